@@ -1,0 +1,55 @@
+Partial Class FrmEmployee
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label6 As Label
+    Friend WithEvents TxtEmployeeNameE As TextBox
+    Friend WithEvents TxtEmployeeNameA As TextBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents CmbQualification As ComboBox
+    Friend WithEvents CmbReligion As ComboBox
+    Friend WithEvents CmbBloodType As ComboBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label87 As Label
+    Friend WithEvents TxtMajor As TextBox
+    Friend WithEvents Label93 As Label
+    Friend WithEvents Label92 As Label
+    Friend WithEvents NumDependents As NumericUpDown
+    Friend WithEvents Label91 As Label
+    Friend WithEvents CmbMaritalStatus As ComboBox
+    Friend WithEvents Label90 As Label
+    Friend WithEvents CmbGender As ComboBox
+    Friend WithEvents CmbNationality As ComboBox
+    Friend WithEvents Label88 As Label
+    Friend WithEvents Label89 As Label
+    Friend WithEvents Label12 As Label
+    Friend WithEvents PCBLog As PictureBox
+    Friend WithEvents Label106 As Label
+    Friend WithEvents TxtEmail As TextBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label39 As Label
+    Friend WithEvents Label16 As Label
+    Friend WithEvents Label28 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents TxtMobile As TextBox
+    Friend WithEvents TxtPhone As TextBox
+    Friend WithEvents TxtAddressE As TextBox
+    Friend WithEvents TxtAddressA As TextBox
+    Friend WithEvents BtnPrint As Button
+    Friend WithEvents BtnUndo As Button
+    Friend WithEvents BtnExit As Button
+    Friend WithEvents BtnDelete As Button
+    Friend WithEvents BtnEdit As Button
+    Friend WithEvents BtnSave As Button
+    Friend WithEvents BtnAddImage As Button
+    Friend WithEvents BtnClear As Button
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents TxtImageLog As TextBox
+    Friend WithEvents BtnFind As Button
+    Friend WithEvents miniToolStrip As ToolStrip
+    Friend WithEvents ToolStripButton1 As ToolStripButton
+    Friend WithEvents ToolStripButton2 As ToolStripButton
+    Friend WithEvents ToolStrip1 As ToolStrip
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label58 As Label
+    Friend WithEvents CmbBranchName As ComboBox
+End Class

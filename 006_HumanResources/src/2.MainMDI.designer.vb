@@ -1,0 +1,4 @@
+Partial Class MainMDI
+    Inherits System.Windows.Forms.Form
+
+End Class

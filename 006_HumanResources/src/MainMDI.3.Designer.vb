@@ -1,0 +1,56 @@
+Partial Class MainMDI
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripSeparator33 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FrmExpriData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator34 As ToolStripSeparator
+    Friend WithEvents FrmDivisonData As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator36 As ToolStripSeparator
+    Friend WithEvents FrmRenwalData As ToolStripMenuItem
+    Friend WithEvents FrmLeaveData As ToolStripMenuItem
+    Friend WithEvents FrmLoansData As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator37 As ToolStripSeparator
+    Friend WithEvents FrmOhdaData As ToolStripMenuItem
+    Friend WithEvents FrmDiscountData As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator40 As ToolStripSeparator
+    Friend WithEvents FrmBounsData As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator41 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator38 As ToolStripSeparator
+    Friend WithEvents FrmLearningData As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator44 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator45 As ToolStripSeparator
+    Friend WithEvents FrmTypeLeave As ToolStripMenuItem
+    Friend WithEvents FrmAramDocme As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator47 As ToolStripSeparator
+    Friend WithEvents FrmTypeBouns As ToolStripMenuItem
+    Friend WithEvents FrmTypeDiscount As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator48 As ToolStripSeparator
+    Friend WithEvents FrmOverTimeData As ToolStripMenuItem
+    Friend WithEvents FrmAbsentData As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator49 As ToolStripSeparator
+    Friend WithEvents FrmSkillsData As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As ToolStripSeparator
+    Friend WithEvents FrmLanagData As ToolStripMenuItem
+    Friend WithEvents FrmStatus As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator39 As ToolStripSeparator
+    Friend WithEvents FrmFamailyData As ToolStripMenuItem
+    Friend WithEvents FrmTicketData As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator50 As ToolStripSeparator
+    Friend WithEvents FrmPoSalartData As ToolStripMenuItem
+    Friend WithEvents FrmPoEmpData As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator43 As ToolStripSeparator
+    Friend WithEvents FrmTypeOhda As ToolStripMenuItem
+    Friend WithEvents FrmRecordComany As ToolStripMenuItem
+    Friend WithEvents نموذجإصداررخصهToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator29 As ToolStripSeparator
+    Friend WithEvents نموذجإصدارتأشيرةسفرToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator26 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator51 As ToolStripSeparator
+    Friend WithEvents نمــوذجنقلكفالهToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ReportAllEmp As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator25 As ToolStripSeparator
+    Friend WithEvents ReportLeave As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator55 As ToolStripSeparator
+    Friend WithEvents ReportLoans As ToolStripMenuItem
+End Class

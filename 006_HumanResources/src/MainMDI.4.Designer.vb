@@ -1,0 +1,55 @@
+Partial Class MainMDI
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents نموذجطلبإجازهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents نموذجطلبسلفهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents نموذجإذنخروجToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents نموذجصرفماليToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ReportStatment As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TsSettingCompany As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportSalaryMonthly As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator68 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TsBalanceCustomer As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FrmSettingPeriod As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FrmAttendancManwal As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator69 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FrmAttendancAuto As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents نموذaجتعيينموظفToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator52 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ReportEvaluationEmp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator71 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents columnHeader1 As System.Windows.Forms.ColumnHeader
+    Private WithEvents columnHeader2 As System.Windows.Forms.ColumnHeader
+    Private WithEvents columnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ToolStripSeparator73 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents مخططوشجرةالموظفينToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator74 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ReportMapLeave As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FrmSettSalaryData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator42 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents تنبيهاتالعهدالمستحقهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents أرصدةالموظفينToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator46 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents بياناتالكفلاءToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator70 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator72 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents نقلملفموظفToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents كشفالتأميناتالاجتماعيهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator76 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents التأميناتالاجتماعيهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator77 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MCountry As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Mcity As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TReportAtomated As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator78 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator79 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AssessmentEmployee As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator80 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AssessmentWorkEmp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportAssessmentEmp As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,54 @@
+Partial Class MainMDI
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripSeparator82 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ReportOfAttendance As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator81 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator83 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExitEmp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MDeviceFP As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator85 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MDocText As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator86 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MFrmOthers As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MAccountBankPaymnet As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MDisSingle As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator88 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MDisMulte As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionSystem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator60 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents إدارةالمــــهــــــامToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents إخـتصاراتالنظامToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator24 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents EnglishLanIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator28 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents تفعـــيلالبـرنامــجToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator56 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents الالـــهالحــــاسبـهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator57 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents أنمـــــاطالنظامToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator75 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents التحويلبينالتواريخToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator84 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MEmails As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenLeave As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Holidays As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FrmReportMoveAllEmp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FrmBankData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FrmReportTikets As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FrmNoOfDaysInYear As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents أغلاقكلالنوافذToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator89 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator91 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FrmAllLantaniaForms As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator92 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FrmBioSense As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FrmLeaveDetials As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator95 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FrmLeaveTotal As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FrmPostDocument As System.Windows.Forms.ToolStripMenuItem
+End Class
