@@ -398,4 +398,88 @@ Partial Public Class ClsClasses
         End Try
     End Function
 
+#Region "Lookups by table and field"
+    ''' <summary>
+    ''' Runs Sql with @V1, @V2 ... bound to Values as nvarchar and returns the first column of the
+    ''' first row, or NoRow when there is none or on error.
+    ''' </summary>
+    Private Function ReadFirst(ByVal Sql As String, ByVal NoRow As Object, ByVal ParamArray Values() As String) As Object
+        ReadFirst = NoRow
+        Try
+            Using SCN As New SqlConnection(SqlConstring), sCmd As New SqlCommand(Sql, SCN)
+                For i As Integer = 0 To Values.Length - 1
+                    sCmd.Parameters.Add("@V" & (i + 1), SqlDbType.NVarChar).Value = Values(i) & ""
+                Next
+                SCN.Open()
+                Using REDA As SqlDataReader = sCmd.ExecuteReader()
+                    If REDA.Read() Then ReadFirst = REDA(0)
+                End Using
+            End Using
+        Catch ex As Exception
+        End Try
+    End Function
+    Public Function GetEnter2(ByVal [TABLE] As String, ByVal [FIELD] As String)
+        Return ReadFirst("SELECT " & [FIELD] & " FROM " & [TABLE], "")
+    End Function
+    Public Function GetEnter4(ByVal [TABLE] As String, ByVal [FIELD] As String, ByVal [FIELD1] As String, ByVal [FIELD2] As String)
+        Return ReadFirst("SELECT " & [FIELD] & " FROM " & [TABLE] & " WHERE " & [FIELD1] & "=@V1", "", [FIELD2])
+    End Function
+    ''' <summary>As GetEnter4, with "" also for a NULL value.</summary>
+    Public Function GetEnter4None(ByVal [TABLE] As String, ByVal [FIELD] As String, ByVal [FIELD1] As String, ByVal [FIELD2] As String) As String
+        Return GetEnter4([TABLE], [FIELD], [FIELD1], [FIELD2]).ToString()
+    End Function
+    Public Function MaxRecord4(ByVal Tab As String, ByVal Filed1 As String, ByVal Filed2 As String, ByVal Value2 As String)
+        Return Val(ReadFirst("select max(" & Filed1 & ") from " & Tab & " where " & Filed2 & "=@V1", 0, Value2).ToString()) + 1
+    End Function
+    Public Function MaxRecord6(ByVal Tab As String, ByVal Filed1 As String, ByVal Filed2 As String, ByVal Value2 As String, ByVal Filed3 As String, ByVal Value3 As String)
+        Return Val(ReadFirst("select max(" & Filed1 & ") from " & Tab & " where " & Filed2 & "=@V1 and " & Filed3 & "=@V2", 0, Value2, Value3).ToString()) + 1
+    End Function
+    Public Function GetCount3(ByVal Tab As String, ByVal Filed1 As String, ByVal Value1 As String) As Integer
+        Return ReadFirst("select count(*) from " & Tab & " where " & Filed1 & "=@V1", 0, Value1)
+    End Function
+    Public Function GetCount5(ByVal Tab As String, ByVal Filed1 As String, ByVal Value1 As String, ByVal Filed2 As String, ByVal Value2 As String) As Integer
+        Return ReadFirst("select count(*) from " & Tab & " where " & Filed1 & "=@V1 and " & Filed2 & "=@V2", 0, Value1, Value2)
+    End Function
+    ''' <summary>Counts the other records (Filed2 not Value2) that hold Value1 in Filed1.</summary>
+    Public Function GetCountNot5(ByVal Tab As String, ByVal Filed1 As String, ByVal Value1 As String, ByVal Filed2 As String, ByVal Value2 As String) As Integer
+        Return ReadFirst("select count(*) from " & Tab & " where " & Filed1 & "=@V1 and " & Filed2 & "<>@V2", 0, Value1, Value2)
+    End Function
+    Public Function GetCountNot9(ByVal Tab As String, ByVal Filed1 As String, ByVal Value1 As String, ByVal Filed2 As String, ByVal Value2 As String, ByVal Filed3 As String, ByVal Value3 As String, ByVal Filed4 As String, ByVal Value4 As String) As Integer
+        Return ReadFirst("select count(*) from " & Tab & " where " & Filed1 & "=@V1 and " & Filed2 & "=@V2 and " & Filed3 & "=@V3 and " & Filed4 & "<>@V4", 0, Value1, Value2, Value3, Value4)
+    End Function
+    ''' <summary>
+    ''' The voucher number (MoveCode) under which the document was posted, 0 when it is not posted.
+    ''' </summary>
+    Public Function DocmentPost(ByVal BrID As String, ByVal FinID As String, ByVal DocNo As String, ByVal GaneralType As String)
+        Return Val(ReadFirst("SELECT MoveCode FROM ViewMovementsEntry WHERE DocNo=@V1 and BranchID=@V2 and FinancialID=@V3 and GaneralType=@V4", 0, DocNo, BrID, FinID, GaneralType).ToString())
+    End Function
+    ''' <summary>
+    ''' Lists Filed1 (shown) and FiledValue (value) of the rows whose SearchFiled starts with
+    ''' ValueIn; further pairs of field and value narrow the rows.
+    ''' </summary>
+    Private Sub SearchTab(ByVal Tab As String, ByVal Filed1 As String, ByVal FiledValue As String, ByVal SearchFiled As String, ByVal ValueIn As String, ByVal COMBO As Object, ByVal ParamArray Pairs() As String)
+        Try
+            Using Cnn As New SqlConnection(SqlConstring)
+                Dim Ad As New SqlDataAdapter("Select " & Filed1 & " ," & FiledValue & " from " & Tab & " where " & SearchFiled & " like @ValueIn + N'%'", Cnn)
+                Ad.SelectCommand.Parameters.AddWithValue("@ValueIn", ValueIn & "")
+                For i As Integer = 0 To Pairs.Length - 1 Step 2
+                    Ad.SelectCommand.CommandText &= " and " & Pairs(i) & "=@P" & i
+                    Ad.SelectCommand.Parameters.AddWithValue("@P" & i, Pairs(i + 1) & "")
+                Next
+                Dim Ds As New DataSet
+                Ad.Fill(Ds, "Tab")
+                COMBO.DataSource = Ds.Tables(0)
+                COMBO.DisplayMember = Filed1
+                COMBO.ValueMember = FiledValue
+            End Using
+        Catch ex As Exception
+        End Try
+    End Sub
+    Public Sub SearchTabNo6(ByVal Tab As String, ByVal Filed1 As String, ByVal FiledValue As String, ByVal SearchFiled As String, ByVal ValueIn As String, ByVal COMBO As Object)
+        SearchTab(Tab, Filed1, FiledValue, SearchFiled, ValueIn, COMBO)
+    End Sub
+    Public Sub SearchTabNo10(ByVal Tab As String, ByVal Filed1 As String, ByVal FiledValue As String, ByVal SearchFiled As String, ByVal ValueIn As String, ByVal Filed2 As String, ByVal Value2 As String, ByVal COMBO As Object, ByVal Filed3 As String, ByVal Value3 As String)
+        SearchTab(Tab, Filed1, FiledValue, SearchFiled, ValueIn, COMBO, Filed2, Value2, Filed3, Value3)
+    End Sub
+#End Region
 End Class

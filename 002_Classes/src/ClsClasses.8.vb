@@ -35,6 +35,57 @@ Partial Public Class ClsClasses
     End Function
 
     ''' <summary>
+    ''' The amount in Arabic words, in riyals and halalas (the Arabic twin of tafketEng). It returns
+    ''' "" for 0 or less.
+    ''' </summary>
+    Public Function tafket(ByVal No As Double) As String
+        If No <= 0 Then Return ""
+        Dim WholePart As Long = CLng(Int(No))
+        Dim FractionPart As Integer = CInt((No - WholePart) * 100)
+        Dim Scales(,) As String = {{"مليون", "مليونان", "ملايين"}, {"ألف", "ألفان", "آلاف"}}
+        Dim Parts As New List(Of String)
+        For i As Integer = 0 To 2
+            Dim G As Integer = CInt(WholePart \ CLng(10 ^ (6 - 3 * i)) Mod 1000)
+            If G = 0 Then Continue For
+            If i = 2 Then
+                Parts.Add(ArabicGroupToWords(G))
+            ElseIf G <= 2 Then
+                Parts.Add(Scales(i, G - 1))
+            Else
+                Parts.Add(ArabicGroupToWords(G) & " " & Scales(i, If(G <= 10, 2, 0)))
+            End If
+        Next
+        Dim Result As String = String.Join(" و ", Parts)
+        If Result <> "" Then Result &= " ريال"
+        If FractionPart > 0 Then
+            If Result <> "" Then Result &= " و "
+            Result &= ArabicGroupToWords(FractionPart) & " هللة"
+        End If
+        Return Result
+    End Function
+
+    ''' <summary>A number from 1 to 999 in Arabic words.</summary>
+    Private Function ArabicGroupToWords(ByVal No As Integer) As String
+        Dim Units() As String = {"", "واحد", "اثنان", "ثلاثة", "أربعة", "خمسة", "ستة", "سبعة", "ثمانية", "تسعة", "عشرة"}
+        Dim Tens() As String = {"", "عشرة", "عشرون", "ثلاثون", "أربعون", "خمسون", "ستون", "سبعون", "ثمانون", "تسعون"}
+        Dim Parts As New List(Of String)
+        If No \ 100 > 0 Then Parts.Add(HundredToWords(No \ 100))
+        Dim R As Integer = No Mod 100
+        If R = 11 Then
+            Parts.Add("أحد عشر")
+        ElseIf R = 12 Then
+            Parts.Add("اثنا عشر")
+        ElseIf R > 12 And R < 20 Then
+            Parts.Add(Units(R - 10) & " عشر")
+        ElseIf R > 10 Then
+            Parts.Add(If(R Mod 10 > 0, Units(R Mod 10) & " و ", "") & Tens(R \ 10))
+        ElseIf R > 0 Then
+            Parts.Add(Units(R))
+        End If
+        Return String.Join(" و ", Parts)
+    End Function
+
+    ''' <summary>
     ''' Returns the value of column Filed1 for the account in the branch and in the current
     ''' ModClasses.FinancialID. It returns 0 when there is no row, when Val finds no leading number,
     ''' or on any error.

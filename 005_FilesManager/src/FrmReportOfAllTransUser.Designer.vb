@@ -58,8 +58,8 @@ Partial Class FrmReportOfAllTransUser
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.CmbUserName = New System.Windows.Forms.ComboBox()
-        Me.DTTo = New Classes.NullableDateTimePicker1()
-        Me.DTFrom = New Classes.NullableDateTimePicker1()
+        Me.DTTo = New Classes.NullableDateTimePicker()
+        Me.DTFrom = New Classes.NullableDateTimePicker()
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -483,8 +483,8 @@ Partial Class FrmReportOfAllTransUser
     Friend WithEvents Label2 As Label
     Friend WithEvents Label3 As Label
     Friend WithEvents DGVINVOICE As DataGridView
-    Friend WithEvents DTFrom As Classes.NullableDateTimePicker1
-    Friend WithEvents DTTo As Classes.NullableDateTimePicker1
+    Friend WithEvents DTFrom As Classes.NullableDateTimePicker
+    Friend WithEvents DTTo As Classes.NullableDateTimePicker
     Friend WithEvents BtnDetails As Button
     Friend WithEvents BtnExit As Button
     Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn

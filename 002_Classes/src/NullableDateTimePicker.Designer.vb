@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class NullableDateTimePicker1
+Partial Class NullableDateTimePicker
     Inherits System.Windows.Forms.UserControl
 
     'UserControl overrides dispose to clean up the component list.
@@ -22,7 +22,7 @@ Partial Class NullableDateTimePicker1
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(NullableDateTimePicker1))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(NullableDateTimePicker))
         Me.MaskedTextBox1 = New System.Windows.Forms.MaskedTextBox()
         Me.TxtMonth = New System.Windows.Forms.TextBox()
         Me.TxtDay = New System.Windows.Forms.TextBox()
@@ -92,7 +92,7 @@ Partial Class NullableDateTimePicker1
         Me.BtnShow.Size = New System.Drawing.Size(25, 26)
         Me.BtnShow.TabIndex = 0
         '
-        'NullableDateTimePicker1
+        'NullableDateTimePicker
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -103,7 +103,7 @@ Partial Class NullableDateTimePicker1
         Me.Controls.Add(Me.TxtDay)
         Me.Controls.Add(Me.TxtYear)
         Me.Controls.Add(Me.MaskedTextBox1)
-        Me.Name = "NullableDateTimePicker1"
+        Me.Name = "NullableDateTimePicker"
         Me.Size = New System.Drawing.Size(113, 24)
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -1,4 +1,4 @@
-Public Class NullableDateTimePicker1
+Public Class NullableDateTimePicker
 
     Public CalendarHelper As New ClsClasses
     Dim CalT As Integer = 0
@@ -507,7 +507,7 @@ Public Class NullableDateTimePicker1
     ''' </summary>
     Protected Class Calendar
         Inherits Form
-        Private MyPicker As NullableDateTimePicker1
+        Private MyPicker As NullableDateTimePicker
         Private WithEvents Label1 As Label
         Private WithEvents label2 As Label
 
@@ -515,7 +515,7 @@ Public Class NullableDateTimePicker1
         Public CalendarHelper As New ClsClasses
         Dim CalT As Integer = 0
 
-        Public Sub New(ByRef Picker As NullableDateTimePicker1)
+        Public Sub New(ByRef Picker As NullableDateTimePicker)
             MyPicker = Picker
             Me.MonthCalendar1 = New MonthCalendar()
             Me.Label1 = New Label
