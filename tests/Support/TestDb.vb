@@ -1,0 +1,50 @@
+Imports Classes
+
+''' <summary>
+''' The test database: created once a run on the SQL Server stand-in (tests/run.sh starts it) from
+''' the program's own script, with its first rows (branch 1, administrator 1, financial year 1).
+''' </summary>
+Public Module TestDb
+    Public Const Name As String = "HRTest"
+    Public Const UserID As String = "1"
+    Public Const BranchID As String = "1"
+    Public Const FinancialID As String = "1"
+    Public ReadOnly ConnectionString As String = "Data Source=127.0.0.1,1433;Initial Catalog=" & Name & ";User ID=sa;Password=sa;connect Timeout=20"
+    Private Created As Boolean
+
+    ''' <summary>Creates the database on first use and sets the Classes session values to it.</summary>
+    Public Sub Use(Optional Language As String = "en-Us")
+        If Not Created Then
+            Using Cn As New SqlConnection(ConnectionString.Replace("Initial Catalog=" & Name, "Initial Catalog=master"))
+                Cn.Open()
+                Run(Cn, "IF EXISTS (SELECT * FROM master..sysdatabases WHERE Name='" & Name & "') DROP DATABASE [" & Name & "]")
+                Run(Cn, "CREATE DATABASE [" & Name & "]")
+            End Using
+            Dim Script = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ScriptBraterixAccounting.sql"))
+            Using Cn As New SqlConnection(ConnectionString)
+                Cn.Open()
+                For Each Batch In Text.RegularExpressions.Regex.Split(Script, "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline Or Text.RegularExpressions.RegexOptions.IgnoreCase)
+                    If Batch.Trim() <> "" Then Run(Cn, Batch)
+                Next
+            End Using
+            Created = True
+        End If
+        Call New ClsClasses().Setvalues(ConnectionString, UserID, BranchID, FinancialID, "True", Language)
+    End Sub
+
+    ''' <summary>Runs SQL on the test database and returns the first value (Nothing for none).</summary>
+    Public Function Scalar(Sql As String, ParamArray Values() As Object) As Object
+        Using Cn As New SqlConnection(ConnectionString), Cmd As New SqlCommand(Sql, Cn)
+            For i = 0 To Values.Length - 1 : Cmd.Parameters.AddWithValue("@p" & i, Values(i)) : Next
+            Cn.Open()
+            Return Cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Sub Run(Cn As SqlConnection, Sql As String)
+        Using Cmd As New SqlCommand(Sql, Cn)
+            Cmd.CommandTimeout = 300
+            Cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+End Module
