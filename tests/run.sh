@@ -7,11 +7,17 @@ export MONO_IOMAP=all
 if ! dotnet build HR.slnx -nologo -clp:ErrorsOnly; then
     echo "build failed"; echo "0 passed, 1 failed"; exit 1
 fi
-SQL=stubs/SqlServer/run.sh
-if [ -x "$SQL" ]; then "$SQL" start || { echo "SQL Server stand-in did not start"; echo "0 passed, 1 failed"; exit 1; }; fi
+if ! dotnet build stubs/SqlServer/SqlServer.vbproj -c Release -nologo -clp:ErrorsOnly; then
+    echo "build failed"; echo "0 passed, 1 failed"; exit 1
+fi
+# The SQL Server stand-in on 127.0.0.1:1433, with a fresh data folder.
+data=$(mktemp -d)
+dotnet stubs/SqlServer/bin/SqlServer.dll 1433 "$data" > obj/sqlserver.log 2>&1 &
+sql=$!
+for i in $(seq 100); do grep -q listening obj/sqlserver.log && break; sleep 0.2; done
 (cd bin && xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe Tests.dll -noappdomain -parallel none -xml ../obj/test-results.xml)
 rc=$?
-if [ -x "$SQL" ]; then "$SQL" stop; fi
+kill $sql; rm -rf "$data"
 python3 - <<'PY'
 import xml.etree.ElementTree as ET
 try:

@@ -543,7 +543,9 @@ Public Class FrmBanksCash
     Private Sub BtnBrowse_Click(sender As Object, e As EventArgs) Handles BtnBrowse.Click
 
         Dim frm As New FrmTreeAccount
+        frm.AccountNo = AccNoR
         frm.ShowDialog()
+        AccNoR = frm.AccountNo
         ' FrmTreeAccount passes its choice back through AccNoR. This is read even if the dialog
         ' was closed without a pick.
         Me.TxtAccountNo.Text = ModBaiscData.AccNoR

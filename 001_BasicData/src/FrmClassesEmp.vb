@@ -74,9 +74,9 @@ Public Class FrmClassesEmp
                 ctl.Text = ""
             End If
             ctl2 = ctl
-            For Each ctl In ctl2.Controls
-                If TypeOf ctl Is TextBox Or TypeOf ctl Is ComboBox Then
-                    ctl.Text = ""
+            For Each ctl3 As Object In ctl2.Controls
+                If TypeOf ctl3 Is TextBox Or TypeOf ctl3 Is ComboBox Then
+                    ctl3.Text = ""
                 End If
             Next
         Next

@@ -362,7 +362,9 @@ Partial Public Class FrmEmployee
     Private Sub BtnBrowse2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBrowse2.Click
         Dim D As New FrmTreeAccount
 
+        D.AccountNo = AccNoR
         D.ShowDialog()
+        AccNoR = D.AccountNo
         TxtAccountNoD.Text = AccNoR
         AccNoR = 0
 
@@ -370,7 +372,9 @@ Partial Public Class FrmEmployee
     Private Sub BtnBrowse3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBrowse3.Click
         Dim D As New FrmTreeAccount
 
+        D.AccountNo = AccNoR
         D.ShowDialog()
+        AccNoR = D.AccountNo
         TxtAccountNoSD.Text = AccNoR
         AccNoR = 0
 
@@ -378,7 +382,9 @@ Partial Public Class FrmEmployee
     Private Sub BtnBrowse4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBrowse4.Click
         Dim D As New FrmTreeAccount
 
+        D.AccountNo = AccNoR
         D.ShowDialog()
+        AccNoR = D.AccountNo
         TxtOh.Text = AccNoR
         AccNoR = 0
 

@@ -83,9 +83,9 @@ Partial Public Class FrmEmployee
                 CmbProfessions.SelectedValue = recbrand.Item("ProfessionsID").ToString
 
 
-                CmbBranchName.SelectedValue = Val(recbrand.Item("BranchID").ToString)
+                CmbBranchName.SelectedValue = CInt(Val(recbrand.Item("BranchID").ToString))
                 FillCostCenter()
-                CmbCostCenter.SelectedValue = Val(recbrand.Item("CostCenterID").ToString)
+                CmbCostCenter.SelectedValue = Val(recbrand.Item("CostCenterID").ToString).ToString
 
                 TxtMajor.Text = recbrand.Item("Major").ToString
                 TxtResidenceNo.Text = recbrand.Item("ResidenceNo").ToString
@@ -109,7 +109,7 @@ Partial Public Class FrmEmployee
                 CmbStatus.SelectedValue = recbrand.Item("Status").ToString
 
 
-                CmbBank.SelectedValue = Val(recbrand.Item("BankName").ToString)
+                CmbBank.SelectedValue = Val(recbrand.Item("BankName").ToString).ToString
                 TxtAccNo.Text = recbrand.Item("BankAccountNo").ToString
 
                 TxtAccountNoD.Text = recbrand.Item("AccIDDe").ToString

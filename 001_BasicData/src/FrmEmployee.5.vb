@@ -370,10 +370,9 @@ Partial Public Class FrmEmployee
     Private Sub DTPHireDate_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
     End Sub
     ''' <summary>
-    ''' This handler has no Handles clause, so Enter on the hire date only moves to the branch if it
-    ''' is wired up elsewhere.
+    ''' Enter on the hire date moves on to the branch.
     ''' </summary>
-    Private Sub DTPHireDate_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DTPHireDate_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DTPHireDate.KeyUp
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
@@ -471,7 +470,9 @@ Partial Public Class FrmEmployee
     Private Sub BtnBrowse5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBrowse5.Click
         Dim fr As FrmTreeAccount
         fr = New FrmTreeAccount
+        fr.AccountNo = AccNoR
         fr.ShowDialog()
+        AccNoR = fr.AccountNo
         TxtAccountNoLoans.Text = AccNoR
         ' Resetting to 0 keeps one pick from carrying over into the next browse. If the dialog
         ' leaves AccNoR unchanged, the box shows 0.

@@ -88,7 +88,7 @@ Partial Public Class FrmFormsOthers
             End If
         End If
     End Sub
-    Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         BTNSAVEANDUPDATERECORD()
     End Sub
     Public Function Validations() As Boolean

@@ -205,7 +205,7 @@ Partial Public Class FrmFormsOthers
         ToolStripButton5_Click(sender, e)
     End Sub
 
-    Private Sub SelectAllToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub SelectAllToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SelectAllToolStripMenuItem.Click
         Try
             TxtNotes.SelectAll
         Catch ex As Exception
@@ -213,19 +213,19 @@ Partial Public Class FrmFormsOthers
         End Try
     End Sub
 
-    Private Sub CopyToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub CopyToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CopyToolStripMenuItem.Click
         ToolStripButton1_Click(sender, e)
     End Sub
 
-    Private Sub CutToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub CutToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CutToolStripMenuItem.Click
         ToolStripButton2_Click(sender, e)
     End Sub
 
-    Private Sub PasteToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PasteToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PasteToolStripMenuItem.Click
         ToolStripButton3_Click(sender, e)
     End Sub
 
-    Private Sub InsertImageToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub InsertImageToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles InsertImageToolStripMenuItem.Click
         OpenFileDialog1.Title = Clsmain.GetMsg("AddImage")
         OpenFileDialog1.DefaultExt = "rtf"
         OpenFileDialog1.Filter = "Bitmap Files|*.bmp|JPEG Files|*.jpg|GIF Files|*.gif"
@@ -253,7 +253,7 @@ Partial Public Class FrmFormsOthers
         End Try
     End Sub
 
-    Private Sub SelectFontToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub SelectFontToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SelectFontToolStripMenuItem.Click
         On Error Resume Next
         ' A selection with mixed fonts opens the dialog with its default font instead of a font
         ' taken from the text.
@@ -268,7 +268,7 @@ Partial Public Class FrmFormsOthers
         End If
     End Sub
 
-    Private Sub FontColorToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub FontColorToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FontColorToolStripMenuItem.Click
         On Error Resume Next
 
         ' The dialog starts from the control's ForeColor, not the colour of the current selection.
@@ -278,19 +278,19 @@ Partial Public Class FrmFormsOthers
         End If
     End Sub
 
-    Private Sub BoldToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BoldToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles BoldToolStripMenuItem.Click
         tbrBold_Click(sender, e)
     End Sub
 
-    Private Sub ItalicToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ItalicToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ItalicToolStripMenuItem.Click
         tbrItalic_Click(sender, e)
     End Sub
 
-    Private Sub UnderlineToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub UnderlineToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles UnderlineToolStripMenuItem.Click
         tbrUnderline_Click(sender, e)
     End Sub
 
-    Private Sub NormalToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub NormalToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles NormalToolStripMenuItem.Click
         On Error Resume Next
 
         If TxtNotes.SelectionFont Is Nothing Then
@@ -304,7 +304,7 @@ Partial Public Class FrmFormsOthers
         End If
     End Sub
 
-    Private Sub PageColorToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PageColorToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PageColorToolStripMenuItem.Click
         On Error Resume Next
 
         ColorDialog1.Color = TxtNotes.BackColor
@@ -313,50 +313,50 @@ Partial Public Class FrmFormsOthers
         End If
     End Sub
 
-    Private Sub LeftToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub LeftToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles LeftToolStripMenuItem.Click
         tbrLeft_Click(sender, e)
     End Sub
 
-    Private Sub CenterToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub CenterToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CenterToolStripMenuItem.Click
         tbrCenter_Click(sender, e)
     End Sub
 
-    Private Sub RightToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub RightToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RightToolStripMenuItem.Click
         tbrRight_Click(sender, e)
     End Sub
 
-    Private Sub AddBulletsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub AddBulletsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AddBulletsToolStripMenuItem.Click
         ' BulletIndent is set before bullets are switched on so the new bullets get the 10-pixel
         ' indent.
         TxtNotes.BulletIndent = 10
         TxtNotes.SelectionBullet = True
     End Sub
 
-    Private Sub RemoveBulletsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub RemoveBulletsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RemoveBulletsToolStripMenuItem.Click
         TxtNotes.SelectionBullet = False
     End Sub
 
-    Private Sub mnuIndent0_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuIndent0_Click(sender As System.Object, e As System.EventArgs) Handles mnuIndent0.Click
         TxtNotes.SelectionIndent = 0
     End Sub
 
-    Private Sub mnuIndent5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuIndent5_Click(sender As System.Object, e As System.EventArgs) Handles mnuIndent5.Click
         TxtNotes.SelectionIndent = 5
     End Sub
 
-    Private Sub mnuIndent10_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuIndent10_Click(sender As System.Object, e As System.EventArgs) Handles mnuIndent10.Click
         TxtNotes.SelectionIndent = 10
     End Sub
 
-    Private Sub mnuIndent15_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuIndent15_Click(sender As System.Object, e As System.EventArgs) Handles mnuIndent15.Click
         TxtNotes.SelectionIndent = 15
     End Sub
 
-    Private Sub mnuIndent20_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuIndent20_Click(sender As System.Object, e As System.EventArgs) Handles mnuIndent20.Click
         TxtNotes.SelectionIndent = 20
     End Sub
 
-    Private Sub BtnEdit_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtnEdit_Click(sender As System.Object, e As System.EventArgs) Handles BtnEdit.Click
         BTNUPDATERECORD()
     End Sub
 
@@ -373,7 +373,7 @@ Partial Public Class FrmFormsOthers
         BtnEnableFalse()
     End Sub
 
-    Private Sub BtnUndo_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtnUndo_Click(sender As System.Object, e As System.EventArgs) Handles BtnUndo.Click
         BTNUNDORECORD()
     End Sub
 
@@ -381,11 +381,11 @@ Partial Public Class FrmFormsOthers
         BTNENABLEDTRUE()
     End Sub
 
-    Private Sub BtnExit_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtnExit_Click(sender As System.Object, e As System.EventArgs) Handles BtnExit.Click
         Me.Close()
     End Sub
 
-    Private Sub BtnDelete_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtnDelete_Click(sender As System.Object, e As System.EventArgs) Handles BtnDelete.Click
         DELETEDRECORD()
     End Sub
 
@@ -449,7 +449,7 @@ Partial Public Class FrmFormsOthers
 
     End Function
 
-    Private Sub BtnNew_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtnNew_Click(sender As System.Object, e As System.EventArgs) Handles BtnNew.Click
         BTNADDRECORD()
     End Sub
 
@@ -554,7 +554,7 @@ Partial Public Class FrmFormsOthers
     Private Sub TEXTBOX4_TextChanged(sender As System.Object, e As System.EventArgs) Handles TxtNotes.TextChanged
     End Sub
 
-    Private Sub BtnSend_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtnSend_Click(sender As System.Object, e As System.EventArgs) Handles BtnSend.Click
         ' Sending stops early when no sender account is stored or when no recipient was picked in
         ' the search dialog.
         If Clsmain.GetEnter2("EmailSettings", "UserName") = "" Then
@@ -687,11 +687,11 @@ Partial Public Class FrmFormsOthers
 
 #Region "Field In File"
 
-    Private Sub CmbNameForm_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub CmbNameForm_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles CmbNameForm.SelectedIndexChanged
 
     End Sub
 
-    Private Sub CmbNameForm_SelectionChangeCommitted(sender As Object, e As System.EventArgs)
+    Private Sub CmbNameForm_SelectionChangeCommitted(sender As Object, e As System.EventArgs) Handles CmbNameForm.SelectionChangeCommitted
         Try
             ShowConData(CmbNameForm.SelectedValue)
         Catch ex As Exception
@@ -749,7 +749,7 @@ Partial Public Class FrmFormsOthers
 
     End Function
 
-    Private Sub EmpID_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub EmpID_Click(sender As System.Object, e As System.EventArgs) Handles EmpID1.Click
         ' Inserting at SelectedText puts the token at the caret and replaces any selected text.
         TxtNotes.SelectedText = GetMnue(1)
         TxtNotes.Refresh()

@@ -251,7 +251,7 @@ Partial Public Class FrmSettlement
         End Try
     End Function
 
-    Private Sub TxtBranchPhone_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TxtBranchPhone_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtBasicSalary.KeyPress, TxtHostP.KeyPress, TxtHousAllow.KeyPress, TxtOtherAllow.KeyPress, TxtSettAmount.KeyPress, TxtSocialInsurance.KeyPress, TxtTransAllow.KeyPress
         ' Lets through Enter (13), NUL (0), Backspace (8) and digits; every other key is
         ' discarded.
         If Asc(e.KeyChar) <> 13 AndAlso Asc(e.KeyChar) <> 0 AndAlso Asc(e.KeyChar) <> 8 AndAlso Not IsNumeric(e.KeyChar) Then e.Handled = True

@@ -95,7 +95,7 @@ Public Class FrmTreeAccount
         Clsmain.BuildNodes(trNode)
     End Sub
 
-    Public Function SearchTabNo(ByVal Filed1 As String, ByVal FiledValueIn As String, ByVal ValueIn As String, ByVal COMBO) As Object
+    Public Function SearchTabNo(ByVal Filed1 As String, ByVal FiledValueIn As String, ByVal ValueIn As String, ByVal COMBO As Object) As Object
         Try
             Dim Ds As New DataSet
             Dim Cnn As New SqlConnection
@@ -175,6 +175,17 @@ Public Class FrmTreeAccount
     Public Sub getAcc(ByVal FrmR As String)
         Frmv = FrmR
     End Sub
+    ''' <summary>
+    ''' The account chosen in the tree (ModAccounting.AccNoR), for callers in other parts.
+    ''' </summary>
+    Public Property AccountNo As String
+        Get
+            Return AccNoR
+        End Get
+        Set(ByVal value As String)
+            AccNoR = value
+        End Set
+    End Property
     Private Sub ListBoxSeach_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBoxSeach.SelectedIndexChanged
         Try
             ' Passes the AccID value and the displayed name, which together rebuild the node

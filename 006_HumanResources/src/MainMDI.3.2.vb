@@ -102,13 +102,13 @@ Partial Public Class MainMDI
 
             Else
 
-                mesg = MessageBox.Show(GetMsg("ExitSystemN"), GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Information)
+                mesg = MessageBox.Show(Clsmain.GetMsg("ExitSystemN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Information)
             End If
             If mesg = vbYes Then
 
                 Backup()
 
-                SaveAllTransfer("HR خروج المستخدم", -1, 2, UserLoginID, BranchID)
+                Clsmain.SaveAllTransfer("HR خروج المستخدم", -1, 2, UserLoginID, BranchID)
             Else
                 ' Cancelling keeps the main window and its child windows open when the user
                 ' answers No.
@@ -117,7 +117,7 @@ Partial Public Class MainMDI
 
 
         ElseIf Ba = "1" Then
-            SaveAllTransfer("HR خروج المستخدم", -1, 2, UserLoginID, BranchID)
+            Clsmain.SaveAllTransfer("HR خروج المستخدم", -1, 2, UserLoginID, BranchID)
             Environment.Exit(0)
         End If
 
@@ -143,7 +143,7 @@ Partial Public Class MainMDI
             If inf.Read Then
                 Dim messg As String
 
-                messg = MessageBox.Show(GetMsg("BackuPdataN"), GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+                messg = MessageBox.Show(Clsmain.GetMsg("BackuPdataN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
                 If messg = vbYes Then
                     If System.IO.Directory.Exists(inf(0).ToString) Then

@@ -55,7 +55,7 @@ Partial Public Class MainMDI
     ''' </summary>
     Public Sub ExitCurrentUser()
         Me.Hide()
-        SaveAllTransfer("HR خروج المستخدم", -1, 2, UserLoginID, BranchID)
+        Clsmain.SaveAllTransfer("HR خروج المستخدم", -1, 2, UserLoginID, BranchID)
         Dim frm As New FrmLogin
         frm.ShowDialog()
     End Sub
@@ -77,7 +77,7 @@ Partial Public Class MainMDI
     Public Sub ScriptUpdate()
 
         ' 6 is the value of DialogResult.Yes, so only Yes opens the maintenance progress form.
-        Dim Mess As String = MessageBox.Show(GetMsg("MantanDataBase"), GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
+        Dim Mess As String = MessageBox.Show(Clsmain.GetMsg("MantanDataBase"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
         If Mess = 6 Then
             Dim frm As New FilesManager.FrmProgressBackup
             frm.TR = "M"
@@ -123,7 +123,7 @@ Partial Public Class MainMDI
     Private Sub SHOWPHOTOLOGO()
         Try
             ' Val gives 0 for non-numeric text, so such a count also falls through to the file.
-            If Val(MaxAccount("SELECT count(*) FROM LogoHR")) <> 0 Then
+            If Val(Clsmain.MaxAccount("SELECT count(*) FROM LogoHR")) <> 0 Then
                 SHOWPHOTO()
             Else
                 Dim Path As String = Application.StartupPath & "\BG_In_HR.jpg"
@@ -145,19 +145,19 @@ Partial Public Class MainMDI
 
         End If
         My.Application.ChangeUICulture(currentLanguage)
-        TsBranchNameR.Text = GetEnter6("BranchsAndWarehouse", "BWBrWaName", "BWCode", BranchID, "BWType", 0)
-        TsUserNameR.Text = GetEnter4("UsersData", "UserName", "UserID", UserLoginID)
+        TsBranchNameR.Text = Clsmain.GetEnter6("BranchsAndWarehouse", "BWBrWaName", "BWCode", BranchID, "BWType", 0)
+        TsUserNameR.Text = Clsmain.GetEnter4("UsersData", "UserName", "UserID", UserLoginID)
         SHOWPHOTOLOGO()
         SelectMsg()
         ShowLantania()
         ' SetThisFormPermissions reads this value, so it must be loaded first.
-        PermissionString = GetEnter6("UserDataPermissionHR", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
+        PermissionString = Clsmain.GetEnter6("UserDataPermissionHR", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
         SetThisFormPermissions()
         Lantania()
         Dim dateo = DateTime.Now
         ' Both calendar labels come from the same instant, so they always show the same day.
-        TsDateM.Text = ConvertDateCalendar(dateo, "Gregorian", "ar-Sa")
-        TsDateH.Text = ConvertDateCalendar(dateo, "Hijri", "ar-Sa")
+        TsDateM.Text = Clsmain.ConvertDateCalendar(dateo, "Gregorian", "ar-Sa")
+        TsDateH.Text = Clsmain.ConvertDateCalendar(dateo, "Hijri", "ar-Sa")
     End Sub
     ''' <summary>
     ''' Checks passports, contracts, company records, custody and leave in that order. The first
@@ -171,22 +171,22 @@ Partial Public Class MainMDI
         Try
             ' PP is the day count for this alert. If it is not numeric text, CInt throws and only
             ' this check is skipped.
-            Dim PP As String = GetEnter4("SettingSystemHR", "AramPossPortDay", "AramPossPortCh", "True")
+            Dim PP As String = Clsmain.GetEnter4("SettingSystemHR", "AramPossPortDay", "AramPossPortCh", "True")
 
-            If GetEnter2("SettingSystemHR", "TypeCalendarNo") = "0" Then
+            If Clsmain.GetEnter2("SettingSystemHR", "TypeCalendarNo") = "0" Then
                 ' DD is today plus PP days as yyyy/MM/dd text. For example, PP = 30 gives the date
                 ' 30 days ahead.
                 DD = Format(DateAdd("D", CInt(PP), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd")
             Else
                 ' When TypeCalendarNo is not "0", DD is passed through ConvertDateCalendar before
                 ' being used in the query.
-                DD = ConvertDateCalendar(CDate(Format(DateAdd("D", CInt(PP), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd")), "Gregorian", "ar-Sa")
+                DD = Clsmain.ConvertDateCalendar(CDate(Format(DateAdd("D", CInt(PP), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd")), "Gregorian", "ar-Sa")
             End If
 
             ' The IN list holds the latest end date of every employee and type pair. A row
             ' therefore counts when its date equals any such maximum, so earlier renewals are
             ' usually excluded.
-            Dim CountN As String = MaxAccount("Select count(*) as P from ViewPassport where Active =0 and EndNewDateG <='" & DD & "' and EndNewDateG in (select DISTINCT max(EndNewDateG) from ViewPassport group by  EmployeeCode,TypeID)")
+            Dim CountN As String = Clsmain.MaxAccount("Select count(*) as P from ViewPassport where Active =0 and EndNewDateG <='" & DD & "' and EndNewDateG in (select DISTINCT max(EndNewDateG) from ViewPassport group by  EmployeeCode,TypeID)")
             ' CountN is text compared with a number. A non-numeric result throws and is caught.
             If CountN <> 0 Then
                 Dim frm As New FrmLantania
@@ -200,10 +200,10 @@ Partial Public Class MainMDI
 
 
         Try
-            Dim PP As String = GetEnter4("SettingSystemHR", "AramConDay", "AramConCh", "True")
+            Dim PP As String = Clsmain.GetEnter4("SettingSystemHR", "AramConDay", "AramConCh", "True")
             ' The correlated subquery keeps only each employee's latest contract. Unlike the
             ' passport and record checks, the date here is never calendar-converted.
-            Dim CountN As String = MaxAccount("SELECT count(*) as C FROM dbo.ViewContract WHERE Active=0 and (ContractEnd IN (SELECT  MAX(ContractEnd) AS DE FROM  dbo.ViewContract AS ViewContract_1 WHERE    (EmployeeCode = dbo.ViewContract.EmployeeCode))) and ContractEnd <='" & Format(DateAdd("D", CInt(PP), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd") & "'")
+            Dim CountN As String = Clsmain.MaxAccount("SELECT count(*) as C FROM dbo.ViewContract WHERE Active=0 and (ContractEnd IN (SELECT  MAX(ContractEnd) AS DE FROM  dbo.ViewContract AS ViewContract_1 WHERE    (EmployeeCode = dbo.ViewContract.EmployeeCode))) and ContractEnd <='" & Format(DateAdd("D", CInt(PP), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd") & "'")
             If CountN <> 0 Then
                 Dim frm As New FrmLantania
                 frm.MdiParent = Me
@@ -215,15 +215,15 @@ Partial Public Class MainMDI
         End Try
 
         Try
-            Dim PP As String = GetEnter4("SettingSystemHR", "AramDocumentDay", "AramDocumentCh", "True")
-            If GetEnter2("SettingSystemHR", "TypeCalendarNo") = "0" Then
+            Dim PP As String = Clsmain.GetEnter4("SettingSystemHR", "AramDocumentDay", "AramDocumentCh", "True")
+            If Clsmain.GetEnter2("SettingSystemHR", "TypeCalendarNo") = "0" Then
                 DD = Format(DateAdd("D", CInt(PP), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd")
             Else
-                DD = ConvertDateCalendar(CDate(Format(DateAdd("D", CInt(PP), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd")), "Gregorian", "ar-Sa")
+                DD = Clsmain.ConvertDateCalendar(CDate(Format(DateAdd("D", CInt(PP), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd")), "Gregorian", "ar-Sa")
             End If
             ' Company records have no Active filter. Only the latest end date per TypeRecord is
             ' considered.
-            Dim CountN As String = MaxAccount("Select count(*) as D from dbo.RecordsCompany where EndNewDateG <='" & DD & "' and EndNewDateG in (select DISTINCT max(EndNewDateG) from dbo.RecordsCompany group by TypeRecord)")
+            Dim CountN As String = Clsmain.MaxAccount("Select count(*) as D from dbo.RecordsCompany where EndNewDateG <='" & DD & "' and EndNewDateG in (select DISTINCT max(EndNewDateG) from dbo.RecordsCompany group by TypeRecord)")
             If CountN <> 0 Then
                 Dim frm As New FrmLantania
                 frm.MdiParent = Me
@@ -234,10 +234,10 @@ Partial Public Class MainMDI
         Catch ex As Exception
         End Try
         Try
-            Dim PP As String = GetEnter4("SettingSystemHR", "AramDocumentOhda", "AramOhdCh", "True")
+            Dim PP As String = Clsmain.GetEnter4("SettingSystemHR", "AramDocumentOhda", "AramOhdCh", "True")
             ' Custody looks back rather than ahead. With PP = 7, it counts unreturned items with
             ' ReDate on or after 7 days ago.
-            Dim CountN As String = MaxAccount("SELECT count(*) as O  FROM dbo.ViewOhda WHERE Active=0 and  ReDate >='" & Format(DateAdd("D", CInt(-PP), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd") & "' and RetOhdaDone='False'")
+            Dim CountN As String = Clsmain.MaxAccount("SELECT count(*) as O  FROM dbo.ViewOhda WHERE Active=0 and  ReDate >='" & Format(DateAdd("D", CInt(-PP), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd") & "' and RetOhdaDone='False'")
 
             If CountN <> 0 Then
                 Dim frm As New FrmLantania
@@ -250,10 +250,10 @@ Partial Public Class MainMDI
         End Try
 
         Try
-            Dim PP As String = GetEnter4("SettingSystemHR", "AramLeaveDay", "AramLeaveCh", "True")
+            Dim PP As String = Clsmain.GetEnter4("SettingSystemHR", "AramLeaveDay", "AramLeaveCh", "True")
             ' Leave ending from today up to, but not including, today plus PP days. With PP = 5,
             ' today through the fourth day ahead count.
-            Dim CountN As String = MaxAccount("Select count(*) as L from ViewLeave where Active=0 and RetLeaveDone='False' and LeaveEnd <'" & Format(DateAdd("D", CInt(PP), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd") & "' and LeaveEnd>='" & Format(Now, "yyyy/MM/dd") & "'")
+            Dim CountN As String = Clsmain.MaxAccount("Select count(*) as L from ViewLeave where Active=0 and RetLeaveDone='False' and LeaveEnd <'" & Format(DateAdd("D", CInt(PP), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd") & "' and LeaveEnd>='" & Format(Now, "yyyy/MM/dd") & "'")
             If CountN <> 0 Then
                 Dim frm As New FrmLantania
                 frm.MdiParent = Me
@@ -269,14 +269,14 @@ Partial Public Class MainMDI
         Try
 
             If Tdemo = 0 Then
-                Me.Text = GetMsg("HeaderRepN") & " | " & GetMsg("DemoN") & " | " & DBName & " : " & GetMsg("FileNameN") & "  "
+                Me.Text = Clsmain.GetMsg("HeaderRepN") & " | " & Clsmain.GetMsg("DemoN") & " | " & DBName & " : " & Clsmain.GetMsg("FileNameN") & "  "
             ElseIf Tdemo = 2 Then
-                Me.Text = GetMsg("HeaderRepN") & " | " & GetMsg("DemoNE") & " | " & DBName & " : " & GetMsg("FileNameN") & "  "
+                Me.Text = Clsmain.GetMsg("HeaderRepN") & " | " & Clsmain.GetMsg("DemoNE") & " | " & DBName & " : " & Clsmain.GetMsg("FileNameN") & "  "
                 Dim frmA As New FrmRegisteration
                 frmA.MdiParent = Me
                 frmA.Show()
             Else
-                Me.Text = GetMsg("HeaderRepN") & " | " & DBName & " || " & GetMsg("FileNameN") & "  "
+                Me.Text = Clsmain.GetMsg("HeaderRepN") & " | " & DBName & " || " & Clsmain.GetMsg("FileNameN") & "  "
             End If
         Catch ex As Exception
         End Try
@@ -416,7 +416,7 @@ Partial Public Class MainMDI
 
         ' These three items ignore PermissionString and are enabled only for a user whose TypeUser
         ' is "0".
-        If GetCount5("UsersData", "UserID", UserLoginID, "TypeUser", "0") > 0 Then
+        If Clsmain.GetCount5("UsersData", "UserID", UserLoginID, "TypeUser", "0") > 0 Then
 
 
             MEmails.Enabled = True

@@ -88,14 +88,14 @@ Partial Public Class MainMDI
             ' this method the name means the new form, not the menu item. The handlers for
             ' contract types, contract status, leave types, alert screens, bonus types and
             ' discount types follow the same pattern.
-            Dim FrmAddEmp As New FrmAddEmp
+            Dim FrmAddEmp As New FrmEmployee
 
             If NOtOpen(FrmAddEmp.Name) = False Then
                 FrmAddEmp.MdiParent = Me
                 Me.WindowState = FormWindowState.Maximized
                 FrmAddEmp.Show()
             Else
-                Call ISMDIChiled("FrmAddEmp")
+                Call ISMDIChiled("FrmEmployee")
 
 
             End If
@@ -156,7 +156,7 @@ Partial Public Class MainMDI
         Try
             Dim di As New DirectoryInfo(Path)
             Dim FI As New List(Of FileInfo)
-            For Each filter In FilterList
+            For Each filter As String In FilterList
                 FI.AddRange(di.GetFiles(filter))
             Next
             Return FI

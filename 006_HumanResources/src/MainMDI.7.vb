@@ -297,6 +297,12 @@ Partial Public Class MainMDI
         End Try
     End Sub
 
+    Private Sub MDeviceTremianl_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MDeviceFP.Click
+        Dim frm As New SettingSystem.FrmFingerprintDevices
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
     Private Sub MDocText_Click(sender As Object, e As EventArgs) Handles MDocText.Click
         Dim frm As New FrmAttendanceNotes
         frm.MdiParent = Me

@@ -1,6 +1,5 @@
 Imports System.Data.SqlClient
 
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class MainMDI
     Inherits System.Windows.Forms.Form
 

@@ -4,6 +4,8 @@ Imports System.Threading
 Imports Classes
 Imports Microsoft.Win32
 Imports Newtonsoft.Json
+Imports System.IO
+Imports Microsoft.SqlServer.Management.Smo
 
 Module ModInventory_Account
     Public Const SqlConnectionString As String = "Server=(local);DataBase=;Integrated Security=SSPI"
@@ -101,6 +103,71 @@ Module ModInventory_Account
         End Try
     End Function
 
+    Private Sub CreateDatabase()
+        ' Doubling "]" keeps the name inside the brackets; DROP and CREATE cannot take the name as
+        ' a parameter, but the EXISTS lookup does through @Name.
+        Dim QuotedName As String = "[" + Replace(DBName, "]", "]]") + "]"
+        ' Any existing database with this name is dropped before it is recreated, so its data is
+        ' lost.
+        Dim sqlText As String = _
+      "IF EXISTS (SELECT * FROM master..sysdatabases WHERE Name = @Name)" + ControlChars.NewLine + _
+      "DROP DATABASE " + QuotedName + ControlChars.NewLine + _
+      "CREATE DATABASE " + QuotedName + ""
+
+        Try
+            ' As Sqlconstring: Windows login only when AppTyp is 0, else the SQL login from the registry.
+            Dim connection As New SqlConnection("Server=" + DbPath.Trim() + ";DataBase=;" + If(AppTyp = 0, "Integrated Security=SSPI", "User ID=" + UserIdRemote + ";Password=" + UserPasswordRemote))
+            Dim cmd As New SqlCommand(sqlText, connection)
+            cmd.Parameters.AddWithValue("@Name", If(DBName, ""))
+            connection.Open()
+            cmd.ExecuteNonQuery()
+            connection.Close()
+        Catch ex As SqlException
+            MsgBox(ex.Message, , "SQL Exception Error")
+        Catch ex As Exception
+            MsgBox(ex.Message, , "Connection failed.")
+        End Try
+    End Sub
+
+    Public Sub Script()
+        Dim SqlFile As String
+
+        Try
+            If File.Exists(Application.StartupPath + "\ScriptBraterixAccounting.sql") Then
+                ' CreateDatabase reports its own errors in a message box, so the script still runs
+                ' after a failed create.
+                CreateDatabase()
+                SqlFile = Application.StartupPath + "\ScriptBraterixAccounting.sql"
+                ExecuteSqlScriptsWithOsql(DbPath, True, "", "", SqlFile)
+                ' Deleting the script makes this run once. Script errors are swallowed inside
+                ' ExecuteSqlScriptsWithOsql, so the file is deleted even when the script fails.
+                Kill(Application.StartupPath + "\ScriptBraterixAccounting.sql")
+            Else
+                Exit Sub
+            End If
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Public Sub ExecuteSqlScriptsWithOsql(ByVal SrvName As String, ByVal isWinAuth As Boolean, _
+                          ByVal login As String, ByVal pwd As String, _
+                          ByVal ParamArray scriptFiles() As String)
+        Dim ssrv As New Server(SrvName)
+        Dim sr As StreamReader
+        Try
+            Dim db As Database = ssrv.Databases("" + DBName + "")
+            sr = File.OpenText(scriptFiles(0).ToString)
+            Dim strScript As String = sr.ReadToEnd()
+            db.ExecuteNonQuery(strScript)
+            sr.Close()
+        Catch ex As Exception
+            If sr IsNot Nothing Then sr.Close()
+        Finally
+
+        End Try
+
+    End Sub
     Friend Sub SetDbPath()
         Try
             Dim R As New ClsClasses

@@ -1,7 +1,8 @@
 Imports Classes
 
 ''' <summary>
-''' The test database: created once a run on the SQL Server stand-in (tests/run.sh starts it) from
+''' The test database: created once a run on the SQL Server stand-in (tests/run.sh starts it on port
+''' 1433; HR_SQL_PORT names another) from
 ''' the program's own script, with its first rows (branch 1, administrator 1, financial year 1).
 ''' </summary>
 Public Module TestDb
@@ -9,7 +10,7 @@ Public Module TestDb
     Public Const UserID As String = "1"
     Public Const BranchID As String = "1"
     Public Const FinancialID As String = "1"
-    Public ReadOnly ConnectionString As String = "Data Source=127.0.0.1,1433;Initial Catalog=" & Name & ";User ID=sa;Password=sa;connect Timeout=20"
+    Public ReadOnly ConnectionString As String = "Data Source=127.0.0.1," & If(Environment.GetEnvironmentVariable("HR_SQL_PORT"), "1433") & ";Initial Catalog=" & Name & ";User ID=sa;Password=sa;connect Timeout=20"
     Private Created As Boolean
 
     ''' <summary>Creates the database on first use and sets the Classes session values to it.</summary>

@@ -1,0 +1,12 @@
+''' <summary>
+''' Screen not yet written: the class the main window opens (Custody orders), with only what its callers use, so that
+''' the menu compiles and opens an empty window. The screen itself comes with an issue of its own.
+''' </summary>
+Public Class FrmOhdaOrder
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        Me.Name = "FrmOhdaOrder"
+        Me.Text = "Custody orders"
+    End Sub
+End Class
