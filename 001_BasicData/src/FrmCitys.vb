@@ -61,7 +61,7 @@ Public Class FrmCitys
         CLEARDATA()
         SetEditing(True)
         TxtTypeNo.Text = Clsmain.MaxRecord2("Cities", "CityID")
-        CmbCountry.SelectedValue = 0
+        CmbCountry.SelectedValue = "0"
         TxtNameArb.Focus()
     End Sub
     Private Sub BtnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEdit.Click

@@ -508,7 +508,7 @@ Public Class FrmExperience
                     Clsmain.FILLCOMBOBOX6("Cities", "CityNameEng", "CityID", "CountryID", CmbCountry.SelectedValue, CmbCity)
 
                 End If
-                CmbCity.SelectedValue = dr("CityID").ToString
+                CmbCity.SelectedValue = dr("CityID")
 
                 CmbJobDepartment.SelectedValue = dr("DepartmentID").ToString
                 TxtWorkComp.Text = dr("WorkInCompany").ToString

@@ -300,7 +300,7 @@ Partial Public Class FrmFormsOthers
 
         Clsmain.filldataset(CmbNameForm, dataSet, strsql, "2")
 
-        CmbNameForm.SelectedValue = 0
+        CmbNameForm.SelectedValue = "0"
     End Sub
     Private Sub tbrBold_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbrBold.Click
         On Error Resume Next

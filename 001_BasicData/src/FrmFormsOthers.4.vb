@@ -460,7 +460,7 @@ Partial Public Class FrmFormsOthers
         ' The new ID is taken from ClsClasses for the OthersForms table and ID column before the
         ' form is cleared of its combo value and text.
         TxtID.Text = Clsmain.MaxRecord2("OthersForms", "ID")
-        CmbNameForm.SelectedValue = 0
+        CmbNameForm.SelectedValue = "0"
         TxtNotes.Text = ""
     End Sub
 

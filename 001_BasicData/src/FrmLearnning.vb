@@ -450,7 +450,7 @@ Public Class FrmLearnning
                 Else
                     Clsmain.FILLCOMBOBOX6("Cities", "CityNameEng", "CityID", "CountryID", CmbCountry.SelectedValue, CmbCity)
                 End If
-                CmbCity.SelectedValue = Dr("CityID").ToString
+                CmbCity.SelectedValue = Dr("CityID")
                 TxtWorkComp.Text = Dr("WorkInCompany").ToString
             End If
 

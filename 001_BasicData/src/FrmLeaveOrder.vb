@@ -861,7 +861,10 @@ Public Class FrmLeaveOrder
         End Select
     End Sub
 
-    Private Sub DTLeaveStart_TextChanged(sender As Object, e As EventArgs) Handles DTLeaveStart.TextChanged, DtRetLeave.TextChanged, DTPLeaveEnd.TextChanged
+    ''' <summary>
+    ''' Joined to ValueChanged as well: Mono's DateTimePicker raises no TextChanged when its date changes.
+    ''' </summary>
+    Private Sub DTLeaveStart_TextChanged(sender As Object, e As EventArgs) Handles DTLeaveStart.TextChanged, DtRetLeave.TextChanged, DTPLeaveEnd.TextChanged, DTLeaveStart.ValueChanged, DtRetLeave.ValueChanged, DTPLeaveEnd.ValueChanged
         ' Recalculates only while editing, so loading a saved order into the pickers leaves the
         ' stored counts untouched.
         If BtnSave.Enabled = True Then

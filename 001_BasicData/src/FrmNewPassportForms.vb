@@ -230,7 +230,7 @@ Public Class FrmNewPassportForms
         Try
 
             If CmbEmpNo.SelectedValue = 0 Then
-                CmbEmpName.SelectedValue = 0
+                CmbEmpName.SelectedValue = "0"
             End If
 
             If currentLanguage = "ar-Sa" Then
@@ -376,7 +376,7 @@ Public Class FrmNewPassportForms
             ' Committed selection only, so changes made in code, such as setting Text from
             ' CmbEmpNo, do not echo back here.
             If CmbEmpName.SelectedValue = 0 Then
-                CmbEmpNo.SelectedValue = 0
+                CmbEmpNo.SelectedValue = "0"
             End If
 
             If currentLanguage = "ar-Sa" Then
@@ -470,7 +470,7 @@ Public Class FrmNewPassportForms
 
         ' 0 is the value Validations treats as no employee chosen, so the form opens with nothing
         ' selected.
-        CmbEmpNo.SelectedValue = 0
+        CmbEmpNo.SelectedValue = "0"
 
         Dim DS1 As New DataSet
         If currentLanguage = "ar-Sa" Then
@@ -481,7 +481,7 @@ Public Class FrmNewPassportForms
         End If
         Clsmain.filldataset(CmbEmpName, DS1, SQL, "2")
 
-        CmbEmpName.SelectedValue = 0
+        CmbEmpName.SelectedValue = "0"
 
     End Sub
 

@@ -217,7 +217,7 @@ Public Class FrmNewVisaForms
     Private Sub CmbEmpNo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbEmpNo.SelectedIndexChanged
         Try
             If CmbEmpNo.SelectedValue = 0 Then
-                CmbEmpName.SelectedValue = 0
+                CmbEmpName.SelectedValue = "0"
             End If
             If currentLanguage = "ar-Sa" Then
 
@@ -337,7 +337,7 @@ Public Class FrmNewVisaForms
     Private Sub CmbEmpName_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles CmbEmpName.SelectionChangeCommitted
         Try
             If CmbEmpName.SelectedValue = 0 Then
-                CmbEmpNo.SelectedValue = 0
+                CmbEmpNo.SelectedValue = "0"
             End If
             If currentLanguage = "ar-Sa" Then
 
@@ -401,7 +401,7 @@ Public Class FrmNewVisaForms
         ' the other lookups. Only rows with Active=0 are listed.
         X = "SELECT EmployeeCode,EmployeeCode,EmployeeCode FROM ViewEmployessStatus where Active=0"
         Clsmain.filldataset(CmbEmpNo, DsREmp, X, "2")
-        CmbEmpNo.SelectedValue = 0
+        CmbEmpNo.SelectedValue = "0"
 
         Dim DsREmpN As New DataSet
         If currentLanguage = "ar-Sa" Then
@@ -410,7 +410,7 @@ Public Class FrmNewVisaForms
             X = "SELECT EmployeeCode,EmployeeNameE,EmployeeNameA FROM ViewEmployessStatus where Active=0"
         End If
         Clsmain.filldataset(CmbEmpName, DsREmpN, X, "2")
-        CmbEmpName.SelectedValue = 0
+        CmbEmpName.SelectedValue = "0"
     End Sub
 
     Private Sub TxtIndCode_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtIndCode.KeyPress

@@ -147,7 +147,7 @@ Public Class FrmPaymentForms
         ' The code column is selected three times so the number combo shows the code itself.
         sql = "SELECT EmployeeCode,EmployeeCode,EmployeeCode FROM ViewEmployessStatus where  Active=0"
         Clsmain.filldataset(CmbEmpNo, Ds, sql, "2")
-        CmbEmpNo.SelectedValue = 0
+        CmbEmpNo.SelectedValue = "0"
 
         Dim dSet As New DataSet
         ' The language decides which name column comes second and so is shown.
@@ -157,7 +157,7 @@ Public Class FrmPaymentForms
             sql = "SELECT EmployeeCode,EmployeeNameE,EmployeeNameA FROM ViewEmployessStatus where  Active=0"
         End If
         Clsmain.filldataset(CmbEmpName, dSet, sql, "2")
-        CmbEmpName.SelectedValue = 0
+        CmbEmpName.SelectedValue = "0"
 
         Dim dSet4 As New DataSet
         If currentLanguage = "ar-Sa" Then
@@ -203,7 +203,7 @@ Public Class FrmPaymentForms
         Try
             If CmbEmpNo.SelectedValue = 0 Then
 
-                CmbEmpName.SelectedValue = 0
+                CmbEmpName.SelectedValue = "0"
             End If
             If currentLanguage = "ar-Sa" Then
                 CmbEmpName.Text = Clsmain.GetEnter4("EmployeesDetails", "EmployeeNameA", "EmployeeCode", CmbEmpNo.Text)
@@ -229,7 +229,7 @@ Public Class FrmPaymentForms
         Try
             If CmbEmpName.SelectedValue = 0 Then
 
-                CmbEmpNo.SelectedValue = 0
+                CmbEmpNo.SelectedValue = "0"
             End If
 
             If currentLanguage = "ar-Sa" Then

@@ -43,19 +43,19 @@ Public Class FrmReportAccountEmployment
         End If
         Clsmain.filldataset(CmbNameCustomers, Ds, sql, "1")
         'Fill Combobox
-        CmbNameCustomers.SelectedValue = 0
+        CmbNameCustomers.SelectedValue = "0"
 
 
         sql = "SELECT BWCode,BWBrWaName,BWBrWaName FROM BranchsAndWarehouse where BWType=0"
         Clsmain.filldataset(CmbDepName, Ds, sql, "1")
-        CmbDepName.SelectedValue = 0
+        CmbDepName.SelectedValue = "0"
         If currentLanguage = "ar-Sa" Then
             sql = "SELECT DepartmentID,DepartmentNameA,DepartmentNameE FROM Departments"
         Else
             sql = "SELECT DepartmentID,DepartmentNameE,DepartmentNameA FROM Departments"
         End If
         Clsmain.filldataset(CmbDepName, Ds, sql, "1")
-        CmbDepName.SelectedValue = 0
+        CmbDepName.SelectedValue = "0"
     End Sub
 
     ''' <summary>

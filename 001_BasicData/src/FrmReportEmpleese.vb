@@ -347,11 +347,11 @@ Public Class FrmReportEmpleese
 		If CmbBranchName.SelectedValue = 0 Then
 			sql = "SELECT MDCode,MName FROM MainData where MFrmValue=5"
 			Clsmain.filldataset(CmbCostCenter, Ds5, sql, "5")
-			CmbCostCenter.SelectedValue = 0
+			CmbCostCenter.SelectedValue = "0"
 		Else
 			sql = "SELECT MDCode,MName FROM MainData where MFrmValue=5 and MBranchID=" & CmbBranchName.SelectedValue & ""
 			Clsmain.filldataset(CmbCostCenter, Ds5, sql, "5")
-			CmbCostCenter.SelectedValue = 0
+			CmbCostCenter.SelectedValue = "0"
 		End If
 	End Sub
 	Private Sub BtnFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFind.Click

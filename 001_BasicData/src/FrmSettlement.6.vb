@@ -67,6 +67,8 @@ Partial Public Class FrmSettlement
         X = False
         CLEARDATA()
         BtnEnableFalse()
+        ' No employee chosen yet, so that choosing any one loads its figures.
+        CmbEmpNo.SelectedIndex = -1
         TxtSetNo.Text = Clsmain.MaxRecordC2("SettlementEmp", "SettNo")
         DtSett.Text = Format(Now, "yyyy/MM/dd")
         CmbTypeSett.SelectedIndex = 0

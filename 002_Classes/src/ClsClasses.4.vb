@@ -141,21 +141,19 @@ Partial Public Class ClsClasses
                 If DateLangCulture.StartsWith("en-") Then DateLangCulture = "ar-sa"
             End If
 
-            Dim Culturesc As CultureInfo = New CultureInfo(DateLangCulture, False)
-
-            Dim inf As DateTimeFormatInfo = Culturesc.DateTimeFormat
-
+            ' The date is read through the calendar itself: Mono's cultures accept no Hijri (and
+            ' ar-SA no Gregorian) calendar in their DateTimeFormat, .NET gives the same text.
+            Dim Cal As System.Globalization.Calendar
             Select Case Calendar
                 Case "Hijri"
-                    inf.Calendar = New HijriCalendar()
+                    Cal = New HijriCalendar()
                 Case "Gregorian"
-                    inf.Calendar = New GregorianCalendar()
+                    Cal = New GregorianCalendar()
                 Case Else
                     Return ""
             End Select
 
-            inf.ShortDatePattern = "yyyy/MM/dd"
-            Return dt.Date.ToString("yyyy/MM/dd", inf)
+            Return Format(Cal.GetYear(dt), "0000") & "/" & Format(Cal.GetMonth(dt), "00") & "/" & Format(Cal.GetDayOfMonth(dt), "00")
 
         Catch ex As Exception
             Return ""

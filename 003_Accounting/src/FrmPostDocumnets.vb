@@ -44,7 +44,7 @@ Public Class FrmPostDocumnets
             SqlSTR = "SELECT MDDValueNo,MDDNameEng,MDDNameEng FROM MainDataDefault where  MDDFrmValue=7"
         End If
         Clsmain.filldataset(CmbDocmnetType, ds, SqlSTR, 1)
-        CmbDocmnetType.SelectedValue = 0
+        CmbDocmnetType.SelectedValue = "0"
 
 
     End Sub

@@ -54,6 +54,7 @@ Public Class FrmLogin
         End Try
         Clsmain.Setvalues(Sqlconstring(), "", "", "", FYear, currentLanguage)
         Clsmain.FILLCOMBOBOX6("BranchsAndWarehouse", "BWBrWaName", "BWCode", "BWType", "0", CmbBranch)
+        Clsmain.FILLCOMBOBOXUSER8(CmbBranch.SelectedValue & "", CmbUser)
         Clsmain.FILLCOMBOBOX4("FinancialYear", "FinancialName", "FinancialID", CmbYear)
         CmbYear.SelectedValue = Clsmain.GetEnter4("FinancialYear", "FinancialID", "Status", "True")
         GrpConnection.Enabled = False
@@ -106,12 +107,8 @@ Public Class FrmLogin
         If CmbLanguage.SelectedIndex = 1 Then currentLanguage = "en-Us" Else currentLanguage = "ar-Sa"
         Password = TxtPassword.Text
         PermissionString = Clsmain.GetEnter6("UserDataPermissionHR", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID).ToString
-        ' After a logout the hidden main window of the previous user is closed without its exit steps.
-        If Me.Modal Then
-            FClos = "1"
-            My.Forms.MainMDI.Close()
-            FClos = ""
-        End If
+        ' After a logout the hidden main window of the previous user goes, without its exit steps.
+        If Me.Modal Then My.Forms.MainMDI = Nothing
         My.Forms.MainMDI.SetModuleValues()
         Clsmain.SaveAllTransfer("HR دخول المستخدم", -1, 0, UserLoginID, BranchID)
         My.Forms.MainMDI.Show()

@@ -485,8 +485,12 @@ Partial Public Class MainMDI
     ''' Handles clauses follow them.
     ''' </summary>
     Private Sub Reload()
+        ' The MDI client is dropped with the other controls; Mono keeps it unless asked (its Text update then fails).
+        IsMdiContainer = False
         Controls.Clear()
         InitializeComponent()
+        ' Lays the new controls out now: without a window manager (Xvfb) the WindowState change after Reload doesn't.
+        PerformLayout()
     End Sub
     ''' <summary>
     ''' Call only after the module fields at the top are assigned. The parameter lists differ per

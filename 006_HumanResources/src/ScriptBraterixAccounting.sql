@@ -89,7 +89,7 @@ CREATE TABLE dbo.TreeAccount (ID int IDENTITY(1,1) NOT NULL PRIMARY KEY, AccID i
 GO
 CREATE TABLE dbo.AccountBalance (ID int IDENTITY(1,1) NOT NULL PRIMARY KEY, AccID nvarchar(50) NOT NULL, FinancialID int NOT NULL, BranchID int NOT NULL, StartDebit money NULL, StartCredit money NULL, BalanceDebit money NULL, BalanceCredit money NULL, MainAccountNo nvarchar(50) NULL, VirualBalance money NULL)
 GO
-CREATE TABLE dbo.MainAccCompanyHR (MACID int NOT NULL PRIMARY KEY, AccountValue int NOT NULL, NameValue nvarchar(100) NULL, NameValueEng nvarchar(100) NULL, AccountID nvarchar(50) NULL)
+CREATE TABLE dbo.MainAccCompanyHR (MACID int NOT NULL PRIMARY KEY, AccountValue int NOT NULL, NameValue nvarchar(100) NULL, NameValueEng nvarchar(100) NULL, AccountID int NULL)
 GO
 CREATE TABLE dbo.MoveGaid (MoveID int NOT NULL PRIMARY KEY, MoveCode int NULL, BranchID int NULL, TimeGa nvarchar(50) NULL, DateGr nvarchar(50) NULL, MoveGaidType int NULL, Done bit NULL, UserID int NULL, DebitGaid money NULL, CreditGaid money NULL, FinancialID int NULL, DateHi nvarchar(50) NULL)
 GO
@@ -417,7 +417,7 @@ CREATE PROCEDURE dbo.PostDocmentHR @FromDate nvarchar(50), @ToDate nvarchar(50),
 AS
 SELECT y.DocNo, y.InvoiceCode, y.DateGr, y.Net, CAST(y.Posted AS bit) AS TypePost, y.FrmValue
 FROM (SELECT x.DocNo, x.InvoiceCode, x.DateGr, x.Net, x.FrmValue, CASE WHEN (SELECT COUNT(*) FROM dbo.ViewMovementsEntry m WHERE m.DocNo = x.DocNo AND m.GaneralType = x.FrmValue AND m.BranchID = @BranchID AND m.FinancialID = @FileYear) > 0 THEN 1 ELSE 0 END AS Posted
-FROM (SELECT CAST(lf.LoanOrderNo AS nvarchar(50)) AS DocNo, lf.ID AS InvoiceCode, lf.LoanOrderDate AS DateGr, ISNULL(lf.InstallmentAmount, 0) AS Net, 101 AS FrmValue, e.BranchID FROM dbo.LoansForms lf INNER JOIN dbo.EmployeesDetails e ON e.EmployeeCode = lf.EmployeeCode
+FROM (SELECT CAST(lf.LoanOrderNo AS nvarchar(50)) AS DocNo, lf.ID AS InvoiceCode, lf.LoanOrderDate AS DateGr, CAST(ISNULL(lf.InstallmentAmount, 0) AS float) AS Net, 101 AS FrmValue, e.BranchID FROM dbo.LoansForms lf INNER JOIN dbo.EmployeesDetails e ON e.EmployeeCode = lf.EmployeeCode
 UNION ALL SELECT CAST(pr.PayRollID AS nvarchar(50)), pr.PayRollID, pr.PayRollDate, ISNULL(pr.TotalPay, 0), CASE WHEN pr.PaymentType = 1 THEN 103 ELSE 102 END, e.BranchID FROM dbo.PayRoll pr INNER JOIN dbo.EmployeesDetails e ON e.EmployeeCode = pr.EmployeeCode
 UNION ALL SELECT CAST(s.SettNo AS nvarchar(50)), s.SettID, s.SettDate, ISNULL(s.TotalPay, 0), 104, e.BranchID FROM dbo.SettlementEmp s INNER JOIN dbo.EmployeesDetails e ON e.EmployeeCode = s.EmployeeCode
 UNION ALL SELECT CAST(o.OhdaOrderNo AS nvarchar(50)), o.ID, o.OhdaOrderDate, ISNULL(o.OhdaAmount, 0), 105, e.BranchID FROM dbo.OhdaOrder o INNER JOIN dbo.EmployeesDetails e ON e.EmployeeCode = o.EmployeeCode
@@ -430,12 +430,12 @@ GO
 CREATE PROCEDURE dbo.LeaveMonthly @BranchID int, @DateRes nvarchar(50), @DNo int, @DepID nvarchar(50)
 AS
 SELECT e.EmployeeCode, e.BranchID AS BranchIDR, e.EmployeeNameA, e.EmployeeNameE, e.DepartmentID AS DepID,
-dbo.AttenEmp(e.EmployeeCode, @DateRes + N'01') AS Day1, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'02') AS Day2, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'03') AS Day3, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'04') AS Day4, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'05') AS Day5, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'06') AS Day6, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'07') AS Day7, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'08') AS Day8, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'09') AS Day9, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'10') AS Day10,
-dbo.AttenEmp(e.EmployeeCode, @DateRes + N'11') AS Day11, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'12') AS Day12, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'13') AS Day13, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'14') AS Day14, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'15') AS Day15, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'16') AS Day16, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'17') AS Day17, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'18') AS Day18, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'19') AS Day19, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'20') AS Day20,
-dbo.AttenEmp(e.EmployeeCode, @DateRes + N'21') AS Day21, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'22') AS Day22, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'23') AS Day23, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'24') AS Day24, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'25') AS Day25, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'26') AS Day26, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'27') AS Day27, dbo.AttenEmp(e.EmployeeCode, @DateRes + N'28') AS Day28,
-CASE WHEN @DNo >= 29 THEN dbo.AttenEmp(e.EmployeeCode, @DateRes + N'29') ELSE 0 END AS Day29, CASE WHEN @DNo >= 30 THEN dbo.AttenEmp(e.EmployeeCode, @DateRes + N'30') ELSE 0 END AS Day30, CASE WHEN @DNo >= 31 THEN dbo.AttenEmp(e.EmployeeCode, @DateRes + N'31') ELSE 0 END AS Day31
+CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'01') AS nvarchar(10)) AS Day1, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'02') AS nvarchar(10)) AS Day2, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'03') AS nvarchar(10)) AS Day3, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'04') AS nvarchar(10)) AS Day4, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'05') AS nvarchar(10)) AS Day5, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'06') AS nvarchar(10)) AS Day6, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'07') AS nvarchar(10)) AS Day7, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'08') AS nvarchar(10)) AS Day8, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'09') AS nvarchar(10)) AS Day9, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'10') AS nvarchar(10)) AS Day10,
+CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'11') AS nvarchar(10)) AS Day11, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'12') AS nvarchar(10)) AS Day12, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'13') AS nvarchar(10)) AS Day13, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'14') AS nvarchar(10)) AS Day14, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'15') AS nvarchar(10)) AS Day15, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'16') AS nvarchar(10)) AS Day16, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'17') AS nvarchar(10)) AS Day17, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'18') AS nvarchar(10)) AS Day18, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'19') AS nvarchar(10)) AS Day19, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'20') AS nvarchar(10)) AS Day20,
+CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'21') AS nvarchar(10)) AS Day21, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'22') AS nvarchar(10)) AS Day22, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'23') AS nvarchar(10)) AS Day23, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'24') AS nvarchar(10)) AS Day24, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'25') AS nvarchar(10)) AS Day25, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'26') AS nvarchar(10)) AS Day26, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'27') AS nvarchar(10)) AS Day27, CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'28') AS nvarchar(10)) AS Day28,
+CASE WHEN @DNo >= 29 THEN CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'29') AS nvarchar(10)) ELSE CAST(0 AS nvarchar(10)) END AS Day29, CASE WHEN @DNo >= 30 THEN CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'30') AS nvarchar(10)) ELSE CAST(0 AS nvarchar(10)) END AS Day30, CASE WHEN @DNo >= 31 THEN CAST(dbo.AttenEmp(e.EmployeeCode, @DateRes + N'31') AS nvarchar(10)) ELSE CAST(0 AS nvarchar(10)) END AS Day31
 FROM dbo.ViewEmployessStatus s INNER JOIN dbo.EmployeesDetails e ON e.EmployeeCode = s.EmployeeCode
-WHERE s.Active = 0 AND e.BranchID = @BranchID AND (ISNULL(@DepID, N'0') = N'0' OR e.DepartmentID = @DepID)
+WHERE s.Active = 0 AND e.BranchID = @BranchID AND (ISNULL(@DepID, N'') IN (N'', N'0') OR e.DepartmentID = @DepID)
 ORDER BY e.EmployeeCode
 GO
 CREATE PROCEDURE dbo.AttendensEmplDetails @Mont int, @DayMon int, @EmployeeCode nvarchar(50), @DateS nvarchar(50), @DateSH nvarchar(50), @AbsentH int OUTPUT, @AbsentM int OUTPUT, @AbsentNet float OUTPUT, @AvertimeH int OUTPUT, @AvertimeM int OUTPUT, @AvertimeNet float OUTPUT, @NetAbsentH int OUTPUT, @NetAbsentM int OUTPUT, @NetAbsentNet float OUTPUT, @NotAbsA int OUTPUT, @Salary float OUTPUT, @SalaryDa float OUTPUT, @In1 nvarchar(50) OUTPUT, @In2 nvarchar(50) OUTPUT, @Ou1 nvarchar(50) OUTPUT, @Ou2 nvarchar(50) OUTPUT
@@ -490,16 +490,16 @@ INSERT INTO dbo.MainDataDefault (MDDCode, MDDName, MDDNameEng, MDDFrmValue, MDDV
 INSERT INTO dbo.MainDataDefault (MDDCode, MDDName, MDDNameEng, MDDFrmValue, MDDValueNo) VALUES (11, N'تقييم سنوي', N'Annual evaluation', 8, 4)
 INSERT INTO dbo.MainDataDefault (MDDCode, MDDName, MDDNameEng, MDDFrmValue, MDDValueNo) VALUES (12, N'مخالصة نهاية خدمة', N'End of service', 9, 0)
 INSERT INTO dbo.MainDataDefault (MDDCode, MDDName, MDDNameEng, MDDFrmValue, MDDValueNo) VALUES (13, N'مخالصة إجازة', N'Leave settlement', 9, 1)
-INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (1, 20, N'الرواتب والأجور', N'Salaries and wages', N'0')
-INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (2, 21, N'مستحقات الموظفين', N'Employee dues', N'0')
-INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (3, 22, N'الغياب والخصومات', N'Absence and deductions', N'0')
-INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (4, 23, N'سلف الموظفين', N'Employee loans', N'0')
-INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (5, 24, N'عهد الموظفين', N'Employee custody', N'0')
-INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (6, 25, N'المكافآت والعمل الإضافي', N'Bonuses and overtime', N'0')
-INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (7, 26, N'مخصص نهاية الخدمة', N'End of service provision', N'0')
-INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (8, 27, N'حسابات الموظفين', N'Employee accounts', N'0')
-INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (9, 28, N'تذاكر السفر', N'Travel tickets', N'0')
-INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (10, 29, N'بدل الإجازة', N'Leave allowance', N'0')
+INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (1, 20, N'الرواتب والأجور', N'Salaries and wages', 0)
+INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (2, 21, N'مستحقات الموظفين', N'Employee dues', 0)
+INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (3, 22, N'الغياب والخصومات', N'Absence and deductions', 0)
+INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (4, 23, N'سلف الموظفين', N'Employee loans', 0)
+INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (5, 24, N'عهد الموظفين', N'Employee custody', 0)
+INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (6, 25, N'المكافآت والعمل الإضافي', N'Bonuses and overtime', 0)
+INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (7, 26, N'مخصص نهاية الخدمة', N'End of service provision', 0)
+INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (8, 27, N'حسابات الموظفين', N'Employee accounts', 0)
+INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (9, 28, N'تذاكر السفر', N'Travel tickets', 0)
+INSERT INTO dbo.MainAccCompanyHR (MACID, AccountValue, NameValue, NameValueEng, AccountID) VALUES (10, 29, N'بدل الإجازة', N'Leave allowance', 0)
 INSERT INTO dbo.Gender (GenderID, GenderA, GenderE) VALUES (1, N'ذكر', N'Male')
 INSERT INTO dbo.Gender (GenderID, GenderA, GenderE) VALUES (2, N'أنثى', N'Female')
 INSERT INTO dbo.MaritalStatus (MaritalStatusID, MaritalStatusNameA, MaritalStatusNameE) VALUES (1, N'أعزب', N'Single')

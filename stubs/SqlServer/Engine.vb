@@ -91,7 +91,7 @@ Public Class Engine
     End Sub
 
     Sub Close()
-        Try : Reset() : Catch : End Try
+        If TranCount > 0 Then Try : NonQuery("ROLLBACK") : Catch : End Try
         Conn?.Dispose()
     End Sub
 
@@ -107,6 +107,7 @@ Public Class Engine
         fn("tadd", Function(a) Conv.Add(a(0), a(1)))
         fn("tcmp", Function(a) Conv.Cmp(a(0), a(1)))
         fn("tbit", Function(a) Conv.BitArg(a(0)))
+        fn("ttext", Function(a) If(TypeOf a(0) Is Long OrElse TypeOf a(0) Is Double, Conv.ToStr(a(0)), If(a(0), DBNull.Value)))
         fn("tlen", Function(a) Conv.Len(a(0)))
         fn("tsubstr", Function(a) Conv.SubStr(a(0), a(1), a(2)))
         fn("tleft", Function(a) Conv.LeftRight(a(0), a(1), False))
@@ -130,10 +131,8 @@ Public Class Engine
         If name Is Nothing Then Return False
         If BitCols Is Nothing Then
             BitCols = New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
-            For Each t In Rows("SELECT name FROM sqlite_master WHERE type='table' AND name NOT LIKE 'sqlite%' UNION ALL SELECT name FROM sqlite_temp_master WHERE type='table'")
-                For Each c In TableCols(CStr(t(0)))
-                    If c.Type.StartsWith("bit") Then BitCols.Add(c.Name)
-                Next
+            For Each r In Rows("SELECT p.name FROM sqlite_master m JOIN pragma_table_info(m.name) p WHERE m.type='table' AND lower(p.type) LIKE 'bit%'")
+                BitCols.Add(CStr(r(0)))
             Next
         End If
         Return BitCols.Contains(name)
@@ -649,14 +648,14 @@ Public Class Engine
             If tcols.Count = 0 Then Throw New SqlErr($"Invalid object name '{name}'.", 208)
             Dim cols = If(ins.Columns.Count > 0, ins.Columns.Select(Function(c) c.MultiPartIdentifier.Identifiers.Last().Value).ToList(),
                           tcols.Where(Function(c) Not c.Generated AndAlso Not c.Type.Contains("identity")).Select(Function(c) c.Name).ToList())
-            Dim isBit = cols.Select(Function(c) tcols.Any(Function(x) x.Name.Equals(c, StringComparison.OrdinalIgnoreCase) AndAlso x.Type.StartsWith("bit"))).ToList()
+            Dim types = cols.Select(Function(c) tcols.FirstOrDefault(Function(x) x.Name.Equals(c, StringComparison.OrdinalIgnoreCase))?.Type).ToList()
             sql = "INSERT INTO " & If(name.StartsWith("#"), "temp.", "") & Tr.Q(name) & " (" & String.Join(",", cols.Select(Function(c) Tr.Q(c))) & ") "
             If TypeOf ins.InsertSource Is ValuesInsertSource Then
                 Dim vs = DirectCast(ins.InsertSource, ValuesInsertSource)
                 If vs.IsDefaultValues Then
                     sql = "INSERT INTO " & Tr.Q(name) & " DEFAULT VALUES"
                 Else
-                    sql &= "VALUES " & String.Join(",", vs.RowValues.Select(Function(rv) "(" & String.Join(",", rv.ColumnValues.Select(Function(v, i) If(i < isBit.Count AndAlso isBit(i), "tbit(" & t.Gen(v) & ")", t.Gen(v)))) & ")"))
+                    sql &= "VALUES " & String.Join(",", vs.RowValues.Select(Function(rv) "(" & String.Join(",", rv.ColumnValues.Select(Function(v, i) ToColumn(If(i < types.Count, types(i), Nothing), t.Gen(v)))) & ")"))
                 End If
             ElseIf TypeOf ins.InsertSource Is SelectInsertSource Then
                 sql &= t.Gen(DirectCast(ins.InsertSource, SelectInsertSource).Select)
@@ -676,7 +675,7 @@ Public Class Engine
                 Dim v = t.Gen(a.NewValue)
                 If a.AssignmentKind = AssignmentKind.AddEquals Then v = "tadd(" & Tr.Q(cn) & "," & v & ")"
                 If a.AssignmentKind = AssignmentKind.SubtractEquals Then v = Tr.Q(cn) & "-(" & v & ")"
-                If tcols.Any(Function(x) x.Name.Equals(cn, StringComparison.OrdinalIgnoreCase) AndAlso x.Type.StartsWith("bit")) Then v = "tbit(" & v & ")"
+                v = ToColumn(tcols.FirstOrDefault(Function(x) x.Name.Equals(cn, StringComparison.OrdinalIgnoreCase))?.Type, v)
                 sets.Add(Tr.Q(cn) & "=" & v)
             Next
             sql = "UPDATE " & If(name.StartsWith("#"), "temp.", "") & Tr.Q(name) & " SET " & String.Join(",", sets)
@@ -706,6 +705,14 @@ Public Class Engine
         RowCount = n
         Done(n, cur)
     End Sub
+
+    ' SQL Server's implicit conversion of a value stored into a column: 'True'/'False' into bit, numbers into text as text
+    Shared Function ToColumn(type As String, v As String) As String
+        If type Is Nothing Then Return v
+        If type.StartsWith("bit") Then Return "tbit(" & v & ")"
+        If type.Contains("char") OrElse type.Contains("text") Then Return "ttext(" & v & ")"
+        Return v
+    End Function
 
     Shared Function TargetName(t As TableReference) As String
         If TypeOf t Is NamedTableReference Then Return Tr.ObjName(DirectCast(t, NamedTableReference).SchemaObject)

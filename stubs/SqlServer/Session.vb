@@ -56,13 +56,14 @@ Public Class Session
                       r.P = offset : Dim ib = r.U16(), cch = r.U16()
                       r.P = ib : Return r.UStr(cch)
                   End Function
-        Dim db = fld(68)
+        Dim db = fld(68), user = fld(40)
         Dim t As New TokenWriter
         Try
             E.Open(If(db = "", "master", db))
             E.LoginDb = E.Db
         Catch ex As SqlErr
-            t.Err(4060, $"Cannot open database ""{db}"" requested by the login. The login failed.", 11)
+            ' one error numbered 18456: with SQL Server's 4060 in the list, Mono's SqlClient retries the login until its timeout
+            t.Err(18456, $"Cannot open database ""{db}"" requested by the login. The login failed. Login failed for user '{user}'.", 14)
             t.Done(&HFD, 2, 0, 0) : W.Send(4, t.Buf.ToArray()) : Return
         End Try
         If packet < 512 OrElse packet > 32767 Then packet = 4096

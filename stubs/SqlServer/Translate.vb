@@ -72,6 +72,12 @@ Public Class Tr
             If best IsNot Nothing Then
                 sb.Append(" "c).Append(Rewrite(best)).Append(" "c) : i = best.LastTokenIndex + 1 : Continue While
             End If
+            If Toks(i).TokenType = TSqlTokenType.Collate Then
+                ' COLLATE <name>: text compares without case here anyway
+                sb.Append(" COLLATE NOCASE ") : i += 1
+                While i <= b AndAlso Toks(i).TokenType = TSqlTokenType.WhiteSpace : i += 1 : End While
+                i += 1 : Continue While
+            End If
             sb.Append(Tok(i)) : i += 1
         End While
         Return sb.ToString()
@@ -393,8 +399,7 @@ Public Class Tr
             If c IsNot Nothing Then sb.Append(" "c).Append(Gen(c))
         Next
         If qs.TopRowFilter IsNot Nothing Then
-            If qs.OrderByClause Is Nothing AndAlso qs.TopRowFilter.Percent Then Return sb.ToString()
-            sb.Append(" LIMIT ").Append(Gen(qs.TopRowFilter.Expression))
+            If Not qs.TopRowFilter.Percent Then sb.Append(" LIMIT ").Append(Gen(qs.TopRowFilter.Expression))
         End If
         If qs.OffsetClause IsNot Nothing Then
             sb.Append(" LIMIT ").Append(Gen(qs.OffsetClause.FetchExpression)).Append(" OFFSET ").Append(Gen(qs.OffsetClause.OffsetExpression))

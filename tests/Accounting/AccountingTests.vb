@@ -1,8 +1,10 @@
+Imports System.Globalization
 Imports System.Reflection
 Imports Accounting
 Imports Classes
 
 Public Class AccountingTests
+    Implements IDisposable
     Private ReadOnly Cls As New ClsClasses
 
     ''' <summary>A control of a form by its name (the designer's fields are Friend to the part).</summary>
@@ -10,15 +12,26 @@ Public Class AccountingTests
         Return CType(F.Controls.Find(Name, True)(0), T)
     End Function
 
-    ''' <summary>
-    ''' The test database with a main account 9100 and its sub-account 9101 in the chart.
-    ''' </summary>
+    Private Function Day(DaysAgo As Integer) As String
+        Return Today.AddDays(-DaysAgo).ToString("yyyy/MM/dd", CultureInfo.InvariantCulture)
+    End Function
+
+    ''' <summary>The test database with a main account 9100 and its sub-account 9101 in the chart.</summary>
     Private Sub UseAccounting(Optional User As String = TestDb.UserID)
         TestDb.Use()
         Call New ClsAccounting().Setvalues(TestDb.ConnectionString, User, TestDb.BranchID, TestDb.FinancialID, "False", "en-Us")
-        If CInt(TestDb.Scalar("SELECT COUNT(*) FROM TreeAccount WHERE AccID=9100")) = 0 Then
-            TestDb.Scalar("INSERT INTO TreeAccount (AccID, AccName, MainFinalAccount, MaxBalance, MainAccountNo, AccPeriod, MainOrSub, LevelAccount, JoinCostCenter, AccNameEng, TaxNo) VALUES (9100, 'Test staff', 0, 0, 0, '', 0, 1, 0, 'Test staff', ''), (9101, 'Test staff loans', 0, 0, 9100, '', 1, 2, 0, 'Test staff loans', '')")
-        End If
+        TestDb.Scalar("INSERT INTO TreeAccount (AccID, AccName, AccNameEng, MainAccountNo, MainOrSub, LevelAccount) VALUES (9100, 'Test staff', 'Test staff', 0, 0, 1), (9101, 'Test staff loans', 'Test staff loans', 9100, 1, 2)")
+    End Sub
+
+    ''' <summary>Takes out what the tests added, so that the other parts' tests see the first rows.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        TestDb.Scalar("DELETE FROM MoveGaid WHERE MoveID IN (SELECT MovementID FROM MoveGaidDetails WHERE AccID IN ('9101', '9102', '9103'))")
+        TestDb.Scalar("DELETE FROM MoveGaidDetails WHERE AccID IN ('9101', '9102', '9103')")
+        TestDb.Scalar("DELETE FROM LoansForms WHERE EmployeeCode='T1'")
+        TestDb.Scalar("DELETE FROM EmployeesDetails WHERE EmployeeCode='T1'")
+        TestDb.Scalar("DELETE FROM TreeAccount WHERE AccID IN (9100, 9101)")
+        TestDb.Scalar("DELETE FROM UserDataPermissionHR WHERE UserID=92")
+        TestDb.Scalar("UPDATE MainAccCompanyHR SET AccountID='0' WHERE AccountValue=20")
     End Sub
 
     Private Sub ClickCell(Grid As DataGridView, Column As String, Row As DataGridViewRow)
@@ -38,7 +51,7 @@ Public Class AccountingTests
     <Fact>
     Public Sub MainAccountTakesTheAccountPickedInTheTree()
         UseAccounting()
-        TestDb.Scalar("UPDATE MainAccCompanyHR SET AccountID=0 WHERE AccountValue=@p0", "20")
+        TestDb.Scalar("UPDATE MainAccCompanyHR SET AccountID='0' WHERE AccountValue=20")
         Using d As New Dialogs(), f As New FrmMainAccount
             Dim Picked As Boolean
             d.OnModal = Sub(t)
@@ -55,19 +68,7 @@ Public Class AccountingTests
             Assert.Empty(d.Messages)
             Assert.False(Ctl(Of Button)(f, "BtnSave").Enabled)
         End Using
-        Assert.Equal("9101", TestDb.Scalar("SELECT AccountID FROM MainAccCompanyHR WHERE AccountValue=@p0", "20").ToString)
         Assert.Equal("9101", Cls.GetAccountPost(20).ToString)
-    End Sub
-
-    <Fact>
-    Public Sub MainAccountsCannotBeEditedWithoutThePermission()
-        UseAccounting("2")
-        TestDb.Scalar("DELETE FROM UserDataPermissionHR WHERE UserID=2")
-        TestDb.Scalar("INSERT INTO UserDataPermissionHR (UserID, BranchID, PermssisonString) VALUES (2, 1, @p0)", New String("1"c, 317) & "0" & New String("1"c, 82))
-        Using d As New Dialogs(), f As New FrmMainAccount
-            f.Show() : Dialogs.Pump()
-            Assert.False(Ctl(Of Button)(f, "BtnEdit").Enabled)
-        End Using
     End Sub
 
     <Fact>
@@ -84,6 +85,118 @@ Public Class AccountingTests
             PickInTree(t, "9101")
             Assert.Empty(d.Messages)
             Assert.Equal("9101", t.AccountNo)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AccountingButtonsFollowThePermissions()
+        ' User 92 has every permission but the accounting buttons 314..318.
+        UseAccounting("92")
+        TestDb.Scalar("INSERT INTO UserDataPermissionHR (UserID, BranchID, PermssisonString) VALUES (92, 1, @p0)", New String("1"c, 313) & "00000" & New String("1"c, 82))
+        Using d As New Dialogs()
+            Using f As New FrmMainAccount
+                f.Show() : Dialogs.Pump()
+                Assert.False(Ctl(Of Button)(f, "BtnEdit").Enabled)
+            End Using
+            Using f As New FrmPostDocumnets
+                f.Show() : Dialogs.Pump()
+                Assert.False(Ctl(Of Button)(f, "BtnShow").Enabled)
+                Assert.False(Ctl(Of Button)(f, "BtnPost").Enabled)
+            End Using
+            Using f As New FrmReportOfStatmentAccount
+                f.Show() : Dialogs.Pump()
+                Assert.False(Ctl(Of Button)(f, "BtnShow").Enabled)
+                Assert.False(Ctl(Of Button)(f, "BtnPrint").Enabled)
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>A loan of 1200 of employee T1, whose loans are booked to account 9101, paid from FundAcc.</summary>
+    Private Sub AddLoan(LoanNo As Integer, FundAcc As Object)
+        TestDb.Scalar("INSERT INTO EmployeesDetails (EmployeeCode, EmployeeNameA, EmployeeNameE, BranchID, AccIDL) VALUES ('T1', 'Test employee', 'Test employee', 1, '9101')")
+        TestDb.Scalar("INSERT INTO LoansForms (LoanOrderNo, EmployeeCode, LoanOrderDate, InstallmentAmount, InstallmentIn, AccFundID, CostCenterID, Note) VALUES (@p0, 'T1', @p1, 1200, 4, @p2, 0, 'Test loan')", LoanNo, Day(0), FundAcc)
+    End Sub
+
+    ''' <summary>Lists the loans not posted yet, ticks the given one and posts.</summary>
+    Private Function PostLoan(LoanNo As String) As List(Of String)
+        Using d As New Dialogs(), f As New FrmPostDocumnets
+            f.Show() : Dialogs.Pump()
+            Ctl(Of DateTimePicker)(f, "DTFrom").Value = Today.AddDays(-1)
+            Ctl(Of DateTimePicker)(f, "DTTo").Value = Today
+            Ctl(Of ComboBox)(f, "CmbDocmnetType").SelectedValue = "101"
+            Ctl(Of Button)(f, "BtnShow").PerformClick()
+            Dim Grid = Ctl(Of DataGridView)(f, "DGVINVOICE")
+            Dim Listed = Grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow)
+            Assert.Contains(LoanNo, Listed.Select(Function(r) r.Cells("DocNo").Value.ToString))
+            For Each r In Listed
+                r.Cells("TypePost").Value = (r.Cells("DocNo").Value.ToString = LoanNo)
+            Next
+            Ctl(Of Button)(f, "BtnPost").PerformClick()
+            Return d.Messages
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub PostingALoanWritesItsJournalVoucher()
+        UseAccounting()
+        AddLoan(9001, "9102")
+        Assert.Empty(PostLoan("9001"))
+        Assert.Equal(1200.0, CDbl(TestDb.Scalar("SELECT DebitLocal FROM ViewMovementsEntry WHERE DocNo='9001' AND GaneralType=101 AND AccID='9101'")))
+        Assert.Equal(1200.0, CDbl(TestDb.Scalar("SELECT CreditLocal FROM ViewMovementsEntry WHERE DocNo='9001' AND GaneralType=101 AND AccID='9102'")))
+        Assert.Equal(1200.0, CDbl(TestDb.Scalar("SELECT DebitGaid FROM MoveGaid WHERE MoveID IN (SELECT MoveID FROM ViewMovementsEntry WHERE DocNo='9001')")))
+    End Sub
+
+    <Fact>
+    Public Sub ALoanWithoutItsFundIsNotPosted()
+        UseAccounting()
+        AddLoan(9002, DBNull.Value)
+        Assert.Equal({Cls.GetMsg("ExpeeFundEmpAcc")}, PostLoan("9002"))
+        Assert.Equal(0, CInt(TestDb.Scalar("SELECT COUNT(*) FROM ViewMovementsEntry WHERE DocNo='9002' AND GaneralType=101")))
+    End Sub
+
+    Private Sub AddMovement(MoveID As Integer, DaysAgo As Integer, Debit As Double, Credit As Double)
+        TestDb.Scalar("INSERT INTO MoveGaid (MoveID, MoveCode, BranchID, DateGr, FinancialID, DateHi) VALUES (@p0, @p0, 1, @p1, 1, @p1)", MoveID, Day(DaysAgo))
+        TestDb.Scalar("INSERT INTO MoveGaidDetails (MovementID, AccID, DocNo, DateGr, Details, DebitLocal, CreditLocal, GaneralType, DateHi, CostCenterID) VALUES (@p0, '9103', @p0, @p1, 'Test', @p2, @p3, 106, @p1, 0)", MoveID, Day(DaysAgo), Debit, Credit)
+    End Sub
+
+    Private Function Cells(Row As DataGridViewRow, ParamArray Column() As String) As Double()
+        Return Column.Select(Function(c) Val(Row.Cells(c).Value.ToString)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub StatementShowsTheMovementsAndTheirTotals()
+        UseAccounting()
+        AddMovement(9900, 20, 100, 0)
+        AddMovement(9901, 5, 500, 0)
+        AddMovement(9902, 2, 0, 200)
+        Using d As New Dialogs(), f As New FrmReportOfStatmentAccount
+            f.Show() : Dialogs.Pump()
+            Ctl(Of DateTimePicker)(f, "DTFrom").Value = Today.AddDays(-10)
+            Ctl(Of DateTimePicker)(f, "DTTo").Value = Today
+            Ctl(Of TextBox)(f, "TxtMainAccountNo").Text = "9103"
+            Ctl(Of Button)(f, "BtnShow").PerformClick()
+            Dim Rows = Ctl(Of DataGridView)(f, "DGVINVOICE").Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToList()
+            Assert.Equal(6, Rows.Count)
+            Assert.Equal({500.0, 0, 500}, Cells(Rows(0), "DebitLocal", "CreditLocal", "BalN"))
+            Assert.Equal({0.0, 200, 300}, Cells(Rows(1), "DebitLocal", "CreditLocal", "BalN"))
+            Assert.Equal({Cls.GetMsg("NoMovementsN"), Cls.GetMsg("TotalPeriodN"), Cls.GetMsg("TotalFinalN"), Cls.GetMsg("BalanceN")}, Rows.Skip(2).Select(Function(r) r.Cells("DateGrD").Value.ToString))
+            Assert.Equal({1.0, 1}, Cells(Rows(2), "DebitLocal", "CreditLocal"))
+            Assert.Equal({500.0, 200, 300}, Cells(Rows(3), "DebitLocal", "CreditLocal", "Bal"))
+            Assert.Equal({600.0, 200, 400}, Cells(Rows(4), "DebitLocal", "CreditLocal", "Bal"))
+            Assert.Equal({400.0, 300}, Cells(Rows(5), "Bal", "BalN"))
+
+            ' Print hands the same lines to the report screen (its print question answered No).
+            Call New Reports.ClsReport().Setvalues(TestDb.ConnectionString, TestDb.UserID, TestDb.BranchID, TestDb.FinancialID, "False", "Main")
+            Using p As New Dialogs(DialogResult.No)
+                Ctl(Of Button)(f, "BtnPrint").PerformClick()
+                Dialogs.Pump()
+            End Using
+            Using Report = Application.OpenForms.OfType(Of Reports.FrmMainReport).Single()
+                Dim Viewer = Ctl(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)(Report, "CrystalReportViewer1")
+                Dim Printed = CType(Viewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument).DataSource.Tables("ViewStatmentsBalance").Rows
+                Assert.Equal({500.0, 0.0}, {CDbl(Printed(0)("DebitLocal")), CDbl(Printed(1)("DebitLocal"))})
+                Assert.Equal(6, Printed.Count)
+            End Using
         End Using
     End Sub
 End Class

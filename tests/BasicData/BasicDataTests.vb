@@ -8,7 +8,9 @@ Public Class BasicDataTests
     Private ReadOnly Cls As New ClsClasses
 
     Private Function Ctl(Of T As Control)(F As Form, Name As String) As T
-        Return CType(F.Controls.Find(Name, True)(0), T)
+        Dim Found = F.Controls.Find(Name, True)
+        If Found.Length = 0 Then Throw New ArgumentException(F.Name & " has no control " & Name)
+        Return CType(Found(0), T)
     End Function
 
     Private Sub Click(F As Form, Name As String)
@@ -19,6 +21,7 @@ Public Class BasicDataTests
     Private Sub UseBasicData()
         TestDb.Use()
         Call New ClsBasicData().Setvalues(TestDb.ConnectionString, TestDb.UserID, TestDb.BranchID, "False", "en-Us", TestDb.FinancialID)
+        Call New Reports.ClsReport().Setvalues(TestDb.ConnectionString, TestDb.UserID, TestDb.BranchID, TestDb.FinancialID, "False", "Main")
     End Sub
 
     <Fact>
@@ -26,7 +29,6 @@ Public Class BasicDataTests
         UseBasicData()
         Using d As New Dialogs(DialogResult.Yes), f As New FrmTypeContract
             f.Show() : Dialogs.Pump()
-            For Each n In {"DTPWork", "DtSett", "DtCheck", "DTLeave", "DTPeriodSet"} : Ctl(Of DateTimePicker)(f, n).CustomFormat = "yyyy/MM/dd" : Next
             Click(f, "BtnNew")
             Dim No As Integer = CInt(Ctl(Of TextBox)(f, "TxtTypeNo").Text)
             Ctl(Of TextBox)(f, "TxtNameArb").Text = "عقد تجربة"
@@ -57,7 +59,6 @@ Public Class BasicDataTests
         UseBasicData()
         Using d As New Dialogs(), f As New FrmCountries
             f.Show() : Dialogs.Pump()
-            For Each n In {"DTPWork", "DtSett", "DtCheck", "DTLeave", "DTPeriodSet"} : Ctl(Of DateTimePicker)(f, n).CustomFormat = "yyyy/MM/dd" : Next
             Click(f, "BtnNew")
             Dim No As Integer = CInt(Ctl(Of TextBox)(f, "TxtTypeNo").Text)
             Ctl(Of TextBox)(f, "TxtNameArb").Text = "بلد تجربة"
@@ -133,7 +134,7 @@ Public Class BasicDataTests
         TestDb.Scalar("INSERT INTO MainData (MDCode,MBranchID,MName,MNameEng,MFrmValue,MAccID) VALUES (9001,1,N'صندوق','Cash box',0,'0')")
         Using d As New Dialogs(), f As New FrmSettlement
             f.Show() : Dialogs.Pump()
-            For Each n In {"DTPWork", "DtSett", "DtCheck", "DTLeave", "DTPeriodSet"} : Ctl(Of DateTimePicker)(f, n).CustomFormat = "yyyy/MM/dd" : Next
+            For Each n In {"DTPWork", "DtSett", "DtCheck", "DTLeave", "DTPeriodSet"} : Ctl(Of DateTimePicker)(f, n).CustomFormat = "yyyy/MM/dd" : Next 'TEMPHACK
             Click(f, "BtnNew")
             Ctl(Of DateTimePicker)(f, "DtSett").Text = "2025/01/01"
             Ctl(Of ComboBox)(f, "CmbTypeSett").SelectedIndex = 2
@@ -163,6 +164,15 @@ Public Class BasicDataTests
             Dim Grid = Ctl(Of DataGridView)(r, "DataGridView1")
             Assert.Equal(1, Grid.Rows.Count)
             Assert.Equal("902", Grid.Rows(0).Cells("EmployeeCode").Value.ToString)
+            Using p As New Dialogs(DialogResult.No)
+                Click(r, "BtnPrint")
+                Dialogs.Pump()
+            End Using
+            Dim Report = Application.OpenForms.OfType(Of Reports.FrmMainReport).Single()
+            Dim Viewer = Ctl(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)(Report, "CrystalReportViewer1")
+            Dim Rows = CType(Viewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument).DataSource.Tables("ViewSettlement").Rows
+            Report.Close()
+            Assert.Equal(7500.0, CDbl(Assert.Single(Rows.Cast(Of DataRow))("SetAmount")))
         End Using
     End Sub
 
@@ -173,7 +183,7 @@ Public Class BasicDataTests
         AddEmployee("904", "2024/06/01", 3000)
         Using d As New Dialogs(), f As New FrmSettlement
             f.Show() : Dialogs.Pump()
-            For Each n In {"DTPWork", "DtSett", "DtCheck", "DTLeave", "DTPeriodSet"} : Ctl(Of DateTimePicker)(f, n).CustomFormat = "yyyy/MM/dd" : Next
+            For Each n In {"DTPWork", "DtSett", "DtCheck", "DTLeave", "DTPeriodSet"} : Ctl(Of DateTimePicker)(f, n).CustomFormat = "yyyy/MM/dd" : Next 'TEMPHACK
             For Each Emp In {"903", "904"}
                 Click(f, "BtnNew")
                 Ctl(Of DateTimePicker)(f, "DtSett").Text = "2025/01/01"
@@ -195,28 +205,45 @@ Public Class BasicDataTests
     End Sub
 
     <Fact>
-    Public Sub LoanIsSpreadOverItsInstalmentsAndTheSettlementDeductsWhatIsLeft()
+    Public Sub RequestsAreApprovedAndALoanBecomesInstalmentsTheSettlementDeducts()
         UseBasicData()
         AddEmployee("905", "2022/01/01", 3000)
-        Using d As New Dialogs(), f As New FrmLoans
-            f.Show() : Dialogs.Pump()
-            Ctl(Of ComboBox)(f, "CmbEmpNo").Text = "905"
-            Ctl(Of DateTimePicker)(f, "DTADDMonth").Text = "2024/01"
-            Ctl(Of TextBox)(f, "TxtAmount").Text = "1000"
-            Ctl(Of TextBox)(f, "TxtInsNo").Text = "3"
-            Click(f, "BtnSave")
+        TestDb.Scalar("INSERT INTO LoansForms (LoanOrderNo,EmployeeCode,LoanOrderDate,InstallmentAmount,InstallmentIn,FromMonth,Done) VALUES (905,'905','2023/12/20',1000,3,'2024/01/01',0)")
+        TestDb.Scalar("INSERT INTO LeaveOrder (LeaveOrderNo,EmployeeCode,LeaveOrderDate,TypeLeaveID,LeaveStart,LeaveEnd,LeaveDone,CountDayLeave) VALUES (905,'905','2025/02/20',1,'2025/03/02','2025/03/03',0,2)")
+        Using d As New Dialogs(), a As New FrmAramForms
+            a.Show() : Dialogs.Pump()
+            ' The leave request on the first tab is approved from its button column.
+            Dim Leaves = Ctl(Of DataGridView)(a, "DataGridView1")
+            Dim Leave = Leaves.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("LeaveOrderNo").Value.ToString = "905")
+            Leaves.CurrentCell = Leave.Cells("BtnSave")
+            Leaves.GetType().GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Leaves, {New DataGridViewCellEventArgs(Leaves.Columns("BtnSave").Index, Leave.Index)})
+            Assert.True(CBool(TestDb.Scalar("SELECT LeaveDone FROM LeaveOrder WHERE LeaveOrderNo=905")))
+            Ctl(Of TabControl)(a, "TabControl1").SelectedIndex = 1
+            Dialogs.Pump()
+            Dim Grid = Ctl(Of DataGridView)(a, "DataGridView2")
+            Dim Row = Grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("LoanOrderNo").Value.ToString = "905")
+            Grid.CurrentCell = Row.Cells("BtnSave1")
+            d.OnModal = Sub(m)
+                            If TypeOf m Is FrmLoans Then
+                                Assert.Equal("1000", Ctl(Of TextBox)(m, "TxtAmount").Text)
+                                Click(m, "BtnSave")
+                                m.Close()
+                            End If
+                        End Sub
+            Grid.GetType().GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {New DataGridViewCellEventArgs(Grid.Columns("BtnSave1").Index, Row.Index)})
             Assert.Empty(d.Messages)
+            Assert.DoesNotContain(Grid.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("LoanOrderNo").Value.ToString = "905")
         End Using
         Assert.Equal(3, CInt(TestDb.Scalar("SELECT count(*) FROM LoansDetails WHERE EmployeeCode='905'")))
         Assert.Equal(1000.0, CDbl(TestDb.Scalar("SELECT sum(InstallmentAmount) FROM LoansDetails WHERE EmployeeCode='905'")))
         Assert.Equal(333.34, CDbl(TestDb.Scalar("SELECT InstallmentAmount FROM LoansDetails WHERE EmployeeCode='905' AND FromMonth LIKE '2024/03%'")))
-        Assert.True(CBool(TestDb.Scalar("SELECT Done FROM LoansForms WHERE EmployeeCode='905'")))
+        Assert.True(CBool(TestDb.Scalar("SELECT Done FROM LoansForms WHERE LoanOrderNo=905")))
 
         ' One instalment paid through the payroll: the settlement deducts the other two.
         TestDb.Scalar("INSERT INTO PayRoll (PayRollID,EmployeeCode,PayRollDate,Loan) VALUES (905,'905','2024/01/31',333.33)")
         Using d As New Dialogs(), f As New FrmSettlement
             f.Show() : Dialogs.Pump()
-            For Each n In {"DTPWork", "DtSett", "DtCheck", "DTLeave", "DTPeriodSet"} : Ctl(Of DateTimePicker)(f, n).CustomFormat = "yyyy/MM/dd" : Next
+            For Each n In {"DTPWork", "DtSett", "DtCheck", "DTLeave", "DTPeriodSet"} : Ctl(Of DateTimePicker)(f, n).CustomFormat = "yyyy/MM/dd" : Next 'TEMPHACK
             Click(f, "BtnNew")
             Ctl(Of DateTimePicker)(f, "DtSett").Text = "2025/01/01"
             Ctl(Of ComboBox)(f, "CmbTypeSett").SelectedIndex = 2
@@ -228,13 +255,19 @@ Public Class BasicDataTests
     End Sub
 
     <Fact>
-    Public Sub ContractAlertListsAContractEndingWithinTheSetDays()
+    Public Sub AlertsCountTheContractsEndingWithinTheSetDaysAndListThem()
         UseBasicData()
         AddEmployee("906", "2022/01/01", 3000, Format(Now.AddDays(10), "yyyy/MM/dd"))
         AddEmployee("907", "2022/01/01", 3000, Format(Now.AddDays(200), "yyyy/MM/dd"))
-        Using f As New FrmAramContract
-            f.Show() : Dialogs.Pump()
+        Using l As New FrmLantania
+            l.Show() : Dialogs.Pump()
+            Dim Count = Ctl(Of Control)(l, "TxtCountConNo")
+            Assert.Equal(TestDb.Scalar("SELECT count(*) FROM Contracts WHERE ContractEnd<=@p0", Format(Now.AddDays(30), "yyyy/MM/dd")).ToString, Count.Text)
+            Count.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Count, {EventArgs.Empty})
+            Dim f = Application.OpenForms.OfType(Of FrmAramContract).Single()
+            Dialogs.Pump()
             Dim Codes = Ctl(Of DataGridView)(f, "DataGridView1").Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("EmployeeCode").Value.ToString).ToList()
+            f.Close()
             Assert.Contains("906", Codes)
             Assert.DoesNotContain("907", Codes)
         End Using
@@ -254,7 +287,6 @@ Public Class BasicDataTests
         UseBasicData()
         Using d As New Dialogs(), f = CType(Activator.CreateInstance(GetType(ClsBasicData).Assembly.GetType("BasicData." & Screen)), Form)
             f.Show() : Dialogs.Pump()
-            For Each n In {"DTPWork", "DtSett", "DtCheck", "DTLeave", "DTPeriodSet"} : Ctl(Of DateTimePicker)(f, n).CustomFormat = "yyyy/MM/dd" : Next
             Click(f, "BtnNew")
             Dim No As Integer = CInt(Ctl(Of TextBox)(f, NoBox).Text)
             Ctl(Of TextBox)(f, "TxtNameArb").Text = "اسم " & Screen
@@ -274,8 +306,12 @@ Public Class BasicDataTests
         Dim Shown As String = ""
         Using d As New Dialogs(), f As New FrmFormsOthers
             f.Show() : Dialogs.Pump()
-            For Each n In {"DTPWork", "DtSett", "DtCheck", "DTLeave", "DTPeriodSet"} : Ctl(Of DateTimePicker)(f, n).CustomFormat = "yyyy/MM/dd" : Next
             Click(f, "BtnNew")
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("NameForm")}, d.Messages)
+            d.Messages.Clear()
+            ' Typing a new name leaves no list entry selected.
+            Ctl(Of ComboBox)(f, "CmbNameForm").SelectedIndex = -1
             Ctl(Of ComboBox)(f, "CmbNameForm").Text = "Work certificate"
             Ctl(Of RichTextBox)(f, "TxtNotes").Text = "We certify that <<اسم الموظف>> works here since <<تاريخ التعيين>>."
             Click(f, "BtnSave")
@@ -294,5 +330,459 @@ Public Class BasicDataTests
             Ctl(Of ToolStrip)(f, "ToolStrip1").Items("ToolStripButton8").PerformClick()
         End Using
         Assert.Equal("We certify that موظف 908 works here since 2023/05/01.", Shown)
+    End Sub
+    <Fact>
+    Public Sub LeaveOrderCountsItsDaysAndRefusesAnEndBeforeTheStart()
+        UseBasicData()
+        AddEmployee("909", "2022/01/01", 3000)
+        Using d As New Dialogs(), f As New FrmLeaveOrder
+            f.Show() : Dialogs.Pump()
+            For Each n In {"DtRetLeave", "DtOrder", "DTPLeaveEnd", "DTLeaveStart"} : Ctl(Of DateTimePicker)(f, n).CustomFormat = "yyyy/MM/dd" : Next 'TEMPHACK
+            Ctl(Of ComboBox)(f, "CmbEmpNo").Text = "909"
+            Click(f, "BtnNew")
+            Dim No As Integer = CInt(Ctl(Of TextBox)(f, "TxtOrderNo").Text)
+            Ctl(Of ComboBox)(f, "CmTypeLeave").SelectedValue = "1"
+            ' Sunday 2 March to Thursday 6 March 2025, back on Sunday 9 March.
+            Ctl(Of DateTimePicker)(f, "DTLeaveStart").Text = "2025/03/02"
+            Ctl(Of DateTimePicker)(f, "DTPLeaveEnd").Text = "2025/03/06"
+            Ctl(Of DateTimePicker)(f, "DtRetLeave").Text = "2025/03/09"
+            Assert.Equal("5", Ctl(Of TextBox)(f, "TxtNoLeave").Text)
+            Ctl(Of CheckBox)(f, "ChkLeave").Checked = True
+            Click(f, "BtnSave")
+            Assert.Empty(d.Messages)
+            Assert.Equal(5.0, CDbl(TestDb.Scalar("SELECT CountDayLeave FROM LeaveOrder WHERE LeaveOrderNo=@p0 AND EmployeeCode='909'", No)))
+
+            ' The balance window: the approved annual leave is used, and the rest is what remains.
+            Dim Used = "", Accrued = "", Remain = ""
+            d.OnModal = Sub(m)
+                            Ctl(Of DateTimePicker)(m, "DtTo").CustomFormat = "yyyy/MM/dd" 'TEMPHACK
+                            Ctl(Of DateTimePicker)(m, "DtTo").Text = "2025/03/31"
+                            Used = Ctl(Of TextBox)(m, "TxtUseNo").Text : Accrued = Ctl(Of TextBox)(m, "TxtDayNo").Text : Remain = Ctl(Of TextBox)(m, "TxtUseRemain").Text
+                            m.Close()
+                        End Sub
+            Click(f, "BtnDetails")
+            d.OnModal = Nothing
+            Assert.Equal("5", Used)
+            Assert.True(Val(Accrued) > 60)
+            Assert.Equal(Math.Round(Val(Accrued) - 5, 2), Val(Remain))
+
+            Click(f, "BtnNew")
+            Ctl(Of ComboBox)(f, "CmTypeLeave").SelectedValue = "1"
+            Ctl(Of DateTimePicker)(f, "DTLeaveStart").Text = "2025/04/10"
+            Ctl(Of DateTimePicker)(f, "DTPLeaveEnd").Text = "2025/04/06"
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("Dateleave")}, d.Messages)
+            Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM LeaveOrder WHERE EmployeeCode='909'")))
+        End Using
+    End Sub
+    <Fact>
+    Public Sub DeductionIsSpreadOverMonthlyInstalmentsThatMustAddUpToTheAmount()
+        UseBasicData()
+        AddEmployee("910", "2022/01/01", 3000)
+        TestDb.Scalar("INSERT INTO DeductionType (DeductionTypeID,DeductionTypeNameA,DeductionTypeNameE) VALUES (90,N'خصم','Penalty')")
+        Using f As New FrmDiscountInstall
+            f.Show() : Dialogs.Pump()
+            Ctl(Of DateTimePicker)(f, "DtOrder").CustomFormat = "yyyy/MM/dd" 'TEMPHACK
+            Ctl(Of ComboBox)(f, "CmbEmpNo").Text = "910"
+            Dim d As New Dialogs()
+            Click(f, "BtnNew")
+            Ctl(Of ComboBox)(f, "CmTypeLeave").SelectedValue = "90"
+            Ctl(Of DateTimePicker)(f, "DTADDMonth").Text = "2025/02"
+            Ctl(Of TextBox)(f, "TxtAmount").Text = "1000"
+            Ctl(Of TextBox)(f, "TxtInsNo").Text = "3"
+            ' 333.33 three times falls a cent short of 1000.
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("NoeEqelLoans")}, d.Messages)
+            Ctl(Of TextBox)(f, "TxtAmount").Text = "900"
+            Ctl(Of TextBox)(f, "TxtInsNo").Text = "4"
+            Ctl(Of TextBox)(f, "TxtInsNo").Text = "3"
+            Click(f, "BtnSave")
+            Assert.Single(d.Messages)
+            d.Dispose()
+
+            ' Printed as "this order": the report gets the three instalments.
+            Using p As New Dialogs(DialogResult.No)
+                p.OnModal = Sub(m)
+                                For Each n In {"DTFrom", "DTTo"} : Ctl(Of DateTimePicker)(m, n).CustomFormat = "yyyy/MM/dd" : Next 'TEMPHACK
+                                Ctl(Of ComboBox)(m, "CmbTypeReport").SelectedIndex = 0
+                                Click(m, "BtnPrint")
+                            End Sub
+                Click(f, "BtnPrint")
+                Dialogs.Pump()
+            End Using
+            Dim Report = Application.OpenForms.OfType(Of Reports.FrmMainReport).Single()
+            Dim Viewer = Ctl(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)(Report, "CrystalReportViewer1")
+            Dim Rows = CType(Viewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument).DataSource.Tables("ViewDedctionDetials").Rows.Count
+            Report.Close()
+            Assert.Equal(3, Rows)
+        End Using
+        Assert.Equal(900.0, CDbl(TestDb.Scalar("SELECT InstallmentAmount FROM Deduction WHERE EmployeeCode='910'")))
+        Assert.Equal(3, CInt(TestDb.Scalar("SELECT count(*) FROM DeductionDetails WHERE EmployeeCode='910' AND InstallmentAmount=300")))
+        Assert.Equal("2025/04/30", TestDb.Scalar("SELECT max(FromMonth) FROM DeductionDetails WHERE EmployeeCode='910'"))
+    End Sub
+    <Fact>
+    Public Sub CarIsSavedAndTheCarsReportOpensItAgain()
+        UseBasicData()
+        AddEmployee("911", "2022/01/01", 3000)
+        Using d As New Dialogs(), f As New FrmCarsData
+            f.Show() : Dialogs.Pump()
+            Ctl(Of ComboBox)(f, "CmbEmpNo").Text = "911"
+            Click(f, "BtnNew")
+            Ctl(Of TextBox)(f, "TxtOwner").Text = "The company"
+            Ctl(Of TextBox)(f, "TxtPlantNo").Text = "ABC 911"
+            Ctl(Of TextBox)(f, "TxtModuleCar").Text = "2020"
+            Ctl(Of Classes.NullableDateTimePicker)(f, "DtOrder").Text = "2025/01/05"
+            Ctl(Of Classes.NullableDateTimePicker)(f, "DTFStart").Text = "2025/01/05"
+            Ctl(Of Classes.NullableDateTimePicker)(f, "DTFEnd").Text = "2026/01/04"
+            Ctl(Of Classes.NullableDateTimePicker)(f, "DTSStart").Text = "2025/01/05"
+            Ctl(Of Classes.NullableDateTimePicker)(f, "DTSEnd").Text = "2026/01/04"
+            Click(f, "BtnSave")
+            Assert.Empty(d.Messages)
+        End Using
+        Assert.Equal("ABC 911", TestDb.Scalar("SELECT PlantNo FROM CarsData WHERE EmployeeCode='911'"))
+        Using r As New FrmReportCars
+            r.Show() : Dialogs.Pump()
+            Ctl(Of ComboBox)(r, "CmbEmpNo").Text = "911"
+            Click(r, "BtnFind")
+            Dim Grid = Ctl(Of DataGridView)(r, "DataGridView1")
+            Assert.Equal(1, Grid.Rows.Count)
+            Grid.CurrentCell = Grid.Rows(0).Cells(0)
+            Grid.GetType().GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {New DataGridViewCellEventArgs(0, 0)})
+            Dialogs.Pump()
+            Dim f = Application.OpenForms.OfType(Of FrmCarsData).Single()
+            Dim Plate = Ctl(Of TextBox)(f, "TxtPlantNo").Text
+            f.Close()
+            Assert.Equal("ABC 911", Plate)
+        End Using
+    End Sub
+    <Fact>
+    Public Sub EvaluationCriterionIsKeptAndTheEvaluationsReportListsItsMarks()
+        UseBasicData()
+        AddEmployee("912", "2022/01/01", 3000)
+        Using d As New Dialogs(), c As New FrmEvaluationData
+            c.Show() : Dialogs.Pump()
+            Click(c, "BtnNew")
+            Ctl(Of TextBox)(c, "TxtNameCountE").Text = "Punctuality"
+            Ctl(Of Control)(c, "DuDegree").Text = "100"
+            Click(c, "BtnSave")
+            Assert.Empty(d.Messages)
+        End Using
+        Dim Criterion = CInt(TestDb.Scalar("SELECT EvaluationID FROM Evaluation WHERE EvNameArb='Punctuality'"))
+        TestDb.Scalar("INSERT INTO EvaluationEmployees (PerID,EvaluationID,EmpDegree,PerDate,EmployeeCode,ManagerCode,InstallType) VALUES (912,@p0,9,@p1,'912','913',8)", Criterion, Format(Now, "yyyy/MM/dd"))
+        Using r As New FrmReportEmpleeseEvaluation
+            r.Show() : Dialogs.Pump()
+            Ctl(Of ComboBox)(r, "CmbEmpNo").Text = "912"
+            Ctl(Of DateTimePicker)(r, "DtFrom").Text = Format(Now, "yyyy/MM/dd")
+            Click(r, "BtnFind")
+            Assert.Contains(Ctl(Of DataGridView)(r, "DataGridView1").Rows.Cast(Of DataGridViewRow), Function(x) x.Cells("EvNameEng").Value.ToString = "Punctuality")
+        End Using
+    End Sub
+    <Fact>
+    Public Sub CompanyDocumentIsSavedAndItsAlertListsItWhenItEndsSoon()
+        UseBasicData()
+        Dim Ends As String = Format(Now.AddDays(10), "yyyy/MM/dd")
+        Using d As New Dialogs(), f As New FrmCompanyDoucment
+            f.Show() : Dialogs.Pump()
+            Click(f, "BtnNew")
+            Ctl(Of ComboBox)(f, "CmbTypeLeave").Text = "Commercial register"
+            Ctl(Of TextBox)(f, "TxtOrderNo").Text = "4030"
+            Ctl(Of TextBox)(f, "TxtAddress").Text = "Riyadh"
+            Ctl(Of Classes.NullableDateTimePicker)(f, "DTLeaveStart").Text = Ends
+            Ctl(Of Classes.NullableDateTimePicker)(f, "DTPLeaveEnd").Text = "2024/01/01"
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("DataMin")}, d.Messages)
+            Ctl(Of Classes.NullableDateTimePicker)(f, "DTLeaveStart").Text = "2024/01/01"
+            Ctl(Of Classes.NullableDateTimePicker)(f, "DTPLeaveEnd").Text = Ends
+            Click(f, "BtnSave")
+            Assert.Single(d.Messages)
+        End Using
+        Assert.Equal(Ends, TestDb.Scalar("SELECT EndNewDateG FROM RecordsCompany WHERE RecordNo='4030'"))
+        Using a As New FrmAramDocumentCompany
+            a.Show() : Dialogs.Pump()
+            Assert.Contains(Ctl(Of DataGridView)(a, "DataGridView1").Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("RecordNo").Value.ToString = "4030")
+        End Using
+    End Sub
+    <Fact>
+    Public Sub CashBoxNeedsAnAccountPickedFromTheChartAndIsSaved()
+        UseBasicData()
+        Using d As New Dialogs(), f As New FrmBanksCash
+            f.Show() : Dialogs.Pump()
+            Click(f, "BtnNew")
+            Dim No = Ctl(Of TextBox)(f, "TxtCashNo").Text
+            Ctl(Of TextBox)(f, "TxtCashEng").Text = "Petty cash"
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("TxtAccountNameN")}, d.Messages)
+            d.OnModal = Sub(m)
+                            If TypeOf m Is Accounting.FrmTreeAccount Then
+                                CType(m, Accounting.FrmTreeAccount).AccountNo = "1101"
+                                m.Close()
+                            End If
+                        End Sub
+            Click(f, "BtnBrowse")
+            Ctl(Of TextBox)(f, "TxtCashEng").Text = "Petty cash"
+            Click(f, "BtnSave")
+            Assert.Single(d.Messages)
+            Assert.Equal("1101", TestDb.Scalar("SELECT MAccID FROM MainData WHERE MFrmValue=0 AND MDCodeID=@p0", CInt(No)))
+        End Using
+    End Sub
+    <Fact>
+    Public Sub SponsorIsSavedAndASecondOneWithTheSameNameRefused()
+        UseBasicData()
+        Using d As New Dialogs(), f As New FrmSponsors
+            f.Show() : Dialogs.Pump()
+            For Each No In {"77", "78"}
+                Click(f, "BtnNew")
+                Ctl(Of TextBox)(f, "TxtSNo").Text = No
+                Ctl(Of TextBox)(f, "TxtSNameArb").Text = "Sponsor Co"
+                Ctl(Of TextBox)(f, "TxtSPhone").Text = "0112223333"
+                Click(f, "BtnSave")
+            Next
+            Assert.Equal({Cls.GetMsg("NameFoundN")}, d.Messages)
+        End Using
+        Assert.Equal("0112223333", TestDb.Scalar("SELECT SPhone FROM Sponsors WHERE SNo=77"))
+        Assert.Equal(0, CInt(TestDb.Scalar("SELECT count(*) FROM Sponsors WHERE SNo=78")))
+    End Sub
+    <Fact>
+    Public Sub MonthlyStatusShowsTheDaysOnLeaveAndTheWeekend()
+        UseBasicData()
+        AddEmployee("914", "2022/01/01", 3000)
+        TestDb.Scalar("INSERT INTO LeaveOrder (LeaveOrderNo,EmployeeCode,LeaveOrderDate,TypeLeaveID,LeaveStart,LeaveEnd,LeaveDone,CountDayLeave) VALUES (914,'914','2025/02/20',1,'2025/03/02','2025/03/06',1,5)")
+        Using d As New Dialogs(), f As New FrmStatusLeaveMonths
+            f.Show() : Dialogs.Pump()
+            Ctl(Of DateTimePicker)(f, "DtOrder").Text = "2025/03"
+            Click(f, "BtnDetails")
+            Dim Row = Ctl(Of DataGridView)(f, "DGData").Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("EmployeeCode").Value.ToString = "914")
+            Assert.Equal("#", Row.Cells("Day3").Value.ToString)
+            ' Friday 7 March 2025 is a weekly holiday.
+            Assert.Equal("@", Row.Cells("Day7").Value.ToString)
+        End Using
+    End Sub
+    <Fact>
+    Public Sub AttendanceSummaryCountsTheDaysAndOpensTheEmployeesPunches()
+        UseBasicData()
+        AddEmployee("915", "2022/01/01", 3000)
+        For Each Day In {"2025/03/02", "2025/03/03"}
+            TestDb.Scalar("INSERT INTO AttendanceEmployessPeriod (EmployeeCode,DateInsert,FromTime,ToTime,PeriodNo,Hourse,AveLeat) VALUES ('915',@p0,'08:00:00','16:00:00',1,0,0)", Day)
+            TestDb.Scalar("INSERT INTO AttendanceEmployessAutomated (EmployeeCode,DateInsert,TimeInsert,Type) VALUES ('915',@p0,'08:00:00',0)", Day)
+        Next
+        Using d As New Dialogs(), f As New FrmReportSumAttendance
+            f.Show() : Dialogs.Pump()
+            For Each n In {"DTFrom", "DTTo"} : Ctl(Of DateTimePicker)(f, n).CustomFormat = "yyyy/MM/dd" : Next 'TEMPHACK
+            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedValue = "915"
+            Ctl(Of DateTimePicker)(f, "DTFrom").Text = "2025/03/01"
+            Ctl(Of DateTimePicker)(f, "DTTo").Text = "2025/03/31"
+            Click(f, "BtnDetails")
+            Dialogs.Pump(300)
+            Dim Grid = Ctl(Of DataGridView)(f, "DataGridView2")
+            Dim Row = Grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("EmployeeCode").Value.ToString = "915")
+            Assert.Equal("2", Row.Cells("Days").Value.ToString)
+            Grid.CurrentCell = Row.Cells("EmployeeCode")
+            Grid.GetType().GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {New DataGridViewCellEventArgs(Row.Cells("EmployeeCode").ColumnIndex, Row.Index)})
+            Dialogs.Pump()
+            Dim Punches = Application.OpenForms.OfType(Of FrmReportAttendanceAutomated).Single()
+            Dim Count = Ctl(Of DataGridView)(Punches, "DataGridView1").Rows.Count
+            Punches.Close()
+            Assert.Equal(2, Count)
+        End Using
+    End Sub
+    <Fact>
+    Public Sub RecordCountsShowTheEmployeeEditsTheProgramLogged()
+        UseBasicData()
+        Dim Edits = Function()
+                        Using f As New FrmCountAllData
+                            f.Show() : Dialogs.Pump()
+                            Return CInt(Ctl(Of DataGridView)(f, "D2").Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("Frm").Value.ToString = "EM").Cells("EditRow1").Value)
+                        End Using
+                    End Function
+        Dim Before = Edits()
+        Cls.SaveAllTransfer("تعديل موظف", 7, 1, "901", TestDb.BranchID)
+        Assert.Equal(Before + 1, Edits())
+    End Sub
+    <Fact>
+    Public Sub EmployeesReportFindsAndPrintsTheChosenEmployee()
+        UseBasicData()
+        AddEmployee("916", "2022/01/01", 3000)
+        Using f As New FrmReportEmpleese
+            f.Show() : Dialogs.Pump()
+            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedValue = "916"
+            Click(f, "BtnFind")
+            Dim Grid = Ctl(Of DataGridView)(f, "DataGridView1")
+            Assert.Equal("916", Assert.Single(Grid.Rows.Cast(Of DataGridViewRow)).Cells("EmployeeCode").Value.ToString)
+            Using p As New Dialogs(DialogResult.No)
+                Click(f, "BtnPrint")
+                Dialogs.Pump()
+            End Using
+            Dim Report = Application.OpenForms.OfType(Of Reports.FrmMainReport).Single()
+            Dim Viewer = Ctl(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)(Report, "CrystalReportViewer1")
+            Dim Rows = CType(Viewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument).DataSource.Tables("ViewEmployees").Rows
+            Report.Close()
+            Assert.Equal("Employee 916", Assert.Single(Rows.Cast(Of DataRow))("EmployeeNameA"))
+        End Using
+    End Sub
+    <Fact>
+    Public Sub DateConverterGivesTheHijriDateOfAGregorianOne()
+        UseBasicData()
+        Dim Culture = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Using d As New Dialogs(), f As New frmHijCalendar
+                f.Show() : Dialogs.Pump()
+                Ctl(Of MaskedTextBox)(f, "txtGregDate").Text = "2025/03/01"
+                Click(f, "btnGreg")
+                Assert.Empty(d.Messages)
+                Assert.StartsWith("1446/09/01 = (01)", Ctl(Of Label)(f, "lblHijDate").Text)
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Culture
+        End Try
+    End Sub
+    <Fact>
+    Public Sub CurrentUsersShowsWhoIsLoggedIn()
+        UseBasicData()
+        TestDb.Scalar("DELETE FROM UsersLogin WHERE UserID=1")
+        TestDb.Scalar("INSERT INTO UsersLogin (UserID,DateLogin,TimeLogin,ServerName,StatsUser) VALUES (1,'2025/03/01','09:00:00','PC1',1)")
+        Using f As New FrmCurrentUsers
+            f.Show() : Dialogs.Pump()
+            Dim Row = Ctl(Of DataGridView)(f, "D2").Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("UserName").Value.ToString = "admin")
+            Assert.Equal("PC1", Row.Cells("ServerName").Value.ToString)
+            Assert.Equal(Cls.GetMsg("Con1"), Row.Cells("StatsUser").Value.ToString)
+        End Using
+    End Sub
+    <Fact>
+    Public Sub PaymentFormIsRefusedWithoutAnEmployeeAndPrintsTheChosenOne()
+        UseBasicData()
+        AddEmployee("917", "2022/01/01", 3000)
+        Using f As New FrmPaymentForms
+            f.Show() : Dialogs.Pump()
+            Ctl(Of TextBox)(f, "TxtAmount").Text = "1500"
+            Using d As New Dialogs()
+                Click(f, "BtnPrint")
+                Assert.Equal({Cls.GetMsg("EmpNo")}, d.Messages)
+            End Using
+            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedValue = "917"
+            Using d As New Dialogs(DialogResult.No)
+                Click(f, "BtnPrint")
+                Dialogs.Pump()
+            End Using
+            Dim Report = Application.OpenForms.OfType(Of Reports.FrmMainReport).Single()
+            Dim Viewer = Ctl(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)(Report, "CrystalReportViewer1")
+            Dim Name = CType(CType(Viewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument).DataDefinition.ParameterFields("EmpNa").CurrentValues(0), CrystalDecisions.Shared.ParameterDiscreteValue).Value
+            Report.Close()
+            Assert.Equal("Employee 917", Name)
+        End Using
+    End Sub
+    ''' <summary>The passport and visa request forms refuse to print without an employee, then without the place.</summary>
+    <Theory>
+    <InlineData("FrmNewPassportForms")>
+    <InlineData("FrmNewVisaForms")>
+    Public Sub RequestFormIsRefusedWithoutAnEmployeeOrAPlace(Screen As String)
+        UseBasicData()
+        AddEmployee(If(Screen = "FrmNewVisaForms", "918", "919"), "2022/01/01", 3000)
+        Using d As New Dialogs(), f = CType(Activator.CreateInstance(GetType(ClsBasicData).Assembly.GetType("BasicData." & Screen)), Form)
+            f.Show() : Dialogs.Pump()
+            Click(f, "BtnPrint")
+            Assert.Equal(Cls.GetMsg("EmpNo"), d.Messages(0))
+            d.Messages.Clear()
+            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedValue = If(Screen = "FrmNewVisaForms", "918", "919")
+            Click(f, "BtnPrint")
+            Assert.Equal(Cls.GetMsg("LocationPassport"), d.Messages(0))
+        End Using
+    End Sub
+    <Fact>
+    Public Sub SalaryPromotionsOfTheEmployeeAreListed()
+        UseBasicData()
+        AddEmployee("920", "2022/01/01", 3000)
+        TestDb.Scalar("INSERT INTO PromotionSalary (OrderNo,EmployeeCode,OrderDate,BasicSalary,Net) VALUES (920,'920','2024/01/01',3500,3500)")
+        ' The screen lists the employee the calling screen hands over in EmployeeCodeR.
+        GetType(ClsBasicData).Assembly.GetType("BasicData.ModBaiscData").GetField("EmployeeCodeR").SetValue(Nothing, "920")
+        Using f As New FrmPromotionJobReport
+            f.Show() : Dialogs.Pump()
+            Assert.Equal(3500.0, CDbl(Assert.Single(Ctl(Of DataGridView)(f, "DataGridView1").Rows.Cast(Of DataGridViewRow)).Cells("BasicSalary").Value))
+        End Using
+    End Sub
+    <Fact>
+    Public Sub EmployeePhotoAndAccountsArePickedAndSaved()
+        UseBasicData()
+        AddEmployee("921", "2022/01/01", 3000)
+        Dim Photo = IO.Path.Combine(IO.Path.GetTempPath(), "emp921.png")
+        Using b As New Drawing.Bitmap(8, 8) : b.Save(Photo, Drawing.Imaging.ImageFormat.Png) : End Using
+        Using d As New Dialogs(), s As New FrmSearchEmployees
+            s.Show() : Dialogs.Pump()
+            Ctl(Of TextBox)(s, "TxtSearch").Text = "921"
+            s.ShowEmpNo()
+            Dialogs.Pump()
+        End Using
+        Dim f = Application.OpenForms.OfType(Of FrmEmployee).Single()
+        Try
+            Using d As New Dialogs()
+                Click(f, "BtnEdit")
+                ' The photo window hands back an image file; the account tree the chosen account.
+                d.OnModal = Sub(m)
+                                If TypeOf m Is FrmTakeImage Then
+                                    CType(m.GetType().GetField("_OpenFileDialog1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m), OpenFileDialog).FileName = Photo
+                                    Click(m, "BtnSave")
+                                ElseIf TypeOf m Is Accounting.FrmTreeAccount Then
+                                    CType(m, Accounting.FrmTreeAccount).AccountNo = "2201"
+                                    m.Close()
+                                End If
+                            End Sub
+                Click(f, "BtnCamra")
+                Ctl(Of TabControl)(f, "TabControl1").SelectedIndex = 2
+                Dialogs.Pump()
+                Click(f, "BtnBrowse2")
+                Click(f, "BtnBrowse3")
+                Click(f, "BtnBrowse4")
+                Click(f, "BtnSave")
+                Assert.Empty(d.Messages)
+            End Using
+            Assert.NotNull(Ctl(Of PictureBox)(f, "PCBLog").Image)
+        Finally
+            f.Close()
+        End Try
+        Assert.Equal("2201", TestDb.Scalar("SELECT AccIDO FROM EmployeesDetails WHERE EmployeeCode='921'"))
+        Assert.True(CType(TestDb.Scalar("SELECT EmpImage FROM EmployeesDetails WHERE EmployeeCode='921'"), Byte()).Length > 0)
+    End Sub
+    <Fact>
+    Public Sub EmploymentFormIsRefusedWithoutAnIdAndPrintsTheNameAndId()
+        UseBasicData()
+        TestDb.Scalar("DELETE FROM Departments WHERE DepartmentID='9'")
+        TestDb.Scalar("INSERT INTO Departments (DepartmentID,DepartmentNameA,DepartmentNameE) VALUES ('9',N'المبيعات','Sales')")
+        Using f As New FrmEmployeeForms
+            f.Show() : Dialogs.Pump()
+            Using d As New Dialogs()
+                Click(f, "BtnPrint")
+                Assert.Equal({Cls.GetMsg("ID")}, d.Messages)
+            End Using
+            Ctl(Of TextBox)(f, "TxtIndCode").Text = "1020304050"
+            Ctl(Of TextBox)(f, "TxtEmployeeNameA").Text = "New Applicant"
+            For Each n In {"CmbGender", "CmbMaritalStatus", "CmbQualification", "CmbNationality"} : Ctl(Of ComboBox)(f, n).SelectedValue = "1" : Next
+            Ctl(Of ComboBox)(f, "CmbJobDepartment").SelectedValue = "9"
+            Using d As New Dialogs(DialogResult.No)
+                Click(f, "BtnPrint")
+                Dialogs.Pump()
+            End Using
+            Dim Report = Application.OpenForms.OfType(Of Reports.FrmMainReport).Single()
+            Dim Rpt = CType(Ctl(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)(Report, "CrystalReportViewer1").ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+            Dim Param = Function(n As String) CType(Rpt.DataDefinition.ParameterFields(n).CurrentValues(0), CrystalDecisions.Shared.ParameterDiscreteValue).Value
+            Dim Name = Param("EmpNa"), Id = Param("LissNo")
+            Report.Close()
+            Assert.Equal("New Applicant", Name)
+            Assert.Equal("1020304050", Id)
+        End Using
+    End Sub
+    <Fact>
+    Public Sub EmployeeAccountsReportShowsTheBalancesOfTheEmployeesAccounts()
+        UseBasicData()
+        AddEmployee("922", "2022/01/01", 3000)
+        TestDb.Scalar("UPDATE EmployeesDetails SET AccIDDe='2301' WHERE EmployeeCode='922'")
+        TestDb.Scalar("INSERT INTO TreeAccount (AccID,AccName,AccNameEng,MainFinalAccount,MainAccountNo,MainOrSub,LevelAccount) VALUES (2301,N'ذمة موظف','Employee 922 account',1,23,1,3)")
+        TestDb.Scalar("INSERT INTO AccountBalance (AccID,FinancialID,BranchID,StartDebit,StartCredit,MainAccountNo) VALUES ('2301',1,1,500,0,'23')")
+        Using f As New FrmReportAccountEmployment
+            f.Show() : Dialogs.Pump()
+            Ctl(Of ComboBox)(f, "CmbNameCustomers").SelectedValue = "922"
+            Ctl(Of ComboBox)(f, "CmbBalance").SelectedIndex = 0
+            Click(f, "BtnShow")
+            Dim Row = Ctl(Of DataGridView)(f, "DGVINVOICE").Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("AccID").Value.ToString = "2301")
+            Assert.Equal(500.0, CDbl(Row.Cells("StartBalance").Value))
+        End Using
     End Sub
 End Class

@@ -23,9 +23,10 @@ Public Class ClassesRulesTests
     End Sub
 
     <Fact>
-    Public Sub ConvertDateCalendarFormatsTheGregorianDate()
+    Public Sub ConvertDateCalendarBetweenGregorianAndHijri()
         Dim d As New Date(2024, 3, 11)
-        Assert.Equal("2024/03/11", Cls.ConvertDateCalendar(d, "Gregorian", "en-US"))
+        Assert.Equal("2024/03/11", Cls.ConvertDateCalendar(d, "Gregorian", "ar-Sa"))
+        Assert.Equal("1445/09/02", Cls.ConvertDateCalendar(d, "Hijri", "en-US"))
         Assert.Equal("", Cls.ConvertDateCalendar(d, "Julian", "en-US"))
     End Sub
 

@@ -22,9 +22,11 @@ Public Class HumanResourcesTests
     End Sub
 
     ''' <summary>The connection values the program reads from the registry (Sqlconstring / SetDbPath).</summary>
+    Private ReadOnly Server As String = "127.0.0.1," & If(Environment.GetEnvironmentVariable("HR_SQL_PORT"), "1433")
+
     Private Sub SetConnection(DataBase As String)
         Dim App = Cls.GetApplicationName()
-        Cls.SetCommCurrentUserVar(App, "DataPath", "127.0.0.1,1433")
+        Cls.SetCommCurrentUserVar(App, "DataPath", Server)
         Cls.SetCommCurrentUserVar(App, "NameDB", DataBase)
         Cls.SetCommCurrentUserVar(App, "AppTyp", "1")
         Cls.SetCommCurrentUserVar(App, "UserName", "sa")
@@ -46,6 +48,14 @@ Public Class HumanResourcesTests
         Ctl(Of Button)(F, "BtnLogin").PerformClick()
         Dialogs.Pump(300)
     End Sub
+
+    Private Function MenuItem(Items As ToolStripItemCollection, Name As String) As ToolStripMenuItem
+        For Each Item In Items.OfType(Of ToolStripMenuItem)()
+            Dim Found = If(Item.Name = Name, Item, MenuItem(Item.DropDownItems, Name))
+            If Found IsNot Nothing Then Return Found
+        Next
+        Return Nothing
+    End Function
 
     Private Function AdminPassword() As String
         Return TestDb.Scalar("SELECT Password FROM UsersData WHERE UserID=@p0", TestDb.UserID).ToString
@@ -111,7 +121,7 @@ Public Class HumanResourcesTests
             Using d As New Dialogs(), F As New FrmLogin
                 Login(F, AdminPassword())
                 Dim Main = Application.OpenForms.OfType(Of MainMDI)().Single()
-                Dim Item = CType(Ctl(Of MenuStrip)(Main, "MenuStrip1").Items.Find("FrmRecoreduser", True)(0), ToolStripMenuItem)
+                Dim Item = MenuItem(Ctl(Of MenuStrip)(Main, "MenuStrip1").Items, "FrmRecoreduser")
                 Assert.True(Item.Enabled)
                 Item.PerformClick()
                 Dialogs.Pump()
@@ -136,14 +146,14 @@ Public Class HumanResourcesTests
                 F.Show() : Dialogs.Pump()
                 Assert.True(Ctl(Of GroupBox)(F, "GrpConnection").Enabled)
                 Assert.False(Ctl(Of GroupBox)(F, "GrpLogin").Enabled)
-                Ctl(Of TextBox)(F, "TxtDataPath").Text = "127.0.0.1,1433"
+                Ctl(Of TextBox)(F, "TxtDataPath").Text = Server
                 Ctl(Of TextBox)(F, "TxtNameDB").Text = "HRFirstStart"
                 Ctl(Of ComboBox)(F, "CmbAppTyp").SelectedIndex = 1
                 Ctl(Of TextBox)(F, "TxtUserName").Text = "sa"
                 Ctl(Of TextBox)(F, "TxtUserPassword").Text = "sa"
                 Ctl(Of Button)(F, "BtnSaveConnection").PerformClick()
                 Assert.Empty(d.Messages)
-                Assert.Equal("127.0.0.1,1433", Cls.GetRegValue(App, "DataPath"))
+                Assert.Equal(Server, Cls.GetRegValue(App, "DataPath"))
                 Assert.Equal("HRFirstStart", Cls.GetRegValue(App, "NameDB"))
                 Assert.Equal("1", Cls.GetRegValue(App, "AppTyp"))
                 Assert.Equal("sa", Cls.GetRegValue(App, "UserName"))
@@ -155,6 +165,102 @@ Public Class HumanResourcesTests
             End Using
         Finally
             IO.File.WriteAllBytes(ScriptFile, Script)
+        End Try
+    End Sub
+    <Fact>
+    Public Sub LogoutComesBackToTheLoginAndTheNextLoginOpensAFreshMain()
+        TestDb.Use()
+        SetConnection(TestDb.Name)
+        TestDb.Scalar("DELETE FROM AllTransUser WHERE TypeForm=-1")
+        Try
+            Using d As New Dialogs(), F As New FrmLogin
+                Login(F, AdminPassword())
+                Dim Main = Application.OpenForms.OfType(Of MainMDI)().Single()
+                Dim SeenLogin As Boolean
+                d.OnModal = Sub(M)
+                                If TypeOf M Is FrmLogin AndAlso Not SeenLogin Then
+                                    SeenLogin = True
+                                    Assert.False(Main.Visible)
+                                    Ctl(Of TextBox)(M, "TxtPassword").Text = AdminPassword()
+                                    Ctl(Of Button)(M, "BtnLogin").PerformClick()
+                                End If
+                            End Sub
+                MenuItem(Ctl(Of MenuStrip)(Main, "MenuStrip1").Items, "ExitUser").PerformClick()
+                Dialogs.Pump(300)
+                Assert.True(SeenLogin)
+                Assert.True(Main.IsDisposed)
+                Assert.True(Application.OpenForms.OfType(Of MainMDI)().Single().Visible)
+                ' The logout and both logins are in the users' log.
+                Assert.Equal(1, CInt(TestDb.Scalar("SELECT COUNT(*) FROM AllTransUser WHERE UserID=@p0 AND TypeForm=-1 AND NameButton=2", TestDb.UserID)))
+                Assert.Equal(2, CInt(TestDb.Scalar("SELECT COUNT(*) FROM AllTransUser WHERE UserID=@p0 AND TypeForm=-1 AND NameButton=0", TestDb.UserID)))
+                Assert.Equal(1, CInt(TestDb.Scalar("SELECT StatsUser FROM UsersLogin WHERE UserID=@p0", TestDb.UserID)))
+            End Using
+        Finally
+            CloseMain()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LanguageSwitchRebuildsTheMenusAndScreensStillOpen()
+        TestDb.Use()
+        SetConnection(TestDb.Name)
+        Try
+            Using d As New Dialogs(), F As New FrmLogin
+                Login(F, AdminPassword())
+                Dim Main = Application.OpenForms.OfType(Of MainMDI)().Single()
+                Dim OldMenu = Ctl(Of MenuStrip)(Main, "MenuStrip1")
+                MenuItem(OldMenu.Items, "EnglishLanIToolStripMenuItem").PerformClick()
+                Dialogs.Pump()
+                Dim HR = GetType(MainMDI).Assembly.GetType("Human_Resources.ModInventory_Account")
+                Assert.Equal("ar-Sa", HR.GetField("currentLanguage").GetValue(Nothing))
+                Assert.Equal("ar-Sa", Session(GetType(ClsClasses).Assembly, "Classes.ModClasses", "currentLanguage"))
+                Dim NewMenu = Ctl(Of MenuStrip)(Main, "MenuStrip1")
+                Assert.NotSame(OldMenu, NewMenu)
+                Assert.Empty(Main.MdiChildren)
+                MenuItem(NewMenu.Items, "FrmRecoreduser").PerformClick()
+                Dialogs.Pump()
+                Assert.True(Main.MdiChildren.OfType(Of FilesManager.FrmReportOfAllTransUser)().Single().Visible)
+            End Using
+        Finally
+            CloseMain()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CtrlMOffersTheDatabaseMaintenance()
+        TestDb.Use()
+        SetConnection(TestDb.Name)
+        Try
+            Using d As New Dialogs(DialogResult.Yes), F As New FrmLogin
+                Login(F, AdminPassword())
+                Dim Main = Application.OpenForms.OfType(Of MainMDI)().Single()
+                Dim Maintenance As FilesManager.FrmProgressBackup = Nothing
+                d.OnModal = Sub(M)
+                                If TypeOf M Is FilesManager.FrmProgressBackup Then Maintenance = M : M.Close()
+                            End Sub
+                GetType(Form).GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Main, {New Message(), Keys.Control Or Keys.M})
+                Assert.Equal({Cls.GetMsg("MantanDataBase")}, d.Messages)
+                Assert.Equal("M", Maintenance.TR)
+            End Using
+        Finally
+            CloseMain()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AnActivationStoredForAnotherMachineLeavesTheDemo()
+        TestDb.Use()
+        SetConnection(TestDb.Name)
+        Cls.SetCommCurrentUserVarDemo("INVDHR", "KeyInvScHR", ClsEncr_Descr.Encrypt("OTHER-MACHINE" & "HUMACC"))
+        Try
+            Using d As New Dialogs(), F As New FrmLogin
+                Login(F, AdminPassword())
+                Assert.Equal(0, CInt(GetType(MainMDI).Assembly.GetType("Human_Resources.ModInventory_Account").GetField("Tdemo").GetValue(Nothing)))
+                Assert.Contains(Cls.GetMsg("DemoN"), Application.OpenForms.OfType(Of MainMDI)().Single().Text)
+            End Using
+        Finally
+            Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("SOFTWARE\INVDHR", False)
+            CloseMain()
         End Try
     End Sub
 End Class

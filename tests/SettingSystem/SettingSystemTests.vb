@@ -2,21 +2,35 @@ Imports Classes
 Imports SettingSystem
 
 Public Class SettingSystemTests
+    Implements IDisposable
     Private ReadOnly Cls As New ClsClasses
+    Private ReadOnly Saved As New DataTable
+
+    ''' <summary>Keeps the settings row of the first rows, given back after each test.</summary>
+    Public Sub New()
+        TestDb.Use()
+        Call New ClsSetting().Setvalues(TestDb.ConnectionString, TestDb.UserID, TestDb.BranchID, "False", "en-Us", TestDb.Name, "", "1", "sa", "sa")
+        Using a As New SqlDataAdapter("SELECT * FROM SettingSystemHR", TestDb.ConnectionString)
+            a.Fill(Saved)
+        End Using
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dim Cols = Saved.Columns.Cast(Of DataColumn).Where(Function(c) c.ColumnName <> "ID").ToList()
+        Using Cn As New SqlConnection(TestDb.ConnectionString), Cmd As New SqlCommand("UPDATE SettingSystemHR SET " & String.Join(", ", Cols.Select(Function(c) c.ColumnName & "=@" & c.ColumnName)), Cn)
+            For Each c In Cols : Cmd.Parameters.AddWithValue("@" & c.ColumnName, Saved.Rows(0)(c)) : Next
+            Cn.Open()
+            Cmd.ExecuteNonQuery()
+        End Using
+    End Sub
 
     ''' <summary>A control of a form by its name (the designer's fields are Friend to the part).</summary>
     Private Function Ctl(Of T As Control)(F As Form, Name As String) As T
         Return CType(F.Controls.Find(Name, True)(0), T)
     End Function
 
-    Private Sub UseSetting()
-        TestDb.Use()
-        Call New ClsSetting().Setvalues(TestDb.ConnectionString, TestDb.UserID, TestDb.BranchID, "False", "en-Us", TestDb.Name, "", "1", "sa", "sa")
-    End Sub
-
     <Fact>
     Public Sub OptionsScreenSavesTheSettingsTheProgramReads()
-        UseSetting()
         Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "HRBackup")
         Using d As New Dialogs(), f As New FrmOptionsSystem
             f.Show() : Dialogs.Pump()
@@ -48,12 +62,10 @@ Public Class SettingSystemTests
             Assert.False(Ctl(Of CheckBox)(f, "ChkAramLeave").Checked)
             Assert.Equal(Folder, Ctl(Of TextBox)(f, "TxtBackupPath").Text)
         End Using
-        TestDb.Scalar("UPDATE SettingSystemHR SET TypeCalendarNo=0, CeateBackupExitP=0")
     End Sub
 
     <Fact>
     Public Sub OptionsScreenRefusesABackupOnLeavingWithoutAFolder()
-        UseSetting()
         TestDb.Scalar("UPDATE SettingSystemHR SET AramConDay=30, CeateBackupExitP=0")
         Using d As New Dialogs(), f As New FrmOptionsSystem
             f.Show() : Dialogs.Pump()
