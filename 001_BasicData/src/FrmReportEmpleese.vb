@@ -128,7 +128,7 @@ Public Class FrmReportEmpleese
 			' "10", and the query fails if any listed code is not numeric.
 			sql = "Select EmployeeCode,BranchID," & EmployeeNameC & " as  EmployeeNameA," &
 				  AddressC & " as AddressA,Mobile,DOBGR," & GenderC & " as GenderA,ResidenceNo,CConNameArb," &
-				  NameProfessionsC & ",SName,PassportNo,(select max(EndNewDate) from PassportData where PassportData.EmployeeCode=ViewEmployees.EmployeeCode and PassportData.TypeID=1) as ResidenceExpires,DepartmentNameA,DepartmentNameE,BWBrWaName " _
+				  NameProfessionsC & " as NameProfessionsA,SName,PassportNo,(select max(EndNewDate) from PassportData where PassportData.EmployeeCode=ViewEmployees.EmployeeCode and PassportData.TypeID=1) as ResidenceExpires,DepartmentNameA,DepartmentNameE,BWBrWaName " _
 				  & "from ViewEmployees where BranchID <>0 " & Cost & " Order by convert(int,EmployeeCode) "
 			Dim Strpath As String = ""
             If currentLanguage = "ar-Sa" Then
@@ -246,7 +246,7 @@ Public Class FrmReportEmpleese
 				AddressC = "AddressE"
 				NameProfessionsC = "NameProfessionsE"
 			End If
-			Ad = New SqlDataAdapter("Select EmployeeCode," & EmployeeNameC & " as  EmployeeNameA," & AddressC & " as AddressA,Mobile,DOBGR," & GenderC & " as GenderA,ResidenceNo,CConNameArb," & NameProfessionsC & ",SName,PassportNo,(select max(EndNewDate) from PassportData where PassportData.EmployeeCode=ViewEmployees.EmployeeCode and PassportData.TypeID=1) as ResidenceExpires from ViewEmployees where BranchID<>0 " & Cost & " Order by convert(int,EmployeeCode) ", SqlConstring)
+			Ad = New SqlDataAdapter("Select EmployeeCode," & EmployeeNameC & " as  EmployeeNameA," & AddressC & " as AddressA,Mobile,DOBGR," & GenderC & " as GenderA,ResidenceNo,CConNameArb," & NameProfessionsC & " as NameProfessionsA,SName,PassportNo,(select max(EndNewDate) from PassportData where PassportData.EmployeeCode=ViewEmployees.EmployeeCode and PassportData.TypeID=1) as ResidenceExpires from ViewEmployees where BranchID<>0 " & Cost & " Order by convert(int,EmployeeCode) ", SqlConstring)
             ' This condition must match the one that adds @EmployeeCode to the query. Otherwise
             ' the placeholder has no value, or the parameter is not used.
             If CmbEmpNo.SelectedValue <> 0 Then

@@ -66,6 +66,7 @@ Public Class NullableDateTimePicker
     End Sub
 
     Private Sub MaskedTextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MaskedTextBox1.TextChanged
+        RaiseEvent TextChanged(Me, e)
         Try
 
             ' An empty mask reads as spaces around the two slash literals, which trims to "/  /".

@@ -78,6 +78,8 @@ Public Class FrmLogin
             ' The database does not exist yet: Script creates it from ScriptBraterixAccounting.sql beside the program.
             SetDbPath()
             Script()
+            ' The pool keeps the failed open above for a while; the new database is opened afresh.
+            SqlConnection.ClearAllPools()
             OpenDataBase()
         End If
     End Sub

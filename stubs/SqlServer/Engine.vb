@@ -28,7 +28,7 @@ Public Class LoopEx
 End Class
 
 Public Class Engine
-    Shared ReadOnly Trace As Boolean = Environment.GetEnvironmentVariable("SQLTRACE") = "1"
+    Public Shared ReadOnly Trace As Boolean = Environment.GetEnvironmentVariable("SQLTRACE") = "1"
     Public Shared Gens As New ConcurrentDictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
     Private Shared ReadOnly Parsed As New ConcurrentDictionary(Of String, TSqlFragment)
     Private Shared ReadOnly DbLock As New Object
@@ -44,9 +44,14 @@ Public Class Engine
     Private Depth As Integer
     Private BitCols As HashSet(Of String), UserFuncs As HashSet(Of String)
 
+    ' database <name> is the file <name>.db, or <name>~<n>.db once re-created after a DROP (sessions still holding the
+    ' dropped file must not touch the new one's -wal file when they close)
+    Shared Function DbName(f As String) As String
+        Return Path.GetFileNameWithoutExtension(f).Split("~"c)(0)
+    End Function
+
     Shared Function DbFile(name As String) As String
-        Dim f = Directory.GetFiles(DataDir, "*.db").FirstOrDefault(Function(x) Path.GetFileNameWithoutExtension(x).Equals(name, StringComparison.OrdinalIgnoreCase))
-        Return f
+        Return Directory.GetFiles(DataDir, "*.db").FirstOrDefault(Function(x) DbName(x).Equals(name, StringComparison.OrdinalIgnoreCase))
     End Function
 
     Sub Open(name As String)
@@ -58,7 +63,7 @@ Public Class Engine
         TranCount = 0 : TempTables.Clear()
         Conn = New SqliteConnection("Data Source=" & f & ";Pooling=False")
         Conn.Open()
-        Db = Path.GetFileNameWithoutExtension(f) : MyGen = Gens.GetOrAdd(Db, 0)
+        Db = DbName(f) : MyGen = Gens.GetOrAdd(Db, 0)
         NonQuery("PRAGMA busy_timeout=30000")
         Register()
         BitCols = Nothing : UserFuncs = Nothing : ViewTypes = Nothing
@@ -82,9 +87,12 @@ Public Class Engine
         If Db IsNot Nothing AndAlso Gens.TryGetValue(Db, g) AndAlso g <> MyGen Then Open(Db)
     End Sub
 
-    Sub Reset()
-        If TranCount > 0 Then Try : NonQuery("ROLLBACK") : Catch : End Try
-        TranCount = 0
+    ' sp_reset_connection of a pooled connection (keepTran: RESETCONNECTIONSKIPTRAN)
+    Sub Reset(Optional keepTran As Boolean = False)
+        If TranCount > 0 AndAlso Not keepTran Then
+            Try : NonQuery("ROLLBACK") : Catch : End Try
+            TranCount = 0
+        End If
         For Each t In TempTables.ToList() : Try : NonQuery("DROP TABLE IF EXISTS temp." & Tr.Q(t)) : Catch : End Try : Next
         TempTables.Clear() : NoCount = False : FmtOnly = False : Browse = False
         If Not String.Equals(Db, LoginDb, StringComparison.OrdinalIgnoreCase) Then Open(LoginDb)
@@ -202,7 +210,7 @@ Public Class Engine
         For Each f In Directory.GetFiles(DataDir, "*.db")
             Using c = Conn.CreateCommand()
                 c.CommandText = "INSERT INTO temp.__sysdatabases VALUES(@n,@i,@f,@i)"
-                c.Parameters.AddWithValue("@n", Path.GetFileNameWithoutExtension(f)) : c.Parameters.AddWithValue("@i", i) : c.Parameters.AddWithValue("@f", f)
+                c.Parameters.AddWithValue("@n", DbName(f)) : c.Parameters.AddWithValue("@i", i) : c.Parameters.AddWithValue("@f", f)
                 c.ExecuteNonQuery()
             End Using
             i += 1
@@ -409,8 +417,8 @@ Public Class Engine
                 Dim name = DirectCast(s, CreateDatabaseStatement).DatabaseName.Value
                 SyncLock DbLock
                     If DbFile(name) IsNot Nothing Then Throw New SqlErr($"Database '{name}' already exists. Choose a different database name.", 1801)
-                    CreateFile(Path.Combine(DataDir, name & ".db"))
-                    Gens.AddOrUpdate(name, 1, Function(k, g) g + 1)
+                    Dim g = Gens.AddOrUpdate(name, 1, Function(k, n) n + 1)
+                    CreateFile(Path.Combine(DataDir, name & If(g > 1, "~" & g, "") & ".db"))
                 End SyncLock
             Case TypeOf s Is DropDatabaseStatement
                 For Each n In DirectCast(s, DropDatabaseStatement).Databases
@@ -444,7 +452,8 @@ Public Class Engine
                 SqliteConnection.ClearAllPools()
                 Out.Err(3014, $"BACKUP DATABASE successfully processed.", 0, True)
             Case TypeOf s Is BeginTransactionStatement
-                If TranCount = 0 Then NonQuery("BEGIN") : TranId += 1 : Out.EnvBytes(8, BitConverter.GetBytes(TranId), {})
+                ' IMMEDIATE: the write lock is taken at once, so a transaction never has to upgrade a stale read snapshot
+                If TranCount = 0 Then NonQuery("BEGIN IMMEDIATE") : TranId += 1 : Out.EnvBytes(8, BitConverter.GetBytes(TranId), {})
                 TranCount += 1
             Case TypeOf s Is CommitTransactionStatement
                 If TranCount = 1 Then NonQuery("COMMIT") : Out.EnvBytes(9, {}, BitConverter.GetBytes(TranId))
@@ -572,7 +581,8 @@ Public Class Engine
             If Not String.IsNullOrEmpty(bt) Then
                 cols(i).BaseCol = TryCast(row("BaseColumnName"), String)
                 cols(i).IsKey = row("IsKey") IsNot DBNull.Value AndAlso CBool(row("IsKey"))
-                cols(i).Ident = TableCols(bt).Any(Function(c) c.Name.Equals(cols(i).BaseCol, StringComparison.OrdinalIgnoreCase) AndAlso c.Type.Contains("identity"))
+                Dim baseCol = cols(i).BaseCol
+                cols(i).Ident = TableCols(bt).Any(Function(c) c.Name.Equals(baseCol, StringComparison.OrdinalIgnoreCase) AndAlso c.Type.Contains("identity"))
                 cols(i).BaseTable = bt
             End If
         Next
@@ -581,8 +591,8 @@ Public Class Engine
     ' column types: from the declared type where SQLite knows it, else from the values
     Sub SendRows(cols As List(Of Col), rows As List(Of Object()))
         For i = 0 To cols.Count - 1
-            Dim c = cols(i), decl = If(c.Decl, "").ToLowerInvariant()
-            Dim vals = rows.Select(Function(r) r(i)).Where(Function(v) Not Conv.IsNull(v)).ToList()
+            Dim c = cols(i), decl = If(c.Decl, "").ToLowerInvariant(), ci = i
+            Dim vals = rows.Select(Function(r) r(ci)).Where(Function(v) Not Conv.IsNull(v)).ToList()
             Dim kind As K
             Select Case True
                 Case decl.StartsWith("bigint") : kind = K.Big
@@ -706,11 +716,15 @@ Public Class Engine
         Done(n, cur)
     End Sub
 
-    ' SQL Server's implicit conversion of a value stored into a column: 'True'/'False' into bit, numbers into text as text
+    ' SQL Server's implicit conversion of a value stored into a column: 'True'/'False' into bit, numbers into text as text,
+    ' text into numbers ('' is 0)
     Shared Function ToColumn(type As String, v As String) As String
         If type Is Nothing Then Return v
+        type = type.Replace(" identity", "")
         If type.StartsWith("bit") Then Return "tbit(" & v & ")"
         If type.Contains("char") OrElse type.Contains("text") Then Return "ttext(" & v & ")"
+        If type.Contains("int") OrElse type.StartsWith("float") OrElse type.StartsWith("real") OrElse type.Contains("money") OrElse
+           type.StartsWith("decimal") OrElse type.StartsWith("numeric") Then Return "tconvert(" & Tr.Lit(type) & "," & v & ")"
         Return v
     End Function
 

@@ -85,7 +85,7 @@ Public Class Session
         E.Out = New TokenWriter
         E.InRpc = type = 3
         Try
-            If (status And &H18) <> 0 Then E.Reset() : E.Out.EnvBytes(18, {}, {})
+            If (status And &H18) <> 0 Then E.Reset((status And &H8) = 0) : E.Out.EnvBytes(18, {}, {})
             E.CheckGen()
             Select Case type
                 Case 1
@@ -108,6 +108,7 @@ Public Class Session
                 Console.Error.WriteLine("request: " & ex.ToString())
                 E.Out.Err(50000, ex.GetType().Name & ": " & ex.Message, 16)
             End If
+            If Engine.Trace Then Console.Error.WriteLine("ERROR: " & ex.Message)
             E.Out.Done(If(type = 3, &HFE, &HFD), 2, 0, 0)
         End Try
         W.Send(4, E.Out.Buf.ToArray())

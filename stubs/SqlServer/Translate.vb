@@ -152,7 +152,17 @@ Public Class Tr
         Return c.MultiPartIdentifier.Identifiers.Last().Value
     End Function
 
+    ' (a fragment being rewritten is not rewritten again inside itself: some share their tokens with a child)
     Function Rewrite(f As TSqlFragment) As String
+        Active.Add(f)
+        Try
+            Return RewriteCore(f)
+        Finally
+            Active.Remove(f)
+        End Try
+    End Function
+
+    Function RewriteCore(f As TSqlFragment) As String
         Select Case True
             Case TypeOf f Is BinaryExpression
                 Dim b = DirectCast(f, BinaryExpression)
@@ -201,11 +211,7 @@ Public Class Tr
             Case TypeOf f Is ParameterlessCall
                 Return If(DirectCast(f, ParameterlessCall).ParameterlessCallType = ParameterlessCallType.CurrentTimestamp, GetDate, "'sa'")
             Case TypeOf f Is FunctionCall : Return Func(DirectCast(f, FunctionCall))
-            Case TypeOf f Is ExistsPredicate
-                Active.Add(f)
-                Dim r = "EXISTS " & Gen(DirectCast(f, ExistsPredicate).Subquery)
-                Active.Remove(f)
-                Return r
+            Case TypeOf f Is ExistsPredicate : Return "EXISTS " & Gen(DirectCast(f, ExistsPredicate).Subquery)
             Case TypeOf f Is GlobalVariableExpression
                 Select Case DirectCast(f, GlobalVariableExpression).Name.ToUpperInvariant()
                     Case "@@ROWCOUNT" : Vars.Add("@__rowcount") : Return "@__rowcount"

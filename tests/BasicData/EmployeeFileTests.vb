@@ -24,16 +24,24 @@ Public Class EmployeeFileTests
     End Sub
 
     ''' <summary>Clicks the grid's first row, as the user picks a saved record.</summary>
-    Private Shared Sub PickRow(F As Form, Optional Row As Integer = 0)
+    Private Shared Sub PickRow(F As Form)
         Dim Grid = C(Of DataGridView)(F, "DataGridView1")
-        Grid.CurrentCell = Grid.Rows(Row).Cells(Grid.Columns.Cast(Of DataGridViewColumn).First(Function(k) k.Visible).Index)
-        Raise(Grid, "OnCellClick", New DataGridViewCellEventArgs(Grid.CurrentCell.ColumnIndex, Row))
+        Grid.CurrentCell = Grid.Rows(0).Cells(Grid.Columns.Cast(Of DataGridViewColumn).First(Function(k) k.Visible).Index)
+        Raise(Grid, "OnCellClick", New DataGridViewCellEventArgs(Grid.CurrentCell.ColumnIndex, 0))
     End Sub
 
-    ''' <summary>Session values for BasicData, and an employee chosen as the search window leaves him.</summary>
+    ''' <summary>The report the screen printed (FrmMainReport's viewer), its window closed.</summary>
+    Private Shared Function Shown() As CrystalDecisions.CrystalReports.Engine.ReportDocument
+        Dim Rpt = Application.OpenForms.OfType(Of Reports.FrmMainReport).Single()
+        Shown = CType(C(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)(Rpt, "CrystalReportViewer1").ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        Rpt.Close()
+    End Function
+
+    ''' <summary>Session values for BasicData and Reports (as the login sets them), and an employee chosen as the search window leaves him.</summary>
     Private Shared Sub Employee(Code As String)
         TestDb.Use()
         Call New ClsBasicData().Setvalues(TestDb.ConnectionString, TestDb.UserID, TestDb.BranchID, "False", "en-Us", TestDb.FinancialID)
+        Call New Reports.ClsReport().Setvalues(TestDb.ConnectionString, TestDb.UserID, TestDb.BranchID, TestDb.FinancialID, "False", "Main")
         If CInt(TestDb.Scalar("SELECT count(*) FROM EmployeesDetails WHERE EmployeeCode=@p0", Code)) = 0 Then
             TestDb.Scalar("INSERT INTO EmployeesDetails (EmployeeCode,EmployeeNameA,EmployeeNameE,BranchID,Email,GenderID,BloodType,MaritalStatus,Qualification,Nationality,ReligionID,ChType,ProfessionsID,Status) VALUES (@p0,@p1,@p2,1,@p3,1,1,1,1,1,1,1,0,1)", Code, "موظف " & Code, "Employee " & Code, "e" & Code & "@example.com")
         End If
@@ -48,7 +56,7 @@ Public Class EmployeeFileTests
     <Fact>
     Public Sub FamilyMemberIsAddedEditedDeletedAndANamelessOneRefused()
         Employee("950")
-        Using d As New Dialogs(), f As New FrmEmployeeFamily
+        Using d As New Dialogs(DialogResult.No), f As New FrmEmployeeFamily
             f.Show() : Dialogs.Pump()
             Press(f, "BtnNew")
             C(Of TextBox)(f, "TxtEmployeeNameA").Text = "ابن"
@@ -66,10 +74,12 @@ Public Class EmployeeFileTests
             C(Of TextBox)(f, "TxtEmpDe").Text = "Eldest son"
             Press(f, "BtnSave")
             Assert.Equal("Eldest son", TestDb.Scalar("SELECT FamilyEmp FROM EmployeesDetailsFamily WHERE EmployeeCode='950'"))
+            Press(f, "BtnPrint")
+            Assert.Equal("Eldest son", Assert.Single(Shown().DataSource.Tables("ViewFamily").Rows.Cast(Of DataRow))("FamilyEmp"))
 
             Press(f, "BtnNew")
             Press(f, "BtnSave")
-            Assert.Equal({Cls.GetMsg("EmpNa")}, d.Messages)
+            Assert.Equal(Cls.GetMsg("EmpNa"), d.Messages.Last())
             Press(f, "BtnUndo")
 
             PickRow(f)
@@ -81,9 +91,8 @@ Public Class EmployeeFileTests
     <Fact>
     Public Sub LanguageIsAddedEditedDeletedAndOneWithoutYearsRefused()
         Employee("951")
-        Using d As New Dialogs(), f As New FrmLanguages
+        Using d As New Dialogs(DialogResult.OK, DialogResult.No), f As New FrmLanguages
             f.Show() : Dialogs.Pump()
-            C(Of DateTimePicker)(f, "DTADDMonth").CustomFormat = "yyyy/MM" 'TEMPHACK
             Press(f, "BtnNew")
             C(Of ComboBox)(f, "CmbLang").SelectedValue = "2"
             C(Of ComboBox)(f, "CmSkill").SelectedValue = "3"
@@ -93,7 +102,7 @@ Public Class EmployeeFileTests
             C(Of TextBox)(f, "TxtAmount").Text = "4"
             Press(f, "BtnSave")
             Assert.Equal(4.0, CDbl(TestDb.Scalar("SELECT LangYearsOfExperience FROM EmpLang WHERE EmployeeCode='951' AND LanguageID=2 AND LangSkillLevelID=3")))
-            Assert.StartsWith("2024", TestDb.Scalar("SELECT LangLastUsed FROM EmpLang WHERE EmployeeCode='951'").ToString)
+            Assert.Equal("2024/06", TestDb.Scalar("SELECT LangLastUsed FROM EmpLang WHERE EmployeeCode='951'"))
 
             PickRow(f)
             Assert.Equal("4", C(Of TextBox)(f, "TxtAmount").Text)
@@ -101,6 +110,12 @@ Public Class EmployeeFileTests
             C(Of TextBox)(f, "TxtAmount").Text = "6"
             Press(f, "BtnSave")
             Assert.Equal(6.0, CDbl(TestDb.Scalar("SELECT LangYearsOfExperience FROM EmpLang WHERE EmployeeCode='951'")))
+            d.OnModal = Sub(m)
+                            C(Of RadioButton)(m, "RbEmpStat").Checked = True
+                            Press(m, "BtnPrint")
+                        End Sub
+            Press(f, "BtnPrint")
+            Assert.Equal(6.0, CDbl(Assert.Single(Shown().DataSource.Tables("ViewLanguages").Rows.Cast(Of DataRow))("LangYearsOfExperience")))
 
             PickRow(f)
             Press(f, "BtnDelete")
@@ -122,7 +137,6 @@ Public Class EmployeeFileTests
         If CInt(TestDb.Scalar("SELECT count(*) FROM Departments WHERE DepartmentID=1")) = 0 Then TestDb.Scalar("INSERT INTO Departments (DepartmentID,DepartmentNameA,DepartmentNameE) VALUES (1,N'الإدارة','Administration')")
         Using d As New Dialogs(), f As New FrmExperience
             f.Show() : Dialogs.Pump()
-            For Each n In {"DtStartDate", "DTEndDate"} : C(Of DateTimePicker)(f, n).CustomFormat = "yyyy/MM/dd" : Next 'TEMPHACK
             Press(f, "BtnNew")
             C(Of TextBox)(f, "TxtAmount").Text = "5000"
             Press(f, "BtnSave")
@@ -153,7 +167,6 @@ Public Class EmployeeFileTests
         Employee("953")
         Using d As New Dialogs(), f As New FrmLearnning
             f.Show() : Dialogs.Pump()
-            For Each n In {"DtStartDate", "DTEndDate"} : C(Of DateTimePicker)(f, n).CustomFormat = "yyyy/MM/dd" : Next 'TEMPHACK
             Press(f, "BtnNew")
             C(Of TextBox)(f, "TxtWorkComp").Text = "3 months"
             Press(f, "BtnSave")
@@ -181,9 +194,8 @@ Public Class EmployeeFileTests
     Public Sub ResidenceIsKeptAndItsRenewalCostSpreadOverTheMonthsItCovers()
         Employee("954")
         TestDb.Scalar("UPDATE EmployeesDetails SET ResidenceNo='2233445566' WHERE EmployeeCode='954'")
-        Using d As New Dialogs(DialogResult.Yes), f As New FrmPassportData
+        Using d As New Dialogs(DialogResult.OK, DialogResult.No), f As New FrmPassportData
             f.Show() : Dialogs.Pump()
-            C(Of DateTimePicker)(f, "DTS").CustomFormat = "yyyy/MM/dd" 'TEMPHACK
             Press(f, "BtnNew")
             Dim Kind = C(Of ComboBox)(f, "CmbTypeLeave")
             Kind.SelectedValue = "1"
@@ -192,7 +204,8 @@ Public Class EmployeeFileTests
             C(Of TextBox)(f, "TxtAddress").Text = "Riyadh"
             C(Of TextBox)(f, "TxtProied").Text = "1"
             C(Of Control)(f, "DTLeaveStart").Text = "2024/03/15"
-            C(Of Control)(f, "DTPLeaveEnd").Text = "2025/03/15"
+            Raise(C(Of Control)(f, "DTLeaveStart"), "OnLeave", EventArgs.Empty)
+            Assert.Equal("2025/03/15", C(Of Control)(f, "DTPLeaveEnd").Text)
             C(Of TextBox)(f, "TxtAmountRenwal").Text = "1200"
             Press(f, "BtnSave")
             Assert.Equal({Cls.GetMsg("EnterDate")}, d.Messages)
@@ -209,6 +222,15 @@ Public Class EmployeeFileTests
             C(Of TextBox)(f, "TxtNote").Text = "Renewed"
             Press(f, "BtnSave")
             Assert.Equal("Renewed", TestDb.Scalar("SELECT Notes FROM PassportData WHERE EmployeeCode='954'"))
+            d.OnModal = Sub(m)
+                            C(Of ComboBox)(m, "CmbTypeReport").SelectedIndex = 1
+                            C(Of ComboBox)(m, "CmTypeLeave").SelectedValue = "1"
+                            C(Of Control)(m, "DTLeaveStart").Text = "2024/01/01"
+                            C(Of Control)(m, "DTPLeaveEnd").Text = "2024/12/31"
+                            Press(m, "BtnPrint")
+                        End Sub
+            Press(f, "BtnPrint")
+            Assert.Equal("Renewed", Assert.Single(Shown().DataSource.Tables("ViewPassport").Rows.Cast(Of DataRow))("Notes"))
 
             PickRow(f)
             Press(f, "BtnDelete")
@@ -223,9 +245,8 @@ Public Class EmployeeFileTests
         TestDb.Scalar("DELETE FROM Evaluation")
         TestDb.Scalar("INSERT INTO Evaluation (EvaluationID,EvNameArb,EvNameEng,EvDegree) VALUES (1,N'الانضباط','Discipline',100),(2,N'العمل الجماعي','Teamwork',100)")
         Dim No As Integer
-        Using d As New Dialogs(DialogResult.Yes), f As New FrmEvaluationEmployees
+        Using d As New Dialogs(DialogResult.OK, DialogResult.No), f As New FrmEvaluationEmployees
             f.Show() : Dialogs.Pump()
-            C(Of DateTimePicker)(f, "DtOrder").CustomFormat = "yyyy/MM/dd" 'TEMPHACK
             Press(f, "BtnNew")
             No = CInt(C(Of TextBox)(f, "TxtID").Text)
             Press(f, "BtnSave")
@@ -237,16 +258,20 @@ Public Class EmployeeFileTests
             Grid.Rows(1).Cells("EmpDegree").Value = 60
             Press(f, "BtnSave")
             Assert.Single(d.Messages)
+
+            ' The printed evaluation gives the average of the degrees (70 of 100) and its grade: good.
+            d.OnModal = Nothing
+            Press(f, "BtnPrint")
+            Dim Fields = Shown().DataDefinition.ParameterFields
+            Assert.Equal({"70", "  جيد  "}, {"Per1", "Per2"}.Select(Function(n) CType(Fields(n).CurrentValues(0), CrystalDecisions.Shared.ParameterDiscreteValue).Value.ToString))
         End Using
         Assert.Equal(140, CInt(TestDb.Scalar("SELECT sum(DegreeNo) FROM View_EvaluationPer WHERE PerID=@p0 AND EmployeeCode='955' AND ManagerCode='955' AND InstallType=9", No)))
         Assert.Equal(Format(Now, "yyyy/MM/dd"), TestDb.Scalar("SELECT max(PerDate) FROM EvaluationEmployees WHERE PerID=@p0", No))
 
         ' Opened again from the evaluations list (EvID), edited, then deleted.
+        Session("EvID", No.ToString)
         Using d As New Dialogs(DialogResult.Yes), f As New FrmEvaluationEmployees
             f.Show() : Dialogs.Pump()
-            C(Of DateTimePicker)(f, "DtOrder").CustomFormat = "yyyy/MM/dd" 'TEMPHACK
-            Session("EvID", No.ToString)
-            Raise(f, "OnShown", EventArgs.Empty) 'TEMPHACK (Shown again, now that the picker has its format)
             Dim Grid = C(Of DataGridView)(f, "DataGridView1")
             Assert.Equal("80", Grid.Rows(0).Cells("EmpDegree").Value.ToString)
             Press(f, "BtnEdit")
@@ -265,6 +290,7 @@ Public Class EmployeeFileTests
         TestDb.Scalar("UPDATE EmployeesDetails SET Mobile='0551112222', DepartmentID=1, HireDate='2020/02/02' WHERE EmployeeCode='957'")
         TestDb.Scalar("INSERT INTO EmployeesDetailsFamily (EmployeeCode,EmployeeNameA,FamilyEmp) VALUES ('957',N'زوجة','Wife')")
         TestDb.Scalar("INSERT INTO EmpLang (EmployeeCode,LanguageID,LangSkillLevelID,LangYearsOfExperience) VALUES ('957',1,4,10)")
+        TestDb.Scalar("INSERT INTO Contracts (ContractID,EmployeeCode,ContractStart,ContractEnd,BasicSalary) VALUES (957,'957','2024/01/01','2026/01/01',4000)")
         TestDb.Scalar("INSERT INTO Documents (EmployeeCode,DocumentName,DocumentPath) VALUES ('957','Degree','957\degree.jpg'),('957','Licence','957\licence.jpg')")
         Using d As New Dialogs(), f As New FrmTransferNewEmp
             f.Show() : Dialogs.Pump()
@@ -275,7 +301,7 @@ Public Class EmployeeFileTests
             Press(f, "BtnSave")
             Assert.Equal({Cls.GetMsg("EmpNoTrans"), Cls.GetMsg("DateTrans")}, d.Messages)
             Dim Data = C(Of CheckedListBox)(f, "ListData"), Docs = C(Of CheckedListBox)(f, "ListDoc")
-            For Each i In {0, 1, 2, 4} : Data.SetItemChecked(i, True) : Next
+            For Each i In {0, 1, 2, 3, 4} : Data.SetItemChecked(i, True) : Next
             Assert.Equal(2, Docs.Items.Count)
             Docs.SetItemChecked(1, True)
             Press(f, "BtnSave")
@@ -285,6 +311,7 @@ Public Class EmployeeFileTests
         Assert.Equal("2020/02/02", TestDb.Scalar("SELECT HireDate FROM EmployeesDetails WHERE EmployeeCode='956'"))
         Assert.Equal("Wife", TestDb.Scalar("SELECT FamilyEmp FROM EmployeesDetailsFamily WHERE EmployeeCode='956'"))
         Assert.Equal(10.0, CDbl(TestDb.Scalar("SELECT LangYearsOfExperience FROM EmpLang WHERE EmployeeCode='956'")))
+        Assert.Equal(4000.0, CDbl(TestDb.Scalar("SELECT BasicSalary FROM Contracts WHERE EmployeeCode='956' AND ContractID>957")))
         Assert.Equal("Licence", TestDb.Scalar("SELECT DocumentName FROM Documents WHERE EmployeeCode='956'"))
         Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM Documents WHERE EmployeeCode='956'")))
         Assert.Equal("موظف 956", TestDb.Scalar("SELECT EmployeeNameA FROM EmployeesDetails WHERE EmployeeCode='956'"))
@@ -350,7 +377,7 @@ Public Class EmployeeFileTests
 
     ''' <summary>Picks a file in the open-file dialog as a user does: its name typed, then Open.</summary>
     Private Shared Sub PickFile(m As Form, File As String)
-        m.Controls.OfType(Of ComboBox).First(Function(k) Not k.Text.Contains("|") AndAlso Not k.Text.Contains("(*")).Text = File
+        m.Controls.OfType(Of ComboBox).ElementAt(1).Text = File
         m.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
     End Sub
 

@@ -69,6 +69,23 @@ Public Class FilesManagerTests
     End Sub
 
     <Fact>
+    Public Sub TheKindChoiceKeepsTheLoginsApart()
+        UseLog()
+        TestDb.Scalar("INSERT INTO AllTransUser (DateCreate, TimeCreate, UserID, DisForm, TypeForm, NameButton, BranchID, Status, No) VALUES ('2031/03/07', '08:00:00 AM', 1, 'Login', -1, 0, 1, 1, 'LogLogin')")
+        Using d As New Dialogs(), f As New FrmReportOfAllTransUser
+            Dim Grid = SearchLog(f)
+            Dim Shown = Function() Grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("No").Value.ToString).ToArray()
+            Assert.Equal({"LogIn", "LogLogin"}, Shown())
+            Ctl(Of ComboBox)(f, "CmbType").SelectedIndex = 4
+            Ctl(Of Button)(f, "BtnDetails").PerformClick()
+            Assert.Equal({"LogLogin"}, Shown())
+            Ctl(Of ComboBox)(f, "CmbType").SelectedIndex = 1
+            Ctl(Of Button)(f, "BtnDetails").PerformClick()
+            Assert.Equal({"LogIn"}, Shown())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PermissionNumberNIsTheNthCharacter()
         Dim P As New ClsPermissions
         Assert.True(P.HasPermission("0101", 2))

@@ -7,6 +7,7 @@ Imports Human_Resources
 ''' </summary>
 Public Class HumanResourcesTests
     Private ReadOnly Cls As New ClsClasses
+    Private ReadOnly UICulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentUICulture
 
     Private Function Ctl(Of T As Control)(F As Form, Name As String) As T
         Return CType(F.Controls.Find(Name, True)(0), T)
@@ -66,6 +67,7 @@ Public Class HumanResourcesTests
         SetHR("FClos", "1")
         For Each M In Application.OpenForms.OfType(Of MainMDI)().ToList() : M.Close() : Next
         SetHR("FClos", "")
+        Threading.Thread.CurrentThread.CurrentUICulture = UICulture
     End Sub
 
     <Fact>
@@ -137,6 +139,9 @@ Public Class HumanResourcesTests
     <Fact>
     Public Sub FirstStartStoresTheSettingsAndCreatesTheDatabase()
         Dim App = Cls.GetApplicationName()
+        Using Cn As New SqlConnection(TestDb.ConnectionString.Replace("Initial Catalog=" & TestDb.Name, "Initial Catalog=master")), Cmd As New SqlCommand("IF EXISTS (SELECT * FROM master..sysdatabases WHERE Name='HRFirstStart') DROP DATABASE [HRFirstStart]", Cn)
+            Cn.Open() : Cmd.ExecuteNonQuery()
+        End Using
         Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("SOFTWARE\Braterix\Common\" & App, False)
         ' Script deletes the script file once it has run: keep it for the other tests.
         Dim ScriptFile = IO.Path.Combine(Application.StartupPath, "ScriptBraterixAccounting.sql")
@@ -251,6 +256,7 @@ Public Class HumanResourcesTests
     Public Sub AnActivationStoredForAnotherMachineLeavesTheDemo()
         TestDb.Use()
         SetConnection(TestDb.Name)
+        Dim Stored As String = Cls.GetRegValueDemo("INVDHR", "KeyInvScHR") & ""
         Cls.SetCommCurrentUserVarDemo("INVDHR", "KeyInvScHR", ClsEncr_Descr.Encrypt("OTHER-MACHINE" & "HUMACC"))
         Try
             Using d As New Dialogs(), F As New FrmLogin
@@ -259,7 +265,11 @@ Public Class HumanResourcesTests
                 Assert.Contains(Cls.GetMsg("DemoN"), Application.OpenForms.OfType(Of MainMDI)().Single().Text)
             End Using
         Finally
-            Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("SOFTWARE\INVDHR", False)
+            If Stored = "" Then
+                Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\INVDHR", True).DeleteValue("KeyInvScHR", False)
+            Else
+                Cls.SetCommCurrentUserVarDemo("INVDHR", "KeyInvScHR", Stored)
+            End If
             CloseMain()
         End Try
     End Sub

@@ -97,8 +97,8 @@ Public Class SettingSystemTests
             Ctl(Of Button)(f, "BtnReOnline").PerformClick()
             Assert.Equal({Cls.GetMsg("InterntNotfoundN")}, d.Messages)
         End Using
-        Assert.Equal("", Cls.GetRegValueDemo(ModSettingNames.ApplicationDemo, ModSettingNames.KeySTrSC).ToString)
-        Assert.Equal("", Cls.GetRegValueDemo(ModSettingNames.ApplicationDemo, ModSettingNames.KeySTr).ToString)
+        Assert.Equal("", CStr(Cls.GetRegValueDemo(ModSettingNames.ApplicationDemo, ModSettingNames.KeySTrSC)) & "")
+        Assert.Equal("", CStr(Cls.GetRegValueDemo(ModSettingNames.ApplicationDemo, ModSettingNames.KeySTr)) & "")
     End Sub
 
     ''' <summary>The registry names FrmRegisteration writes (ModSetting is Friend to its part).</summary>
