@@ -15,7 +15,7 @@ data=$(mktemp -d)
 dotnet stubs/SqlServer/bin/SqlServer.dll 1433 "$data" > obj/sqlserver.log 2>&1 &
 sql=$!
 for i in $(seq 100); do grep -q listening obj/sqlserver.log && break; sleep 0.2; done
-(cd bin && xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe Tests.dll -noappdomain -parallel none -xml ../obj/test-results.xml)
+(cd bin && timeout 3000 xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe Tests.dll -noappdomain -parallel none -xml ../obj/test-results.xml)
 rc=$?
 kill $sql; rm -rf "$data"
 python3 - <<'PY'
