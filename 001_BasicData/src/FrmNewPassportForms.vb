@@ -594,9 +594,9 @@ Public Class FrmNewPassportForms
 
     Private Sub DTFromPass_TextChanged(sender As Object, e As EventArgs) Handles DTFromPass.TextChanged
         Try
-            ' Proposes an end date exactly one year after the start, for example 15/03/2020 gives
-            ' 15/03/2021. Text that cannot be read as a date leaves DTToPass unchanged.
-            DTToPass.Text = DateAdd("yyyy", 1, DTFromPass.Text)
+            ' Proposes an end date exactly one year after the start, for example 2020/03/15 gives
+            ' 2021/03/15. Text that cannot be read as a date leaves DTToPass unchanged.
+            DTToPass.Text = Format(DateAdd("yyyy", 1, DTFromPass.Text), "yyyy/MM/dd")
         Catch ex As Exception
         End Try
     End Sub

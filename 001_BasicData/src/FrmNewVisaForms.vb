@@ -497,7 +497,7 @@ Public Class FrmNewVisaForms
             ' Default passport end is one calendar year after the start. A start on 29 February
             ' gives 28 February of the next year. If the text does not parse as a date, the
             ' exception is swallowed and DTToPass is left as it was.
-            DTToPass.Text = (DateAdd("yyyy", 1, DTFromPass.Text))
+            DTToPass.Text = Format(DateAdd("yyyy", 1, DTFromPass.Text), "yyyy/MM/dd")
         Catch ex As Exception
 
         End Try

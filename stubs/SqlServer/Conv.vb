@@ -162,10 +162,17 @@ Public Module Conv
         If TypeOf a Is Byte() OrElse TypeOf b Is Byte() Then
             Return CLng(Math.Sign(String.CompareOrdinal(Convert.ToBase64String(If(TryCast(a, Byte()), {})), Convert.ToBase64String(If(TryCast(b, Byte()), {})))))
         End If
-        Dim x, y As Double
-        If (IsText(a) AndAlso ToStr(a).Trim().ToLowerInvariant() Like "[tf][ra][ul][es]*") Then x = If(ToBit(a), 1, 0) Else x = ToDbl(a)
-        If (IsText(b) AndAlso ToStr(b).Trim().ToLowerInvariant() Like "[tf][ra][ul][es]*") Then y = If(ToBit(b), 1, 0) Else y = ToDbl(b)
-        Return CLng(Math.Sign(x.CompareTo(y)))
+        Return CLng(Math.Sign(CmpNum(a, b).CompareTo(CmpNum(b, a))))
+    End Function
+
+    ' one side of a text/number comparison as a number ('True'/'False' as bit), with SQL Server's conversion error
+    Private Function CmpNum(v As Object, other As Object) As Double
+        If Not IsText(v) Then Return ToDbl(v)
+        Dim s = CStr(v).Trim(), d As Double
+        If s.Equals("true", StringComparison.OrdinalIgnoreCase) Then Return 1
+        If s.Equals("false", StringComparison.OrdinalIgnoreCase) Then Return 0
+        If TryNum(s, d) Then Return d
+        Throw New SqlErr($"Conversion failed when converting the nvarchar value '{s}' to data type {If(TypeOf other Is Long, "int", "float")}.", 245)
     End Function
 
     Function BitArg(v As Object) As Object

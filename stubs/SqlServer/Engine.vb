@@ -112,6 +112,8 @@ Public Class Engine
                     FuncErr = ex : Throw
                 End Try
             End Function, False)
+        ' text columns compare as under Arabic_CI_AS: without case, trailing spaces ignored
+        Conn.CreateCollation("NOCASE", Function(x, y) String.Compare(x.TrimEnd(" "c), y.TrimEnd(" "c), StringComparison.OrdinalIgnoreCase))
         fn("tadd", Function(a) Conv.Add(a(0), a(1)))
         fn("tcmp", Function(a) Conv.Cmp(a(0), a(1)))
         fn("tbit", Function(a) Conv.BitArg(a(0)))
@@ -436,9 +438,9 @@ Public Class Engine
                     End SyncLock
                 Next
             Case TypeOf s Is UseStatement
-                Dim name = DirectCast(s, UseStatement).DatabaseName.Value
-                Open(name)
-                Out.Env(1, Db, "master")
+                Dim old = Db
+                Open(DirectCast(s, UseStatement).DatabaseName.Value)
+                Out.Env(1, Db, old)
             Case TypeOf s Is BackupDatabaseStatement
                 Dim b = DirectCast(s, BackupDatabaseStatement)
                 Dim name = If(b.DatabaseName.Identifier IsNot Nothing, b.DatabaseName.Identifier.Value, Conv.ToStr(Eval(b.DatabaseName.ValueExpression, sc)))
@@ -474,8 +476,7 @@ Public Class Engine
                 Out.Err(0, Conv.ToStr(Eval(DirectCast(s, PrintStatement).Expression, sc)), 0, True)
             Case TypeOf s Is CreateIndexStatement, TypeOf s Is SetIdentityInsertStatement, TypeOf s Is AlterTableConstraintModificationStatement,
                  TypeOf s Is SetTransactionIsolationLevelStatement, TypeOf s Is SetCommandStatement,
-                 TypeOf s Is AlterDatabaseSetStatement, TypeOf s Is AlterTableAddTableElementStatement, TypeOf s Is SetOnOffStatement,
-                 TypeOf s Is CreateStatisticsStatement, TypeOf s Is AlterTableStatement
+                 TypeOf s Is AlterDatabaseSetStatement, TypeOf s Is SetOnOffStatement, TypeOf s Is AlterTableStatement
                 ' nothing to do on SQLite (indexes, constraints added later, session options)
             Case Else
                 Throw New SqlErr("Statement not supported by the SQL Server stand-in: " & s.GetType().Name)

@@ -15,6 +15,7 @@ Module Program
         DataDir = IO.Path.GetFullPath(If(args.Length > 1, args(1), "data"))
         IO.Directory.CreateDirectory(DataDir)
         SQLitePCL.Batteries_V2.Init()
+        Text.Encoding.RegisterProvider(Text.CodePagesEncodingProvider.Instance)
         Dim listener As New TcpListener(IPAddress.Loopback, port)
         listener.Start()
         Console.WriteLine($"SqlServer stand-in listening on 127.0.0.1:{port}, data in {DataDir}")

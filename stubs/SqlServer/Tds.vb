@@ -209,6 +209,7 @@ End Class
 ' Reads request payloads (RPC parameters, LOGIN7 fields, ALL_HEADERS)
 Public Class Reader
     Public D As Byte(), P As Integer
+    Shared ReadOnly Ansi As Encoding = Encoding.GetEncoding(1256) ' varchar/text of the Arabic_CI_AS collation
     Sub New(d As Byte())
         Me.D = d
     End Sub
@@ -311,13 +312,13 @@ Public Class Reader
                 End If
                 If data Is Nothing Then Return Nothing
                 If bin Then Return data
-                Return If(uni, Encoding.Unicode.GetString(data), Encoding.Latin1.GetString(data))
+                Return If(uni, Encoding.Unicode.GetString(data), Ansi.GetString(data))
             Case &H23, &H63, &H22
                 I32() : If t <> &H22 Then Take(5)
                 col.Kind = If(t = &H22, K.BinMax, K.StrMax)
                 Dim n = I32() : If n = -1 Then Return Nothing
                 Dim data = Take(n)
-                Return If(t = &H22, CObj(data), If(t = &H63, Encoding.Unicode.GetString(data), Encoding.Latin1.GetString(data)))
+                Return If(t = &H22, CObj(data), If(t = &H63, Encoding.Unicode.GetString(data), Ansi.GetString(data)))
             Case Else
                 Throw New SqlErr("Unsupported parameter type 0x" & t.ToString("X2"))
         End Select

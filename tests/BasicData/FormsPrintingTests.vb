@@ -36,7 +36,7 @@ Public Class FormsPrintingTests
         If CInt(TestDb.Scalar("SELECT count(*) FROM Departments WHERE DepartmentID=81")) = 0 Then
             TestDb.Scalar("INSERT INTO Departments (DepartmentID,DepartmentNameA,DepartmentNameE) VALUES (81,N'المبيعات','Sales')")
             TestDb.Scalar("INSERT INTO Professions (IDProfessions,NameProfessionsA,NameProfessionsE) VALUES (81,N'سائق','Driver')")
-            TestDb.Scalar("INSERT INTO Sponsors (SNo,SName,SPhone,SAddress,SType) VALUES ('81',N'Sponsor Co','0111','Riyadh',1)")
+            TestDb.Scalar("INSERT INTO Sponsors (SNo,SName,SPhone,SAddress,SType) VALUES ('81',N'Kafeel 81','0111','Riyadh',1)")
         End If
     End Sub
 
@@ -86,15 +86,18 @@ Public Class FormsPrintingTests
                             GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(0, g.CurrentCell.RowIndex)})
                         End Sub
             Click(f, "BtnAddLis")
+            ' A new passport start proposes its end a year later.
+            Ctl(Of NullableDateTimePicker)(f, "DTFromPass").Text = "2025/02/10"
+            Assert.Equal("2026/02/10", Ctl(Of NullableDateTimePicker)(f, "DTToPass").Text)
             Dim Rpt = Print(f)
             Assert.Equal("Riyadh", Param(Rpt, "CityP"))
             Assert.Equal("Employee " & Code & " - -", Param(Rpt, "EmpNa"))
             Assert.Equal("Employee " & Code, Param(Rpt, "EmpNaEn"))
-            Assert.Equal("Sponsor Co", Param(Rpt, "CafialName"))
+            Assert.Equal("Kafeel 81", Param(Rpt, "CafialName"))
             Assert.Equal("Driver", Param(Rpt, "Sex"))
             Assert.Equal("3" & Code, Param(Rpt, "NoLiss"))
             Assert.Equal("2023/03/03", Param(Rpt, "ToD"))
-            Assert.Equal({"P" & Code, "Jeddah", "2024/01/01", "2029/01/01"}, {Param(Rpt, "PassNo"), Param(Rpt, "PassIssu"), Param(Rpt, "PassFrom"), Param(Rpt, "PassTo")})
+            Assert.Equal({"P" & Code, "Jeddah", "2025/02/10", "2026/02/10"}, {Param(Rpt, "PassNo"), Param(Rpt, "PassIssu"), Param(Rpt, "PassFrom"), Param(Rpt, "PassTo")})
             Assert.Equal(1, CInt(Param(Rpt, Kind)))
             Assert.Equal(Order, Param(Rpt, "TypeOrder"))
         End Using
@@ -225,7 +228,7 @@ Public Class FormsPrintingTests
             Assert.Equal(CInt(TestDb.Scalar("SELECT count(*) FROM EmployeesDetails WHERE DepartmentID=81")), Codes.Count)
             Dim Rows = Print(f).DataSource.Tables("ViewEmployees").Rows.Cast(Of DataRow)
             Assert.Equal(Codes, Rows.Select(Function(r) r("EmployeeCode").ToString).ToList)
-            Assert.Equal("Sponsor Co", Rows.Single(Function(r) r("EmployeeCode").ToString = "809")("SName"))
+            Assert.Equal("Kafeel 81", Rows.Single(Function(r) r("EmployeeCode").ToString = "809")("SName"))
         End Using
     End Sub
 
