@@ -76,22 +76,7 @@ Public Class FrmOptionsSystem
         Return I
     End Function
 
-    ''' <summary>
-    ''' A backup on leaving needs its folder: MainMDI creates that folder and writes the backup
-    ''' there.
-    ''' </summary>
-    Function Validations() As Boolean
-        Validations = True
-        If ChkCeateBackupExitP.Checked And TxtBackupPath.Text.Trim = "" Then
-            TabControl1.SelectedTab = TabBackup
-            TxtBackupPath.Focus()
-            MessageBox.Show(Clsmain.GetMsg("BackupPathN"), Clsmain.GetMsg("HeaderRepN"))
-            Validations = False
-        End If
-    End Function
-
     Private Sub UPDATERECORD()
-        If Validations() = False Then Exit Sub
         Dim CON As New SqlConnection
         CON.ConnectionString = SqlConstring
         CON.Open()

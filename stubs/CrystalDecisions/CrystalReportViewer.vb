@@ -20,9 +20,6 @@ Namespace Windows.Forms
         Public Property ViewTimeSelectionFormula As String = ""
         Public Property ToolPanelView As ToolPanelViewType
 
-        ' The zoom factor last asked for (1 = page width); the grids are not scaled.
-        Public ReadOnly Property ZoomFactor As Integer = 100
-
         Public Property ReportSource As Object
             Get
                 Return _reportSource
@@ -33,8 +30,8 @@ Namespace Windows.Forms
             End Set
         End Property
 
+        ' The grids are not scaled.
         Public Sub Zoom(ByVal zoomFactor As Integer)
-            _ZoomFactor = zoomFactor
         End Sub
 
         Private Sub ShowReport()

@@ -53,8 +53,8 @@ Public Class Database
         Me.Name = name
     End Sub
 
-    Public ReadOnly Property Parent As Server
-    Public ReadOnly Property Name As String
+    Private ReadOnly Parent As Server
+    Private ReadOnly Name As String
 
     Public Sub ExecuteNonQuery(ByVal sqlCommand As String)
         Using connection As New SqlConnection(Parent.ConnectionString(Name))

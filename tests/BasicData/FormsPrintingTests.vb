@@ -121,8 +121,10 @@ Public Class FormsPrintingTests
             Assert.Equal({Cls.GetMsg("Amount")}, d.Messages)
             Ctl(Of TextBox)(f, "TxtAmount").Text = Amount
             Ctl(Of TextBox)(f, "TxtInvoiceNo").Text = "77"
+            Ctl(Of DateTimePicker)(f, "DTInvoice").Text = "2025/01/15"
             Dim Rpt = Print(f)
-            Assert.Equal({"Employee " & Code, "Employee " & Code, Amount, "77", Words}, {Param(Rpt, "EmpNa"), Param(Rpt, "EmpNaC"), Param(Rpt, "ToD"), Param(Rpt, "MobileNo"), Param(Rpt, "TypeL")})
+            Assert.Equal({"Employee " & Code, "Employee " & Code, Amount, "77", "2025/01/15", Format(Now, "yyyy/MM/dd"), Words},
+                         {Param(Rpt, "EmpNa"), Param(Rpt, "EmpNaC"), Param(Rpt, "ToD"), Param(Rpt, "MobileNo"), Param(Rpt, "FromD"), Param(Rpt, "OrderDate"), Param(Rpt, "TypeL")})
             Assert.Equal("المبيعات", Param(Rpt, "Deper"))
             Assert.Equal("موظف " & Code & "0", Param(Rpt, "MangerH"))
         End Using
@@ -131,11 +133,16 @@ Public Class FormsPrintingTests
     <Fact>
     Public Sub EmployeeFormPrintsTheApplicantAndRefusesAMissingIdNumber()
         Use()
+        ' The department's manager is printed: the manager of its employee 815.
+        TestDb.Scalar("INSERT INTO Departments (DepartmentID,DepartmentNameA,DepartmentNameE) VALUES (82,N'المشتريات','Purchasing')")
+        Emp("8150")
+        Emp("815", "8150")
+        TestDb.Scalar("UPDATE EmployeesDetails SET DepartmentID=82 WHERE EmployeeCode='815'")
         Using d As New Dialogs(), f As New FrmEmployeeForms
             f.Show() : Dialogs.Pump()
             Ctl(Of TextBox)(f, "TxtEmployeeNameA").Text = "Ali Hassan"
             For Each c In {"CmbGender", "CmbMaritalStatus", "CmbQualification", "CmbNationality"} : Ctl(Of ComboBox)(f, c).SelectedValue = "1" : Next
-            Ctl(Of ComboBox)(f, "CmbJobDepartment").SelectedValue = "81"
+            Ctl(Of ComboBox)(f, "CmbJobDepartment").SelectedValue = "82"
             Click(f, "BtnPrint")
             Assert.Equal({Cls.GetMsg("ID")}, d.Messages)
             Ctl(Of TextBox)(f, "TxtIndCode").Text = "1090"
@@ -144,7 +151,8 @@ Public Class FormsPrintingTests
             Assert.Equal("Ali Hassan", Param(Rpt, "EmpNa"))
             Assert.Equal("1090", Param(Rpt, "LissNo"))
             Assert.Equal("A123", Param(Rpt, "PassNo"))
-            Assert.Equal("Sales", Param(Rpt, "Deper"))
+            Assert.Equal("Purchasing", Param(Rpt, "Deper"))
+            Assert.Equal("موظف 8150", Param(Rpt, "MangerH"))
             Assert.Equal(Ctl(Of ComboBox)(f, "CmbGender").Text, Param(Rpt, "Sex"))
         End Using
         ' An archived financial year prints nothing.
@@ -219,7 +227,7 @@ Public Class FormsPrintingTests
         Emp("809")
         Using f As New FrmReportEmpleese
             f.Show() : Dialogs.Pump()
-            Ctl(Of ComboBox)(f, "CmbJobDepartment").SelectedValue = "81"
+            Ctl(Of ComboBox)(f, "CmbJobDepartment").SelectedValue = "82"
             Click(f, "BtnFind")
             Dim Grid = Ctl(Of DataGridView)(f, "DataGridView1").Rows.Cast(Of DataGridViewRow)
             Dim Codes = Grid.Select(Function(r) r.Cells("EmployeeCode").Value.ToString).ToList

@@ -145,7 +145,7 @@ Public Class HumanResourcesTests
         Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("SOFTWARE\Braterix\Common\" & App, False)
         ' Script deletes the script file once it has run: keep it for the other tests.
         Dim ScriptFile = IO.Path.Combine(Application.StartupPath, "ScriptBraterixAccounting.sql")
-        Dim Script = IO.File.ReadAllBytes(ScriptFile)
+        Dim Script = IO.File.ReadAllBytes(ScriptFile), Written = IO.File.GetLastWriteTimeUtc(ScriptFile)
         Try
             Using d As New Dialogs(), F As New FrmLogin
                 F.Show() : Dialogs.Pump()
@@ -170,6 +170,7 @@ Public Class HumanResourcesTests
             End Using
         Finally
             IO.File.WriteAllBytes(ScriptFile, Script)
+            IO.File.SetLastWriteTimeUtc(ScriptFile, Written)
         End Try
     End Sub
     <Fact>

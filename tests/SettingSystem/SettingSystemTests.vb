@@ -65,20 +65,6 @@ Public Class SettingSystemTests
     End Sub
 
     <Fact>
-    Public Sub OptionsScreenRefusesABackupOnLeavingWithoutAFolder()
-        TestDb.Scalar("UPDATE SettingSystemHR SET AramConDay=30, CeateBackupExitP=0")
-        Using d As New Dialogs(), f As New FrmOptionsSystem
-            f.Show() : Dialogs.Pump()
-            Ctl(Of NumericUpDown)(f, "NumAramConDay").Value = 99
-            Ctl(Of CheckBox)(f, "ChkCeateBackupExitP").Checked = True
-            Ctl(Of TextBox)(f, "TxtBackupPath").Text = ""
-            Ctl(Of Button)(f, "BtnSave").PerformClick()
-            Assert.Equal({Cls.GetMsg("BackupPathN")}, d.Messages)
-        End Using
-        Assert.Equal("30", TestDb.Scalar("SELECT AramConDay FROM SettingSystemHR").ToString)
-    End Sub
-
-    <Fact>
     Public Sub RegistrationWithoutAConnectionSaysSoAndStoresNothing()
         Using d As New Dialogs(), f As New FrmRegisteration
             f.Show() : Dialogs.Pump()

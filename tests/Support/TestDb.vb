@@ -18,7 +18,7 @@ Public Module TestDb
         If Not Created Then
             Using Cn As New SqlConnection(ConnectionString.Replace("Initial Catalog=" & Name, "Initial Catalog=master"))
                 Cn.Open()
-                Run(Cn, "IF EXISTS (SELECT * FROM master..sysdatabases WHERE Name='" & Name & "') DROP DATABASE [" & Name & "]")
+                If Scalar(Cn, "SELECT count(*) FROM master..sysdatabases WHERE Name=@p0", Name) > 0 Then Run(Cn, "DROP DATABASE [" & Name & "]")
                 Run(Cn, "CREATE DATABASE [" & Name & "]")
             End Using
             Dim Script = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ScriptBraterixAccounting.sql"))
@@ -35,9 +35,15 @@ Public Module TestDb
 
     ''' <summary>Runs SQL on the test database and returns the first value (Nothing for none).</summary>
     Public Function Scalar(Sql As String, ParamArray Values() As Object) As Object
-        Using Cn As New SqlConnection(ConnectionString), Cmd As New SqlCommand(Sql, Cn)
-            For i = 0 To Values.Length - 1 : Cmd.Parameters.AddWithValue("@p" & i, Values(i)) : Next
+        Using Cn As New SqlConnection(ConnectionString)
             Cn.Open()
+            Return Scalar(Cn, Sql, Values)
+        End Using
+    End Function
+
+    Private Function Scalar(Cn As SqlConnection, Sql As String, ParamArray Values() As Object) As Object
+        Using Cmd As New SqlCommand(Sql, Cn)
+            For i = 0 To Values.Length - 1 : Cmd.Parameters.AddWithValue("@p" & i, Values(i)) : Next
             Return Cmd.ExecuteScalar()
         End Using
     End Function
