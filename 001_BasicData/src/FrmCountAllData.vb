@@ -36,6 +36,8 @@ Public Class FrmCountAllData
             ' Must run after Fill, because the new rows need the CountsData table and its columns
             ' to exist.
             ADDTotalSend()
+            ' Mono's grid raises no RowsAdded for the rows of its DataSource: number them here.
+            DGVINVOICE_RowsAdded(D2, Nothing)
         Catch ex As Exception
         End Try
     End Sub

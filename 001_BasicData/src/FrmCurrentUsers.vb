@@ -35,6 +35,8 @@ Public Class FrmCurrentUsers
             cmd = New SqlCommandBuilder(Ad)
             Ad.Fill(Tb, "CountsData")
             D2.DataSource = Tb.Tables("CountsData")
+            ' Mono's grid raises no RowsAdded for the rows of its DataSource: number them here.
+            DGVINVOICE_RowsAdded(D2, Nothing)
         Catch ex As Exception
         End Try
     End Sub

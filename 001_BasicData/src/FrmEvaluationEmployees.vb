@@ -388,6 +388,8 @@ Public Class FrmEvaluationEmployees
         Tb.Clear()
         Ad.Fill(Tb)
         DataGridView1.DataSource = Tb
+        ' Mono's grid raises no RowsAdded for the rows of its DataSource: number them here.
+        DataGridView1_RowsAdded(DataGridView1, Nothing)
     End Sub
     ''' <summary>
     ''' The combos must be filled before CmbEmpNo.Text is set, or the code will not match any item.

@@ -173,6 +173,8 @@ Public Class FrmReportAccountEmployment
             DGVINVOICE.DataSource = Tb
             ADDLine()
             ADDTotal()
+            ' Mono's grid raises no RowsAdded for the rows of its DataSource: number and colour them here.
+            DGVINVOICE_RowsAdded(DGVINVOICE, Nothing)
         Catch ex As Exception
 
         End Try

@@ -113,6 +113,8 @@ Public Class FrmPostDocumnets
             Tb.Clear()
             DA.Fill(Tb, "Post")
             DGVINVOICE.DataSource = Tb.Tables("Post")
+            ' Mono's grid raises no RowsAdded for the rows of its DataSource: colour them here.
+            DGVINVOICE_RowsAdded(DGVINVOICE, Nothing)
 
             cn.Close()
             ' Runs after binding because it reads FrmValue from every bound row; it does one

@@ -228,6 +228,8 @@ Public Class FrmReportOfStatmentAccount
             ADDTotal()
             SumTN()
             DGVINVOICE.DataSource = Tb.Tables("ViewStatmentsBalance")
+            ' Mono's grid raises no RowsAdded for the rows of its DataSource: number them here.
+            DGVINVOICE_RowsAdded(DGVINVOICE, Nothing)
             S.Close()
         Catch ex As Exception
         End Try

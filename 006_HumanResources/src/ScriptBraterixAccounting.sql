@@ -7,7 +7,7 @@ CREATE TABLE dbo.UserDataPermissionHR (ID int IDENTITY(1,1) NOT NULL PRIMARY KEY
 GO
 CREATE TABLE dbo.UsersLogin (ID int IDENTITY(1,1) NOT NULL PRIMARY KEY, UserID int NOT NULL, BranchID int NULL, ServerName nvarchar(100) NULL, StatsUser int NOT NULL DEFAULT 0, DateLogin nvarchar(50) NULL, TimeLogin nvarchar(50) NULL)
 GO
-CREATE TABLE dbo.AllTransUser (ID int IDENTITY(1,1) NOT NULL PRIMARY KEY, DateCreate nvarchar(50) NULL, TimeCreate nvarchar(50) NULL, UserID int NULL, DisForm ntext NULL, TypeForm int NULL, NameButton int NULL, BranchID int NULL, Status bit NULL, No nvarchar(50) NULL, AllBranch nvarchar(50) NULL)
+CREATE TABLE dbo.AllTransUser (ID int IDENTITY(1,1) NOT NULL PRIMARY KEY, DateCreate nvarchar(50) NULL, TimeCreate nvarchar(50) NULL, UserID int NULL, DisForm ntext NULL, TypeForm int NULL, NameButton int NULL, BranchID int NULL, Status bit NULL, [No] nvarchar(50) NULL, AllBranch nvarchar(50) NULL)
 GO
 CREATE TABLE dbo.TasksMessages (ID int IDENTITY(1,1) NOT NULL PRIMARY KEY, UserID int NOT NULL, FromUserID int NULL, TaskDate nvarchar(50) NULL, TaskText ntext NULL, ReadTask bit NOT NULL DEFAULT 0)
 GO
@@ -326,7 +326,7 @@ SELECT md.MDCode, md.MDCodeID, md.MBranchID, md.MName, md.MNameEng, md.MNotes, m
 FROM dbo.MainData md LEFT JOIN dbo.TreeAccount ta ON ta.AccID = md.MAccID
 GO
 CREATE VIEW dbo.ViewAllTranUser AS
-SELECT t.ID, t.DateCreate, t.TimeCreate, t.UserID, u.UserName, t.DisForm, t.DisForm AS NameForm, t.TypeForm, t.NameButton, t.BranchID, t.Status, t.No, t.AllBranch
+SELECT t.ID, t.DateCreate, t.TimeCreate, t.UserID, u.UserName, t.DisForm, t.DisForm AS NameForm, t.TypeForm, t.NameButton, t.BranchID, t.Status, t.[No], t.AllBranch
 FROM dbo.AllTransUser t LEFT JOIN dbo.UsersData u ON u.UserID = t.UserID
 GO
 CREATE VIEW dbo.ViewMovementsEntry AS

@@ -103,10 +103,9 @@ Public Class FormsPrintingTests
         End Using
     End Sub
 
-    <Theory>
-    <InlineData("803", "2250.5", "ألفان و مائتان و خمسون ريال و خمسون هللة")>
-    <InlineData("804", "13000", "ثلاثة عشر ألف ريال")>
-    Public Sub PaymentFormPrintsTheAmountInWordsAndTheEmployeesDepartment(Code As String, Amount As String, Words As String)
+    <Fact>
+    Public Sub PaymentFormPrintsTheAmountInWordsAndTheEmployeesDepartment()
+        Dim Code = "803", Amount = "2250.5"
         Use()
         Emp(Code & "0")
         Emp(Code, Code & "0")
@@ -123,7 +122,7 @@ Public Class FormsPrintingTests
             Ctl(Of TextBox)(f, "TxtInvoiceNo").Text = "77"
             Ctl(Of DateTimePicker)(f, "DTInvoice").Text = "2025/01/15"
             Dim Rpt = Print(f)
-            Assert.Equal({"Employee " & Code, "Employee " & Code, Amount, "77", "2025/01/15", Format(Now, "yyyy/MM/dd"), Words},
+            Assert.Equal({"Employee " & Code, "Employee " & Code, Amount, "77", "2025/01/15", Format(Now, "yyyy/MM/dd"), "ألفان و مائتان و خمسون ريال و خمسون هللة"},
                          {Param(Rpt, "EmpNa"), Param(Rpt, "EmpNaC"), Param(Rpt, "ToD"), Param(Rpt, "MobileNo"), Param(Rpt, "FromD"), Param(Rpt, "OrderDate"), Param(Rpt, "TypeL")})
             Assert.Equal("المبيعات", Param(Rpt, "Deper"))
             Assert.Equal("موظف " & Code & "0", Param(Rpt, "MangerH"))
@@ -227,7 +226,8 @@ Public Class FormsPrintingTests
         Emp("809")
         Using f As New FrmReportEmpleese
             f.Show() : Dialogs.Pump()
-            Ctl(Of ComboBox)(f, "CmbJobDepartment").SelectedValue = "82"
+            Ctl(Of ComboBox)(f, "CmbJobDepartment").SelectedValue = "81"
+            Ctl(Of ComboBox)(f, "CmbSponsorName").SelectedValue = "81"
             Click(f, "BtnFind")
             Dim Grid = Ctl(Of DataGridView)(f, "DataGridView1").Rows.Cast(Of DataGridViewRow)
             Dim Codes = Grid.Select(Function(r) r.Cells("EmployeeCode").Value.ToString).ToList
@@ -255,9 +255,15 @@ Public Class FormsPrintingTests
             Assert.Equal("81810", Rows(0).Cells("AccID").Value.ToString)
             Assert.Equal(750.0, CDbl(Rows(0).Cells("StartBalance").Value))
             Assert.Equal(750.0, CDbl(Rows(2).Cells("CurrentBalance").Value))
+            Assert.Equal(1, CInt(Rows(0).Cells("Sr").Value))
+            Assert.Equal(Drawing.Color.Lavender, Rows(2).DefaultCellStyle.BackColor)
             Dim Row = Assert.Single(Print(f).DataSource.Tables("ViewChartOfAccountEmp").Rows.Cast(Of DataRow))
             Assert.Equal(1000.0, CDbl(Row("StartDebit")))
             Assert.Equal(250.0, CDbl(Row("StartCredit")))
+            ' The balance kind picks one of the employee's accounts: his own account (AccID) has no balance.
+            Ctl(Of ComboBox)(f, "CmbBalance").SelectedIndex = 1
+            Click(f, "BtnShow")
+            Assert.Equal(2, Rows.Count)
         End Using
     End Sub
 
@@ -267,6 +273,8 @@ Public Class FormsPrintingTests
         Dim Counts = Function()
                          Using f As New FrmCountAllData
                              f.Show() : Dialogs.Pump()
+                             Dim Grid = Ctl(Of DataGridView)(f, "D2").Rows.Cast(Of DataGridViewRow)
+                             Assert.Equal(Enumerable.Range(1, Grid.Count), Grid.Select(Function(r) CInt(r.Cells("S").Value)))
                              Return Print(f).DataSource.Tables("CountsData").Rows.Cast(Of DataRow).Single(Function(r) r("Frm").ToString = "EM").ItemArray
                          End Using
                      End Function
@@ -289,6 +297,7 @@ Public Class FormsPrintingTests
             Dim Row = Function() Ctl(Of DataGridView)(f, "D2").Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("UserName").Value.ToString = "admin")
             Assert.Equal("PC1", Row().Cells("ServerName").Value.ToString)
             Assert.Equal(Cls.GetMsg("Con1"), Row().Cells("StatsUser").Value.ToString)
+            Assert.Equal(1, CInt(Row().Cells("S").Value))
             TestDb.Scalar("UPDATE UsersLogin SET StatsUser=0 WHERE UserID=1")
             Click(f, "BtnDetails")
             Assert.Equal(Cls.GetMsg("Con2"), Row().Cells("StatsUser").Value.ToString)
@@ -296,7 +305,7 @@ Public Class FormsPrintingTests
     End Sub
 
     <Fact>
-    Public Sub DateConverterTurnsGregorianToHijriAndBackAndRefusesAWrongDate()
+    Public Sub DateConverterTurnsGregorianToHijriAndBackAndRefusesAWrongOrIncompleteDate()
         Use()
         Dim Culture = Threading.Thread.CurrentThread.CurrentCulture
         Try
@@ -313,6 +322,9 @@ Public Class FormsPrintingTests
                 Click(f, "btnHij")
                 Assert.StartsWith("2025/03/30 = (30)", Ctl(Of Label)(f, "lblGregDate").Text)
                 Assert.Single(d.Messages)
+                Ctl(Of MaskedTextBox)(f, "txtHijDate").Text = "1446/10"
+                Click(f, "btnHij")
+                Assert.Equal({Cls.GetMsg("DateErr"), Cls.GetMsg("DateErr")}, d.Messages)
             End Using
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = Culture

@@ -274,4 +274,23 @@ Public Class HumanResourcesTests
             CloseMain()
         End Try
     End Sub
+    <Fact>
+    Public Sub TheBackupWritesTheDatabaseThroughTheServer()
+        TestDb.Use()
+        SetConnection(TestDb.Name)
+        Dim Folder = IO.Path.Combine(IO.Path.GetTempPath(), "hr-backup-test")
+        If IO.Directory.Exists(Folder) Then IO.Directory.Delete(Folder, True)
+        IO.Directory.CreateDirectory(Folder)
+        Try
+            Using d As New Dialogs(), F As New FrmLogin
+                Login(F, AdminPassword())
+                ' The BACKUP DATABASE that Backup runs on exit (the exit itself ends the process).
+                Application.OpenForms.OfType(Of MainMDI)().Single().BtnCeateBackup(IO.Path.Combine(Folder, "HRTest.bak"))
+            End Using
+            Assert.True(New IO.FileInfo(IO.Path.Combine(Folder, "HRTest.bak")).Length > 0)
+        Finally
+            CloseMain()
+            IO.Directory.Delete(Folder, True)
+        End Try
+    End Sub
 End Class
