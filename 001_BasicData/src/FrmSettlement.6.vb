@@ -2,9 +2,6 @@ Partial Public Class FrmSettlement
     Inherits System.Windows.Forms.Form
 
     Private Sub FrmSettlement_Load(sender As Object, e As EventArgs) Handles Me.Load
-        If currentLanguage = "en-Us" Then
-            flipflop()
-        End If
         FillComboBoxes()
         PermissionString = Clsmain.GetEnter6("UserDataPermissionHR", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
         BTNENABLEDTRUE()

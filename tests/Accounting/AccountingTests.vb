@@ -40,12 +40,12 @@ Public Class AccountingTests
     End Sub
 
     ''' <summary>Searches the tree for an account number and asks to take it, as the user does.</summary>
-    Private Sub PickInTree(Tree As Form, AccID As String)
-        Ctl(Of TextBox)(Tree, "TxtAccName").Text = AccID
-        Dim List = Ctl(Of ListBox)(Tree, "ListBoxSeach")
+    Friend Shared Sub PickInTree(Tree As Form, AccID As String)
+        Tree.Controls.Find("TxtAccName", True)(0).Text = AccID
+        Dim List = CType(Tree.Controls.Find("ListBoxSeach", True)(0), ListBox)
         List.SelectedIndex = -1
         List.SelectedIndex = 0
-        Ctl(Of Button)(Tree, "BtnShow").PerformClick()
+        CType(Tree.Controls.Find("BtnShow", True)(0), Button).PerformClick()
     End Sub
 
     <Fact>

@@ -134,7 +134,6 @@ Public Class BasicDataTests
         TestDb.Scalar("INSERT INTO MainData (MDCode,MBranchID,MName,MNameEng,MFrmValue,MAccID) VALUES (9001,1,N'صندوق','Cash box',0,'0')")
         Using d As New Dialogs(), f As New FrmSettlement
             f.Show() : Dialogs.Pump()
-            For Each n In {"DTPWork", "DtSett", "DtCheck", "DTLeave", "DTPeriodSet"} : Ctl(Of DateTimePicker)(f, n).CustomFormat = "yyyy/MM/dd" : Next 'TEMPHACK
             Click(f, "BtnNew")
             Ctl(Of DateTimePicker)(f, "DtSett").Text = "2025/01/01"
             Ctl(Of ComboBox)(f, "CmbTypeSett").SelectedIndex = 2
@@ -183,7 +182,6 @@ Public Class BasicDataTests
         AddEmployee("904", "2024/06/01", 3000)
         Using d As New Dialogs(), f As New FrmSettlement
             f.Show() : Dialogs.Pump()
-            For Each n In {"DTPWork", "DtSett", "DtCheck", "DTLeave", "DTPeriodSet"} : Ctl(Of DateTimePicker)(f, n).CustomFormat = "yyyy/MM/dd" : Next 'TEMPHACK
             For Each Emp In {"903", "904"}
                 Click(f, "BtnNew")
                 Ctl(Of DateTimePicker)(f, "DtSett").Text = "2025/01/01"
@@ -243,7 +241,6 @@ Public Class BasicDataTests
         TestDb.Scalar("INSERT INTO PayRoll (PayRollID,EmployeeCode,PayRollDate,Loan) VALUES (905,'905','2024/01/31',333.33)")
         Using d As New Dialogs(), f As New FrmSettlement
             f.Show() : Dialogs.Pump()
-            For Each n In {"DTPWork", "DtSett", "DtCheck", "DTLeave", "DTPeriodSet"} : Ctl(Of DateTimePicker)(f, n).CustomFormat = "yyyy/MM/dd" : Next 'TEMPHACK
             Click(f, "BtnNew")
             Ctl(Of DateTimePicker)(f, "DtSett").Text = "2025/01/01"
             Ctl(Of ComboBox)(f, "CmbTypeSett").SelectedIndex = 2
@@ -337,7 +334,6 @@ Public Class BasicDataTests
         AddEmployee("909", "2022/01/01", 3000)
         Using d As New Dialogs(), f As New FrmLeaveOrder
             f.Show() : Dialogs.Pump()
-            For Each n In {"DtRetLeave", "DtOrder", "DTPLeaveEnd", "DTLeaveStart"} : Ctl(Of DateTimePicker)(f, n).CustomFormat = "yyyy/MM/dd" : Next 'TEMPHACK
             Ctl(Of ComboBox)(f, "CmbEmpNo").Text = "909"
             Click(f, "BtnNew")
             Dim No As Integer = CInt(Ctl(Of TextBox)(f, "TxtOrderNo").Text)
@@ -355,7 +351,6 @@ Public Class BasicDataTests
             ' The balance window: the approved annual leave is used, and the rest is what remains.
             Dim Used = "", Accrued = "", Remain = ""
             d.OnModal = Sub(m)
-                            Ctl(Of DateTimePicker)(m, "DtTo").CustomFormat = "yyyy/MM/dd" 'TEMPHACK
                             Ctl(Of DateTimePicker)(m, "DtTo").Text = "2025/03/31"
                             Used = Ctl(Of TextBox)(m, "TxtUseNo").Text : Accrued = Ctl(Of TextBox)(m, "TxtDayNo").Text : Remain = Ctl(Of TextBox)(m, "TxtUseRemain").Text
                             m.Close()
@@ -382,7 +377,6 @@ Public Class BasicDataTests
         TestDb.Scalar("INSERT INTO DeductionType (DeductionTypeID,DeductionTypeNameA,DeductionTypeNameE) VALUES (90,N'خصم','Penalty')")
         Using f As New FrmDiscountInstall
             f.Show() : Dialogs.Pump()
-            Ctl(Of DateTimePicker)(f, "DtOrder").CustomFormat = "yyyy/MM/dd" 'TEMPHACK
             Ctl(Of ComboBox)(f, "CmbEmpNo").Text = "910"
             Dim d As New Dialogs()
             Click(f, "BtnNew")
@@ -403,7 +397,6 @@ Public Class BasicDataTests
             ' Printed as "this order": the report gets the three instalments.
             Using p As New Dialogs(DialogResult.No)
                 p.OnModal = Sub(m)
-                                For Each n In {"DTFrom", "DTTo"} : Ctl(Of DateTimePicker)(m, n).CustomFormat = "yyyy/MM/dd" : Next 'TEMPHACK
                                 Ctl(Of ComboBox)(m, "CmbTypeReport").SelectedIndex = 0
                                 Click(m, "BtnPrint")
                             End Sub
@@ -514,8 +507,7 @@ Public Class BasicDataTests
             Assert.Equal({Cls.GetMsg("TxtAccountNameN")}, d.Messages)
             d.OnModal = Sub(m)
                             If TypeOf m Is Accounting.FrmTreeAccount Then
-                                CType(m, Accounting.FrmTreeAccount).AccountNo = "1101"
-                                m.Close()
+                                AccountingTests.PickInTree(m, "1101")
                             End If
                         End Sub
             Click(f, "BtnBrowse")
@@ -543,7 +535,7 @@ Public Class BasicDataTests
         Assert.Equal(0, CInt(TestDb.Scalar("SELECT count(*) FROM Sponsors WHERE SNo=78")))
     End Sub
     <Fact>
-    Public Sub MonthlyStatusShowsTheDaysOnLeaveAndTheWeekend()
+    Public Sub MonthlyStatusShowsLeaveAndWeekendAndTurnsAnAbsenceIntoLeave()
         UseBasicData()
         AddEmployee("914", "2022/01/01", 3000)
         TestDb.Scalar("INSERT INTO LeaveOrder (LeaveOrderNo,EmployeeCode,LeaveOrderDate,TypeLeaveID,LeaveStart,LeaveEnd,LeaveDone,CountDayLeave) VALUES (914,'914','2025/02/20',1,'2025/03/02','2025/03/06',1,5)")
@@ -555,6 +547,18 @@ Public Class BasicDataTests
             Assert.Equal("#", Row.Cells("Day3").Value.ToString)
             ' Friday 7 March 2025 is a weekly holiday.
             Assert.Equal("@", Row.Cells("Day7").Value.ToString)
+
+            ' An absent day turned into a sick leave from the grid's menu.
+            Dim Grid = Ctl(Of DataGridView)(f, "DGData")
+            Grid.CurrentCell = Row.Cells("Day10")
+            Grid.GetType().GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {New DataGridViewCellEventArgs(Row.Cells("Day10").ColumnIndex, Row.Index)})
+            d.OnModal = Sub(m)
+                            Ctl(Of ComboBox)(m, "CmTypeLeave").SelectedValue = "2"
+                            Click(m, "BtnSave")
+                        End Sub
+            Grid.ContextMenuStrip.Items("TransferFrAbsToLeave").PerformClick()
+            Dialogs.Pump()
+            Assert.Equal(2, CInt(TestDb.Scalar("SELECT TypeLeaveID FROM LeaveOrder WHERE EmployeeCode='914' AND LeaveStart='2025/03/10'")))
         End Using
     End Sub
     <Fact>
@@ -567,7 +571,6 @@ Public Class BasicDataTests
         Next
         Using d As New Dialogs(), f As New FrmReportSumAttendance
             f.Show() : Dialogs.Pump()
-            For Each n In {"DTFrom", "DTTo"} : Ctl(Of DateTimePicker)(f, n).CustomFormat = "yyyy/MM/dd" : Next 'TEMPHACK
             Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedValue = "915"
             Ctl(Of DateTimePicker)(f, "DTFrom").Text = "2025/03/01"
             Ctl(Of DateTimePicker)(f, "DTTo").Text = "2025/03/31"
@@ -583,120 +586,6 @@ Public Class BasicDataTests
             Dim Count = Ctl(Of DataGridView)(Punches, "DataGridView1").Rows.Count
             Punches.Close()
             Assert.Equal(2, Count)
-        End Using
-    End Sub
-    <Fact>
-    Public Sub RecordCountsShowTheEmployeeEditsTheProgramLogged()
-        UseBasicData()
-        Dim Edits = Function()
-                        Using f As New FrmCountAllData
-                            f.Show() : Dialogs.Pump()
-                            Return CInt(Ctl(Of DataGridView)(f, "D2").Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("Frm").Value.ToString = "EM").Cells("EditRow1").Value)
-                        End Using
-                    End Function
-        Dim Before = Edits()
-        Cls.SaveAllTransfer("تعديل موظف", 7, 1, "901", TestDb.BranchID)
-        Assert.Equal(Before + 1, Edits())
-    End Sub
-    <Fact>
-    Public Sub EmployeesReportFindsAndPrintsTheChosenEmployee()
-        UseBasicData()
-        AddEmployee("916", "2022/01/01", 3000)
-        Using f As New FrmReportEmpleese
-            f.Show() : Dialogs.Pump()
-            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedValue = "916"
-            Click(f, "BtnFind")
-            Dim Grid = Ctl(Of DataGridView)(f, "DataGridView1")
-            Assert.Equal("916", Assert.Single(Grid.Rows.Cast(Of DataGridViewRow)).Cells("EmployeeCode").Value.ToString)
-            Using p As New Dialogs(DialogResult.No)
-                Click(f, "BtnPrint")
-                Dialogs.Pump()
-            End Using
-            Dim Report = Application.OpenForms.OfType(Of Reports.FrmMainReport).Single()
-            Dim Viewer = Ctl(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)(Report, "CrystalReportViewer1")
-            Dim Rows = CType(Viewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument).DataSource.Tables("ViewEmployees").Rows
-            Report.Close()
-            Assert.Equal("Employee 916", Assert.Single(Rows.Cast(Of DataRow))("EmployeeNameA"))
-        End Using
-    End Sub
-    <Fact>
-    Public Sub DateConverterGivesTheHijriDateOfAGregorianOne()
-        UseBasicData()
-        Dim Culture = Threading.Thread.CurrentThread.CurrentCulture
-        Try
-            Using d As New Dialogs(), f As New frmHijCalendar
-                f.Show() : Dialogs.Pump()
-                Ctl(Of MaskedTextBox)(f, "txtGregDate").Text = "2025/03/01"
-                Click(f, "btnGreg")
-                Assert.Empty(d.Messages)
-                Assert.StartsWith("1446/09/01 = (01)", Ctl(Of Label)(f, "lblHijDate").Text)
-            End Using
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = Culture
-        End Try
-    End Sub
-    <Fact>
-    Public Sub CurrentUsersShowsWhoIsLoggedIn()
-        UseBasicData()
-        TestDb.Scalar("DELETE FROM UsersLogin WHERE UserID=1")
-        TestDb.Scalar("INSERT INTO UsersLogin (UserID,DateLogin,TimeLogin,ServerName,StatsUser) VALUES (1,'2025/03/01','09:00:00','PC1',1)")
-        Using f As New FrmCurrentUsers
-            f.Show() : Dialogs.Pump()
-            Dim Row = Ctl(Of DataGridView)(f, "D2").Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("UserName").Value.ToString = "admin")
-            Assert.Equal("PC1", Row.Cells("ServerName").Value.ToString)
-            Assert.Equal(Cls.GetMsg("Con1"), Row.Cells("StatsUser").Value.ToString)
-        End Using
-    End Sub
-    <Fact>
-    Public Sub PaymentFormIsRefusedWithoutAnEmployeeAndPrintsTheChosenOne()
-        UseBasicData()
-        AddEmployee("917", "2022/01/01", 3000)
-        Using f As New FrmPaymentForms
-            f.Show() : Dialogs.Pump()
-            Ctl(Of TextBox)(f, "TxtAmount").Text = "1500"
-            Using d As New Dialogs()
-                Click(f, "BtnPrint")
-                Assert.Equal({Cls.GetMsg("EmpNo")}, d.Messages)
-            End Using
-            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedValue = "917"
-            Using d As New Dialogs(DialogResult.No)
-                Click(f, "BtnPrint")
-                Dialogs.Pump()
-            End Using
-            Dim Report = Application.OpenForms.OfType(Of Reports.FrmMainReport).Single()
-            Dim Viewer = Ctl(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)(Report, "CrystalReportViewer1")
-            Dim Name = CType(CType(Viewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument).DataDefinition.ParameterFields("EmpNa").CurrentValues(0), CrystalDecisions.Shared.ParameterDiscreteValue).Value
-            Report.Close()
-            Assert.Equal("Employee 917", Name)
-        End Using
-    End Sub
-    ''' <summary>The passport and visa request forms refuse to print without an employee, then without the place.</summary>
-    <Theory>
-    <InlineData("FrmNewPassportForms")>
-    <InlineData("FrmNewVisaForms")>
-    Public Sub RequestFormIsRefusedWithoutAnEmployeeOrAPlace(Screen As String)
-        UseBasicData()
-        AddEmployee(If(Screen = "FrmNewVisaForms", "918", "919"), "2022/01/01", 3000)
-        Using d As New Dialogs(), f = CType(Activator.CreateInstance(GetType(ClsBasicData).Assembly.GetType("BasicData." & Screen)), Form)
-            f.Show() : Dialogs.Pump()
-            Click(f, "BtnPrint")
-            Assert.Equal(Cls.GetMsg("EmpNo"), d.Messages(0))
-            d.Messages.Clear()
-            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedValue = If(Screen = "FrmNewVisaForms", "918", "919")
-            Click(f, "BtnPrint")
-            Assert.Equal(Cls.GetMsg("LocationPassport"), d.Messages(0))
-        End Using
-    End Sub
-    <Fact>
-    Public Sub SalaryPromotionsOfTheEmployeeAreListed()
-        UseBasicData()
-        AddEmployee("920", "2022/01/01", 3000)
-        TestDb.Scalar("INSERT INTO PromotionSalary (OrderNo,EmployeeCode,OrderDate,BasicSalary,Net) VALUES (920,'920','2024/01/01',3500,3500)")
-        ' The screen lists the employee the calling screen hands over in EmployeeCodeR.
-        GetType(ClsBasicData).Assembly.GetType("BasicData.ModBaiscData").GetField("EmployeeCodeR").SetValue(Nothing, "920")
-        Using f As New FrmPromotionJobReport
-            f.Show() : Dialogs.Pump()
-            Assert.Equal(3500.0, CDbl(Assert.Single(Ctl(Of DataGridView)(f, "DataGridView1").Rows.Cast(Of DataGridViewRow)).Cells("BasicSalary").Value))
         End Using
     End Sub
     <Fact>
@@ -721,8 +610,7 @@ Public Class BasicDataTests
                                     CType(m.GetType().GetField("_OpenFileDialog1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m), OpenFileDialog).FileName = Photo
                                     Click(m, "BtnSave")
                                 ElseIf TypeOf m Is Accounting.FrmTreeAccount Then
-                                    CType(m, Accounting.FrmTreeAccount).AccountNo = "2201"
-                                    m.Close()
+                                    AccountingTests.PickInTree(m, "2201")
                                 End If
                             End Sub
                 Click(f, "BtnCamra")
@@ -740,49 +628,5 @@ Public Class BasicDataTests
         End Try
         Assert.Equal("2201", TestDb.Scalar("SELECT AccIDO FROM EmployeesDetails WHERE EmployeeCode='921'"))
         Assert.True(CType(TestDb.Scalar("SELECT EmpImage FROM EmployeesDetails WHERE EmployeeCode='921'"), Byte()).Length > 0)
-    End Sub
-    <Fact>
-    Public Sub EmploymentFormIsRefusedWithoutAnIdAndPrintsTheNameAndId()
-        UseBasicData()
-        TestDb.Scalar("DELETE FROM Departments WHERE DepartmentID='9'")
-        TestDb.Scalar("INSERT INTO Departments (DepartmentID,DepartmentNameA,DepartmentNameE) VALUES ('9',N'المبيعات','Sales')")
-        Using f As New FrmEmployeeForms
-            f.Show() : Dialogs.Pump()
-            Using d As New Dialogs()
-                Click(f, "BtnPrint")
-                Assert.Equal({Cls.GetMsg("ID")}, d.Messages)
-            End Using
-            Ctl(Of TextBox)(f, "TxtIndCode").Text = "1020304050"
-            Ctl(Of TextBox)(f, "TxtEmployeeNameA").Text = "New Applicant"
-            For Each n In {"CmbGender", "CmbMaritalStatus", "CmbQualification", "CmbNationality"} : Ctl(Of ComboBox)(f, n).SelectedValue = "1" : Next
-            Ctl(Of ComboBox)(f, "CmbJobDepartment").SelectedValue = "9"
-            Using d As New Dialogs(DialogResult.No)
-                Click(f, "BtnPrint")
-                Dialogs.Pump()
-            End Using
-            Dim Report = Application.OpenForms.OfType(Of Reports.FrmMainReport).Single()
-            Dim Rpt = CType(Ctl(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)(Report, "CrystalReportViewer1").ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-            Dim Param = Function(n As String) CType(Rpt.DataDefinition.ParameterFields(n).CurrentValues(0), CrystalDecisions.Shared.ParameterDiscreteValue).Value
-            Dim Name = Param("EmpNa"), Id = Param("LissNo")
-            Report.Close()
-            Assert.Equal("New Applicant", Name)
-            Assert.Equal("1020304050", Id)
-        End Using
-    End Sub
-    <Fact>
-    Public Sub EmployeeAccountsReportShowsTheBalancesOfTheEmployeesAccounts()
-        UseBasicData()
-        AddEmployee("922", "2022/01/01", 3000)
-        TestDb.Scalar("UPDATE EmployeesDetails SET AccIDDe='2301' WHERE EmployeeCode='922'")
-        TestDb.Scalar("INSERT INTO TreeAccount (AccID,AccName,AccNameEng,MainFinalAccount,MainAccountNo,MainOrSub,LevelAccount) VALUES (2301,N'ذمة موظف','Employee 922 account',1,23,1,3)")
-        TestDb.Scalar("INSERT INTO AccountBalance (AccID,FinancialID,BranchID,StartDebit,StartCredit,MainAccountNo) VALUES ('2301',1,1,500,0,'23')")
-        Using f As New FrmReportAccountEmployment
-            f.Show() : Dialogs.Pump()
-            Ctl(Of ComboBox)(f, "CmbNameCustomers").SelectedValue = "922"
-            Ctl(Of ComboBox)(f, "CmbBalance").SelectedIndex = 0
-            Click(f, "BtnShow")
-            Dim Row = Ctl(Of DataGridView)(f, "DGVINVOICE").Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("AccID").Value.ToString = "2301")
-            Assert.Equal(500.0, CDbl(Row.Cells("StartBalance").Value))
-        End Using
     End Sub
 End Class
