@@ -10,7 +10,8 @@ Public Class FrmAramOhda
     Private Sub FrmAramOhda_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Days As String = Val(Clsmain.GetEnter4("SettingSystemHR", "AramDocumentOhda", "AramOhdCh", "True"))
         Dim Valuedate As String = Format(DateAdd("D", CInt(Days), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd")
-        Dim Sql As String = "SELECT OhdaOrderNo,EmployeeCode,EmployeeNameA as EmployeeName,OhdaOrderDate,ReDate,Notes FROM dbo.ViewOhda WHERE Active=0 and ReDate <=@D and RetOhdaDone='False' order by ReDate"
+        Dim Emp As String = If(currentLanguage = "ar-Sa", "EmployeeNameA", "EmployeeNameE")
+        Dim Sql As String = "SELECT OhdaOrderNo,EmployeeCode," & Emp & " as EmployeeName,OhdaOrderDate,ReDate,Notes FROM dbo.ViewOhda WHERE Active=0 and ReDate <=@D and RetOhdaDone='False' order by ReDate"
         Try
             Dim Tb As New DataTable
             Dim Ad As New SqlDataAdapter(Sql, SqlConstring)

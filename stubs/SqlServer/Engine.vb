@@ -444,7 +444,8 @@ Public Class Engine
             Case TypeOf s Is BackupDatabaseStatement
                 Dim b = DirectCast(s, BackupDatabaseStatement)
                 Dim name = If(b.DatabaseName.Identifier IsNot Nothing, b.DatabaseName.Identifier.Value, Conv.ToStr(Eval(b.DatabaseName.ValueExpression, sc)))
-                Dim dest = Conv.ToStr(Eval(b.Devices(0).PhysicalDevice, sc))
+                ' SQL Server on Windows reads "\" in the path as a folder separator, as the program writes it.
+                Dim dest = Conv.ToStr(Eval(b.Devices(0).PhysicalDevice, sc)).Replace("\"c, "/"c)
                 Dim f = DbFile(name)
                 If f Is Nothing Then Throw New SqlErr($"Database '{name}' does not exist.", 911)
                 If Path.GetDirectoryName(Path.GetFullPath(dest)) <> "" Then Directory.CreateDirectory(Path.GetDirectoryName(Path.GetFullPath(dest)))

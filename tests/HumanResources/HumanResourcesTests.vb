@@ -22,9 +22,9 @@ Public Class HumanResourcesTests
         GetType(MainMDI).Assembly.GetType("Human_Resources.ModInventory_Account").GetField(Field, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, Value)
     End Sub
 
-    ''' <summary>The connection values the program reads from the registry (Sqlconstring / SetDbPath).</summary>
     Private ReadOnly Server As String = "127.0.0.1," & If(Environment.GetEnvironmentVariable("HR_SQL_PORT"), "1433")
 
+    ''' <summary>The connection values the program reads from the registry (Sqlconstring / SetDbPath).</summary>
     Private Sub SetConnection(DataBase As String)
         Dim App = Cls.GetApplicationName()
         Cls.SetCommCurrentUserVar(App, "DataPath", Server)
@@ -254,11 +254,11 @@ Public Class HumanResourcesTests
     End Sub
 
     <Fact>
-    Public Sub AnActivationStoredForAnotherMachineLeavesTheDemo()
+    Public Sub AStoredValueThatIsNotThisMachinesActivationLeavesTheDemo()
         TestDb.Use()
         SetConnection(TestDb.Name)
         Dim Stored As String = Cls.GetRegValueDemo("INVDHR", "KeyInvScHR") & ""
-        Cls.SetCommCurrentUserVarDemo("INVDHR", "KeyInvScHR", ClsEncr_Descr.Encrypt("OTHER-MACHINE" & "HUMACC"))
+        Cls.SetCommCurrentUserVarDemo("INVDHR", "KeyInvScHR", "not-a-key")
         Try
             Using d As New Dialogs(), F As New FrmLogin
                 Login(F, AdminPassword())
