@@ -274,8 +274,9 @@ Public Class HumanResourcesTests
             CloseMain()
         End Try
     End Sub
+
     <Fact>
-    Public Sub TheBackupWritesTheDatabaseThroughTheServer()
+    Public Sub TheExitBackupWritesTheDatabaseIntoTheBackupFolder()
         TestDb.Use()
         SetConnection(TestDb.Name)
         Dim Folder = IO.Path.Combine(IO.Path.GetTempPath(), "hr-backup-test")
@@ -284,10 +285,12 @@ Public Class HumanResourcesTests
         Try
             Using d As New Dialogs(), F As New FrmLogin
                 Login(F, AdminPassword())
-                ' The BACKUP DATABASE that Backup runs on exit (the exit itself ends the process).
-                Application.OpenForms.OfType(Of MainMDI)().Single().BtnCeateBackup(IO.Path.Combine(Folder, "HRTest.bak"))
+                ' What Backup runs on exit for SettingSystemHR.BackupPath (the exit itself ends the process).
+                Application.OpenForms.OfType(Of MainMDI)().Single().BackupBath(Folder)
             End Using
-            Assert.True(New IO.FileInfo(IO.Path.Combine(Folder, "HRTest.bak")).Length > 0)
+            Dim Files = IO.Directory.GetFiles(Folder, TestDb.Name & "_*")
+            Assert.Single(Files)
+            Assert.True(New IO.FileInfo(Files(0)).Length > 0)
         Finally
             CloseMain()
             IO.Directory.Delete(Folder, True)
