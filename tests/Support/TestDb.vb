@@ -13,7 +13,7 @@ Public Module TestDb
     Public ReadOnly ConnectionString As String = "Data Source=127.0.0.1," & If(Environment.GetEnvironmentVariable("HR_SQL_PORT"), "1433") & ";Initial Catalog=" & Name & ";User ID=sa;Password=sa;connect Timeout=20"
     Private Created As Boolean
 
-    ''' <summary>Creates the database on first use and sets the Classes session values to it.</summary>
+    ''' <summary>Creates the database on first use and sets every part's session values to it.</summary>
     Public Sub Use(Optional Language As String = "en-Us")
         If Not Created Then
             Using Cn As New SqlConnection(ConnectionString.Replace("Initial Catalog=" & Name, "Initial Catalog=master"))
@@ -30,7 +30,14 @@ Public Module TestDb
             End Using
             Created = True
         End If
+        ' Every part's session values, as MainMDI.SetModuleValues sets them after a login; a test
+        ' sets its own part's values again where it needs others.
         Call New ClsClasses().Setvalues(ConnectionString, UserID, BranchID, FinancialID, "True", Language)
+        Call New Reports.ClsReport().Setvalues(ConnectionString, UserID, BranchID, FinancialID, "False", "Main")
+        Call New FilesManager.ClsFiles().Setvalues(ConnectionString, UserID, BranchID, FinancialID, "False", Language, Name, "127.0.0.1", "1", "sa", "sa")
+        Call New Accounting.ClsAccounting().Setvalues(ConnectionString, UserID, BranchID, FinancialID, "False", Language)
+        Call New SettingSystem.ClsSetting().Setvalues(ConnectionString, UserID, BranchID, "False", Language, Name, "", "1", "sa", "sa")
+        Call New BasicData.ClsBasicData().Setvalues(ConnectionString, UserID, BranchID, "False", Language, FinancialID)
     End Sub
 
     ''' <summary>Runs SQL on the test database and returns the first value (Nothing for none).</summary>
