@@ -562,6 +562,37 @@ Public Class BasicDataTests
         End Using
     End Sub
     <Fact>
+    Public Sub MonthlyStatusTurnsAnAbsenceIntoAttendanceAtTheEmployeesPeriodTimes()
+        UseBasicData()
+        AddEmployee("916", "2022/01/01", 3000)
+        ' Monday (datepart dw 2): one period, 08:00 to 16:00.
+        TestDb.Scalar("INSERT INTO EmployessPeriod (EmployeeCode,PeriodNo,DayID,FromTime,ToTime,FromTime24,ToTime24,MuLeat) VALUES ('916',1,2,@p0,@p1,8,16,0)", "08:00:00", "16:00:00")
+        Using d As New Dialogs(), f As New FrmStatusLeaveMonths
+            f.Show() : Dialogs.Pump()
+            Ctl(Of DateTimePicker)(f, "DtOrder").Text = "2025/03"
+            Click(f, "BtnDetails")
+            Dim Grid = Ctl(Of DataGridView)(f, "DGData")
+            Dim Row = Grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("EmployeeCode").Value.ToString = "916")
+            Assert.Equal("X", Row.Cells("Day10").Value.ToString)
+            Grid.CurrentCell = Row.Cells("Day10")
+            Grid.GetType().GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {New DataGridViewCellEventArgs(Row.Cells("Day10").ColumnIndex, Row.Index)})
+            Dim Shown As String = ""
+            ' The period's times are offered; the employee came 20 minutes late.
+            d.OnModal = Sub(m)
+                            Shown = Ctl(Of DateTimePicker)(m, "TimLeaveStart1").Text & "-" & Ctl(Of DateTimePicker)(m, "TimLeaveEnd1").Text
+                            Ctl(Of DateTimePicker)(m, "TimLeaveStart1").Value = New Date(2025, 3, 10, 8, 20, 0)
+                            Click(m, "BtnSave")
+                        End Sub
+            Grid.ContextMenuStrip.Items("TransferFromAsentToPersnt").PerformClick()
+            Dialogs.Pump()
+            Assert.Equal("08:00:00-16:00:00", Shown)
+            ' A check-in row 20 minutes late and a check-out row on time.
+            Dim Sql = "SELECT TimeInsert + ' ' + CAST(Hourse AS nvarchar(20)) FROM AttendanceEmployessPeriod WHERE EmployeeCode='916' AND DateInsert='2025/03/10' AND PeriodNo=1 AND TypePeriod=@p0"
+            Assert.Equal("08:20:00 20", TestDb.Scalar(Sql, 0))
+            Assert.Equal("16:00:00 0", TestDb.Scalar(Sql, 1))
+        End Using
+    End Sub
+    <Fact>
     Public Sub AttendanceSummaryCountsTheDaysAndOpensTheEmployeesPunches()
         UseBasicData()
         AddEmployee("915", "2022/01/01", 3000)
