@@ -1,0 +1,94 @@
+Imports Classes
+Imports BasicData
+
+''' <summary>
+''' The basic-data lookup screens (issue 13) driven through their own controls against the test
+''' database: the rows they write where the employee file, leave orders and reports read them.
+''' </summary>
+Public Class LookupScreensTests
+    Private ReadOnly Cls As New ClsClasses
+
+    Private Function Ctl(Of T As Control)(F As Form, Name As String) As T
+        Dim Found = F.Controls.Find(Name, True)
+        If Found.Length = 0 Then Throw New ArgumentException(F.Name & " has no control " & Name)
+        Return CType(Found(0), T)
+    End Function
+
+    Private Sub Click(F As Form, Name As String)
+        Ctl(Of Button)(F, Name).PerformClick()
+        Dialogs.Pump(50)
+    End Sub
+
+    Private Function Open(Screen As String) As Form
+        Dim f = CType(Activator.CreateInstance(GetType(ClsBasicData).Assembly.GetType("BasicData." & Screen)), Form)
+        Assert.Equal(Screen, f.Name)
+        f.Show() : Dialogs.Pump()
+        Return f
+    End Function
+
+    <Theory>
+    <InlineData("FrmDepartment", "Departments", "DepartmentID", "DepartmentNameA", "DepartmentNameE", "")>
+    <InlineData("FrmEmpStatus", "EmpStatus", "StTypeID", "StTypeNameA", "StTypeNameE", "ChActive:Active")>
+    <InlineData("FrmJobsNoEmp", "Job", "JobID", "JobNameA", "JobNameE", "")>
+    <InlineData("FrmProfessions", "Professions", "IDProfessions", "NameProfessionsA", "NameProfessionsE", "")>
+    <InlineData("FrmQualification", "Qualifications", "QualificationID", "QualificationNameA", "QualificationNameE", "")>
+    <InlineData("FrmTypeLeave", "LeaveType", "LeaveTypeID", "LeaveTypeNameAr", "LeaveTypeNameEn", "ChLeaveYear:ChLeaveYear")>
+    Public Sub LookupIsAddedFoundEditedAndDeletedAndABlankOrTakenNameIsRefused(Screen As String, Table As String, ID As String, NameA As String, NameE As String, Check As String)
+        TestDb.Use()
+        Dim Row = Function(Col As String, No As String) TestDb.Scalar("SELECT " & Col & " FROM " & Table & " WHERE " & ID & "=@p0", No)
+        Using d As New Dialogs(DialogResult.Yes), f = Open(Screen)
+            Click(f, "BtnNew")
+            Dim No = Ctl(Of TextBox)(f, "TxtTypeNo").Text
+            Assert.True(CInt(No) > 0)
+            Ctl(Of TextBox)(f, "TxtNameArb").Text = "تجربة " & Screen
+            Ctl(Of TextBox)(f, "TxtNameEng").Text = "Test " & Screen
+            If Check <> "" Then Ctl(Of CheckBox)(f, Check.Split(":"c)(0)).Checked = True
+            Click(f, "BtnSave")
+            Assert.Equal("تجربة " & Screen, Row(NameA, No))
+            If Check <> "" Then Assert.True(CBool(Row(Check.Split(":"c)(1), No)))
+
+            Ctl(Of ComboBox)(f, "CmbSearch").SelectedIndex = 1
+            Ctl(Of TextBox)(f, "TxtSearch").Text = "Test " & Screen
+            Dim List = Ctl(Of ListBox)(f, "LisBSearch")
+            Assert.Equal(1, List.Items.Count)
+            Assert.Equal(No, List.SelectedValue.ToString)
+            Click(f, "BtnEdit")
+            Ctl(Of TextBox)(f, "TxtNameEng").Text = "Edited " & Screen
+            Click(f, "BtnSave")
+            Assert.Equal("Edited " & Screen, Row(NameE, No))
+
+            Click(f, "BtnNew")
+            Dim Other = Ctl(Of TextBox)(f, "TxtTypeNo").Text
+            Ctl(Of TextBox)(f, "TxtNameArb").Text = "تجربة " & Screen
+            Click(f, "BtnSave")
+            Ctl(Of TextBox)(f, "TxtNameArb").Text = ""
+            Ctl(Of TextBox)(f, "TxtNameEng").Text = ""
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("NameFoundN"), Cls.GetMsg("SelectNameN")}, d.Messages)
+            Assert.Null(Row(ID, Other))
+            Click(f, "BtnUndo")
+
+            Assert.Equal(No, Ctl(Of TextBox)(f, "TxtTypeNo").Text)
+            Click(f, "BtnDelete")
+            Assert.Null(Row(ID, No))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StatusMarkedNotWorkingTakesItsEmployeesOffTheWorkingList()
+        TestDb.Use()
+        Using d As New Dialogs(), f = Open("FrmEmpStatus")
+            Click(f, "BtnNew")
+            Dim No = Ctl(Of TextBox)(f, "TxtTypeNo").Text
+            Ctl(Of TextBox)(f, "TxtNameEng").Text = "Seconded"
+            Click(f, "BtnSave")
+            TestDb.Scalar("INSERT INTO EmployeesDetails (EmployeeCode,EmployeeNameA,EmployeeNameE,BranchID,Status) VALUES ('1301',N'موظف 1301','Employee 1301',1,@p0)", No)
+            Assert.Equal(0, CInt(TestDb.Scalar("SELECT Active FROM ViewEmployessStatus WHERE EmployeeCode='1301'")))
+            Click(f, "BtnEdit")
+            Ctl(Of CheckBox)(f, "ChActive").Checked = True
+            Click(f, "BtnSave")
+            Assert.Equal(1, CInt(TestDb.Scalar("SELECT Active FROM ViewEmployessStatus WHERE EmployeeCode='1301'")))
+            Assert.Empty(d.Messages)
+        End Using
+    End Sub
+End Class
