@@ -91,4 +91,44 @@ Public Class LookupScreensTests
             Assert.Empty(d.Messages)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub BranchIsKeptWithPhoneFaxAndImageAndABlankNameIsRefused()
+        TestDb.Use()
+        Dim Logo = IO.Path.Combine(IO.Path.GetTempPath(), "branch1302.png")
+        Using b As New Drawing.Bitmap(8, 8) : b.Save(Logo, Drawing.Imaging.ImageFormat.Png) : End Using
+        Using d As New Dialogs(DialogResult.Yes), f = Open("FrmBranches")
+            ' Mono's file dialog: the file name is typed in its editable box and Open is clicked.
+            d.OnModal = Sub(Dlg)
+                            For Each c In AllControls(Dlg)
+                                If TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then c.Text = Logo
+                            Next
+                            AllControls(Dlg).OfType(Of Button).First(Function(x) x.Text.Replace("&", "") = "Open").PerformClick()
+                        End Sub
+            Click(f, "BtnNew")
+            Dim No = Ctl(Of TextBox)(f, "TxtTypeNo").Text
+            Ctl(Of TextBox)(f, "TxtBranchName").Text = "Branch " & No
+            Ctl(Of TextBox)(f, "TxtBranchPhone").Text = "0112345"
+            Ctl(Of TextBox)(f, "TxtBranchFax").Text = "0116789"
+            Click(f, "BtnAddImage")
+            Click(f, "BtnSave")
+            Assert.Equal("0116789", TestDb.Scalar("SELECT BWFax FROM BranchsAndWarehouse WHERE BWCode=@p0 AND BWType=0 AND BWPhone='0112345'", No))
+            Assert.Equal(IO.File.ReadAllBytes(Logo), TestDb.Scalar("SELECT BWImage FROM BranchsAndWarehouse WHERE BWCode=@p0", No))
+
+            Click(f, "BtnEdit")
+            Ctl(Of TextBox)(f, "TxtBranchName").Text = ""
+            Click(f, "BtnSave")
+            Ctl(Of TextBox)(f, "TxtBranchName").Text = "Edited branch " & No
+            Click(f, "BtnClear")
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("SelectNameN")}, d.Messages)
+            Assert.Equal(DBNull.Value, TestDb.Scalar("SELECT BWImage FROM BranchsAndWarehouse WHERE BWCode=@p0 AND BWBrWaName=@p1", No, "Edited branch " & No))
+            Click(f, "BtnDelete")
+            Assert.Null(TestDb.Scalar("SELECT BWCode FROM BranchsAndWarehouse WHERE BWCode=@p0", No))
+        End Using
+    End Sub
+
+    Private Function AllControls(Root As Control) As IEnumerable(Of Control)
+        Return Root.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
 End Class
