@@ -131,4 +131,38 @@ Public Class LookupScreensTests
     Private Function AllControls(Root As Control) As IEnumerable(Of Control)
         Return Root.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
+    <Fact>
+    Public Sub HolidayIsRefusedToLeaveOrdersAndPrintedAndDatesOutOfOrderAreRefused()
+        TestDb.Use()
+        Using d As New Dialogs(DialogResult.Yes), f = Open("FrmLeaveYear")
+            Click(f, "BtnNew")
+            Ctl(Of TextBox)(f, "TxtNameEng").Text = "Test holiday"
+            Ctl(Of DateTimePicker)(f, "DTLeaveStart").Value = New Date(2035, 3, 12)
+            Ctl(Of DateTimePicker)(f, "DTPLeaveEnd").Value = New Date(2035, 3, 10)
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("DataMin")}, d.Messages)
+            Ctl(Of DateTimePicker)(f, "DTPLeaveEnd").Value = New Date(2035, 3, 14)
+            Click(f, "BtnSave")
+            Dim ID = TestDb.Scalar("SELECT ID FROM Holidays WHERE HolidayNameA='Test holiday' AND StartDate='2035/03/12' AND EndDate='2035/03/14'")
+            Assert.Equal("1", Cls.GetLeaveYear("2035/03/13"))
+            Assert.Equal("0", Cls.GetLeaveYear("2035/03/15"))
+
+            Dim Grid = Ctl(Of DataGridView)(f, "DataGridView1")
+            Grid.CurrentCell = Grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("ColID").Value.Equals(ID)).Cells(1)
+            Click(f, "BtnEdit")
+            Ctl(Of DateTimePicker)(f, "DTPLeaveEnd").Value = New Date(2035, 3, 15)
+            Click(f, "BtnSave")
+            Assert.Equal("1", Cls.GetLeaveYear("2035/03/15"))
+
+            Click(f, "BtnPrint")
+            Dim Report = Application.OpenForms.OfType(Of Reports.FrmMainReport).Single()
+            Dim Rpt = CType(Ctl(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)(Report, "CrystalReportViewer1").ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+            Report.Close()
+            Assert.Contains(Rpt.DataSource.Tables("Holidays").Rows.Cast(Of DataRow), Function(r) r("ID").Equals(ID) AndAlso r("EndDate").Equals("2035/03/15"))
+
+            Grid.CurrentCell = Grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("ColID").Value.Equals(ID)).Cells(1)
+            Click(f, "BtnDelete")
+            Assert.Equal("0", Cls.GetLeaveYear("2035/03/13"))
+        End Using
+    End Sub
 End Class
