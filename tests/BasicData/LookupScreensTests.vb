@@ -165,4 +165,24 @@ Public Class LookupScreensTests
             Assert.Equal("0", Cls.GetLeaveYear("2035/03/13"))
         End Using
     End Sub
+    <Fact>
+    Public Sub WeeklyDaysOffAreSetForLeaveOrders()
+        TestDb.Use()
+        ' 2035/03/12 is a Monday (DayValue 2) and 2035/03/16 a Friday (DayValue 6, off in the script).
+        Try
+            Using d As New Dialogs(), f = Open("FrmDataYear")
+                Dim Days = Ctl(Of CheckedListBox)(f, "LisDays")
+                Assert.Equal({"Sunday", "Monday", "Tuesday", "Wednesday", "Thursday", "Friday", "Saturday"}, Days.Items.Cast(Of String))
+                Assert.True(Days.GetItemChecked(5))
+                Days.SetItemChecked(1, True)
+                Days.SetItemChecked(5, False)
+                Click(f, "BtnSave")
+                Assert.Equal("1", Cls.GetLeaveWeek("2035/03/12"))
+                Assert.Equal("0", Cls.GetLeaveWeek("2035/03/16"))
+                Assert.Empty(d.Messages)
+            End Using
+        Finally
+            TestDb.Scalar("UPDATE LeaveDays SET Status=CASE WHEN DayValue IN (6,7) THEN 1 ELSE 0 END")
+        End Try
+    End Sub
 End Class
