@@ -137,7 +137,7 @@ GO
 -- Contracts and pay
 CREATE TABLE dbo.Contracts (ContractID int NOT NULL PRIMARY KEY, EmployeeCode nvarchar(50) NOT NULL, ContractType int NULL, ContractStatusID int NULL, ContractStart nvarchar(50) NULL, ContractEnd nvarchar(50) NULL, WorkingDays int NULL, WorkingHours float NULL, NoOfVacationDay int NULL, NoOfTicket int NULL, PayType int NULL, BasicSalary float NULL, HousingAllow float NULL, TransAllow float NULL, HealthInsurance float NULL, OtherAllow float NULL, TicketAmount float NULL, Net float NULL, SocialnsuranceAmount float NULL)
 GO
-CREATE TABLE dbo.PromotionSalary (ID int IDENTITY(1,1) NOT NULL PRIMARY KEY, OrderNo int NULL, EmployeeCode nvarchar(50) NOT NULL, OrderDate nvarchar(50) NULL, BasicSalary float NULL, HousingAllow float NULL, TransAllow float NULL, HealthInsurance float NULL, OtherAllow float NULL, SocialnsuranceAmount float NULL, NoOfTicket int NULL, NoOfVacationDay int NULL, Net float NULL, Notes nvarchar(250) NULL)
+CREATE TABLE dbo.PromotionSalary (ID int IDENTITY(1,1) NOT NULL PRIMARY KEY, OrderNo int NULL, EmployeeCode nvarchar(50) NOT NULL, OrderDate nvarchar(50) NULL, BasicSalary float NULL, HousingAllow float NULL, TransAllow float NULL, HealthInsurance float NULL, OtherAllow float NULL, SocialnsuranceAmount float NULL, NoOfTicket int NULL, NoOfVacationDay int NULL, Net float NULL, Notes nvarchar(250) NULL, TicketAmount float NULL)
 GO
 CREATE TABLE dbo.PromotionJob (ID int IDENTITY(1,1) NOT NULL PRIMARY KEY, OrderNo int NULL, EmployeeCode nvarchar(50) NOT NULL, OrderDate nvarchar(50) NULL, DepartmentID int NULL, JobID nvarchar(50) NULL, CategoryID int NULL, OldDepartmentID int NULL, OldJobID nvarchar(50) NULL, OldCategoryID int NULL, Notes nvarchar(250) NULL)
 GO
@@ -278,7 +278,7 @@ SELECT pj.ID, pj.OrderNo, pj.EmployeeCode, pj.OrderDate, pj.DepartmentID, d.Depa
 FROM dbo.PromotionJob pj LEFT JOIN dbo.Departments d ON d.DepartmentID = pj.DepartmentID LEFT JOIN dbo.Job j ON j.JobID = pj.JobID LEFT JOIN dbo.Job oj ON oj.JobID = pj.OldJobID LEFT JOIN dbo.EmployeeCategory c ON c.CategoryID = pj.CategoryID LEFT JOIN dbo.EmployeesDetails e ON e.EmployeeCode = pj.EmployeeCode
 GO
 CREATE VIEW dbo.ViewPromotionSalary AS
-SELECT ps.ID, ps.OrderNo, ps.EmployeeCode, ps.OrderDate, ps.BasicSalary, ps.HousingAllow, ps.TransAllow, ps.HealthInsurance, ps.OtherAllow, ps.SocialnsuranceAmount, ps.NoOfTicket, ps.NoOfVacationDay, ps.Net, ps.Notes, e.EmployeeNameA, e.EmployeeNameE
+SELECT ps.ID, ps.OrderNo, ps.EmployeeCode, ps.OrderDate, ps.BasicSalary, ps.HousingAllow, ps.TransAllow, ps.HealthInsurance, ps.OtherAllow, ps.SocialnsuranceAmount, ps.NoOfTicket, ps.NoOfVacationDay, ps.Net, ps.Notes, ps.TicketAmount, e.EmployeeNameA, e.EmployeeNameE
 FROM dbo.PromotionSalary ps LEFT JOIN dbo.EmployeesDetails e ON e.EmployeeCode = ps.EmployeeCode
 GO
 CREATE VIEW dbo.ViewLanguages AS

@@ -98,4 +98,198 @@ Public Class OrdersTests
             Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM BonusOrder WHERE EmployeeCode='1602'")))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SingleDeductionIsSavedForItsPayMonthUntilThatPayrollIsPrepared()
+        Emp("1603")
+        TestDb.Scalar("INSERT INTO DeductionType (DeductionTypeID,DeductionTypeNameA,DeductionTypeNameE) VALUES (160,N'جزاء','Penalty')")
+        TestDb.Scalar("INSERT INTO PayRoll (PayRollID,EmployeeCode,PayRollDate,TotalPay) VALUES (16030,'1603','2025/06/30',3000)")
+        Using d As New Dialogs(), f = Open(Of FrmDiscounOrder)("1603")
+            Click(f, "BtnNew")
+            Dim No = Ctl(Of TextBox)(f, "TxtOrderNo").Text
+            Ctl(Of ComboBox)(f, "CmTypeLeave").SelectedValue = "160"
+            Ctl(Of DateTimePicker)(f, "DTADDMonth").Text = "2025/05"
+            Ctl(Of TextBox)(f, "TxtDays").Text = "2"
+            Ctl(Of TextBox)(f, "TxtAmount").Text = "200"
+            Click(f, "BtnSave")
+            Assert.Empty(d.Messages)
+            Assert.Equal("2025/05/31", TestDb.Scalar("SELECT DeductionForDate FROM ViewDeducation WHERE DeductionOrderNo=@p0 AND EmployeeCode='1603' AND DeductionAmount=200 AND DeductionDays=2", No))
+            Assert.Contains(Cls.GetMsg("PayRollNoPost"), f.Text)
+
+            ' June's payroll is prepared: a deduction for June is refused.
+            Click(f, "BtnNew")
+            Ctl(Of ComboBox)(f, "CmTypeLeave").SelectedValue = "160"
+            Ctl(Of DateTimePicker)(f, "DTADDMonth").Text = "2025/06"
+            Ctl(Of TextBox)(f, "TxtAmount").Text = "100"
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("DonePay")}, d.Messages)
+            Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM DeductionOrder WHERE EmployeeCode='1603'")))
+        End Using
+        ' And an order of a prepared month is locked.
+        TestDb.Scalar("UPDATE DeductionOrder SET DeductionForDate='2025/06/30' WHERE EmployeeCode='1603'")
+        Using f = Open(Of FrmDiscounOrder)("1603")
+            Assert.Contains(Cls.GetMsg("PayRollPost"), f.Text)
+            Assert.False(Ctl(Of Button)(f, "BtnEdit").Enabled)
+            Assert.False(Ctl(Of Button)(f, "BtnDelete").Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OvertimeIsSavedForItsPayMonthAndNeedsItsHours()
+        Emp("1604")
+        Using d As New Dialogs(DialogResult.Yes), f = Open(Of FrmOverTimeOrder)("1604")
+            For Each Hours In {"5", "3"}
+                Click(f, "BtnNew")
+                Ctl(Of TextBox)(f, "TxtHours").Text = Hours
+                Ctl(Of TextBox)(f, "TxtAmount").Text = "150"
+                Ctl(Of DateTimePicker)(f, "DTADDMonth").Text = "2025/05"
+                Click(f, "BtnSave")
+            Next
+            Assert.Empty(d.Messages)
+            Assert.Equal(8.0, CDbl(TestDb.Scalar("SELECT sum(OverTimeHours) FROM OverTimeOrder WHERE EmployeeCode='1604' AND AddOverDate='2025/05/31' AND OverTimeAmount=150")))
+            Assert.Equal(2, Ctl(Of DataGridView)(f, "DataGridView1").Rows.Count)
+
+            Click(f, "BtnDelete")
+            Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM OverTimeOrder WHERE EmployeeCode='1604'")))
+
+            Click(f, "BtnNew")
+            Ctl(Of TextBox)(f, "TxtAmount").Text = "150"
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("DeleteN"), Cls.GetMsg("SelectNoN")}, d.Messages)
+            Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM OverTimeOrder WHERE EmployeeCode='1604'")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AbsenceCountsItsDaysForTheAttendanceReadersAndRefusesAnEndBeforeTheStart()
+        Emp("1605")
+        Using d As New Dialogs(), f = Open(Of FrmAbsenceOrder)("1605")
+            Click(f, "BtnNew")
+            Ctl(Of DateTimePicker)(f, "DTStart").Text = "2025/03/02"
+            Ctl(Of DateTimePicker)(f, "DTEnd").Text = "2025/03/04"
+            Assert.Equal("3", Ctl(Of TextBox)(f, "TxtDays").Text)
+            Ctl(Of TextBox)(f, "TxtAmount").Text = "300"
+            Click(f, "BtnSave")
+            Assert.Empty(d.Messages)
+            Assert.Equal(3.0, CDbl(TestDb.Scalar("SELECT CountAbsentNo FROM ViewAbsence WHERE EmployeeCode='1605' AND ReDate='2025/03/02' AND AbsenceOrderEndDate='2025/03/04' AND AbsenceAmount=300 AND TypeID=0")))
+            Assert.Equal(TestDb.Scalar("SELECT ID FROM AbsenceOrder WHERE EmployeeCode='1605'").ToString, Ctl(Of TextBox)(f, "TxtOrderNo").Text)
+
+            Click(f, "BtnNew")
+            Ctl(Of DateTimePicker)(f, "DTStart").Text = "2025/04/10"
+            Ctl(Of DateTimePicker)(f, "DTEnd").Text = "2025/04/08"
+            Ctl(Of TextBox)(f, "TxtAmount").Text = "100"
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("DataMin")}, d.Messages)
+            Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM AbsenceOrder WHERE EmployeeCode='1605'")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CustodyIsIssuedFromACashFundAndOncePostedOnlyItsReturnChanges()
+        Emp("1606")
+        TestDb.Scalar("INSERT INTO TypeOhda (OhdaTypeID,OhdaTypeNameA,OhdaTypeNameE) VALUES (160,N'حاسب','Laptop')")
+        TestDb.Scalar("INSERT INTO MainData (MDCode,MBranchID,MName,MNameEng,MFrmValue,MAccID) VALUES (16060,1,N'الصندوق','Cash box 1606',0,'16061')")
+        Using d As New Dialogs(), f = Open(Of FrmOhdaOrder)("1606")
+            Click(f, "BtnNew")
+            Dim No = Ctl(Of TextBox)(f, "TxtOrderNo").Text
+            Ctl(Of ComboBox)(f, "CmTypeLeave").SelectedValue = "160"
+            Ctl(Of TextBox)(f, "TxtAmount").Text = "2500"
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("CashFundN")}, d.Messages)
+            Ctl(Of ComboBox)(f, "CmbFund").SelectedValue = "16061"
+            Ctl(Of DateTimePicker)(f, "DTReDate").Text = "2025/12/31"
+            Click(f, "BtnSave")
+            Assert.Single(d.Messages)
+            ' The custody alerts read it through ViewOhda while it is not returned.
+            Assert.Equal("16061", TestDb.Scalar("SELECT AccFundID FROM ViewOhda WHERE OhdaOrderNo=@p0 AND EmployeeCode='1606' AND OhdaAmount=2500 AND ReDate='2025/12/31' AND RetOhdaDone=0 AND Active=0", No))
+
+            Post(16060, No, 105)
+        End Using
+        Using f = Open(Of FrmOhdaOrder)("1606")
+            Assert.Contains(Cls.GetMsg("PostInvoice") & " : 16060", f.Text)
+            Assert.False(Ctl(Of Button)(f, "BtnDelete").Enabled)
+            Click(f, "BtnEdit")
+            Assert.False(Ctl(Of TextBox)(f, "TxtAmount").Enabled)
+            Ctl(Of CheckBox)(f, "ChkRet").Checked = True
+            Click(f, "BtnSave")
+        End Using
+        Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM OhdaOrder WHERE EmployeeCode='1606' AND RetOhdaDone=1 AND OhdaAmount=2500")))
+    End Sub
+
+    <Fact>
+    Public Sub TicketsAreSavedWhereTheSettlementCountsThemAndNeedTheirNumber()
+        Emp("1607")
+        Using d As New Dialogs(), f = Open(Of FrmTicketOrder)("1607")
+            Click(f, "BtnNew")
+            Ctl(Of TextBox)(f, "TxtAmount").Text = "1200"
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("SelectNoN")}, d.Messages)
+            Ctl(Of TextBox)(f, "TxtTicNo").Text = "2"
+            Click(f, "BtnSave")
+            Assert.Single(d.Messages)
+        End Using
+        Assert.Equal(2.0, CDbl(TestDb.Scalar("SELECT sum(TicNo) FROM ViewTickets WHERE EmployeeCode='1607' AND TicAmount=1200 AND AccIDDe='2101'")))
+    End Sub
+
+    <Fact>
+    Public Sub SalaryPromotionKeepsThePackageTheEmployeeFileShowsAndNeedsASalary()
+        Emp("1608")
+        Using d As New Dialogs(), f = Open(Of FrmPromotionSalary)("1608")
+            Click(f, "BtnNew")
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("SalerGana")}, d.Messages)
+            Ctl(Of DateTimePicker)(f, "DtOrder").Text = "2025/07/01"
+            Ctl(Of TextBox)(f, "TxtBasic").Text = "4000"
+            Ctl(Of TextBox)(f, "TxtHousing").Text = "1000"
+            Ctl(Of TextBox)(f, "TxtTicketAmount").Text = "900"
+            Assert.Equal("5000", Ctl(Of TextBox)(f, "TxtNet").Text)
+            Click(f, "BtnSave")
+            Assert.Single(d.Messages)
+        End Using
+        Assert.Equal(900.0, CDbl(TestDb.Scalar("SELECT TicketAmount FROM ViewPromotionSalary WHERE EmployeeCode='1608' AND OrderDate='2025/07/01' AND BasicSalary=4000 AND Net=5000")))
+        ' From its date the payroll takes the promoted basic salary instead of the contract's.
+        Assert.Equal(4000.0, CDbl(TestDb.Scalar("SELECT dbo.PayrollDes('1608','2025/07/31','',1)")))
+    End Sub
+
+    <Fact>
+    Public Sub JobPromotionKeepsTheJobTheEmployeeLeaves()
+        Emp("1609")
+        TestDb.Scalar("INSERT INTO Departments (DepartmentID,DepartmentNameA,DepartmentNameE) VALUES ('162',N'المبيعات','Sales 162')")
+        TestDb.Scalar("INSERT INTO Job (JobID,JobNameA,JobNameE) VALUES ('162',N'مدير','Manager 162')")
+        TestDb.Scalar("INSERT INTO Job (JobID,JobNameA,JobNameE) VALUES ('163',N'مدير عام','Director 163')")
+        Using d As New Dialogs(), f = Open(Of FrmPromotionJob)("1609")
+            For Each J In {"162", "163"}
+                Click(f, "BtnNew")
+                Ctl(Of ComboBox)(f, "CmbDepartment").SelectedValue = "162"
+                Ctl(Of ComboBox)(f, "CmbJob").SelectedValue = J
+                Ctl(Of ComboBox)(f, "CmbCategory").SelectedValue = "1"
+                Click(f, "BtnSave")
+            Next
+            Click(f, "BtnNew")
+            Click(f, "BtnSave")
+            Assert.Empty(d.Messages)
+            Assert.Equal(2, Ctl(Of DataGridView)(f, "DataGridView1").Rows.Count)
+        End Using
+        Assert.Equal("Accountant", TestDb.Scalar("SELECT JobNameEO FROM ViewPromotion WHERE EmployeeCode='1609' AND JobID='162' AND DepartmentID=162"))
+        Assert.Equal("Manager 162", TestDb.Scalar("SELECT JobNameEO FROM ViewPromotion WHERE EmployeeCode='1609' AND JobID='163'"))
+        Assert.Equal(163, CInt(TestDb.Scalar("SELECT sum(OldDepartmentID) FROM PromotionJob WHERE EmployeeCode='1609'")))
+    End Sub
+
+    <Fact>
+    Public Sub EndOfServiceTakesTheEmployeeOffTheWorkingLists()
+        Emp("1610")
+        Using d As New Dialogs(DialogResult.Yes), f As New FrmExitData
+            f.Show() : Dialogs.Pump()
+            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedIndex = -1
+            Ctl(Of ComboBox)(f, "CmbStatus").SelectedValue = "3"
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("EmpNo")}, d.Messages)
+            Ctl(Of ComboBox)(f, "CmbEmpNo").Text = "1610"
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("EmpNo"), Cls.GetMsg("ConN")}, d.Messages)
+            Assert.DoesNotContain("1610", Ctl(Of ComboBox)(f, "CmbEmpNo").Items.Cast(Of DataRowView).Select(Function(r) r("EmployeeCode").ToString))
+        End Using
+        Assert.Equal(3, CInt(TestDb.Scalar("SELECT Status FROM EmployeesDetails WHERE EmployeeCode='1610'")))
+        Assert.Equal(0, CInt(TestDb.Scalar("SELECT count(*) FROM ViewEmployessStatus WHERE EmployeeCode='1610' AND Active=0")))
+    End Sub
 End Class

@@ -1,0 +1,368 @@
+Imports System.Data.SqlClient
+''' <summary>
+''' Custody issued to an employee (OhdaOrder): type, value, the cash fund whose ledger account (MainData
+''' MAccID) is credited, and the date it is due back; Returned marks it back. FrmPostDocumnets posts it as
+''' document 105. A posted order can't be deleted, and editing it changes only the return.
+''' </summary>
+Public Class FrmOhdaOrder
+    ''' <summary>
+    ''' False (set by BTNADDRECORD) inserts a new order; True (set by BTNUPDATERECORD) updates the
+    ''' shown one.
+    ''' </summary>
+    Dim X As Boolean = True
+    Dim Clsmain As New Classes.ClsClasses
+    Dim Tb As New DataTable
+    ''' <summary>The caption from the layout; PostGaid adds the order's state to it.</summary>
+    Dim Caption As String = ""
+    ''' <summary>Set by PostGaid when the order is posted (document 105).</summary>
+    Dim Posted As Boolean
+    Private Sub SetThisFormPermissions()
+        Dim ClsPer As New FilesManager.ClsPermissions
+        BtnNew.Enabled = ClsPer.HasPermission(PermissionString, 248)
+        BtnDelete.Enabled = ClsPer.HasPermission(PermissionString, 249)
+        BtnEdit.Enabled = ClsPer.HasPermission(PermissionString, 250)
+        BtnPrint.Enabled = ClsPer.HasPermission(PermissionString, 251)
+    End Sub
+    ''' <summary>
+    ''' Enables or disables every input, at any depth.
+    ''' </summary>
+    Sub EnableInputs(ByVal root As Control, ByVal Value As Boolean)
+        For Each ctrl As Control In root.Controls
+            EnableInputs(ctrl, Value)
+            If TypeOf ctrl Is TextBox OrElse TypeOf ctrl Is ComboBox OrElse TypeOf ctrl Is DateTimePicker OrElse TypeOf ctrl Is CheckBox Then ctrl.Enabled = Value
+        Next
+    End Sub
+    Private Sub CLEARDATA()
+        For Each ctl As Control In Controls
+            If TypeOf ctl Is TextBox Then ctl.Text = ""
+        Next
+        CmTypeLeave.SelectedValue = "0"
+        CmbFund.SelectedValue = "0"
+        CmbCostCenter.SelectedValue = "0"
+        ChkRet.Checked = False
+    End Sub
+    ''' <summary>
+    ''' Browse mode. Permissions, the archived year and PostGaid run after it and can only switch
+    ''' buttons off.
+    ''' </summary>
+    Private Sub BTNENABLEDTRUE()
+        BtnNew.Enabled = True
+        BtnUndo.Enabled = False
+        BtnSave.Enabled = False
+        BtnEdit.Enabled = True
+        BtnExit.Enabled = True
+        BtnDelete.Enabled = True
+        BtnPrint.Enabled = True
+        EnableInputs(Me, False)
+        SetThisFormPermissions()
+        ArchiveFiles()
+        CmbEmpNo.Enabled = True
+        CmbEmpName.Enabled = True
+        BtnBrowse.Enabled = True
+    End Sub
+    ''' <summary>
+    ''' Edit mode. The employee pickers are locked while an order is open.
+    ''' </summary>
+    Private Sub BtnEnableFalse()
+        BtnNew.Enabled = False
+        BtnSave.Enabled = True
+        BtnUndo.Enabled = True
+        BtnEdit.Enabled = False
+        BtnExit.Enabled = False
+        BtnDelete.Enabled = False
+        BtnPrint.Enabled = False
+        EnableInputs(Me, True)
+        CmbEmpNo.Enabled = False
+        CmbEmpName.Enabled = False
+        BtnBrowse.Enabled = False
+    End Sub
+    ''' <summary>
+    ''' With FYear True (an archived year) every write button is disabled.
+    ''' </summary>
+    Sub ArchiveFiles()
+        If FYear = True Then
+            BtnUndo.Enabled = False
+            BtnSave.Enabled = False
+            BtnNew.Enabled = False
+            BtnEdit.Enabled = False
+            BtnDelete.Enabled = False
+        End If
+    End Sub
+    Private Sub FrmOhdaOrder_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Caption = Me.Text
+        PermissionString = Clsmain.GetEnter6("UserDataPermissionHR", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
+        FillComboBoxes()
+        CmbEmpNo.Text = EmployeeCodeR
+        CmbEmpNo_SelectedIndexChanged(sender, e)
+    End Sub
+    Sub FillComboBoxes()
+        Clsmain.FILLCOMBOBOX6("ViewEmployessStatus", "EmployeeCode", "EmployeeCode", "Active", 0, CmbEmpNo)
+        If currentLanguage = "ar-Sa" Then
+            Clsmain.FILLCOMBOBOX6("ViewEmployessStatus", "EmployeeNameA", "EmployeeCode", "Active", 0, CmbEmpName)
+        Else
+            Clsmain.FILLCOMBOBOX6("ViewEmployessStatus", "EmployeeNameE", "EmployeeCode", "Active", 0, CmbEmpName)
+        End If
+        If currentLanguage = "ar-Sa" Then
+            Clsmain.filldataset(CmTypeLeave, New DataSet, "SELECT OhdaTypeID,OhdaTypeNameA,OhdaTypeNameE FROM TypeOhda", "2")
+        Else
+            Clsmain.filldataset(CmTypeLeave, New DataSet, "SELECT OhdaTypeID,OhdaTypeNameE,OhdaTypeNameA FROM TypeOhda", "2")
+        End If
+        If currentLanguage = "ar-Sa" Then
+            Clsmain.filldataset(CmbFund, New DataSet, "SELECT MAccID,MName,MNameEng FROM MainData where MFrmValue=0", "2")
+        Else
+            Clsmain.filldataset(CmbFund, New DataSet, "SELECT MAccID,MNameEng,MName FROM MainData where MFrmValue=0", "2")
+        End If
+        If currentLanguage = "ar-Sa" Then
+            Clsmain.filldataset(CmbCostCenter, New DataSet, "SELECT MDCode,MName,MNameEng FROM MainData where MFrmValue=5", "2")
+        Else
+            Clsmain.filldataset(CmbCostCenter, New DataSet, "SELECT MDCode,MNameEng,MName FROM MainData where MFrmValue=5", "2")
+        End If
+    End Sub
+    ''' <summary>
+    ''' Lists the employee's orders and shows the first; an employee without orders leaves the
+    ''' fields empty.
+    ''' </summary>
+    Private Sub CmbEmpNo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbEmpNo.SelectedIndexChanged
+        CmbEmpName.SelectedValue = CmbEmpNo.Text
+        LoadOrders()
+        CLEARDATA()
+        BTNENABLEDTRUE()
+        PostGaid()
+        If Tb.Rows.Count > 0 Then ShowConData(Tb.Rows(0)("OhdaOrderNo").ToString)
+    End Sub
+    Private Sub CmbEmpName_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmbEmpName.SelectionChangeCommitted
+        CmbEmpNo.Text = CmbEmpName.SelectedValue & ""
+    End Sub
+    Private Sub LoadOrders()
+        Dim Ad As New SqlDataAdapter("Select OhdaOrderNo,OhdaOrderDate,OhdaAmount,ReDate,RetOhdaDone from OhdaOrder where EmployeeCode=@EmployeeCode order by OhdaOrderNo", SqlConstring)
+        Ad.SelectCommand.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+        Tb.Clear()
+        Ad.Fill(Tb)
+        DataGridView1.DataSource = Tb
+    End Sub
+    Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        If BtnSave.Enabled = False AndAlso DataGridView1.CurrentRow IsNot Nothing Then ShowConData(DataGridView1.CurrentRow.Cells("OhdaOrderNo").Value & "")
+    End Sub
+    ''' <summary>
+    ''' Loads one order into the fields, then applies the buttons, the permissions and the locks.
+    ''' </summary>
+    Sub ShowConData(ByVal OrderNo As String)
+        Try
+            BTNENABLEDTRUE()
+            Using cnn As New SqlConnection(SqlConstring)
+                Dim cmd As New SqlCommand("Select * from OhdaOrder where OhdaOrderNo=@OhdaOrderNo", cnn)
+                cmd.Parameters.AddWithValue("@OhdaOrderNo", Val(OrderNo))
+                cnn.Open()
+                Dim Dr As SqlDataReader = cmd.ExecuteReader
+                If Dr.Read Then
+                    TxtOrderNo.Text = Dr("OhdaOrderNo").ToString
+                    DtOrder.Text = Dr("OhdaOrderDate").ToString
+                    CmTypeLeave.SelectedValue = Dr("TypeOhdaID").ToString
+                    TxtAmount.Text = Math.Round(Val(Dr("OhdaAmount").ToString), 2)
+                    CmbFund.SelectedValue = Dr("AccFundID").ToString
+                    CmbCostCenter.SelectedValue = Dr("CostCenterID").ToString
+                    DTReDate.Text = Dr("ReDate").ToString
+                    ChkRet.Checked = Dr("RetOhdaDone").ToString
+                    TxtNote.Text = Dr("Notes").ToString
+                End If
+                Dr.Close()
+            End Using
+            PostGaid()
+        Catch ex As Exception
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Shows in the caption whether the order is posted (document 105) and, if so, under which voucher;
+    ''' a posted order keeps Delete disabled and BTNUPDATERECORD then opens only the return fields.
+    ''' </summary>
+    Public Sub PostGaid()
+        Me.Text = Caption
+        Posted = False
+        If TxtOrderNo.Text = "" Then Exit Sub
+        Dim MoveNo As String = Clsmain.DocmentPost(BranchID, FinancialID, TxtOrderNo.Text, 105)
+        If Val(MoveNo) <> 0 Then
+            Me.Text = Caption & " | " & Clsmain.GetMsg("PostInvoice") & " : " & MoveNo
+            BtnDelete.Enabled = False
+            Posted = True
+        Else
+            Me.Text = Caption & " | " & Clsmain.GetMsg("NotPostInvoice")
+        End If
+    End Sub
+    Function Validations() As Boolean
+        If CmbEmpNo.Text = "" Then
+            MessageBox.Show(Clsmain.GetMsg("EmpNo"), Clsmain.GetMsg("HeaderRepN"))
+            CmbEmpNo.Focus()
+            Return False
+        End If
+        If Val(CmTypeLeave.SelectedValue & "") = 0 Then
+            ' No message key fits a missing choice here; as in FrmDiscountInstall only the focus moves.
+            CmTypeLeave.Focus()
+            Return False
+        End If
+        If Val(TxtAmount.Text) = 0 Then
+            MessageBox.Show(Clsmain.GetMsg("Amount"), Clsmain.GetMsg("HeaderRepN"))
+            TxtAmount.Focus()
+            Return False
+        End If
+        If Val(CmbFund.SelectedValue & "") = 0 Then
+            MessageBox.Show(Clsmain.GetMsg("CashFundN"), Clsmain.GetMsg("HeaderRepN"))
+            CmbFund.Focus()
+            Return False
+        End If
+        Return True
+    End Function
+    Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
+        BTNSAVEANDUPDATERECORD()
+    End Sub
+    Sub BTNSAVEANDUPDATERECORD()
+        If Validations() = False Then Exit Sub
+        Using cnn As New SqlConnection(SqlConstring)
+            Dim cmd As New SqlCommand("", cnn)
+            cmd.Parameters.AddWithValue("@OhdaOrderNo", Val(TxtOrderNo.Text))
+            cmd.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+            cmd.Parameters.AddWithValue("@OhdaOrderDate", DtOrder.Text)
+            cmd.Parameters.AddWithValue("@TypeOhdaID", Val(CmTypeLeave.SelectedValue & ""))
+            cmd.Parameters.AddWithValue("@OhdaAmount", Val(TxtAmount.Text))
+            cmd.Parameters.AddWithValue("@AccFundID", CmbFund.SelectedValue & "")
+            cmd.Parameters.AddWithValue("@CostCenterID", Val(CmbCostCenter.SelectedValue & ""))
+            cmd.Parameters.AddWithValue("@ReDate", DTReDate.Text)
+            cmd.Parameters.AddWithValue("@RetOhdaDone", ChkRet.Checked)
+            cmd.Parameters.AddWithValue("@Notes", TxtNote.Text)
+            If X = False Then
+                cmd.CommandText = "Insert into OhdaOrder (OhdaOrderNo,EmployeeCode,OhdaOrderDate,TypeOhdaID,OhdaAmount,AccFundID,CostCenterID,ReDate,RetOhdaDone,Notes) Values (@OhdaOrderNo,@EmployeeCode,@OhdaOrderDate,@TypeOhdaID,@OhdaAmount,@AccFundID,@CostCenterID,@ReDate,@RetOhdaDone,@Notes)"
+            Else
+                cmd.CommandText = "Update OhdaOrder set EmployeeCode=@EmployeeCode,OhdaOrderDate=@OhdaOrderDate,TypeOhdaID=@TypeOhdaID,OhdaAmount=@OhdaAmount,AccFundID=@AccFundID,CostCenterID=@CostCenterID,ReDate=@ReDate,RetOhdaDone=@RetOhdaDone,Notes=@Notes where OhdaOrderNo=@OhdaOrderNo"
+            End If
+            Try
+                cnn.Open()
+                If cmd.ExecuteNonQuery() > 0 Then
+                    LoadOrders()
+                    ShowConData(TxtOrderNo.Text)
+                    Beep()
+                End If
+            Catch ex As Exception
+            End Try
+        End Using
+    End Sub
+    Private Sub BtnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNew.Click
+        BTNADDRECORD()
+    End Sub
+    Sub BTNADDRECORD()
+        X = False
+        CLEARDATA()
+        BtnEnableFalse()
+        TxtOrderNo.Text = Clsmain.MaxRecordC2("OhdaOrder", "OhdaOrderNo")
+        DtOrder.Text = Format(Now, "yyyy/MM/dd")
+        DTReDate.Text = Format(Now, "yyyy/MM/dd")
+        DTReDate.Text = Format(Now, "yyyy/MM/dd")
+        Me.Text = Caption
+    End Sub
+    Private Sub BtnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEdit.Click
+        BTNUPDATERECORD()
+    End Sub
+    Sub BTNUPDATERECORD()
+        If TxtOrderNo.Text = "" Then
+            MessageBox.Show(Clsmain.GetMsg("SelectEditN"), Clsmain.GetMsg("HeaderRepN"))
+            Exit Sub
+        End If
+        X = True
+        BtnEnableFalse()
+        If Posted Then
+            EnableInputs(Me, False)
+            ChkRet.Enabled = True
+            DTReDate.Enabled = True
+        End If
+    End Sub
+    Private Sub BtnUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUndo.Click
+        BTNUNDORECORD()
+    End Sub
+    Sub BTNUNDORECORD()
+        CLEARDATA()
+        BTNENABLEDTRUE()
+        PostGaid()
+        If DataGridView1.CurrentRow IsNot Nothing Then ShowConData(DataGridView1.CurrentRow.Cells("OhdaOrderNo").Value & "")
+    End Sub
+    Private Sub BtnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelete.Click
+        DELETEDRECORD()
+    End Sub
+    Sub DELETEDRECORD()
+        If TxtOrderNo.Text = "" Then
+            MessageBox.Show(Clsmain.GetMsg("SelectDeleteN"), Clsmain.GetMsg("HeaderRepN"))
+            Exit Sub
+        End If
+        If MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
+        Try
+            Using cnn As New SqlConnection(SqlConstring)
+                Dim cmd As New SqlCommand("Delete from OhdaOrder where OhdaOrderNo=@OhdaOrderNo and EmployeeCode=@EmployeeCode", cnn)
+                cmd.Parameters.AddWithValue("@OhdaOrderNo", Val(TxtOrderNo.Text))
+                cmd.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+                cnn.Open()
+                cmd.ExecuteNonQuery()
+            End Using
+            CmbEmpNo_SelectedIndexChanged(Nothing, Nothing)
+        Catch ex As Exception
+            MessageBox.Show(Clsmain.GetMsg("NotDeleteN"), Clsmain.GetMsg("HeaderRepN"))
+        End Try
+    End Sub
+    Private Sub BtnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrint.Click
+        BTNPRINTED()
+    End Sub
+    ''' <summary>
+    ''' The print options give this order (1), all orders (2) or the employee's orders (3), and a
+    ''' filter (SqlTypefrm) on the columns of ViewOhda.
+    ''' </summary>
+    Sub BTNPRINTED()
+        Try
+            EmployeeCodeR = CmbEmpNo.Text
+            TypeFrm = "FrmOhda"
+            Dim FSo As New FrmOptionsPrintSearch
+            FSo.ShowDialog()
+            TypeFrm = ""
+            Dim RptSql As String = "Select * from ViewOhda where "
+            If PrintOpID = "" Then
+                Exit Sub
+            ElseIf PrintOpID = "1" Then
+                RptSql &= "OhdaOrderNo=" & Val(TxtOrderNo.Text)
+            ElseIf PrintOpID = "2" Then
+                RptSql &= "OhdaOrderNo<>0"
+            Else
+                RptSql &= "EmployeeCode='" & CmbEmpNo.Text.Replace("'", "''") & "'"
+            End If
+            Dim Slc As New Reports.ClsReport
+            Slc.SetvaluesForReport(RptSql & SqlTypefrm, New Reports.DSReport, Application.StartupPath & "\RbtOhdaOrder.rpt", "ViewOhda")
+            Dim FRpt As New Reports.FrmMainReport
+            FRpt.Show()
+        Catch ex As Exception
+        End Try
+    End Sub
+    Sub BTNBROWSEEMPLOYEE()
+        EmpS = "1"
+        Dim FSO As New FrmSearchEmployees()
+        FSO.ShowDialog()
+        CmbEmpNo.Text = EmployeeCodeR
+    End Sub
+    Private Sub BtnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBrowse.Click
+        BTNBROWSEEMPLOYEE()
+    End Sub
+    Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExit.Click
+        Me.Close()
+    End Sub
+    Private Sub TxtAmount_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtAmount.KeyPress
+        If Asc(e.KeyChar) <> 8 AndAlso Asc(e.KeyChar) <> 46 AndAlso Not IsNumeric(e.KeyChar) Then e.Handled = True
+    End Sub
+    ''' <summary>
+    ''' The sibling screens' keys; each acts only when its button is enabled. Returns False, so the
+    ''' key still reaches the focused control.
+    ''' </summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
+        If keyData = Keys.Return Then SendKeys.Send("{TAB}")
+        If keyData = Keys.F2 AndAlso BtnNew.Enabled Then BTNADDRECORD()
+        If keyData = Keys.F3 AndAlso BtnEdit.Enabled Then BTNUPDATERECORD()
+        If keyData = Keys.F4 AndAlso BtnPrint.Enabled Then BTNPRINTED()
+        If keyData = Keys.F5 AndAlso BtnSave.Enabled Then BTNSAVEANDUPDATERECORD()
+        If keyData = Keys.F6 AndAlso BtnUndo.Enabled Then BTNUNDORECORD()
+        If keyData = Keys.F8 AndAlso BtnDelete.Enabled Then DELETEDRECORD()
+        If keyData = Keys.F12 AndAlso CmbEmpNo.Enabled Then BTNBROWSEEMPLOYEE()
+        If keyData = Keys.Escape AndAlso BtnExit.Enabled Then Me.Close()
+    End Function
+End Class

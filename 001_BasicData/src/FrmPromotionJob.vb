@@ -1,0 +1,360 @@
+Imports System.Data.SqlClient
+''' <summary>
+''' A job promotion (PromotionJob): the employee's new department, job and category from OrderDate. The old
+''' ones are kept with it: those of the latest promotion, else the employee file's. FrmEmployee lists the
+''' rows (LoadJob) and shows the latest (ShowOldJob); the employee file itself is left as it is.
+''' </summary>
+Public Class FrmPromotionJob
+    ''' <summary>
+    ''' False (set by BTNADDRECORD) inserts a new order; True (set by BTNUPDATERECORD) updates the
+    ''' shown one.
+    ''' </summary>
+    Dim X As Boolean = True
+    Dim Clsmain As New Classes.ClsClasses
+    Dim Tb As New DataTable
+    ''' <summary>The caption from the layout; PostGaid adds the order's state to it.</summary>
+    Dim Caption As String = ""
+    Private Sub SetThisFormPermissions()
+        Dim ClsPer As New FilesManager.ClsPermissions
+        BtnNew.Enabled = ClsPer.HasPermission(PermissionString, 65)
+        BtnDelete.Enabled = ClsPer.HasPermission(PermissionString, 65)
+        BtnEdit.Enabled = ClsPer.HasPermission(PermissionString, 65)
+        BtnPrint.Enabled = ClsPer.HasPermission(PermissionString, 65)
+    End Sub
+    ''' <summary>
+    ''' Enables or disables every input, at any depth.
+    ''' </summary>
+    Sub EnableInputs(ByVal root As Control, ByVal Value As Boolean)
+        For Each ctrl As Control In root.Controls
+            EnableInputs(ctrl, Value)
+            If TypeOf ctrl Is TextBox OrElse TypeOf ctrl Is ComboBox OrElse TypeOf ctrl Is DateTimePicker OrElse TypeOf ctrl Is CheckBox Then ctrl.Enabled = Value
+        Next
+    End Sub
+    Private Sub CLEARDATA()
+        For Each ctl As Control In Controls
+            If TypeOf ctl Is TextBox Then ctl.Text = ""
+        Next
+        CmbDepartment.SelectedValue = "0"
+        CmbJob.SelectedValue = "0"
+        CmbCategory.SelectedValue = "0"
+    End Sub
+    ''' <summary>
+    ''' Browse mode. Permissions, the archived year and PostGaid run after it and can only switch
+    ''' buttons off.
+    ''' </summary>
+    Private Sub BTNENABLEDTRUE()
+        BtnNew.Enabled = True
+        BtnUndo.Enabled = False
+        BtnSave.Enabled = False
+        BtnEdit.Enabled = True
+        BtnExit.Enabled = True
+        BtnDelete.Enabled = True
+        BtnPrint.Enabled = True
+        EnableInputs(Me, False)
+        SetThisFormPermissions()
+        ArchiveFiles()
+        CmbEmpNo.Enabled = True
+        CmbEmpName.Enabled = True
+        BtnBrowse.Enabled = True
+    End Sub
+    ''' <summary>
+    ''' Edit mode. The employee pickers are locked while an order is open.
+    ''' </summary>
+    Private Sub BtnEnableFalse()
+        BtnNew.Enabled = False
+        BtnSave.Enabled = True
+        BtnUndo.Enabled = True
+        BtnEdit.Enabled = False
+        BtnExit.Enabled = False
+        BtnDelete.Enabled = False
+        BtnPrint.Enabled = False
+        EnableInputs(Me, True)
+        CmbEmpNo.Enabled = False
+        CmbEmpName.Enabled = False
+        BtnBrowse.Enabled = False
+    End Sub
+    ''' <summary>
+    ''' With FYear True (an archived year) every write button is disabled.
+    ''' </summary>
+    Sub ArchiveFiles()
+        If FYear = True Then
+            BtnUndo.Enabled = False
+            BtnSave.Enabled = False
+            BtnNew.Enabled = False
+            BtnEdit.Enabled = False
+            BtnDelete.Enabled = False
+        End If
+    End Sub
+    Private Sub FrmPromotionJob_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Caption = Me.Text
+        PermissionString = Clsmain.GetEnter6("UserDataPermissionHR", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
+        FillComboBoxes()
+        CmbEmpNo.Text = EmployeeCodeR
+        CmbEmpNo_SelectedIndexChanged(sender, e)
+    End Sub
+    Sub FillComboBoxes()
+        Clsmain.FILLCOMBOBOX6("ViewEmployessStatus", "EmployeeCode", "EmployeeCode", "Active", 0, CmbEmpNo)
+        If currentLanguage = "ar-Sa" Then
+            Clsmain.FILLCOMBOBOX6("ViewEmployessStatus", "EmployeeNameA", "EmployeeCode", "Active", 0, CmbEmpName)
+        Else
+            Clsmain.FILLCOMBOBOX6("ViewEmployessStatus", "EmployeeNameE", "EmployeeCode", "Active", 0, CmbEmpName)
+        End If
+        If currentLanguage = "ar-Sa" Then
+            Clsmain.filldataset(CmbDepartment, New DataSet, "SELECT DepartmentID,DepartmentNameA,DepartmentNameE FROM Departments", "2")
+        Else
+            Clsmain.filldataset(CmbDepartment, New DataSet, "SELECT DepartmentID,DepartmentNameE,DepartmentNameA FROM Departments", "2")
+        End If
+        If currentLanguage = "ar-Sa" Then
+            Clsmain.filldataset(CmbJob, New DataSet, "SELECT JobID,JobNameA,JobNameE FROM Job", "2")
+        Else
+            Clsmain.filldataset(CmbJob, New DataSet, "SELECT JobID,JobNameE,JobNameA FROM Job", "2")
+        End If
+        If currentLanguage = "ar-Sa" Then
+            Clsmain.filldataset(CmbCategory, New DataSet, "SELECT CategoryID,CategoryNameA,CategoryNameE FROM EmployeeCategory", "2")
+        Else
+            Clsmain.filldataset(CmbCategory, New DataSet, "SELECT CategoryID,CategoryNameE,CategoryNameA FROM EmployeeCategory", "2")
+        End If
+    End Sub
+    ''' <summary>
+    ''' Lists the employee's orders and shows the first; an employee without orders leaves the
+    ''' fields empty.
+    ''' </summary>
+    Private Sub CmbEmpNo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbEmpNo.SelectedIndexChanged
+        CmbEmpName.SelectedValue = CmbEmpNo.Text
+        LoadOrders()
+        CLEARDATA()
+        BTNENABLEDTRUE()
+        PostGaid()
+        If Tb.Rows.Count > 0 Then ShowConData(Tb.Rows(0)("OrderNo").ToString)
+    End Sub
+    Private Sub CmbEmpName_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmbEmpName.SelectionChangeCommitted
+        CmbEmpNo.Text = CmbEmpName.SelectedValue & ""
+    End Sub
+    Private Sub LoadOrders()
+        Dim Sql As String = "Select OrderNo,OrderDate,DepartmentNameE as DepartmentName,JobNameEO as OldJobName,JobNameE as JobName,CategoryNameE as CategoryName from ViewPromotion where EmployeeCode=@EmployeeCode order by OrderNo"
+        If currentLanguage = "ar-Sa" Then Sql = "Select OrderNo,OrderDate,DepartmentNameA as DepartmentName,JobNameAO as OldJobName,JobNameA as JobName,CategoryNameA as CategoryName from ViewPromotion where EmployeeCode=@EmployeeCode order by OrderNo"
+        Dim Ad As New SqlDataAdapter(Sql, SqlConstring)
+        Ad.SelectCommand.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+        Tb.Clear()
+        Ad.Fill(Tb)
+        DataGridView1.DataSource = Tb
+    End Sub
+    Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        If BtnSave.Enabled = False AndAlso DataGridView1.CurrentRow IsNot Nothing Then ShowConData(DataGridView1.CurrentRow.Cells("OrderNo").Value & "")
+    End Sub
+    ''' <summary>
+    ''' Loads one order into the fields, then applies the buttons, the permissions and the locks.
+    ''' </summary>
+    Sub ShowConData(ByVal OrderNo As String)
+        Try
+            BTNENABLEDTRUE()
+            Using cnn As New SqlConnection(SqlConstring)
+                Dim cmd As New SqlCommand("Select * from PromotionJob where OrderNo=@OrderNo", cnn)
+                cmd.Parameters.AddWithValue("@OrderNo", Val(OrderNo))
+                cnn.Open()
+                Dim Dr As SqlDataReader = cmd.ExecuteReader
+                If Dr.Read Then
+                    TxtOrderNo.Text = Dr("OrderNo").ToString
+                    DtOrder.Text = Dr("OrderDate").ToString
+                    CmbDepartment.SelectedValue = Dr("DepartmentID").ToString
+                    CmbJob.SelectedValue = Dr("JobID").ToString
+                    CmbCategory.SelectedValue = Dr("CategoryID").ToString
+                    TxtNote.Text = Dr("Notes").ToString
+                End If
+                Dr.Close()
+            End Using
+            PostGaid()
+        Catch ex As Exception
+        End Try
+    End Sub
+    ''' <summary>
+    ''' The caption stays the layout's: a promotion has no lock.
+    ''' </summary>
+    Public Sub PostGaid()
+        Me.Text = Caption
+        If TxtOrderNo.Text = "" Then Exit Sub
+    End Sub
+    Function Validations() As Boolean
+        If CmbEmpNo.Text = "" Then
+            MessageBox.Show(Clsmain.GetMsg("EmpNo"), Clsmain.GetMsg("HeaderRepN"))
+            CmbEmpNo.Focus()
+            Return False
+        End If
+        If Val(CmbDepartment.SelectedValue & "") = 0 Then
+            ' No message key fits a missing choice here; as in FrmDiscountInstall only the focus moves.
+            CmbDepartment.Focus()
+            Return False
+        End If
+        If CmbJob.SelectedValue & "" = "0" Then
+            ' No message key fits a missing choice here; as in FrmDiscountInstall only the focus moves.
+            CmbJob.Focus()
+            Return False
+        End If
+        Return True
+    End Function
+    Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
+        BTNSAVEANDUPDATERECORD()
+    End Sub
+    Sub BTNSAVEANDUPDATERECORD()
+        If Validations() = False Then Exit Sub
+        Dim Old() As String = OldJob()
+        Using cnn As New SqlConnection(SqlConstring)
+            Dim cmd As New SqlCommand("", cnn)
+            cmd.Parameters.AddWithValue("@OrderNo", Val(TxtOrderNo.Text))
+            cmd.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+            cmd.Parameters.AddWithValue("@OrderDate", DtOrder.Text)
+            cmd.Parameters.AddWithValue("@DepartmentID", Val(CmbDepartment.SelectedValue & ""))
+            cmd.Parameters.AddWithValue("@JobID", CmbJob.SelectedValue & "")
+            cmd.Parameters.AddWithValue("@CategoryID", Val(CmbCategory.SelectedValue & ""))
+            cmd.Parameters.AddWithValue("@Notes", TxtNote.Text)
+            cmd.Parameters.AddWithValue("@OldDepartmentID", Val(Old(0)))
+            cmd.Parameters.AddWithValue("@OldJobID", Old(1))
+            cmd.Parameters.AddWithValue("@OldCategoryID", Val(Old(2)))
+            If X = False Then
+                cmd.CommandText = "Insert into PromotionJob (OrderNo,EmployeeCode,OrderDate,DepartmentID,JobID,CategoryID,Notes,OldDepartmentID,OldJobID,OldCategoryID) Values (@OrderNo,@EmployeeCode,@OrderDate,@DepartmentID,@JobID,@CategoryID,@Notes,@OldDepartmentID,@OldJobID,@OldCategoryID)"
+            Else
+                cmd.CommandText = "Update PromotionJob set EmployeeCode=@EmployeeCode,OrderDate=@OrderDate,DepartmentID=@DepartmentID,JobID=@JobID,CategoryID=@CategoryID,Notes=@Notes where OrderNo=@OrderNo"
+            End If
+            Try
+                cnn.Open()
+                If cmd.ExecuteNonQuery() > 0 Then
+                    LoadOrders()
+                    ShowConData(TxtOrderNo.Text)
+                    Beep()
+                End If
+            Catch ex As Exception
+            End Try
+        End Using
+    End Sub
+    Private Sub BtnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNew.Click
+        BTNADDRECORD()
+    End Sub
+    Sub BTNADDRECORD()
+        X = False
+        CLEARDATA()
+        BtnEnableFalse()
+        TxtOrderNo.Text = Clsmain.MaxRecordC2("PromotionJob", "OrderNo")
+        DtOrder.Text = Format(Now, "yyyy/MM/dd")
+        Me.Text = Caption
+    End Sub
+    Private Sub BtnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEdit.Click
+        BTNUPDATERECORD()
+    End Sub
+    Sub BTNUPDATERECORD()
+        If TxtOrderNo.Text = "" Then
+            MessageBox.Show(Clsmain.GetMsg("SelectEditN"), Clsmain.GetMsg("HeaderRepN"))
+            Exit Sub
+        End If
+        X = True
+        BtnEnableFalse()
+    End Sub
+    Private Sub BtnUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUndo.Click
+        BTNUNDORECORD()
+    End Sub
+    Sub BTNUNDORECORD()
+        CLEARDATA()
+        BTNENABLEDTRUE()
+        PostGaid()
+        If DataGridView1.CurrentRow IsNot Nothing Then ShowConData(DataGridView1.CurrentRow.Cells("OrderNo").Value & "")
+    End Sub
+    Private Sub BtnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelete.Click
+        DELETEDRECORD()
+    End Sub
+    Sub DELETEDRECORD()
+        If TxtOrderNo.Text = "" Then
+            MessageBox.Show(Clsmain.GetMsg("SelectDeleteN"), Clsmain.GetMsg("HeaderRepN"))
+            Exit Sub
+        End If
+        If MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
+        Try
+            Using cnn As New SqlConnection(SqlConstring)
+                Dim cmd As New SqlCommand("Delete from PromotionJob where OrderNo=@OrderNo and EmployeeCode=@EmployeeCode", cnn)
+                cmd.Parameters.AddWithValue("@OrderNo", Val(TxtOrderNo.Text))
+                cmd.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+                cnn.Open()
+                cmd.ExecuteNonQuery()
+            End Using
+            CmbEmpNo_SelectedIndexChanged(Nothing, Nothing)
+        Catch ex As Exception
+            MessageBox.Show(Clsmain.GetMsg("NotDeleteN"), Clsmain.GetMsg("HeaderRepN"))
+        End Try
+    End Sub
+    Private Sub BtnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrint.Click
+        BTNPRINTED()
+    End Sub
+    ''' <summary>
+    ''' The print options give this order (1), all orders (2) or the employee's orders (3), and a
+    ''' filter (SqlTypefrm) on the columns of ViewPromotion.
+    ''' </summary>
+    Sub BTNPRINTED()
+        Try
+            EmployeeCodeR = CmbEmpNo.Text
+            TypeFrm = "FrmPorJob"
+            Dim FSo As New FrmOptionsPrintSearch
+            FSo.ShowDialog()
+            TypeFrm = ""
+            Dim RptSql As String = "Select * from ViewPromotion where "
+            If PrintOpID = "" Then
+                Exit Sub
+            ElseIf PrintOpID = "1" Then
+                RptSql &= "OrderNo=" & Val(TxtOrderNo.Text)
+            ElseIf PrintOpID = "2" Then
+                RptSql &= "OrderNo<>0"
+            Else
+                RptSql &= "EmployeeCode='" & CmbEmpNo.Text.Replace("'", "''") & "'"
+            End If
+            Dim Slc As New Reports.ClsReport
+            Slc.SetvaluesForReport(RptSql & SqlTypefrm, New Reports.DSReport, Application.StartupPath & "\RbtPromoJobOrder.rpt", "ViewPromotion")
+            Dim FRpt As New Reports.FrmMainReport
+            FRpt.Show()
+        Catch ex As Exception
+        End Try
+    End Sub
+    Sub BTNBROWSEEMPLOYEE()
+        EmpS = "1"
+        Dim FSO As New FrmSearchEmployees()
+        FSO.ShowDialog()
+        CmbEmpNo.Text = EmployeeCodeR
+    End Sub
+    Private Sub BtnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBrowse.Click
+        BTNBROWSEEMPLOYEE()
+    End Sub
+    Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExit.Click
+        Me.Close()
+    End Sub
+    ''' <summary>
+    ''' Department, job and category the employee leaves: the latest promotion's, else the employee file's.
+    ''' </summary>
+    Function OldJob() As String()
+        Using cnn As New SqlConnection(SqlConstring)
+            Dim cmd As New SqlCommand("Select DepartmentID,JobID,CategoryID from PromotionJob where ID=(Select max(ID) from PromotionJob where EmployeeCode=@EmployeeCode)", cnn)
+            cmd.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+            cnn.Open()
+            Dim Dr As SqlDataReader = cmd.ExecuteReader
+            If Not Dr.Read Then
+                Dr.Close()
+                cmd.CommandText = "Select DepartmentID,JobID,CategoryID from EmployeesDetails where EmployeeCode=@EmployeeCode"
+                Dr = cmd.ExecuteReader
+                Dr.Read()
+            End If
+            Dim Old() As String = {Dr(0).ToString, Dr(1).ToString, Dr(2).ToString}
+            Dr.Close()
+            Return Old
+        End Using
+    End Function
+    ''' <summary>
+    ''' The sibling screens' keys; each acts only when its button is enabled. Returns False, so the
+    ''' key still reaches the focused control.
+    ''' </summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
+        If keyData = Keys.Return Then SendKeys.Send("{TAB}")
+        If keyData = Keys.F2 AndAlso BtnNew.Enabled Then BTNADDRECORD()
+        If keyData = Keys.F3 AndAlso BtnEdit.Enabled Then BTNUPDATERECORD()
+        If keyData = Keys.F4 AndAlso BtnPrint.Enabled Then BTNPRINTED()
+        If keyData = Keys.F5 AndAlso BtnSave.Enabled Then BTNSAVEANDUPDATERECORD()
+        If keyData = Keys.F6 AndAlso BtnUndo.Enabled Then BTNUNDORECORD()
+        If keyData = Keys.F8 AndAlso BtnDelete.Enabled Then DELETEDRECORD()
+        If keyData = Keys.F12 AndAlso CmbEmpNo.Enabled Then BTNBROWSEEMPLOYEE()
+        If keyData = Keys.Escape AndAlso BtnExit.Enabled Then Me.Close()
+    End Function
+End Class

@@ -1,0 +1,335 @@
+Imports System.Data.SqlClient
+''' <summary>
+''' A salary promotion (PromotionSalary): the pay package that applies from OrderDate. PayrollDes prefers
+''' it to the contract from that date, and FrmEmployee.ShowOldSalary shows the latest one. Net is the sum
+''' of the pay items, as in the contract.
+''' </summary>
+Public Class FrmPromotionSalary
+    ''' <summary>
+    ''' False (set by BTNADDRECORD) inserts a new order; True (set by BTNUPDATERECORD) updates the
+    ''' shown one.
+    ''' </summary>
+    Dim X As Boolean = True
+    Dim Clsmain As New Classes.ClsClasses
+    Dim Tb As New DataTable
+    ''' <summary>The caption from the layout; PostGaid adds the order's state to it.</summary>
+    Dim Caption As String = ""
+    Private Sub SetThisFormPermissions()
+        Dim ClsPer As New FilesManager.ClsPermissions
+        BtnNew.Enabled = ClsPer.HasPermission(PermissionString, 64)
+        BtnDelete.Enabled = ClsPer.HasPermission(PermissionString, 64)
+        BtnEdit.Enabled = ClsPer.HasPermission(PermissionString, 64)
+        BtnPrint.Enabled = ClsPer.HasPermission(PermissionString, 64)
+    End Sub
+    ''' <summary>
+    ''' Enables or disables every input, at any depth.
+    ''' </summary>
+    Sub EnableInputs(ByVal root As Control, ByVal Value As Boolean)
+        For Each ctrl As Control In root.Controls
+            EnableInputs(ctrl, Value)
+            If TypeOf ctrl Is TextBox OrElse TypeOf ctrl Is ComboBox OrElse TypeOf ctrl Is DateTimePicker OrElse TypeOf ctrl Is CheckBox Then ctrl.Enabled = Value
+        Next
+    End Sub
+    Private Sub CLEARDATA()
+        For Each ctl As Control In Controls
+            If TypeOf ctl Is TextBox Then ctl.Text = ""
+        Next
+    End Sub
+    ''' <summary>
+    ''' Browse mode. Permissions, the archived year and PostGaid run after it and can only switch
+    ''' buttons off.
+    ''' </summary>
+    Private Sub BTNENABLEDTRUE()
+        BtnNew.Enabled = True
+        BtnUndo.Enabled = False
+        BtnSave.Enabled = False
+        BtnEdit.Enabled = True
+        BtnExit.Enabled = True
+        BtnDelete.Enabled = True
+        BtnPrint.Enabled = True
+        EnableInputs(Me, False)
+        SetThisFormPermissions()
+        ArchiveFiles()
+        CmbEmpNo.Enabled = True
+        CmbEmpName.Enabled = True
+        BtnBrowse.Enabled = True
+    End Sub
+    ''' <summary>
+    ''' Edit mode. The employee pickers are locked while an order is open.
+    ''' </summary>
+    Private Sub BtnEnableFalse()
+        BtnNew.Enabled = False
+        BtnSave.Enabled = True
+        BtnUndo.Enabled = True
+        BtnEdit.Enabled = False
+        BtnExit.Enabled = False
+        BtnDelete.Enabled = False
+        BtnPrint.Enabled = False
+        EnableInputs(Me, True)
+        CmbEmpNo.Enabled = False
+        CmbEmpName.Enabled = False
+        BtnBrowse.Enabled = False
+    End Sub
+    ''' <summary>
+    ''' With FYear True (an archived year) every write button is disabled.
+    ''' </summary>
+    Sub ArchiveFiles()
+        If FYear = True Then
+            BtnUndo.Enabled = False
+            BtnSave.Enabled = False
+            BtnNew.Enabled = False
+            BtnEdit.Enabled = False
+            BtnDelete.Enabled = False
+        End If
+    End Sub
+    Private Sub FrmPromotionSalary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Caption = Me.Text
+        PermissionString = Clsmain.GetEnter6("UserDataPermissionHR", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
+        FillComboBoxes()
+        CmbEmpNo.Text = EmployeeCodeR
+        CmbEmpNo_SelectedIndexChanged(sender, e)
+    End Sub
+    Sub FillComboBoxes()
+        Clsmain.FILLCOMBOBOX6("ViewEmployessStatus", "EmployeeCode", "EmployeeCode", "Active", 0, CmbEmpNo)
+        If currentLanguage = "ar-Sa" Then
+            Clsmain.FILLCOMBOBOX6("ViewEmployessStatus", "EmployeeNameA", "EmployeeCode", "Active", 0, CmbEmpName)
+        Else
+            Clsmain.FILLCOMBOBOX6("ViewEmployessStatus", "EmployeeNameE", "EmployeeCode", "Active", 0, CmbEmpName)
+        End If
+    End Sub
+    ''' <summary>
+    ''' Lists the employee's orders and shows the first; an employee without orders leaves the
+    ''' fields empty.
+    ''' </summary>
+    Private Sub CmbEmpNo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbEmpNo.SelectedIndexChanged
+        CmbEmpName.SelectedValue = CmbEmpNo.Text
+        LoadOrders()
+        CLEARDATA()
+        BTNENABLEDTRUE()
+        PostGaid()
+        If Tb.Rows.Count > 0 Then ShowConData(Tb.Rows(0)("OrderNo").ToString)
+    End Sub
+    Private Sub CmbEmpName_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmbEmpName.SelectionChangeCommitted
+        CmbEmpNo.Text = CmbEmpName.SelectedValue & ""
+    End Sub
+    Private Sub LoadOrders()
+        Dim Ad As New SqlDataAdapter("Select OrderNo,OrderDate,BasicSalary,Net from PromotionSalary where EmployeeCode=@EmployeeCode order by OrderNo", SqlConstring)
+        Ad.SelectCommand.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+        Tb.Clear()
+        Ad.Fill(Tb)
+        DataGridView1.DataSource = Tb
+    End Sub
+    Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        If BtnSave.Enabled = False AndAlso DataGridView1.CurrentRow IsNot Nothing Then ShowConData(DataGridView1.CurrentRow.Cells("OrderNo").Value & "")
+    End Sub
+    ''' <summary>
+    ''' Loads one order into the fields, then applies the buttons, the permissions and the locks.
+    ''' </summary>
+    Sub ShowConData(ByVal OrderNo As String)
+        Try
+            BTNENABLEDTRUE()
+            Using cnn As New SqlConnection(SqlConstring)
+                Dim cmd As New SqlCommand("Select * from PromotionSalary where OrderNo=@OrderNo", cnn)
+                cmd.Parameters.AddWithValue("@OrderNo", Val(OrderNo))
+                cnn.Open()
+                Dim Dr As SqlDataReader = cmd.ExecuteReader
+                If Dr.Read Then
+                    TxtOrderNo.Text = Dr("OrderNo").ToString
+                    DtOrder.Text = Dr("OrderDate").ToString
+                    TxtBasic.Text = Math.Round(Val(Dr("BasicSalary").ToString), 2)
+                    TxtHousing.Text = Math.Round(Val(Dr("HousingAllow").ToString), 2)
+                    TxtTrans.Text = Math.Round(Val(Dr("TransAllow").ToString), 2)
+                    TxtHealth.Text = Math.Round(Val(Dr("HealthInsurance").ToString), 2)
+                    TxtOther.Text = Math.Round(Val(Dr("OtherAllow").ToString), 2)
+                    TxtSocial.Text = Math.Round(Val(Dr("SocialnsuranceAmount").ToString), 2)
+                    TxtTickets.Text = Math.Round(Val(Dr("NoOfTicket").ToString), 2)
+                    TxtTicketAmount.Text = Math.Round(Val(Dr("TicketAmount").ToString), 2)
+                    TxtVacation.Text = Math.Round(Val(Dr("NoOfVacationDay").ToString), 2)
+                    TxtNet.Text = Math.Round(Val(Dr("Net").ToString), 2)
+                    TxtNote.Text = Dr("Notes").ToString
+                End If
+                Dr.Close()
+            End Using
+            PostGaid()
+        Catch ex As Exception
+        End Try
+    End Sub
+    ''' <summary>
+    ''' The caption stays the layout's: a promotion has no lock.
+    ''' </summary>
+    Public Sub PostGaid()
+        Me.Text = Caption
+        If TxtOrderNo.Text = "" Then Exit Sub
+    End Sub
+    Function Validations() As Boolean
+        If CmbEmpNo.Text = "" Then
+            MessageBox.Show(Clsmain.GetMsg("EmpNo"), Clsmain.GetMsg("HeaderRepN"))
+            CmbEmpNo.Focus()
+            Return False
+        End If
+        If Val(TxtBasic.Text) = 0 Then
+            MessageBox.Show(Clsmain.GetMsg("SalerGana"), Clsmain.GetMsg("HeaderRepN"))
+            TxtBasic.Focus()
+            Return False
+        End If
+        Return True
+    End Function
+    Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
+        BTNSAVEANDUPDATERECORD()
+    End Sub
+    Sub BTNSAVEANDUPDATERECORD()
+        If Validations() = False Then Exit Sub
+        Using cnn As New SqlConnection(SqlConstring)
+            Dim cmd As New SqlCommand("", cnn)
+            cmd.Parameters.AddWithValue("@OrderNo", Val(TxtOrderNo.Text))
+            cmd.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+            cmd.Parameters.AddWithValue("@OrderDate", DtOrder.Text)
+            cmd.Parameters.AddWithValue("@BasicSalary", Val(TxtBasic.Text))
+            cmd.Parameters.AddWithValue("@HousingAllow", Val(TxtHousing.Text))
+            cmd.Parameters.AddWithValue("@TransAllow", Val(TxtTrans.Text))
+            cmd.Parameters.AddWithValue("@HealthInsurance", Val(TxtHealth.Text))
+            cmd.Parameters.AddWithValue("@OtherAllow", Val(TxtOther.Text))
+            cmd.Parameters.AddWithValue("@SocialnsuranceAmount", Val(TxtSocial.Text))
+            cmd.Parameters.AddWithValue("@NoOfTicket", Val(TxtTickets.Text))
+            cmd.Parameters.AddWithValue("@TicketAmount", Val(TxtTicketAmount.Text))
+            cmd.Parameters.AddWithValue("@NoOfVacationDay", Val(TxtVacation.Text))
+            cmd.Parameters.AddWithValue("@Net", Val(TxtNet.Text))
+            cmd.Parameters.AddWithValue("@Notes", TxtNote.Text)
+            If X = False Then
+                cmd.CommandText = "Insert into PromotionSalary (OrderNo,EmployeeCode,OrderDate,BasicSalary,HousingAllow,TransAllow,HealthInsurance,OtherAllow,SocialnsuranceAmount,NoOfTicket,TicketAmount,NoOfVacationDay,Net,Notes) Values (@OrderNo,@EmployeeCode,@OrderDate,@BasicSalary,@HousingAllow,@TransAllow,@HealthInsurance,@OtherAllow,@SocialnsuranceAmount,@NoOfTicket,@TicketAmount,@NoOfVacationDay,@Net,@Notes)"
+            Else
+                cmd.CommandText = "Update PromotionSalary set EmployeeCode=@EmployeeCode,OrderDate=@OrderDate,BasicSalary=@BasicSalary,HousingAllow=@HousingAllow,TransAllow=@TransAllow,HealthInsurance=@HealthInsurance,OtherAllow=@OtherAllow,SocialnsuranceAmount=@SocialnsuranceAmount,NoOfTicket=@NoOfTicket,TicketAmount=@TicketAmount,NoOfVacationDay=@NoOfVacationDay,Net=@Net,Notes=@Notes where OrderNo=@OrderNo"
+            End If
+            Try
+                cnn.Open()
+                If cmd.ExecuteNonQuery() > 0 Then
+                    LoadOrders()
+                    ShowConData(TxtOrderNo.Text)
+                    Beep()
+                End If
+            Catch ex As Exception
+            End Try
+        End Using
+    End Sub
+    Private Sub BtnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNew.Click
+        BTNADDRECORD()
+    End Sub
+    Sub BTNADDRECORD()
+        X = False
+        CLEARDATA()
+        BtnEnableFalse()
+        TxtOrderNo.Text = Clsmain.MaxRecordC2("PromotionSalary", "OrderNo")
+        DtOrder.Text = Format(Now, "yyyy/MM/dd")
+        TxtNet.ReadOnly = True
+        Me.Text = Caption
+    End Sub
+    Private Sub BtnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEdit.Click
+        BTNUPDATERECORD()
+    End Sub
+    Sub BTNUPDATERECORD()
+        If TxtOrderNo.Text = "" Then
+            MessageBox.Show(Clsmain.GetMsg("SelectEditN"), Clsmain.GetMsg("HeaderRepN"))
+            Exit Sub
+        End If
+        X = True
+        BtnEnableFalse()
+    End Sub
+    Private Sub BtnUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUndo.Click
+        BTNUNDORECORD()
+    End Sub
+    Sub BTNUNDORECORD()
+        CLEARDATA()
+        BTNENABLEDTRUE()
+        PostGaid()
+        If DataGridView1.CurrentRow IsNot Nothing Then ShowConData(DataGridView1.CurrentRow.Cells("OrderNo").Value & "")
+    End Sub
+    Private Sub BtnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelete.Click
+        DELETEDRECORD()
+    End Sub
+    Sub DELETEDRECORD()
+        If TxtOrderNo.Text = "" Then
+            MessageBox.Show(Clsmain.GetMsg("SelectDeleteN"), Clsmain.GetMsg("HeaderRepN"))
+            Exit Sub
+        End If
+        If MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
+        Try
+            Using cnn As New SqlConnection(SqlConstring)
+                Dim cmd As New SqlCommand("Delete from PromotionSalary where OrderNo=@OrderNo and EmployeeCode=@EmployeeCode", cnn)
+                cmd.Parameters.AddWithValue("@OrderNo", Val(TxtOrderNo.Text))
+                cmd.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+                cnn.Open()
+                cmd.ExecuteNonQuery()
+            End Using
+            CmbEmpNo_SelectedIndexChanged(Nothing, Nothing)
+        Catch ex As Exception
+            MessageBox.Show(Clsmain.GetMsg("NotDeleteN"), Clsmain.GetMsg("HeaderRepN"))
+        End Try
+    End Sub
+    Private Sub BtnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrint.Click
+        BTNPRINTED()
+    End Sub
+    ''' <summary>
+    ''' The print options give this order (1), all orders (2) or the employee's orders (3), and a
+    ''' filter (SqlTypefrm) on the columns of ViewPromotionSalary.
+    ''' </summary>
+    Sub BTNPRINTED()
+        Try
+            EmployeeCodeR = CmbEmpNo.Text
+            TypeFrm = "FrmPorSal"
+            Dim FSo As New FrmOptionsPrintSearch
+            FSo.ShowDialog()
+            TypeFrm = ""
+            Dim RptSql As String = "Select * from ViewPromotionSalary where "
+            If PrintOpID = "" Then
+                Exit Sub
+            ElseIf PrintOpID = "1" Then
+                RptSql &= "OrderNo=" & Val(TxtOrderNo.Text)
+            ElseIf PrintOpID = "2" Then
+                RptSql &= "OrderNo<>0"
+            Else
+                RptSql &= "EmployeeCode='" & CmbEmpNo.Text.Replace("'", "''") & "'"
+            End If
+            Dim Slc As New Reports.ClsReport
+            Slc.SetvaluesForReport(RptSql & SqlTypefrm, New Reports.DSReport, Application.StartupPath & "\RbtPromoSalaryOrder.rpt", "ViewPromotionSalary")
+            Dim FRpt As New Reports.FrmMainReport
+            FRpt.Show()
+        Catch ex As Exception
+        End Try
+    End Sub
+    Sub BTNBROWSEEMPLOYEE()
+        EmpS = "1"
+        Dim FSO As New FrmSearchEmployees()
+        FSO.ShowDialog()
+        CmbEmpNo.Text = EmployeeCodeR
+    End Sub
+    Private Sub BtnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBrowse.Click
+        BTNBROWSEEMPLOYEE()
+    End Sub
+    Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExit.Click
+        Me.Close()
+    End Sub
+    Private Sub TxtAmount_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtBasic.KeyPress, TxtHousing.KeyPress, TxtTrans.KeyPress, TxtHealth.KeyPress, TxtOther.KeyPress, TxtSocial.KeyPress, TxtTickets.KeyPress, TxtTicketAmount.KeyPress, TxtVacation.KeyPress, TxtNet.KeyPress
+        If Asc(e.KeyChar) <> 8 AndAlso Asc(e.KeyChar) <> 46 AndAlso Not IsNumeric(e.KeyChar) Then e.Handled = True
+    End Sub
+    ''' <summary>
+    ''' Net follows the pay items: basic, housing, transport, health insurance and other allowances.
+    ''' </summary>
+    Private Sub TxtBasic_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtBasic.TextChanged, TxtHousing.TextChanged, TxtTrans.TextChanged, TxtHealth.TextChanged, TxtOther.TextChanged
+        TxtNet.Text = Math.Round(Val(TxtBasic.Text) + Val(TxtHousing.Text) + Val(TxtTrans.Text) + Val(TxtHealth.Text) + Val(TxtOther.Text), 2)
+    End Sub
+    ''' <summary>
+    ''' The sibling screens' keys; each acts only when its button is enabled. Returns False, so the
+    ''' key still reaches the focused control.
+    ''' </summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
+        If keyData = Keys.Return Then SendKeys.Send("{TAB}")
+        If keyData = Keys.F2 AndAlso BtnNew.Enabled Then BTNADDRECORD()
+        If keyData = Keys.F3 AndAlso BtnEdit.Enabled Then BTNUPDATERECORD()
+        If keyData = Keys.F4 AndAlso BtnPrint.Enabled Then BTNPRINTED()
+        If keyData = Keys.F5 AndAlso BtnSave.Enabled Then BTNSAVEANDUPDATERECORD()
+        If keyData = Keys.F6 AndAlso BtnUndo.Enabled Then BTNUNDORECORD()
+        If keyData = Keys.F8 AndAlso BtnDelete.Enabled Then DELETEDRECORD()
+        If keyData = Keys.F12 AndAlso CmbEmpNo.Enabled Then BTNBROWSEEMPLOYEE()
+        If keyData = Keys.Escape AndAlso BtnExit.Enabled Then Me.Close()
+    End Function
+End Class
