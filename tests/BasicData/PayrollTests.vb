@@ -1,0 +1,104 @@
+Imports Classes
+Imports BasicData
+
+''' <summary>
+''' The payroll screens (prepare, sheet, statements) and the opening leave balances, driven through
+''' their own controls. Contracts and orders, written by other screens, are put in as test rows.
+''' </summary>
+Public Class PayrollTests
+    Private ReadOnly Cls As New ClsClasses
+
+    Private Function Ctl(Of T As Control)(F As Form, Name As String) As T
+        Dim Found = F.Controls.Find(Name, True)
+        If Found.Length = 0 Then Throw New ArgumentException(F.Name & " has no control " & Name)
+        Return CType(Found(0), T)
+    End Function
+
+    Private Sub Click(F As Form, Name As String)
+        Ctl(Of Button)(F, Name).PerformClick()
+        Dialogs.Pump(50)
+    End Sub
+
+    ''' <summary>
+    ''' A department of its own with two employees: E1 (3000 + 750 + 300 + 100, social insurance 350,
+    ''' a loan instalment of 500 and a bonus of 400 in the month) and E2 (2000, a deduction of 200).
+    ''' Returns the department's number; the employees are "P" &amp; Dep &amp; "1" and "2".
+    ''' </summary>
+    Private Function Seed(Month As String) As Integer
+        TestDb.Use()
+        Call New ClsBasicData().Setvalues(TestDb.ConnectionString, TestDb.UserID, TestDb.BranchID, "False", "en-Us", TestDb.FinancialID)
+        Call New Reports.ClsReport().Setvalues(TestDb.ConnectionString, TestDb.UserID, TestDb.BranchID, TestDb.FinancialID, "False", "Main")
+        Dim Dep = CInt(TestDb.Scalar("SELECT ISNULL(MAX(DepartmentID),0)+1 FROM Departments")) + 1700
+        TestDb.Scalar("INSERT INTO Departments (DepartmentID, DepartmentNameA, DepartmentNameE) VALUES (@p0, @p1, @p1)", Dep, "Payroll " & Dep)
+        Dim Last = Month & "/" & Date.DaysInMonth(CInt(Month.Substring(0, 4)), CInt(Month.Substring(5, 2)))
+        For Each E In {({"1", 3000, 750, 300, 100, 350}), ({"2", 2000, 0, 0, 0, 0})}
+            Dim Code = "P" & Dep & E(0)
+            TestDb.Scalar("INSERT INTO EmployeesDetails (EmployeeCode, EmployeeNameA, EmployeeNameE, BranchID, DepartmentID, HireDate, BankName, BankAccountNo, AccIDDe, AccIDL, CostCenterID) VALUES (@p0, @p1, @p1, 1, @p2, '2025/01/01', NULL, @p3, '2201', '121', 0)", Code, "Employee " & Code, Dep, "SA" & Code)
+            TestDb.Scalar("INSERT INTO Contracts (ContractID, EmployeeCode, ContractStart, ContractEnd, BasicSalary, HousingAllow, TransAllow, HealthInsurance, OtherAllow, SocialnsuranceAmount) VALUES ((SELECT ISNULL(MAX(ContractID),0)+1 FROM Contracts), @p0, '2025/01/01', '2027/12/31', @p1, @p2, @p3, 0, @p4, @p5)", Code, E(1), E(2), E(3), E(4), E(5))
+        Next
+        TestDb.Scalar("INSERT INTO LoansDetails (IDLoan, EmployeeCode, FromMonth, InstallmentAmount) VALUES (0, @p0, @p1, 500)", "P" & Dep & "1", Last)
+        TestDb.Scalar("INSERT INTO BonusOrder (BonusOrderNo, EmployeeCode, BonusOrderDate, AddBounsDate, BonusAmount) VALUES (0, @p0, @p1, @p1, 400)", "P" & Dep & "1", Month & "/10")
+        TestDb.Scalar("INSERT INTO DeductionOrder (DeductionOrderNo, EmployeeCode, DeductionOrderDate, DeductionForDate, DeductionAmount) VALUES (0, @p0, @p1, @p1, 200)", "P" & Dep & "2", Last)
+        Return Dep
+    End Function
+
+    ''' <summary>Prepares the month for the department, as the user does in FrmPayrollSettingMontly.</summary>
+    Private Function Prepare(Month As String, Dep As Integer, Optional PaymentType As Integer = 0, Optional Bank As String = "0") As List(Of String)
+        Using d As New Dialogs(), f As New FrmPayrollSettingMontly
+            f.Show() : Dialogs.Pump()
+            Ctl(Of DateTimePicker)(f, "DtOrder").Value = New Date(CInt(Month.Substring(0, 4)), CInt(Month.Substring(5, 2)), 1)
+            Ctl(Of ComboBox)(f, "CmbJobDepartment").SelectedValue = Dep.ToString
+            Ctl(Of ComboBox)(f, "CmbPaymentType").SelectedIndex = PaymentType
+            Ctl(Of ComboBox)(f, "CmbBank").SelectedValue = Bank
+            Click(f, "BtnSave")
+            Return d.Messages
+        End Using
+    End Function
+
+    Private Function Pay(Code As String, Column As String) As Double
+        Return CDbl(TestDb.Scalar("SELECT " & Column & " FROM PayRoll WHERE EmployeeCode=@p0", Code))
+    End Function
+
+    <Fact>
+    Public Sub PreparedPayrollIsPostedBalancedAndAPostedRowIsNotPreparedAgain()
+        Dim Dep = Seed("2026/03")
+        Dim E1 = "P" & Dep & "1", E2 = "P" & Dep & "2"
+        Assert.Empty(Prepare("2026/03", Dep))
+        Assert.Equal("2026/03/31", TestDb.Scalar("SELECT PayRollDate FROM PayRoll WHERE EmployeeCode=@p0", E1))
+        Assert.Equal({3000.0, 750, 300, 100, 350, 400, 500, 31}, {"BasicSalary", "HousingAllow", "TransAllow", "OtherAllow", "Socialinsurance", "BonusAmount", "Loan", "Days"}.Select(Function(c) Pay(E1, c)))
+        Assert.Equal(3700.0, Pay(E1, "TotalPay"))
+        Assert.Equal(200.0, Pay(E2, "TotalDeduction"))
+        Assert.Equal(1800.0, Pay(E2, "TotalPay"))
+
+        ' FrmPostDocumnets posts E1's payroll (102: credit the employee's account) and the voucher balances.
+        Dim ID1 = TestDb.Scalar("SELECT PayRollID FROM PayRoll WHERE EmployeeCode=@p0", E1).ToString
+        TestDb.Scalar("UPDATE MainAccCompanyHR SET AccountID=CASE AccountValue WHEN 20 THEN 5101 WHEN 22 THEN 4101 ELSE 5102 END WHERE AccountValue IN (20, 22, 25)")
+        Try
+            Using d As New Dialogs(), f As New Accounting.FrmPostDocumnets
+                f.Show() : Dialogs.Pump()
+                Ctl(Of DateTimePicker)(f, "DTFrom").Value = New Date(2026, 3, 1)
+                Ctl(Of DateTimePicker)(f, "DTTo").Value = New Date(2026, 3, 31)
+                Ctl(Of ComboBox)(f, "CmbDocmnetType").SelectedValue = "102"
+                Click(f, "BtnShow")
+                For Each r As DataGridViewRow In Ctl(Of DataGridView)(f, "DGVINVOICE").Rows
+                    r.Cells("TypePost").Value = (r.Cells("DocNo").Value.ToString = ID1)
+                Next
+                Click(f, "BtnPost")
+                Assert.Empty(d.Messages)
+            End Using
+        Finally
+            TestDb.Scalar("UPDATE MainAccCompanyHR SET AccountID=0 WHERE AccountValue IN (20, 22, 25)")
+        End Try
+        Assert.Equal(4200.0, CDbl(TestDb.Scalar("SELECT SUM(DebitLocal) FROM ViewMovementsEntry WHERE DocNo=@p0 AND GaneralType=102", ID1)))
+        Assert.Equal(4200.0, CDbl(TestDb.Scalar("SELECT SUM(CreditLocal) FROM ViewMovementsEntry WHERE DocNo=@p0 AND GaneralType=102", ID1)))
+        Assert.Equal(3700.0, CDbl(TestDb.Scalar("SELECT CreditLocal FROM ViewMovementsEntry WHERE DocNo=@p0 AND GaneralType=102 AND AccID='2201'", ID1)))
+
+        ' Prepared again after a new bonus each: the posted row stays, the other is replaced.
+        TestDb.Scalar("INSERT INTO BonusOrder (BonusOrderNo, EmployeeCode, BonusOrderDate, AddBounsDate, BonusAmount) VALUES (0, @p0, '2026/03/20', '2026/03/20', 100), (0, @p1, '2026/03/20', '2026/03/20', 100)", E1, E2)
+        Assert.Empty(Prepare("2026/03", Dep))
+        Assert.Equal(ID1, TestDb.Scalar("SELECT PayRollID FROM PayRoll WHERE EmployeeCode=@p0", E1).ToString)
+        Assert.Equal(3700.0, Pay(E1, "TotalPay"))
+        Assert.Equal(1, CInt(TestDb.Scalar("SELECT COUNT(*) FROM PayRoll WHERE EmployeeCode=@p0", E2)))
+        Assert.Equal(1900.0, Pay(E2, "TotalPay"))
+    End Sub
+End Class
