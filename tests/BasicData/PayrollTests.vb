@@ -1,5 +1,6 @@
 Imports Classes
 Imports BasicData
+Imports CrystalDecisions.CrystalReports.Engine
 
 ''' <summary>
 ''' The payroll screens (prepare, sheet, statements) and the opening leave balances, driven through
@@ -59,6 +60,33 @@ Public Class PayrollTests
         Return CDbl(TestDb.Scalar("SELECT " & Column & " FROM PayRoll WHERE EmployeeCode=@p0", Code))
     End Function
 
+    ''' <summary>Clicks Print answering the print question No; returns the report shown.</summary>
+    Private Function Print(F As Form) As ReportDocument
+        Using d As New Dialogs(DialogResult.No)
+            Click(F, "BtnPrint")
+            Dialogs.Pump()
+        End Using
+        Using Report = Application.OpenForms.OfType(Of Reports.FrmMainReport).Single()
+            Return CType(Ctl(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)(Report, "CrystalReportViewer1").ReportSource, ReportDocument)
+        End Using
+    End Function
+
+    ''' <summary>Sets the screen's month and department (the branch stays the session's).</summary>
+    Private Sub Filter(F As Form, Month As Date, Dep As Integer)
+        Ctl(Of DateTimePicker)(F, "DtOrder").Value = Month
+        Ctl(Of ComboBox)(F, "CmbJobDepartment").SelectedValue = Dep.ToString
+    End Sub
+
+    Private Function Rows(F As Form) As List(Of DataGridViewRow)
+        Return Ctl(Of DataGridView)(F, "DataGridView1").Rows.Cast(Of DataGridViewRow).ToList()
+    End Function
+
+    Private Sub SelectRow(F As Form, Code As String)
+        Dim Grid = Ctl(Of DataGridView)(F, "DataGridView1")
+        Grid.CurrentCell = Rows(F).First(Function(r) r.Cells("EmployeeCode").Value.ToString = Code).Cells("EmployeeCode")
+        Dialogs.Pump(50)
+    End Sub
+
     <Fact>
     Public Sub PreparedPayrollIsPostedBalancedAndAPostedRowIsNotPreparedAgain()
         Dim Dep = Seed("2026/03")
@@ -100,5 +128,56 @@ Public Class PayrollTests
         Assert.Equal(3700.0, Pay(E1, "TotalPay"))
         Assert.Equal(1, CInt(TestDb.Scalar("SELECT COUNT(*) FROM PayRoll WHERE EmployeeCode=@p0", E2)))
         Assert.Equal(1900.0, Pay(E2, "TotalPay"))
+    End Sub
+    <Fact>
+    Public Sub PayrollSheetCorrectsARowAndPrintsTheMonth()
+        Dim Dep = Seed("2026/04")
+        Dim E1 = "P" & Dep & "1", E2 = "P" & Dep & "2"
+        Assert.Empty(Prepare("2026/04", Dep))
+        Using d As New Dialogs(), f As New FrmPayrollEmp
+            f.Show() : Dialogs.Pump()
+            Filter(f, New Date(2026, 4, 1), Dep)
+            Click(f, "BtnFind")
+            Assert.Equal({E1, E2}, Rows(f).Select(Function(r) r.Cells("EmployeeCode").Value.ToString))
+            Assert.Equal("5500", Ctl(Of TextBox)(f, "TxtTotal").Text)
+            SelectRow(f, E2)
+            Assert.Equal("2000", Ctl(Of TextBox)(f, "TxtBasicSalary").Text)
+            Click(f, "BtnEdit")
+            Ctl(Of TextBox)(f, "TxtBonusAmount").Text = "50"
+            Ctl(Of TextBox)(f, "TxtNotes").Text = "April bonus"
+            Click(f, "BtnSave")
+            Assert.Empty(d.Messages)
+            Assert.Equal({50.0, 1850}, {Pay(E2, "BonusAmount"), Pay(E2, "TotalPay")})
+            Assert.Equal("5550", Ctl(Of TextBox)(f, "TxtTotal").Text)
+
+            Dim Rpt = Print(f)
+            Assert.Equal("RbtPayRoll", Rpt.Name)
+            Dim Printed = Rpt.DataSource.Tables("ViewPayroll").Rows.Cast(Of DataRow).ToList()
+            Assert.Equal({"3700", "1850"}, Printed.Select(Function(r) Val(r("TotalPay").ToString).ToString))
+            Assert.Equal("April bonus", Printed(1)("Notes"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PayrollSheetLocksAPostedRowAndAsksForARowToEdit()
+        Dim Dep = Seed("2026/05")
+        Dim E1 = "P" & Dep & "1"
+        Assert.Empty(Prepare("2026/05", Dep))
+        Dim ID1 = TestDb.Scalar("SELECT PayRollID FROM PayRoll WHERE EmployeeCode=@p0", E1).ToString
+        Dim MoveID = CInt(TestDb.Scalar("SELECT ISNULL(MAX(MoveID),0)+1 FROM MoveGaid"))
+        TestDb.Scalar("INSERT INTO MoveGaid (MoveID, MoveCode, BranchID, DateGr, FinancialID, DateHi) VALUES (@p0, @p0, 1, '2026/05/31', 1, '2026/05/31')", MoveID)
+        TestDb.Scalar("INSERT INTO MoveGaidDetails (MovementID, AccID, DocNo, DateGr, Details, DebitLocal, CreditLocal, GaneralType, DateHi, CostCenterID) VALUES (@p0, '2201', @p1, '2026/05/31', 'Payroll', 0, 3700, 102, '2026/05/31', 0)", MoveID, ID1)
+        Using d As New Dialogs(), f As New FrmPayrollEmp
+            f.Show() : Dialogs.Pump()
+            Click(f, "BtnEdit")
+            Assert.Equal({Cls.GetMsg("SelectEditN")}, d.Messages)
+            Filter(f, New Date(2026, 5, 1), Dep)
+            Click(f, "BtnFind")
+            SelectRow(f, E1)
+            Assert.False(Ctl(Of Button)(f, "BtnEdit").Enabled)
+            Assert.EndsWith(Cls.GetMsg("PostInvoice") & " " & MoveID, f.Text)
+            SelectRow(f, "P" & Dep & "2")
+            Assert.True(Ctl(Of Button)(f, "BtnEdit").Enabled)
+        End Using
     End Sub
 End Class
