@@ -601,3 +601,8 @@ INSERT INTO dbo.AccountBalance (AccID, FinancialID, BranchID, StartDebit, StartC
 INSERT INTO dbo.AccountBalance (AccID, FinancialID, BranchID, StartDebit, StartCredit, BalanceDebit, BalanceCredit, MainAccountNo, VirualBalance) VALUES (N'5104', 1, 1, 0, 0, 0, 0, N'51', 0)
 INSERT INTO dbo.AccountBalance (AccID, FinancialID, BranchID, StartDebit, StartCredit, BalanceDebit, BalanceCredit, MainAccountNo, VirualBalance) VALUES (N'5105', 1, 1, 0, 0, 0, 0, N'51', 0)
 GO
+-- Issue 17: payroll totals per month, branch and department (DSReport ViewPayrollTotal, FrmPayrollStatmentsTotal)
+CREATE VIEW dbo.ViewPayrollTotal AS
+SELECT PayRollDate, BranchID, BWBrWaName, DepartmentID, DepartmentNameA, DepartmentNameE, COUNT(*) AS EmpCount, SUM(BasicSalary) AS BasicSalary, SUM(HousingAllow) AS HousingAllow, SUM(TransAllow) AS TransAllow, SUM(HealthInsurance) AS HealthInsurance, SUM(OtherAllow) AS OtherAllow, SUM(BonusAmount) AS BonusAmount, SUM(TotalOverTime) AS TotalOverTime, SUM(AllowanceLeave) AS AllowanceLeave, SUM(TotalDeduction) AS TotalDeduction, SUM(AbesnAmount) AS AbesnAmount, SUM(Loan) AS Loan, SUM(Socialinsurance) AS Socialinsurance, SUM(OpenBalance) AS OpenBalance, SUM(TotalPay) AS TotalPay
+FROM dbo.ViewPayroll GROUP BY PayRollDate, BranchID, BWBrWaName, DepartmentID, DepartmentNameA, DepartmentNameE
+GO

@@ -180,4 +180,76 @@ Public Class PayrollTests
             Assert.True(Ctl(Of Button)(f, "BtnEdit").Enabled)
         End Using
     End Sub
+    <Fact>
+    Public Sub PayrollStatementListsTheMonthByEmployeeAndPrintsIt()
+        Dim Dep = Seed("2026/06")
+        Dim E1 = "P" & Dep & "1"
+        Assert.Empty(Prepare("2026/06", Dep))
+        Using d As New Dialogs(), f As New FrmPayrollStatments
+            f.Show() : Dialogs.Pump()
+            Filter(f, New Date(2026, 6, 1), Dep)
+            Click(f, "BtnFind")
+            Assert.Equal(2, Rows(f).Count)
+            Assert.Equal("5500", Ctl(Of TextBox)(f, "TxtTotal").Text)
+            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedValue = E1
+            Click(f, "BtnFind")
+            Assert.Equal({"3700"}, Rows(f).Select(Function(r) Val(r.Cells("TotalPay").Value.ToString).ToString))
+            Dim Rpt = Print(f)
+            Assert.Equal("RptReportPayrollStatment", Rpt.Name)
+            Dim Printed = Rpt.DataSource.Tables("ViewPayroll").Rows.Cast(Of DataRow).Single()
+            Assert.Equal({3000.0, 400, 500, 3700}, {"BasicSalary", "BonusAmount", "Loan", "TotalPay"}.Select(Function(c) Val(Printed(c).ToString)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PayrollTotalsGiveEachMonthOfThePeriodAndRefuseMonthsOutOfOrder()
+        Dim Dep = Seed("2026/08")
+        Assert.Empty(Prepare("2026/08", Dep))
+        Assert.Empty(Prepare("2026/09", Dep))
+        Using d As New Dialogs(), f As New FrmPayrollStatmentsTotal
+            f.Show() : Dialogs.Pump()
+            Ctl(Of DateTimePicker)(f, "DtFrom").Value = New Date(2026, 8, 1)
+            Ctl(Of DateTimePicker)(f, "DtTo").Value = New Date(2026, 9, 1)
+            Ctl(Of ComboBox)(f, "CmbJobDepartment").SelectedValue = Dep.ToString
+            Click(f, "BtnFind")
+            Assert.Equal({"2026/08/31 2 5500", "2026/09/30 2 5800"}, Rows(f).Select(Function(r) r.Cells("PayRollDate").Value.ToString & " " & r.Cells("EmpCount").Value.ToString & " " & Val(r.Cells("TotalPay").Value.ToString)))
+            Assert.Equal("11300", Ctl(Of TextBox)(f, "TxtTotal").Text)
+            Dim Rpt = Print(f)
+            Assert.Equal("RptReportPayrollStatmentTotal", Rpt.Name)
+            Assert.Equal({"5500", "5800"}, Rpt.DataSource.Tables("ViewPayrollTotal").Rows.Cast(Of DataRow).Select(Function(r) Val(r("TotalPay").ToString).ToString))
+
+            d.Messages.Clear()
+            Ctl(Of DateTimePicker)(f, "DtFrom").Value = New Date(2026, 10, 1)
+            Click(f, "BtnFind")
+            Assert.Equal({Cls.GetMsg("DataMin")}, d.Messages)
+            Assert.Equal(2, Rows(f).Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BankPaymentNeedsAFundAndListsTheBankTransfers()
+        Dim Dep = Seed("2026/07")
+        Dim E1 = "P" & Dep & "1"
+        Dim Bank = CInt(TestDb.Scalar("SELECT ISNULL(MAX(BankID),0)+1 FROM BankData"))
+        TestDb.Scalar("INSERT INTO BankData (BankID, BankName, BankNameEng) VALUES (@p0, @p1, @p1)", Bank, "Bank " & Bank)
+        TestDb.Scalar("UPDATE EmployeesDetails SET BankName=@p0 WHERE EmployeeCode=@p1", Bank, E1)
+        Dim Fund = CInt(TestDb.Scalar("SELECT ISNULL(MAX(MDCode),0)+1 FROM MainData"))
+        TestDb.Scalar("INSERT INTO MainData (MDCode, MDCodeID, MBranchID, MName, MNameEng, MFrmValue, MAccID) VALUES (@p0, @p0, 1, 'Payroll bank', 'Payroll bank', 0, '1101')", Fund)
+
+        Assert.Equal({Cls.GetMsg("CashFundN")}, Prepare("2026/07", Dep, 1))
+        Assert.Equal(0, CInt(TestDb.Scalar("SELECT COUNT(*) FROM PayRoll WHERE EmployeeCode=@p0", E1)))
+        Assert.Empty(Prepare("2026/07", Dep, 1, Fund.ToString))
+        Assert.Equal(1101, CInt(TestDb.Scalar("SELECT BankID FROM ViewPayroll WHERE EmployeeCode=@p0", E1)))
+
+        Using d As New Dialogs(), f As New FrmPayrollStatmentsBanks
+            f.Show() : Dialogs.Pump()
+            Ctl(Of DateTimePicker)(f, "DtOrder").Value = New Date(2026, 7, 1)
+            Ctl(Of ComboBox)(f, "CmbBank").SelectedValue = Bank.ToString
+            Click(f, "BtnFind")
+            Assert.Equal({E1 & " SA" & E1 & " 3700"}, Rows(f).Select(Function(r) r.Cells("EmployeeCode").Value.ToString & " " & r.Cells("BankAccountNo").Value.ToString & " " & Val(r.Cells("TotalPay").Value.ToString)))
+            Dim Rpt = Print(f)
+            Assert.Equal("RptReportPayrollStatmentBanks", Rpt.Name)
+            Assert.Equal("Bank " & Bank, Rpt.DataSource.Tables("ViewPayroll").Rows(0)("BankNameA"))
+        End Using
+    End Sub
 End Class
