@@ -252,4 +252,51 @@ Public Class PayrollTests
             Assert.Equal("Bank " & Bank, Rpt.DataSource.Tables("ViewPayroll").Rows(0)("BankNameA"))
         End Using
     End Sub
+    Private Sub ClickRow(F As Form, Index As Integer)
+        Dim Grid = Ctl(Of DataGridView)(F, "DataGridView1")
+        Grid.CurrentCell = Grid.Rows(Index).Cells(0)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {New DataGridViewCellEventArgs(0, Index)})
+    End Sub
+
+    <Fact>
+    Public Sub OpenLeaveBalanceIsAddedToTheLeaveBalanceEditedAndDeleted()
+        Dim Dep = Seed("2026/10")
+        Dim E1 = "P" & Dep & "1"
+        Dim Before = Val(Cls.GetLeaveNo(E1, "2026/12/31", "2").ToString)
+        Using d As New Dialogs(), f As New FrmReportLeaveOpen
+            f.Show() : Dialogs.Pump()
+            Ctl(Of ComboBox)(f, "CmbEmpNo").Text = E1
+            Click(f, "BtnNew")
+            Ctl(Of DateTimePicker)(f, "DtOpen").Text = "2026/01/01"
+            Ctl(Of TextBox)(f, "TxtOpenLeave").Text = "12.5"
+            Click(f, "BtnSave")
+            Assert.Equal(12.5, CDbl(TestDb.Scalar("SELECT OpenLeave FROM OpenBalanceLeave WHERE EmployeeCode=@p0 AND OpenDate='2026/01/01'", E1)))
+            Assert.Equal(Before + 12.5, Val(Cls.GetLeaveNo(E1, "2026/12/31", "2").ToString))
+
+            ClickRow(f, 0)
+            Click(f, "BtnEdit")
+            Ctl(Of TextBox)(f, "TxtOpenLeave").Text = "10"
+            Click(f, "BtnSave")
+            Assert.Equal(10.0, CDbl(TestDb.Scalar("SELECT SUM(OpenLeave) FROM OpenBalanceLeave WHERE EmployeeCode=@p0", E1)))
+
+            ClickRow(f, 0)
+            Click(f, "BtnDelete")
+            Assert.Equal(0, CInt(TestDb.Scalar("SELECT COUNT(*) FROM OpenBalanceLeave WHERE EmployeeCode=@p0", E1)))
+            Assert.Equal({Cls.GetMsg("DeleteN")}, d.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OpenLeaveBalanceNeedsAnEmployee()
+        Seed("2026/11")
+        Dim Count = CInt(TestDb.Scalar("SELECT COUNT(*) FROM OpenBalanceLeave"))
+        Using d As New Dialogs(), f As New FrmReportLeaveOpen
+            f.Show() : Dialogs.Pump()
+            Click(f, "BtnNew")
+            Ctl(Of TextBox)(f, "TxtOpenLeave").Text = "5"
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("EmpNo")}, d.Messages)
+        End Using
+        Assert.Equal(Count, CInt(TestDb.Scalar("SELECT COUNT(*) FROM OpenBalanceLeave")))
+    End Sub
 End Class
