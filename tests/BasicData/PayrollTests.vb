@@ -128,6 +128,24 @@ Public Class PayrollTests
         Assert.Equal(3700.0, Pay(E1, "TotalPay"))
         Assert.Equal(1, CInt(TestDb.Scalar("SELECT COUNT(*) FROM PayRoll WHERE EmployeeCode=@p0", E2)))
         Assert.Equal(1900.0, Pay(E2, "TotalPay"))
+
+        ' A leave order paying its allowance with the prepared month is refused (FrmLeaveOrder's own check).
+        Using d As New Dialogs(), f As New FrmLeaveOrder
+            f.Show() : Dialogs.Pump()
+            Ctl(Of ComboBox)(f, "CmbEmpNo").Text = E2
+            Click(f, "BtnNew")
+            Ctl(Of ComboBox)(f, "CmTypeLeave").SelectedValue = "1"
+            Ctl(Of DateTimePicker)(f, "DTLeaveStart").Text = "2026/03/01"
+            Ctl(Of DateTimePicker)(f, "DTPLeaveEnd").Text = "2026/03/05"
+            Ctl(Of DateTimePicker)(f, "DtRetLeave").Text = "2026/03/08"
+            Ctl(Of CheckBox)(f, "ChAltLeave").Checked = True
+            Ctl(Of ComboBox)(f, "CmbTypePayment").SelectedIndex = 1
+            Ctl(Of TextBox)(f, "TxtAmount").Text = "500"
+            Ctl(Of DateTimePicker)(f, "DtTypePayment").Value = New Date(2026, 3, 1)
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("DonePay")}, d.Messages)
+        End Using
+        Assert.Equal(0, CInt(TestDb.Scalar("SELECT COUNT(*) FROM LeaveOrder WHERE EmployeeCode=@p0", E2)))
     End Sub
     <Fact>
     Public Sub PayrollSheetCorrectsARowAndPrintsTheMonth()
