@@ -601,3 +601,16 @@ INSERT INTO dbo.AccountBalance (AccID, FinancialID, BranchID, StartDebit, StartC
 INSERT INTO dbo.AccountBalance (AccID, FinancialID, BranchID, StartDebit, StartCredit, BalanceDebit, BalanceCredit, MainAccountNo, VirualBalance) VALUES (N'5104', 1, 1, 0, 0, 0, 0, N'51', 0)
 INSERT INTO dbo.AccountBalance (AccID, FinancialID, BranchID, StartDebit, StartCredit, BalanceDebit, BalanceCredit, MainAccountNo, VirualBalance) VALUES (N'5105', 1, 1, 0, 0, 0, 0, N'51', 0)
 GO
+-- Issue 18: views of the loans, social insurance and pay movements reports
+CREATE VIEW dbo.ViewLoansInstallment AS
+SELECT ld.ID, ld.IDLoan, lf.LoanOrderNo, lf.LoanOrderDate, lf.InstallmentAmount AS LoanAmount, lf.InstallmentIn, ld.EmployeeCode, v.EmployeeNameA, v.EmployeeNameE, v.BranchID, ld.FromMonth, ld.InstallmentAmount, (SELECT ISNULL(SUM(pr.Loan), 0) FROM dbo.PayRoll pr WHERE pr.EmployeeCode = ld.EmployeeCode AND pr.PayRollDate = ld.FromMonth) AS PaymentAm, ld.InstallmentAmount - (SELECT ISNULL(SUM(pr.Loan), 0) FROM dbo.PayRoll pr WHERE pr.EmployeeCode = ld.EmployeeCode AND pr.PayRollDate = ld.FromMonth) AS RemainAm
+FROM dbo.LoansDetails ld INNER JOIN dbo.LoansForms lf ON lf.LoanOrderNo = ld.IDLoan INNER JOIN dbo.ViewEmployees v ON v.EmployeeCode = ld.EmployeeCode
+GO
+CREATE VIEW dbo.ViewSocial AS
+SELECT p.PayRollID, p.EmployeeCode, p.EmployeeNameA, p.EmployeeNameE, e.SocialInsurance AS SocialInsuranceNo, p.PayRollDate, p.BasicSalary, p.HousingAllow, p.Socialinsurance, p.BranchID, p.DepartmentID, p.DepartmentNameA, p.DepartmentNameE
+FROM dbo.ViewPayroll p INNER JOIN dbo.EmployeesDetails e ON e.EmployeeCode = p.EmployeeCode
+GO
+CREATE VIEW dbo.MovementPay AS
+SELECT PayRollID, EmployeeCode, EmployeeNameA, EmployeeNameE, PayRollDate, Days, BasicSalary, HousingAllow, TransAllow, HealthInsurance, OtherAllow, BonusAmount, TotalOverTime, AllowanceLeave, TotalDeduction, AbesnAmount, Loan, Socialinsurance, TotalPay, BranchID, DepartmentNameA, DepartmentNameE
+FROM dbo.ViewPayroll
+GO

@@ -82,4 +82,107 @@ Public Class FormsReportsTests
             End Using
         End Using
     End Sub
+    <Fact>
+    Public Sub SettlementTotalsAddUpTheEmployeesSettlementsOfThePeriod()
+        Use()
+        Emp("1811")
+        TestDb.Scalar("INSERT INTO SettlementEmp (SettNo,EmployeeCode,SettDate,SetAmount,SetLeveAmount,TickAmount,Loan,TotalPay,TypeSett) VALUES (1811,'1811','2025/02/01',1000,200,0,0,1200,1),(1812,'1811','2025/08/01',500,0,100,0,600,1),(1813,'1811','2024/08/01',900,0,0,0,900,1)")
+        Using f As New FrmReportSettelmentTotal
+            f.Show() : Dialogs.Pump()
+            Find(f, "1811", "2025/01/01", "2025/12/31")
+            Dim Row = Assert.Single(Grid(f))
+            Assert.Equal({2.0, 1500.0, 1800.0}, {CDbl(Row.Cells("SettNo").Value), CDbl(Row.Cells("SetAmount").Value), CDbl(Row.Cells("TotalPay").Value)})
+            Dim Printed = Assert.Single(Print(f).DataSource.Tables("ViewSettlement").Rows.Cast(Of DataRow))
+            Assert.Equal(1800.0, CDbl(Printed("TotalPay")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TicketsReportListsTheEmployeesTicketsOfThePeriod()
+        Use()
+        Emp("1812")
+        TestDb.Scalar("INSERT INTO Tickets (TicOrderNo,EmployeeCode,TicOrderDate,TicNo,TicAmount) VALUES (1812,'1812','2025/03/01',2,1800),(1813,'1812','2025/09/01',1,950),(1814,'1812','2023/09/01',1,700)")
+        Using f As New FrmReportTicktNo
+            f.Show() : Dialogs.Pump()
+            Find(f, "1812", "2025/01/01", "2025/12/31")
+            Assert.Equal({1800.0, 950.0}, Grid(f).Select(Function(r) CDbl(r.Cells("TicAmount").Value)))
+            Assert.Equal({"1812", "1813"}, Print(f).DataSource.Tables("ViewTickets").Rows.Cast(Of DataRow).Select(Function(r) r("TicOrderNo").ToString))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SocialInsuranceAndPayMovementsListTheEmployeesPayrollMonths()
+        Use()
+        Emp("1813")
+        TestDb.Scalar("INSERT INTO PayRoll (PayRollID,EmployeeCode,PayRollDate,BasicSalary,HousingAllow,Socialinsurance,Loan,TotalPay) VALUES (1813,'1813','2025/01/31',3000,750,337.5,0,3412.5),(1814,'1813','2025/02/28',3000,750,337.5,100,3312.5),(1815,'1813','2024/12/31',3000,750,337.5,0,3412.5)")
+        Using f As New FrmReportSocialinsurance
+            f.Show() : Dialogs.Pump()
+            Find(f, "1813", "2025/01/01", "2025/12/31")
+            Assert.Equal({"2025/01/31", "2025/02/28"}, Grid(f).Select(Function(r) r.Cells("PayRollDate").Value.ToString))
+            Assert.Equal("S1813", Grid(f)(0).Cells("SocialInsuranceNo").Value)
+            Assert.Equal(675.0, Print(f).DataSource.Tables("ViewSocial").Rows.Cast(Of DataRow).Sum(Function(r) CDbl(r("Socialinsurance"))))
+        End Using
+        Using f As New FrmReportMovement
+            f.Show() : Dialogs.Pump()
+            Find(f, "1813", "2025/02/01", "2025/12/31")
+            Assert.Equal(3312.5, CDbl(Assert.Single(Grid(f)).Cells("TotalPay").Value))
+            Assert.Equal(100.0, CDbl(Assert.Single(Print(f).DataSource.Tables("MovementPay").Rows.Cast(Of DataRow))("Loan")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoansReportShowsEachInstalmentWithWhatThePayrollPaid()
+        Use()
+        Emp("1814")
+        TestDb.Scalar("INSERT INTO LoansForms (LoanOrderNo,EmployeeCode,LoanOrderDate,InstallmentAmount,InstallmentIn,FromMonth,Done) VALUES (1814,'1814','2025/01/20',900,2,'2025/02/01',1)")
+        TestDb.Scalar("INSERT INTO LoansDetails (IDLoan,EmployeeCode,FromMonth,InstallmentAmount) VALUES (1814,'1814','2025/02/28',450),(1814,'1814','2025/03/31',450)")
+        TestDb.Scalar("INSERT INTO PayRoll (PayRollID,EmployeeCode,PayRollDate,Loan) VALUES (1816,'1814','2025/02/28',450)")
+        Using f As New FrmReportLoans
+            f.Show() : Dialogs.Pump()
+            Find(f, "1814", "2025/01/01", "2025/12/31")
+            Assert.Equal({"450|0", "0|450"}, Grid(f).Select(Function(r) CDbl(r.Cells("PaymentAm").Value) & "|" & CDbl(r.Cells("RemainAm").Value)))
+            Assert.Equal(2, Print(f).DataSource.Tables("ViewLoansInstallment").Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AgeReportGivesTheAgeAndServiceOfTheDepartmentsEmployeesOnTheDate()
+        Use()
+        TestDb.Scalar("INSERT INTO Departments (DepartmentID,DepartmentNameA,DepartmentNameE) VALUES (1815,N'الصيانة','Maintenance')")
+        Emp("1815")
+        Emp("1816")
+        TestDb.Scalar("UPDATE EmployeesDetails SET DepartmentID=1815 WHERE EmployeeCode='1815'")
+        Using f As New FrmReportEmpleeseAge
+            f.Show() : Dialogs.Pump()
+            Ctl(Of ComboBox)(f, "CmbJobDepartment").SelectedValue = "1815"
+            Ctl(Of DateTimePicker)(f, "DtFrom").Text = "2025/06/20"
+            Click(f, "BtnFind")
+            Dim Row = Assert.Single(Grid(f))
+            Assert.Equal({"1815", "35", "5"}, {Row.Cells("EmployeeCode").Value.ToString, Row.Cells("Age").Value.ToString, Row.Cells("ServiceYears").Value.ToString})
+            Assert.Equal(35, CInt(Assert.Single(Print(f).DataSource.Tables("ViewEmployees").Rows.Cast(Of DataRow))("Age")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LeaveTotalsGiveTheDaysOfThePeriodAndTheBalanceLeft()
+        Use()
+        Emp("1817", "2023/01/01")
+        TestDb.Scalar("INSERT INTO Contracts (ContractID,EmployeeCode,ContractStart,ContractEnd,BasicSalary,NoOfVacationDay) VALUES (1817,'1817','2023/01/01','2030/01/01',3000,30)")
+        TestDb.Scalar("INSERT INTO LeaveOrder (LeaveOrderNo,EmployeeCode,LeaveOrderDate,TypeLeaveID,LeaveStart,LeaveEnd,LeaveDone,CountDayLeave) VALUES (1817,'1817','2025/02/10',1,'2025/03/02','2025/03/06',1,5),(1818,'1817','2025/04/10',2,'2025/05/02','2025/05/03',1,2),(1819,'1817','2024/06/01',1,'2024/06/10','2024/06/12',1,3),(1820,'1817','2025/06/01',1,'2025/06/10','2025/06/19',0,10)")
+        Using f As New FrmReportLeaveSum
+            f.Show() : Dialogs.Pump()
+            Find(f, "1817", "2025/01/01", "2025/12/31")
+            Dim Row = Assert.Single(Grid(f))
+            ' Approved days of the period, of any type; the unapproved request counts nowhere.
+            Assert.Equal(7.0, CDbl(Row.Cells("CountDayLeave").Value))
+            Assert.Equal(8.0, CDbl(Row.Cells("LeaveUse").Value))
+            Dim Earned = CDbl(Row.Cells("LeaveNo").Value)
+            Assert.InRange(Earned, 85.0, 90.0)
+            Assert.Equal(Math.Round(Earned - 8, 2), CDbl(Row.Cells("LeaveRemain").Value))
+            Ctl(Of ComboBox)(f, "CmbTypeLeave").SelectedValue = "1"
+            Click(f, "BtnFind")
+            Assert.Equal(5.0, CDbl(Assert.Single(Grid(f)).Cells("CountDayLeave").Value))
+            Assert.Equal(5.0, CDbl(Assert.Single(Print(f).DataSource.Tables("ViewLeave1").Rows.Cast(Of DataRow))("CountDayLeave")))
+        End Using
+    End Sub
 End Class

@@ -1,0 +1,79 @@
+Imports System.Data.SqlClient
+Imports Classes
+
+''' <summary>
+''' Report of the employees' pay movements, month by month from the payroll, by employee and payroll month.
+''' </summary>
+Public Class FrmReportMovement
+    Dim Clsmain As New ClsClasses
+    Dim Tb As New DataTable
+
+    Private Sub FrmReportMovement_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim Ds As New DataSet, Ds2 As New DataSet
+        Clsmain.filldataset(CmbEmpNo, Ds, "SELECT EmployeeCode,EmployeeCode FROM ViewEmployessStatus", "1")
+        If currentLanguage = "ar-Sa" Then
+            Clsmain.filldataset(CmbEmpName, Ds2, "SELECT EmployeeCode,EmployeeNameA FROM ViewEmployessStatus", "1")
+        Else
+            Clsmain.filldataset(CmbEmpName, Ds2, "SELECT EmployeeCode,EmployeeNameE FROM ViewEmployessStatus", "1")
+        End If
+        DtFrom.Text = Format(Now, "yyyy") & "/01/01"
+    End Sub
+
+    ''' <summary>
+    ''' The chosen employee ("" for all) and dates go in as parameters.
+    ''' </summary>
+    Function GetCommand() As SqlDataAdapter
+        Dim Ad As New SqlDataAdapter("Select PayRollID,PayRollDate,EmployeeCode,EmployeeNameA,EmployeeNameE,Days,BasicSalary,HousingAllow,TransAllow,HealthInsurance,OtherAllow,BonusAmount,TotalOverTime,AllowanceLeave,TotalDeduction,AbesnAmount,Loan,Socialinsurance,TotalPay from MovementPay where (@EmployeeCode='' or EmployeeCode=@EmployeeCode) and PayRollDate>=@DF and PayRollDate<=@DT order by EmployeeCode,PayRollDate", SqlConstring)
+        Ad.SelectCommand.Parameters.AddWithValue("@EmployeeCode", If(CmbEmpNo.SelectedIndex <= 0, "", CmbEmpNo.Text))
+        Ad.SelectCommand.Parameters.AddWithValue("@DF", DtFrom.Text)
+        Ad.SelectCommand.Parameters.AddWithValue("@DT", DtTo.Text)
+        Return Ad
+    End Function
+
+    Sub GetData(T As DataTable)
+        GetCommand().Fill(T)
+    End Sub
+
+    Sub LoadData()
+        Try
+            Tb = New DataTable
+            GetData(Tb)
+            DataGridView1.DataSource = Tb
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub BtnFind_Click(sender As Object, e As EventArgs) Handles BtnFind.Click
+        LoadData()
+    End Sub
+
+    Private Sub BtnPrint_Click(sender As Object, e As EventArgs) Handles BtnPrint.Click
+        Try
+            ' The rows are read here with parameters, so the report runs no query of its own.
+            Dim Ds As New Reports.DSReport
+            GetData(Ds.Tables("MovementPay"))
+            Dim Rpt As New Reports.ClsReport
+            Rpt.SetvaluesForReport("", Ds, Application.StartupPath & "\RptReportMovementSalary.rpt", "MovementPay")
+            Dim Frm As New Reports.FrmMainReport
+            Frm.Show()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub BtnExit_Click(sender As Object, e As EventArgs) Handles BtnExit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub CmbEmpNo_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles CmbEmpNo.SelectionChangeCommitted
+        CmbEmpName.SelectedValue = CmbEmpNo.SelectedValue
+    End Sub
+
+    Private Sub CmbEmpName_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles CmbEmpName.SelectionChangeCommitted
+        CmbEmpNo.SelectedValue = CmbEmpName.SelectedValue
+    End Sub
+
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        If keyData = Keys.F7 Then LoadData()
+        If keyData = Keys.Escape Then Me.Close()
+    End Function
+End Class
