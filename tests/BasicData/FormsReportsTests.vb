@@ -185,4 +185,140 @@ Public Class FormsReportsTests
             Assert.Equal(5.0, CDbl(Assert.Single(Print(f).DataSource.Tables("ViewLeave1").Rows.Cast(Of DataRow))("CountDayLeave")))
         End Using
     End Sub
+    ''' <summary>Clicks a grid's button column on the row, as Alerts' approve buttons are clicked.</summary>
+    Private Sub CellClick(G As DataGridView, Row As DataGridViewRow, Column As String)
+        G.CurrentCell = Row.Cells(Column)
+        G.GetType().GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(G, {New DataGridViewCellEventArgs(G.Columns(Column).Index, Row.Index)})
+        Dialogs.Pump()
+    End Sub
+
+    <Fact>
+    Public Sub LoanRequestsAreRecordedPrintedAndApprovedInAlertsAndAnIncompleteOneRefused()
+        Use()
+        Emp("1821")
+        Dim No As Integer
+        Using d As New Dialogs(), f As New FrmLoansForms
+            f.Show() : Dialogs.Pump()
+            No = CInt(Ctl(Of TextBox)(f, "TxtOrderNo").Text)
+            Click(f, "BtnSave")
+            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedValue = "1821"
+            Ctl(Of TextBox)(f, "TxtAmount").Text = "1200"
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("EmpNo"), Cls.GetMsg("InstaAmount")}, d.Messages)
+            Assert.Equal(0, CInt(TestDb.Scalar("SELECT count(*) FROM LoansForms WHERE EmployeeCode='1821'")))
+            Ctl(Of TextBox)(f, "TxtInsNo").Text = "3"
+            Ctl(Of DateTimePicker)(f, "DTADDMonth").Text = "2025/04"
+            Click(f, "BtnSave")
+            Dim Rpt = Print(f)
+            Assert.Equal({"1200", "3", "2025/04", "2025/06", No.ToString}, {Param(Rpt, "TotaL"), Param(Rpt, "DayNo"), Param(Rpt, "FromD"), Param(Rpt, "ToD"), Param(Rpt, "OrderNo")})
+            Click(f, "BtnNew")
+            Assert.Equal(No + 1, CInt(Ctl(Of TextBox)(f, "TxtOrderNo").Text))
+            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedValue = "1821"
+            Ctl(Of TextBox)(f, "TxtAmount").Text = "500"
+            Ctl(Of TextBox)(f, "TxtInsNo").Text = "1"
+            Click(f, "BtnSave")
+        End Using
+        Assert.Equal("1200|3|2025/04/01|False", TestDb.Scalar("SELECT CAST(CAST(InstallmentAmount AS int) AS nvarchar(20))+'|'+CAST(InstallmentIn AS nvarchar(20))+'|'+FromMonth+'|'+CASE WHEN Done=1 THEN 'True' ELSE 'False' END FROM LoansForms WHERE LoanOrderNo=@p0", No))
+        ' Both requests wait in Alerts; the first is approved there through the loan screen.
+        Using d As New Dialogs(), a As New FrmAramForms
+            a.Show() : Dialogs.Pump()
+            Ctl(Of TabControl)(a, "TabControl1").SelectedIndex = 1
+            Dialogs.Pump()
+            Dim G = Ctl(Of DataGridView)(a, "DataGridView2")
+            Dim Pending = Function() G.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.Cells("EmployeeCode1").Value.ToString = "1821").Select(Function(r) CInt(r.Cells("LoanOrderNo").Value)).ToList
+            Assert.Equal({No, No + 1}, Pending())
+            d.OnModal = Sub(m)
+                            If TypeOf m Is FrmLoans Then
+                                Click(m, "BtnSave")
+                                m.Close()
+                            End If
+                        End Sub
+            CellClick(G, G.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells("LoanOrderNo").Value) = No), "BtnSave1")
+            Assert.Equal({No + 1}, Pending())
+        End Using
+        Assert.Equal(1200.0, CDbl(TestDb.Scalar("SELECT sum(InstallmentAmount) FROM LoansDetails WHERE IDLoan=@p0", No)))
+    End Sub
+
+    <Fact>
+    Public Sub ExitPermissionIsRecordedWithItsMinutesAndApprovedInAlertsAndTimesOutOfOrderRefused()
+        Use()
+        Emp("1822")
+        Dim No As Integer
+        Using d As New Dialogs(), f As New FrmExitForms
+            f.Show() : Dialogs.Pump()
+            No = CInt(Ctl(Of TextBox)(f, "TxtOrderNo").Text)
+            Click(f, "BtnSave")
+            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedValue = "1822"
+            Ctl(Of ComboBox)(f, "CmbPermissionType").SelectedValue = "4"
+            Ctl(Of DateTimePicker)(f, "TimFrom").Value = Today.AddHours(11)
+            Ctl(Of DateTimePicker)(f, "TimTo").Value = Today.AddHours(10)
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("EmpNo"), Cls.GetMsg("ExitTimes")}, d.Messages)
+            Ctl(Of DateTimePicker)(f, "TimTo").Value = Today.AddHours(12.5)
+            Assert.Equal("90", Ctl(Of TextBox)(f, "TxtMinutes").Text)
+            Click(f, "BtnSave")
+            Dim Rpt = Print(f)
+            Assert.Equal({"11:00", "12:30", "90", "Emergency leave", No.ToString}, {Param(Rpt, "FromD"), Param(Rpt, "ToD"), Param(Rpt, "Remain"), Param(Rpt, "TypeL"), Param(Rpt, "OrderNo")})
+        End Using
+        Assert.Equal("1822|11:00|12:30|90|4", TestDb.Scalar("SELECT EmployeeCode+'|'+FromTime+'|'+ToTime+'|'+CAST(CAST(NoMinutes AS int) AS nvarchar(10))+'|'+CAST(PermissionType AS nvarchar(10)) FROM PermissionExit WHERE PermissionOrderNo=@p0 AND PermissionDone=0", No))
+        Using d As New Dialogs(), a As New FrmAramForms
+            a.Show() : Dialogs.Pump()
+            Ctl(Of TabControl)(a, "TabControl1").SelectedIndex = 2
+            Dialogs.Pump()
+            Dim G = Ctl(Of DataGridView)(a, "DataGridView3")
+            CellClick(G, G.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells("PermissionOrderNo").Value) = No), "BtnSave2")
+        End Using
+        Assert.True(CBool(TestDb.Scalar("SELECT PermissionDone FROM PermissionExit WHERE PermissionOrderNo=@p0", No)))
+    End Sub
+
+    <Fact>
+    Public Sub LeaveRequestPrintsTheDaysAndBalanceAndRefusesNoTypeOrAnEndBeforeTheStart()
+        Use()
+        Emp("1823", "2023/01/01")
+        Emp("1824")
+        TestDb.Scalar("INSERT INTO Contracts (ContractID,EmployeeCode,ContractStart,ContractEnd,BasicSalary,NoOfVacationDay) VALUES (1823,'1823','2023/01/01','2030/01/01',3000,30)")
+        TestDb.Scalar("UPDATE EmployeesDetails SET Mobile='0555',AddressA='Riyadh' WHERE EmployeeCode='1823'")
+        Using d As New Dialogs(), f As New FrmLeaveForms
+            f.Show() : Dialogs.Pump()
+            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedValue = "1823"
+            Click(f, "BtnPrint")
+            Ctl(Of ComboBox)(f, "CmTypeLeave").SelectedValue = "1"
+            Ctl(Of DateTimePicker)(f, "DTLeaveStart").Text = "2025/03/10"
+            Ctl(Of DateTimePicker)(f, "DTPLeaveEnd").Text = "2025/03/05"
+            Click(f, "BtnPrint")
+            Assert.Equal({Cls.GetMsg("WorkLeave"), Cls.GetMsg("Dateleave")}, d.Messages)
+            Ctl(Of DateTimePicker)(f, "DTPLeaveEnd").Text = "2025/03/14"
+            Ctl(Of ComboBox)(f, "CmbEmpNameC").SelectedValue = "1824"
+            Dim Balance = Cls.GetLeaveNo("1823", "2025/03/10", "2")
+            ' Five days, less the weekly holiday the end falls on (a Friday), as FrmLeaveOrder counts them.
+            Dim Rpt = Print(f)
+            Assert.Equal({"1823", "Annual leave", "2025/03/10", "2025/03/14", "4", "0555", "Riyadh", "1824", "Employee 1824", "2025/03/15"},
+                         {Param(Rpt, "EmpNo"), Param(Rpt, "TypeL"), Param(Rpt, "FromD"), Param(Rpt, "ToD"), Param(Rpt, "DayNo"), Param(Rpt, "MobileNo"), Param(Rpt, "AddressH"), Param(Rpt, "EmpNoC"), Param(Rpt, "EmpNaC"), Param(Rpt, "DateN")})
+            Assert.Equal(CDbl(Balance), CDbl(Param(Rpt, "Remain")))
+            Assert.Equal(Math.Round(CDbl(Balance) - 4, 2), CDbl(Param(Rpt, "TotaL")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TransferFormPrintsTheEmployeesPapersAndTheNewSponsorAndRefusesAMissingCity()
+        Use()
+        Emp("1825")
+        TestDb.Scalar("INSERT INTO Sponsors (SNo,SName,SPhone,SAddress,SType) VALUES ('1825',N'Kafeel 1825','0111','Riyadh',1),('1826',N'Kafeel 1826','0222','Jeddah',0)")
+        TestDb.Scalar("INSERT INTO Professions (IDProfessions,NameProfessionsA,NameProfessionsE) VALUES (1825,N'نجار','Carpenter')")
+        TestDb.Scalar("UPDATE EmployeesDetails SET SponsorName='1825',ProfessionsID=1825,ResidenceNo='21825',PassportNo='P1825' WHERE EmployeeCode='1825'")
+        TestDb.Scalar("INSERT INTO PassportData (PassportNo,EmployeeCode,TypeID,StratNewDate,EndNewDate,EndNewDateG,IssuCountry) VALUES ('21825','1825',1,'2025/05/01','2027/05/01','2027/05/01',''),('P1825','1825',2,'2024/01/01','2029/01/01','2029/01/01','Jeddah')")
+        Using d As New Dialogs(), f As New FrmNewTransferVisaForms
+            f.Show() : Dialogs.Pump()
+            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedValue = "1825"
+            Click(f, "BtnPrint")
+            Assert.Equal({Cls.GetMsg("LocationPassport")}, d.Messages)
+            Ctl(Of TextBox)(f, "TxtJCity").Text = "Riyadh"
+            Ctl(Of TextBox)(f, "TxtPeriod").Text = "2"
+            Ctl(Of ComboBox)(f, "CmbNewSponsor").SelectedValue = "1826"
+            Dim Rpt = Print(f)
+            Assert.Equal({"Riyadh", "Employee 1825 - -", "Kafeel 1825", "Carpenter", "21825", "2027/05/01", "P1825", "Jeddah", "Kafeel 1826", "نقل كفاله"},
+                         {Param(Rpt, "CityP"), Param(Rpt, "EmpNa"), Param(Rpt, "CafialName"), Param(Rpt, "Sex"), Param(Rpt, "NoLiss"), Param(Rpt, "ToD"), Param(Rpt, "PassNo"), Param(Rpt, "PassIssu"), Param(Rpt, "AddNew"), Param(Rpt, "TypeOrder")})
+            Assert.Equal({2, 1}, {CInt(Param(Rpt, "T1")), CInt(Param(Rpt, "T3"))})
+        End Using
+    End Sub
 End Class

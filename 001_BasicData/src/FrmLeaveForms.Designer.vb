@@ -1,0 +1,310 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmLeaveForms
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmLeaveForms))
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.DtOrder = New System.Windows.Forms.DateTimePicker()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.CmbEmpNo = New System.Windows.Forms.ComboBox()
+        Me.CmbEmpName = New System.Windows.Forms.ComboBox()
+        Me.BtnBrowse = New System.Windows.Forms.Button()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.CmTypeLeave = New System.Windows.Forms.ComboBox()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.DTLeaveStart = New System.Windows.Forms.DateTimePicker()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.DTPLeaveEnd = New System.Windows.Forms.DateTimePicker()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.TxtNoLeave = New System.Windows.Forms.TextBox()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.TxtLeaveNo = New System.Windows.Forms.TextBox()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.TxtAddress = New System.Windows.Forms.TextBox()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.TxtMobile = New System.Windows.Forms.TextBox()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.TxtNote = New System.Windows.Forms.TextBox()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.CmbEmpNameC = New System.Windows.Forms.ComboBox()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.CmbManager = New System.Windows.Forms.ComboBox()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.CmbManagerC = New System.Windows.Forms.ComboBox()
+        Me.BtnPrint = New System.Windows.Forms.Button()
+        Me.BtnExit = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        resources.ApplyResources(Me.Label1, "Label1")
+        Me.Label1.Name = "Label1"
+        Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        '
+        'DtOrder
+        '
+        resources.ApplyResources(Me.DtOrder, "DtOrder")
+        Me.DtOrder.Name = "DtOrder"
+        Me.DtOrder.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DtOrder.CustomFormat = "yyyy/MM/dd"
+        '
+        'Label2
+        '
+        resources.ApplyResources(Me.Label2, "Label2")
+        Me.Label2.Name = "Label2"
+        Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        '
+        'CmbEmpNo
+        '
+        resources.ApplyResources(Me.CmbEmpNo, "CmbEmpNo")
+        Me.CmbEmpNo.Name = "CmbEmpNo"
+        Me.CmbEmpNo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        '
+        'CmbEmpName
+        '
+        resources.ApplyResources(Me.CmbEmpName, "CmbEmpName")
+        Me.CmbEmpName.Name = "CmbEmpName"
+        Me.CmbEmpName.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        '
+        'BtnBrowse
+        '
+        resources.ApplyResources(Me.BtnBrowse, "BtnBrowse")
+        Me.BtnBrowse.Name = "BtnBrowse"
+        Me.BtnBrowse.Image = Global.BasicData.My.Resources.Resources.props
+        Me.BtnBrowse.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        '
+        'Label3
+        '
+        resources.ApplyResources(Me.Label3, "Label3")
+        Me.Label3.Name = "Label3"
+        Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        '
+        'CmTypeLeave
+        '
+        resources.ApplyResources(Me.CmTypeLeave, "CmTypeLeave")
+        Me.CmTypeLeave.Name = "CmTypeLeave"
+        Me.CmTypeLeave.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        '
+        'Label4
+        '
+        resources.ApplyResources(Me.Label4, "Label4")
+        Me.Label4.Name = "Label4"
+        Me.Label4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        '
+        'DTLeaveStart
+        '
+        resources.ApplyResources(Me.DTLeaveStart, "DTLeaveStart")
+        Me.DTLeaveStart.Name = "DTLeaveStart"
+        Me.DTLeaveStart.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTLeaveStart.CustomFormat = "yyyy/MM/dd"
+        '
+        'Label5
+        '
+        resources.ApplyResources(Me.Label5, "Label5")
+        Me.Label5.Name = "Label5"
+        Me.Label5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        '
+        'DTPLeaveEnd
+        '
+        resources.ApplyResources(Me.DTPLeaveEnd, "DTPLeaveEnd")
+        Me.DTPLeaveEnd.Name = "DTPLeaveEnd"
+        Me.DTPLeaveEnd.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTPLeaveEnd.CustomFormat = "yyyy/MM/dd"
+        '
+        'Label6
+        '
+        resources.ApplyResources(Me.Label6, "Label6")
+        Me.Label6.Name = "Label6"
+        Me.Label6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        '
+        'TxtNoLeave
+        '
+        resources.ApplyResources(Me.TxtNoLeave, "TxtNoLeave")
+        Me.TxtNoLeave.Name = "TxtNoLeave"
+        Me.TxtNoLeave.ReadOnly = True
+        '
+        'Label7
+        '
+        resources.ApplyResources(Me.Label7, "Label7")
+        Me.Label7.Name = "Label7"
+        Me.Label7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        '
+        'TxtLeaveNo
+        '
+        resources.ApplyResources(Me.TxtLeaveNo, "TxtLeaveNo")
+        Me.TxtLeaveNo.Name = "TxtLeaveNo"
+        Me.TxtLeaveNo.ReadOnly = True
+        '
+        'Label8
+        '
+        resources.ApplyResources(Me.Label8, "Label8")
+        Me.Label8.Name = "Label8"
+        Me.Label8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        '
+        'TxtAddress
+        '
+        resources.ApplyResources(Me.TxtAddress, "TxtAddress")
+        Me.TxtAddress.Name = "TxtAddress"
+        '
+        'Label9
+        '
+        resources.ApplyResources(Me.Label9, "Label9")
+        Me.Label9.Name = "Label9"
+        Me.Label9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        '
+        'TxtMobile
+        '
+        resources.ApplyResources(Me.TxtMobile, "TxtMobile")
+        Me.TxtMobile.Name = "TxtMobile"
+        '
+        'Label10
+        '
+        resources.ApplyResources(Me.Label10, "Label10")
+        Me.Label10.Name = "Label10"
+        Me.Label10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        '
+        'TxtNote
+        '
+        resources.ApplyResources(Me.TxtNote, "TxtNote")
+        Me.TxtNote.Name = "TxtNote"
+        '
+        'Label11
+        '
+        resources.ApplyResources(Me.Label11, "Label11")
+        Me.Label11.Name = "Label11"
+        Me.Label11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        '
+        'CmbEmpNameC
+        '
+        resources.ApplyResources(Me.CmbEmpNameC, "CmbEmpNameC")
+        Me.CmbEmpNameC.Name = "CmbEmpNameC"
+        Me.CmbEmpNameC.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        '
+        'Label12
+        '
+        resources.ApplyResources(Me.Label12, "Label12")
+        Me.Label12.Name = "Label12"
+        Me.Label12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        '
+        'CmbManager
+        '
+        resources.ApplyResources(Me.CmbManager, "CmbManager")
+        Me.CmbManager.Name = "CmbManager"
+        Me.CmbManager.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        '
+        'Label13
+        '
+        resources.ApplyResources(Me.Label13, "Label13")
+        Me.Label13.Name = "Label13"
+        Me.Label13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        '
+        'CmbManagerC
+        '
+        resources.ApplyResources(Me.CmbManagerC, "CmbManagerC")
+        Me.CmbManagerC.Name = "CmbManagerC"
+        Me.CmbManagerC.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        '
+        'BtnPrint
+        '
+        resources.ApplyResources(Me.BtnPrint, "BtnPrint")
+        Me.BtnPrint.Name = "BtnPrint"
+        Me.BtnPrint.Image = Global.BasicData.My.Resources.Resources.Printer
+        Me.BtnPrint.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        '
+        'BtnExit
+        '
+        resources.ApplyResources(Me.BtnExit, "BtnExit")
+        Me.BtnExit.Name = "BtnExit"
+        Me.BtnExit.Image = Global.BasicData.My.Resources.Resources.Power
+        Me.BtnExit.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        '
+        'FrmLeaveForms
+        '
+        resources.ApplyResources(Me, "$this")
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
+        Me.MaximizeBox = False
+        Me.ShowIcon = False
+        Me.Controls.Add(Me.BtnExit)
+        Me.Controls.Add(Me.BtnPrint)
+        Me.Controls.Add(Me.CmbManagerC)
+        Me.Controls.Add(Me.Label13)
+        Me.Controls.Add(Me.CmbManager)
+        Me.Controls.Add(Me.Label12)
+        Me.Controls.Add(Me.CmbEmpNameC)
+        Me.Controls.Add(Me.Label11)
+        Me.Controls.Add(Me.TxtNote)
+        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.TxtMobile)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.TxtAddress)
+        Me.Controls.Add(Me.Label8)
+        Me.Controls.Add(Me.TxtLeaveNo)
+        Me.Controls.Add(Me.Label7)
+        Me.Controls.Add(Me.TxtNoLeave)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.DTPLeaveEnd)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.DTLeaveStart)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.CmTypeLeave)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.BtnBrowse)
+        Me.Controls.Add(Me.CmbEmpName)
+        Me.Controls.Add(Me.CmbEmpNo)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.DtOrder)
+        Me.Controls.Add(Me.Label1)
+        Me.Name = "FrmLeaveForms"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents DtOrder As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents CmbEmpNo As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbEmpName As System.Windows.Forms.ComboBox
+    Friend WithEvents BtnBrowse As System.Windows.Forms.Button
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents CmTypeLeave As System.Windows.Forms.ComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents DTLeaveStart As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents DTPLeaveEnd As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents TxtNoLeave As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents TxtLeaveNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents TxtAddress As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents TxtMobile As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents TxtNote As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents CmbEmpNameC As System.Windows.Forms.ComboBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents CmbManager As System.Windows.Forms.ComboBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents CmbManagerC As System.Windows.Forms.ComboBox
+    Friend WithEvents BtnPrint As System.Windows.Forms.Button
+    Friend WithEvents BtnExit As System.Windows.Forms.Button
+End Class
