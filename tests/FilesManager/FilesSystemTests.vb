@@ -1,0 +1,88 @@
+Imports Classes
+Imports FilesManager
+
+''' <summary>
+''' The system screens of FilesManager (users and permissions, password, financial years, backup and
+''' restore, maintenance) driven through their own controls against the test database.
+''' </summary>
+Public Class FilesSystemTests
+    Private ReadOnly Cls As New ClsClasses
+
+    Private Function Ctl(Of T As Control)(F As Form, Name As String) As T
+        Dim Found = F.Controls.Find(Name, True)
+        If Found.Length = 0 Then Throw New ArgumentException(F.Name & " has no control " & Name)
+        Return CType(Found(0), T)
+    End Function
+
+    Private Sub Click(F As Form, Name As String)
+        Ctl(Of Button)(F, Name).PerformClick()
+        Dialogs.Pump(50)
+    End Sub
+
+    Private Sub Tick(F As Form, No As Integer, Value As Boolean)
+        Dim L = Ctl(Of CheckedListBox)(F, "LisPermissions")
+        For i = 0 To L.Items.Count - 1
+            If CInt(Val(L.Items(i))) = No Then L.SetItemChecked(i, Value) : Exit Sub
+        Next
+        Throw New ArgumentException("no permission " & No)
+    End Sub
+
+    <Fact>
+    Public Sub AUserIsAddedWithTheBranchsPermissionsTheLoginListsThemAndEditsChangeThem()
+        TestDb.Use()
+        Dim Name = "user" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Using d As New Dialogs(DialogResult.Yes), f As New FrmPermissionsUsers
+            f.Show() : Dialogs.Pump()
+            Click(f, "BtnNew")
+            Dim No = CInt(Ctl(Of TextBox)(f, "TxtUserNo").Text)
+            Ctl(Of TextBox)(f, "TxtUserName").Text = Name
+            Ctl(Of TextBox)(f, "TxtPassword").Text = "pw1"
+            Ctl(Of TextBox)(f, "TxtConfirmPassword").Text = "pw1"
+            Tick(f, 20, True) : Tick(f, 21, True)
+            Click(f, "BtnSave")
+            Assert.Equal("pw1", TestDb.Scalar("SELECT Password FROM UsersData WHERE UserID=@p0 AND TypeUser=1 AND NoActive=0", No))
+            Dim Perm = Function() TestDb.Scalar("SELECT PermssisonString FROM UserDataPermissionHR WHERE UserID=@p0 AND BranchID=1", No).ToString
+            Assert.Equal("11", Perm().Substring(19, 2))
+            Assert.Equal(2, Perm().Count(Function(c) c = "1"c))
+            Dim Combo As New ComboBox With {.BindingContext = New BindingContext}
+            Cls.FILLCOMBOBOXUSER8("1", Combo)
+            Assert.Contains(Name, CType(Combo.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("UserName").ToString))
+
+            Ctl(Of ListBox)(f, "LisBSearch").SelectedValue = No
+            Click(f, "BtnEdit")
+            Tick(f, 21, False)
+            Ctl(Of ComboBox)(f, "CmbTypeUser").SelectedIndex = 0
+            Click(f, "BtnSave")
+            Assert.Equal("10", Perm().Substring(19, 2))
+            Assert.Equal(0, CInt(TestDb.Scalar("SELECT TypeUser FROM UsersData WHERE UserID=@p0", No)))
+
+            Ctl(Of ListBox)(f, "LisBSearch").SelectedValue = No
+            Click(f, "BtnDelete")
+            Assert.Equal(0, CInt(TestDb.Scalar("SELECT count(*) FROM UsersData WHERE UserID=@p0", No)))
+            Assert.Equal(0, CInt(TestDb.Scalar("SELECT count(*) FROM UserDataPermissionHR WHERE UserID=@p0", No)))
+            Assert.Empty(d.Messages.Where(Function(m) m <> Cls.GetMsg("DeleteN")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AUnconfirmedPasswordADuplicateNameAndDeletingTheLoggedInUserAreRefused()
+        TestDb.Use()
+        Using d As New Dialogs(), f As New FrmPermissionsUsers
+            f.Show() : Dialogs.Pump()
+            Click(f, "BtnNew")
+            Dim No = CInt(Ctl(Of TextBox)(f, "TxtUserNo").Text)
+            Ctl(Of TextBox)(f, "TxtUserName").Text = "admin"
+            Click(f, "BtnSave")
+            Ctl(Of TextBox)(f, "TxtPassword").Text = "a"
+            Ctl(Of TextBox)(f, "TxtUserName").Text = "someone new"
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("NameFoundN"), Cls.GetMsg("ConfirnPasswordN")}, d.Messages)
+            Assert.Equal(0, CInt(TestDb.Scalar("SELECT count(*) FROM UsersData WHERE UserID=@p0", No)))
+            Click(f, "BtnUndo")
+            Ctl(Of ListBox)(f, "LisBSearch").SelectedValue = CInt(TestDb.UserID)
+            Click(f, "BtnDelete")
+            Assert.Equal(Cls.GetMsg("NotDeleteN"), d.Messages.Last)
+            Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM UsersData WHERE UserID=@p0", TestDb.UserID)))
+        End Using
+    End Sub
+End Class
