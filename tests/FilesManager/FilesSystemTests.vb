@@ -85,4 +85,47 @@ Public Class FilesSystemTests
             Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM UsersData WHERE UserID=@p0", TestDb.UserID)))
         End Using
     End Sub
+    ''' <summary>A user of its own (so the admin's password stays) logged in to FilesManager.</summary>
+    Private Function UseOwnUser() As Integer
+        TestDb.Use()
+        Dim No = CInt(TestDb.Scalar("SELECT max(UserID)+1 FROM UsersData"))
+        TestDb.Scalar("INSERT INTO UsersData (UserID, UserName, Password, TypeUser, NoActive) VALUES (@p0, @p1, 'old', 1, 0)", No, "pwuser" & No)
+        Call New ClsFiles().Setvalues(TestDb.ConnectionString, No.ToString, TestDb.BranchID, TestDb.FinancialID, "False", "en-Us", TestDb.Name, "127.0.0.1", "1", "sa", "sa")
+        Return No
+    End Function
+
+    <Fact>
+    Public Sub TheLoggedInUsersPasswordIsChangedAsTheLoginComparesIt()
+        Dim No = UseOwnUser()
+        Using d As New Dialogs(), f As New FrmChangePassword
+            f.Show() : Dialogs.Pump()
+            Assert.Equal("pwuser" & No, Ctl(Of TextBox)(f, "TxtUserArb").Text)
+            Ctl(Of TextBox)(f, "TxtOldPassword").Text = "old"
+            Ctl(Of TextBox)(f, "TxtPassword").Text = "New7"
+            Ctl(Of TextBox)(f, "TxtConfirmPassword").Text = "New7"
+            Click(f, "BtnSave")
+            Assert.Empty(d.Messages)
+            Assert.False(f.Visible)
+        End Using
+        Assert.Equal(1, Cls.GetCount5("UsersData", "UserID", No.ToString, "Password", "New7"))
+        TestDb.Use()
+    End Sub
+
+    <Fact>
+    Public Sub AWrongCurrentPasswordOrAnUnconfirmedNewOneChangesNothing()
+        Dim No = UseOwnUser()
+        Using d As New Dialogs(), f As New FrmChangePassword
+            f.Show() : Dialogs.Pump()
+            Ctl(Of TextBox)(f, "TxtOldPassword").Text = "wrong"
+            Ctl(Of TextBox)(f, "TxtPassword").Text = "x"
+            Ctl(Of TextBox)(f, "TxtConfirmPassword").Text = "x"
+            Click(f, "BtnSave")
+            Ctl(Of TextBox)(f, "TxtOldPassword").Text = "old"
+            Ctl(Of TextBox)(f, "TxtConfirmPassword").Text = "y"
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("PassEnterKeyN"), Cls.GetMsg("ConfirnPasswordN")}, d.Messages)
+        End Using
+        Assert.Equal("old", TestDb.Scalar("SELECT Password FROM UsersData WHERE UserID=@p0", No))
+        TestDb.Use()
+    End Sub
 End Class
