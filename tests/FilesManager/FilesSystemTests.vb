@@ -128,4 +128,57 @@ Public Class FilesSystemTests
         Assert.Equal("old", TestDb.Scalar("SELECT Password FROM UsersData WHERE UserID=@p0", No))
         TestDb.Use()
     End Sub
+    <Fact>
+    Public Sub AYearIsAddedMadeCurrentForTheLoginArchivedAndDeleted()
+        TestDb.Use()
+        Dim Name = "FY" & Guid.NewGuid.ToString("N").Substring(0, 6)
+        Try
+            Using d As New Dialogs(DialogResult.Yes), f As New FrmOpenYears
+                f.Show() : Dialogs.Pump()
+                Click(f, "BtnNew")
+                Dim No = CInt(Ctl(Of TextBox)(f, "TxtYearNo").Text)
+                Ctl(Of TextBox)(f, "TxtYearName").Text = Name
+                Ctl(Of NullableDateTimePicker)(f, "DTFrom").Value = New Date(2099, 1, 1)
+                Ctl(Of NullableDateTimePicker)(f, "DTTo").Value = New Date(2099, 12, 31)
+                Ctl(Of CheckBox)(f, "ChkStatus").Checked = True
+                Click(f, "BtnSave")
+                Assert.Equal("2099/01/01|2099/12/31|False", TestDb.Scalar("SELECT BeginingFYGr + '|' + EndingFYGr + '|' + CASE WHEN Archive=1 THEN 'True' ELSE 'False' END FROM FinancialYear WHERE FinancialID=@p0", No))
+                Assert.Equal(No, CInt(TestDb.Scalar("SELECT FinancialID FROM FinancialYear WHERE Status='True'")))
+
+                Ctl(Of ListBox)(f, "LisBSearch").SelectedValue = No
+                Click(f, "BtnEdit")
+                Ctl(Of CheckBox)(f, "ChkStatus").Checked = False
+                Ctl(Of CheckBox)(f, "ChkArchive").Checked = True
+                Click(f, "BtnSave")
+                Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM FinancialYear WHERE FinancialID=@p0 AND Archive='True' AND Status='False'", No)))
+
+                Ctl(Of ListBox)(f, "LisBSearch").SelectedValue = No
+                Click(f, "BtnDelete")
+                Assert.Equal(0, CInt(TestDb.Scalar("SELECT count(*) FROM FinancialYear WHERE FinancialID=@p0", No)))
+                Assert.Equal({Cls.GetMsg("DeleteN")}, d.Messages)
+            End Using
+        Finally
+            TestDb.Scalar("UPDATE FinancialYear SET Status=1 WHERE FinancialID=@p0", TestDb.FinancialID)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AYearEndingBeforeItStartsAndDeletingTheLoginsYearAreRefused()
+        TestDb.Use()
+        Using d As New Dialogs(), f As New FrmOpenYears
+            f.Show() : Dialogs.Pump()
+            Click(f, "BtnNew")
+            Dim No = CInt(Ctl(Of TextBox)(f, "TxtYearNo").Text)
+            Ctl(Of TextBox)(f, "TxtYearName").Text = "FY" & Guid.NewGuid.ToString("N").Substring(0, 6)
+            Ctl(Of NullableDateTimePicker)(f, "DTFrom").Value = New Date(2099, 12, 31)
+            Ctl(Of NullableDateTimePicker)(f, "DTTo").Value = New Date(2099, 1, 1)
+            Click(f, "BtnSave")
+            Assert.Equal(0, CInt(TestDb.Scalar("SELECT count(*) FROM FinancialYear WHERE FinancialID=@p0", No)))
+            Click(f, "BtnUndo")
+            Ctl(Of ListBox)(f, "LisBSearch").SelectedValue = CInt(TestDb.FinancialID)
+            Click(f, "BtnDelete")
+            Assert.Equal({Cls.GetMsg("DataMin"), Cls.GetMsg("NotDeleteN")}, d.Messages)
+            Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM FinancialYear WHERE FinancialID=@p0", TestDb.FinancialID)))
+        End Using
+    End Sub
 End Class
