@@ -1,0 +1,76 @@
+Imports System.Reflection
+Imports Classes
+Imports Human_Resources
+
+''' <summary>
+''' The system screens of the HumanResources part (company setup, tasks, about) driven through their
+''' own controls against the test database.
+''' </summary>
+Public Class HRSystemTests
+    Private ReadOnly Cls As New ClsClasses
+
+    Private Function Ctl(Of T As Control)(F As Form, Name As String) As T
+        Dim Found = F.Controls.Find(Name, True)
+        If Found.Length = 0 Then Throw New ArgumentException(F.Name & " has no control " & Name)
+        Return CType(Found(0), T)
+    End Function
+
+    Private Sub Click(F As Form, Name As String)
+        Ctl(Of Button)(F, Name).PerformClick()
+        Dialogs.Pump(50)
+    End Sub
+
+    ''' <summary>The test database, reached as the program reaches it (Sqlconstring reads the registry).</summary>
+    Private Sub UseHR()
+        TestDb.Use()
+        Dim App = Cls.GetApplicationName()
+        Cls.SetCommCurrentUserVar(App, "DataPath", "127.0.0.1," & If(Environment.GetEnvironmentVariable("HR_SQL_PORT"), "1433"))
+        Cls.SetCommCurrentUserVar(App, "NameDB", TestDb.Name)
+        Cls.SetCommCurrentUserVar(App, "AppTyp", "1")
+        Cls.SetCommCurrentUserVar(App, "UserName", "sa")
+        Cls.SetCommCurrentUserVar(App, "UserPassword", ClsEncr_Descr.Encrypt("sa"))
+        For Each V In {({"UserLoginID", TestDb.UserID}), ({"BranchID", TestDb.BranchID}), ({"currentLanguage", "en-Us"})}
+            GetType(MainMDI).Assembly.GetType("Human_Resources.ModInventory_Account").GetField(V(0), BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, V(1))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub CompanySetupWritesTheHeaderEveryReportReadsWithItsLogo()
+        UseHR()
+        Dim Country = CInt(TestDb.Scalar("SELECT isnull(max(CountryID),0)+1 FROM Country"))
+        TestDb.Scalar("INSERT INTO Country (CountryID, CConNameArb, CConNameEng) VALUES (@p0, N'بلد', 'Setupland')", Country)
+        Dim City = CInt(TestDb.Scalar("SELECT isnull(max(CityID),0)+1 FROM Cities"))
+        TestDb.Scalar("INSERT INTO Cities (CityID, CountryID, CityNameArb, CityNameEng) VALUES (@p0, @p1, N'مدينة', 'Setup city')", City, Country)
+        Dim Logo = IO.Path.Combine(IO.Path.GetTempPath(), "i19logo.png")
+        Using B As New Drawing.Bitmap(4, 4) : B.Save(Logo, Drawing.Imaging.ImageFormat.Png) : End Using
+        Dim Old = TestDb.Scalar("SELECT CINameArb FROM CompanyInformation").ToString
+        Try
+            Using d As New Dialogs(), f As New FrmSettingSetup
+                f.Show() : Dialogs.Pump()
+                Assert.Equal(Old, Ctl(Of TextBox)(f, "TxtNameArb").Text)
+                Ctl(Of TextBox)(f, "TxtNameArb").Text = "شركة التجربة"
+                Ctl(Of TextBox)(f, "TxtNameEng").Text = "Trial Co"
+                Ctl(Of TextBox)(f, "TxtPhone").Text = "0111"
+                Ctl(Of ComboBox)(f, "CmbCountry").SelectedValue = Country
+                f.GetType().GetMethod("FillCities", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+                Ctl(Of ComboBox)(f, "CmbCity").SelectedValue = City
+                CType(f.GetType().GetProperty("OpenFileDialog1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), OpenFileDialog).FileName = Logo
+                Click(f, "BtnSave")
+                Assert.Empty(d.Messages)
+            End Using
+            Assert.Equal("Trial Co|0111|Setupland|Setup city", TestDb.Scalar("SELECT CINameEng + '|' + Phone + '|' + CConNameEng + '|' + CityNameEng FROM ViewCompanyData"))
+            Assert.Equal(IO.File.ReadAllBytes(Logo), CType(TestDb.Scalar("SELECT CIImage FROM ViewCompanyData"), Byte()))
+
+            Using d As New Dialogs(), f As New FrmSettingSetup
+                f.Show() : Dialogs.Pump()
+                Ctl(Of TextBox)(f, "TxtNameArb").Text = ""
+                Ctl(Of TextBox)(f, "TxtNameEng").Text = ""
+                Click(f, "BtnSave")
+                Assert.Equal({Cls.GetMsg("CompanyName")}, d.Messages)
+            End Using
+            Assert.Equal("Trial Co", TestDb.Scalar("SELECT CINameEng FROM CompanyInformation"))
+        Finally
+            TestDb.Scalar("UPDATE CompanyInformation SET CINameArb=@p0, CINameEng='Company Name', CIImage=NULL", Old)
+        End Try
+    End Sub
+End Class
