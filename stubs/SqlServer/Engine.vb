@@ -454,6 +454,28 @@ Public Class Engine
                 End Using
                 SqliteConnection.ClearAllPools()
                 Out.Err(3014, $"BACKUP DATABASE successfully processed.", 0, True)
+            Case TypeOf s Is RestoreStatement
+                ' the backup file copied back as a new generation of the database (as DROP then CREATE), so other sessions reopen it
+                Dim r = DirectCast(s, RestoreStatement)
+                Dim name = If(r.DatabaseName.Identifier IsNot Nothing, r.DatabaseName.Identifier.Value, Conv.ToStr(Eval(r.DatabaseName.ValueExpression, sc)))
+                Dim src = Conv.ToStr(Eval(r.Devices(0).PhysicalDevice, sc)).Replace("\"c, "/"c)
+                If Not File.Exists(src) Then Throw New SqlErr($"Cannot open backup device '{src}'. Operating system error 2(The system cannot find the file specified.).", 3201)
+                If String.Equals(Db, name, StringComparison.OrdinalIgnoreCase) Then Throw New SqlErr("Exclusive access could not be obtained because the database is in use.", 3101)
+                SyncLock DbLock
+                    Dim f = DbFile(name)
+                    Dim g = Gens.AddOrUpdate(name, 1, Function(k, n) n + 1)
+                    Dim tmp = Path.Combine(DataDir, name & "~" & g & ".restore")
+                    Using a As New SqliteConnection("Data Source=" & src & ";Mode=ReadOnly;Pooling=False"), b As New SqliteConnection("Data Source=" & tmp & ";Pooling=False")
+                        a.Open() : b.Open() : a.BackupDatabase(b)
+                    End Using
+                    If f IsNot Nothing Then
+                        For Each x In {f, f & "-wal", f & "-shm"} : If File.Exists(x) Then File.Delete(x)
+                        Next
+                    End If
+                    File.Move(tmp, Path.ChangeExtension(tmp, ".db"))
+                End SyncLock
+                SqliteConnection.ClearAllPools()
+                Out.Err(3014, $"RESTORE DATABASE successfully processed.", 0, True)
             Case TypeOf s Is BeginTransactionStatement
                 ' IMMEDIATE: the write lock is taken at once, so a transaction never has to upgrade a stale read snapshot
                 If TranCount = 0 Then NonQuery("BEGIN IMMEDIATE") : TranId += 1 : Out.EnvBytes(8, BitConverter.GetBytes(TranId), {})

@@ -181,4 +181,41 @@ Public Class FilesSystemTests
             Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM FinancialYear WHERE FinancialID=@p0", TestDb.FinancialID)))
         End Using
     End Sub
+    <Fact>
+    Public Sub ABackupMadeToAFolderIsRestoredOverLaterChanges()
+        TestDb.Use()
+        Dim Folder = IO.Path.Combine(IO.Path.GetTempPath(), "i19backup" & Guid.NewGuid.ToString("N").Substring(0, 6))
+        IO.Directory.CreateDirectory(Folder)
+        Dim Marker = CInt(TestDb.Scalar("SELECT isnull(max(CountryID),0)+1 FROM Country"))
+        Using d As New Dialogs(DialogResult.OK, DialogResult.Yes, DialogResult.OK), f As New FrmBackupRestor
+            f.Show() : Dialogs.Pump()
+            Ctl(Of TextBox)(f, "TxtBackupPath").Text = Folder
+            Click(f, "BtnBackup")
+            Dim Backup = IO.Directory.GetFiles(Folder).Single()
+            Assert.StartsWith(TestDb.Name & "_", IO.Path.GetFileName(Backup))
+            TestDb.Scalar("INSERT INTO Country (CountryID, CConNameArb, CConNameEng) VALUES (@p0, 'x', 'After the backup')", Marker)
+            Ctl(Of TextBox)(f, "TxtRestoreFile").Text = Backup
+            Click(f, "BtnRestore")
+            Assert.Equal({Cls.GetMsg("BackupDone"), Cls.GetMsg("ConN"), Cls.GetMsg("RestoreDone")}, d.Messages)
+        End Using
+        Assert.Equal(0, CInt(TestDb.Scalar("SELECT count(*) FROM Country WHERE CountryID=@p0", Marker)))
+        Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM UsersData WHERE UserID=@p0", TestDb.UserID)))
+        IO.Directory.Delete(Folder, True)
+    End Sub
+
+    <Fact>
+    Public Sub NoFolderNoFileOrAMissingFileBacksUpAndRestoresNothing()
+        TestDb.Use()
+        Using d As New Dialogs(DialogResult.OK, DialogResult.OK, DialogResult.Yes, DialogResult.OK), f As New FrmBackupRestor
+            f.Show() : Dialogs.Pump()
+            Ctl(Of TextBox)(f, "TxtBackupPath").Text = ""
+            Click(f, "BtnBackup")
+            Click(f, "BtnRestore")
+            Ctl(Of TextBox)(f, "TxtRestoreFile").Text = "/tmp/i19-no-such-backup"
+            Click(f, "BtnRestore")
+            Assert.Equal({Cls.GetMsg("SelectFolderN"), Cls.GetMsg("OpenFile"), Cls.GetMsg("ConN")}, d.Messages.Take(3))
+            Assert.Contains("i19-no-such-backup", d.Messages(3))
+        End Using
+        Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM UsersData WHERE UserID=@p0", TestDb.UserID)))
+    End Sub
 End Class
