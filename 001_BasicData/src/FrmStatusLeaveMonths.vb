@@ -609,7 +609,7 @@ Public Class FrmStatusLeaveMonths
             ' check-in call just before it.
             If PeriodType = 0 Then ST = 0
             Obj(5) = TimeCurr
-            Y = Y = Clsmain.MaxAccount(" Select Count(*) from EmployessPeriod where EmployeeCode='" & Replace(EmpID, "'", "''") & "' and DayID=(Select datepart (dw, ('" & DateDayIn & "'))) ")
+            Y = Clsmain.MaxAccount(" Select Count(*) from EmployessPeriod where EmployeeCode='" & Replace(EmpID, "'", "''") & "' and DayID=(Select datepart (dw, ('" & DateDayIn & "'))) ")
             If Y = 1 Then
                 PO = PO1
                 PC = PC1
