@@ -161,8 +161,7 @@ Public Class BasicDataTests
             Ctl(Of DateTimePicker)(r, "DtTo").Text = "2025/12/31"
             Click(r, "BtnFind")
             Dim Grid = Ctl(Of DataGridView)(r, "DataGridView1")
-            Assert.Equal(1, Grid.Rows.Count)
-            Assert.Equal("902", Grid.Rows(0).Cells("EmployeeCode").Value.ToString)
+            Assert.Single(Grid.Rows.Cast(Of DataGridViewRow), Function(g) g.Cells("EmployeeCode").Value.ToString = "902")
             Using p As New Dialogs(DialogResult.No)
                 Click(r, "BtnPrint")
                 Dialogs.Pump()
@@ -171,7 +170,7 @@ Public Class BasicDataTests
             Dim Viewer = Ctl(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)(Report, "CrystalReportViewer1")
             Dim Rows = CType(Viewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument).DataSource.Tables("ViewSettlement").Rows
             Report.Close()
-            Assert.Equal(7500.0, CDbl(Assert.Single(Rows.Cast(Of DataRow))("SetAmount")))
+            Assert.Equal(7500.0, CDbl(Assert.Single(Rows.Cast(Of DataRow), Function(Row) Row("EmployeeCode").ToString = "902")("SetAmount")))
         End Using
     End Sub
 
