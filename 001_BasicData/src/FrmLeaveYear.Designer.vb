@@ -142,6 +142,7 @@ Partial Class FrmLeaveYear
         Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGridView1.BackgroundColor = System.Drawing.Color.White
         Me.DataGridView1.AutoGenerateColumns = False
+        Me.DataGridView1.RowHeadersVisible = False
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ColID, Me.ColName, Me.ColStart, Me.ColEnd})
         Me.DataGridView1.Name = "DataGridView1"
         '

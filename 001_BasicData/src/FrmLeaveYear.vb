@@ -30,8 +30,9 @@ Public Class FrmLeaveYear
     End Sub
     Private Sub FrmLeaveYear_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PermissionString = Clsmain.GetEnter6("UserDataPermissionHR", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
-        LoadLeave()
+        ' Browse mode first, so that the row the grid selects is shown.
         BTNENABLEDTRUE()
+        LoadLeave()
     End Sub
     ''' <summary>
     ''' Lists the holidays with the name in the current language; selecting a row shows it.
