@@ -1,0 +1,168 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmAttendanceAutomated
+    Inherits System.Windows.Forms.Form
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmAttendanceAutomated))
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.CmbBranchName = New System.Windows.Forms.ComboBox()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.CmbJobDepartment = New System.Windows.Forms.ComboBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.CmbEmpNo = New System.Windows.Forms.ComboBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.CmbEmpName = New System.Windows.Forms.ComboBox()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.DTFrom = New System.Windows.Forms.DateTimePicker()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.DTTo = New System.Windows.Forms.DateTimePicker()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.BtnSave = New System.Windows.Forms.Button()
+        Me.BtnExit = New System.Windows.Forms.Button()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Label3
+        '
+        resources.ApplyResources(Me.Label3, "Label3")
+        Me.Label3.Name = "Label3"
+        '
+        'CmbBranchName
+        '
+        resources.ApplyResources(Me.CmbBranchName, "CmbBranchName")
+        Me.CmbBranchName.Name = "CmbBranchName"
+        Me.CmbBranchName.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        '
+        'Label4
+        '
+        resources.ApplyResources(Me.Label4, "Label4")
+        Me.Label4.Name = "Label4"
+        '
+        'CmbJobDepartment
+        '
+        resources.ApplyResources(Me.CmbJobDepartment, "CmbJobDepartment")
+        Me.CmbJobDepartment.Name = "CmbJobDepartment"
+        Me.CmbJobDepartment.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        '
+        'Label1
+        '
+        resources.ApplyResources(Me.Label1, "Label1")
+        Me.Label1.Name = "Label1"
+        '
+        'CmbEmpNo
+        '
+        resources.ApplyResources(Me.CmbEmpNo, "CmbEmpNo")
+        Me.CmbEmpNo.Name = "CmbEmpNo"
+        Me.CmbEmpNo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        '
+        'Label2
+        '
+        resources.ApplyResources(Me.Label2, "Label2")
+        Me.Label2.Name = "Label2"
+        '
+        'CmbEmpName
+        '
+        resources.ApplyResources(Me.CmbEmpName, "CmbEmpName")
+        Me.CmbEmpName.Name = "CmbEmpName"
+        Me.CmbEmpName.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        '
+        'Label5
+        '
+        resources.ApplyResources(Me.Label5, "Label5")
+        Me.Label5.Name = "Label5"
+        '
+        'DTFrom
+        '
+        resources.ApplyResources(Me.DTFrom, "DTFrom")
+        Me.DTFrom.Name = "DTFrom"
+        Me.DTFrom.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTFrom.CustomFormat = "yyyy/MM/dd"
+        '
+        'Label6
+        '
+        resources.ApplyResources(Me.Label6, "Label6")
+        Me.Label6.Name = "Label6"
+        '
+        'DTTo
+        '
+        resources.ApplyResources(Me.DTTo, "DTTo")
+        Me.DTTo.Name = "DTTo"
+        Me.DTTo.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTTo.CustomFormat = "yyyy/MM/dd"
+        '
+        'DataGridView1
+        '
+        resources.ApplyResources(Me.DataGridView1, "DataGridView1")
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.AllowUserToDeleteRows = False
+        Me.DataGridView1.ReadOnly = True
+        Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        '
+        'BtnSave
+        '
+        resources.ApplyResources(Me.BtnSave, "BtnSave")
+        Me.BtnSave.Name = "BtnSave"
+        Me.BtnSave.UseVisualStyleBackColor = True
+        '
+        'BtnExit
+        '
+        resources.ApplyResources(Me.BtnExit, "BtnExit")
+        Me.BtnExit.Name = "BtnExit"
+        Me.BtnExit.UseVisualStyleBackColor = True
+        '
+        'FrmAttendanceAutomated
+        '
+        resources.ApplyResources(Me, "$this")
+        Me.Controls.Add(Me.BtnExit)
+        Me.Controls.Add(Me.BtnSave)
+        Me.Controls.Add(Me.DataGridView1)
+        Me.Controls.Add(Me.DTTo)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.DTFrom)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.CmbEmpName)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.CmbEmpNo)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.CmbJobDepartment)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.CmbBranchName)
+        Me.Controls.Add(Me.Label3)
+        Me.Name = "FrmAttendanceAutomated"
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents CmbBranchName As System.Windows.Forms.ComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents CmbJobDepartment As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents CmbEmpNo As System.Windows.Forms.ComboBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents CmbEmpName As System.Windows.Forms.ComboBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents DTFrom As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents DTTo As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents BtnSave As System.Windows.Forms.Button
+    Friend WithEvents BtnExit As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,104 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmAttendanceNotesBioSense
+    Inherits System.Windows.Forms.Form
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmAttendanceNotesBioSense))
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.TxtPath = New System.Windows.Forms.TextBox()
+        Me.BtnBrowse = New System.Windows.Forms.Button()
+        Me.LblFormat = New System.Windows.Forms.Label()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.BtnSave = New System.Windows.Forms.Button()
+        Me.BtnExit = New System.Windows.Forms.Button()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        resources.ApplyResources(Me.Label1, "Label1")
+        Me.Label1.Name = "Label1"
+        '
+        'TxtPath
+        '
+        resources.ApplyResources(Me.TxtPath, "TxtPath")
+        Me.TxtPath.Name = "TxtPath"
+        Me.TxtPath.ReadOnly = True
+        '
+        'BtnBrowse
+        '
+        resources.ApplyResources(Me.BtnBrowse, "BtnBrowse")
+        Me.BtnBrowse.Name = "BtnBrowse"
+        Me.BtnBrowse.UseVisualStyleBackColor = True
+        '
+        'LblFormat
+        '
+        resources.ApplyResources(Me.LblFormat, "LblFormat")
+        Me.LblFormat.Name = "LblFormat"
+        '
+        'DataGridView1
+        '
+        resources.ApplyResources(Me.DataGridView1, "DataGridView1")
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.AllowUserToDeleteRows = False
+        Me.DataGridView1.ReadOnly = True
+        Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        '
+        'OpenFileDialog1
+        '
+        Me.OpenFileDialog1.Filter = "Text files|*.txt;*.csv|All files|*.*"
+        '
+        'BtnSave
+        '
+        resources.ApplyResources(Me.BtnSave, "BtnSave")
+        Me.BtnSave.Name = "BtnSave"
+        Me.BtnSave.UseVisualStyleBackColor = True
+        '
+        'BtnExit
+        '
+        resources.ApplyResources(Me.BtnExit, "BtnExit")
+        Me.BtnExit.Name = "BtnExit"
+        Me.BtnExit.UseVisualStyleBackColor = True
+        '
+        'FrmAttendanceNotesBioSense
+        '
+        resources.ApplyResources(Me, "$this")
+        Me.Controls.Add(Me.BtnExit)
+        Me.Controls.Add(Me.BtnSave)
+        Me.Controls.Add(Me.DataGridView1)
+        Me.Controls.Add(Me.LblFormat)
+        Me.Controls.Add(Me.BtnBrowse)
+        Me.Controls.Add(Me.TxtPath)
+        Me.Controls.Add(Me.Label1)
+        Me.Name = "FrmAttendanceNotesBioSense"
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TxtPath As System.Windows.Forms.TextBox
+    Friend WithEvents BtnBrowse As System.Windows.Forms.Button
+    Friend WithEvents LblFormat As System.Windows.Forms.Label
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents BtnSave As System.Windows.Forms.Button
+    Friend WithEvents BtnExit As System.Windows.Forms.Button
+End Class
