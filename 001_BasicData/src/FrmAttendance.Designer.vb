@@ -44,6 +44,14 @@ Partial Class FrmAttendance
         Me.BtnDelete = New System.Windows.Forms.Button()
         Me.BtnUndo = New System.Windows.Forms.Button()
         Me.BtnExit = New System.Windows.Forms.Button()
+        Me.ID = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DayName = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DayID = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.PeriodNo = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.FromTime = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ToTime = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.MuLeat = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.AveAbsen = New System.Windows.Forms.DataGridViewTextBoxColumn()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -151,12 +159,15 @@ Partial Class FrmAttendance
         '
         'DataGridView1
         '
+        Me.DataGridView1.AutoGenerateColumns = False
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ID, Me.DayName, Me.DayID, Me.PeriodNo, Me.FromTime, Me.ToTime, Me.MuLeat, Me.AveAbsen})
         resources.ApplyResources(Me.DataGridView1, "DataGridView1")
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AllowUserToDeleteRows = False
         Me.DataGridView1.ReadOnly = True
         Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         '
         'BtnNew
         '
@@ -193,6 +204,56 @@ Partial Class FrmAttendance
         resources.ApplyResources(Me.BtnExit, "BtnExit")
         Me.BtnExit.Name = "BtnExit"
         Me.BtnExit.UseVisualStyleBackColor = True
+        '
+        'ID
+        '
+        Me.ID.DataPropertyName = "ID"
+        resources.ApplyResources(Me.ID, "ID")
+        Me.ID.Name = "ID"
+        Me.ID.Visible = False
+        '
+        'DayName
+        '
+        Me.DayName.DataPropertyName = "DayName"
+        resources.ApplyResources(Me.DayName, "DayName")
+        Me.DayName.Name = "DayName"
+        '
+        'DayID
+        '
+        Me.DayID.DataPropertyName = "DayID"
+        resources.ApplyResources(Me.DayID, "DayID")
+        Me.DayID.Name = "DayID"
+        Me.DayID.Visible = False
+        '
+        'PeriodNo
+        '
+        Me.PeriodNo.DataPropertyName = "PeriodNo"
+        resources.ApplyResources(Me.PeriodNo, "PeriodNo")
+        Me.PeriodNo.Name = "PeriodNo"
+        '
+        'FromTime
+        '
+        Me.FromTime.DataPropertyName = "FromTime"
+        resources.ApplyResources(Me.FromTime, "FromTime")
+        Me.FromTime.Name = "FromTime"
+        '
+        'ToTime
+        '
+        Me.ToTime.DataPropertyName = "ToTime"
+        resources.ApplyResources(Me.ToTime, "ToTime")
+        Me.ToTime.Name = "ToTime"
+        '
+        'MuLeat
+        '
+        Me.MuLeat.DataPropertyName = "MuLeat"
+        resources.ApplyResources(Me.MuLeat, "MuLeat")
+        Me.MuLeat.Name = "MuLeat"
+        '
+        'AveAbsen
+        '
+        Me.AveAbsen.DataPropertyName = "AveAbsen"
+        resources.ApplyResources(Me.AveAbsen, "AveAbsen")
+        Me.AveAbsen.Name = "AveAbsen"
         '
         'FrmAttendance
         '
@@ -253,4 +314,12 @@ Partial Class FrmAttendance
     Friend WithEvents BtnDelete As System.Windows.Forms.Button
     Friend WithEvents BtnUndo As System.Windows.Forms.Button
     Friend WithEvents BtnExit As System.Windows.Forms.Button
+    Friend WithEvents ID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DayName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DayID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PeriodNo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FromTime As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ToTime As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MuLeat As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AveAbsen As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class

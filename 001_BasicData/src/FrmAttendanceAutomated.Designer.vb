@@ -34,6 +34,16 @@ Partial Class FrmAttendanceAutomated
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.BtnSave = New System.Windows.Forms.Button()
         Me.BtnExit = New System.Windows.Forms.Button()
+        Me.EmployeeCode = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.EmployeeNameA = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DateInsert = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Status = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.In1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Ou1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.In2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Ou2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Late = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.OverTime = New System.Windows.Forms.DataGridViewTextBoxColumn()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -107,12 +117,15 @@ Partial Class FrmAttendanceAutomated
         '
         'DataGridView1
         '
+        Me.DataGridView1.AutoGenerateColumns = False
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.EmployeeCode, Me.EmployeeNameA, Me.DateInsert, Me.Status, Me.In1, Me.Ou1, Me.In2, Me.Ou2, Me.Late, Me.OverTime})
         resources.ApplyResources(Me.DataGridView1, "DataGridView1")
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AllowUserToDeleteRows = False
         Me.DataGridView1.ReadOnly = True
         Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         '
         'BtnSave
         '
@@ -125,6 +138,66 @@ Partial Class FrmAttendanceAutomated
         resources.ApplyResources(Me.BtnExit, "BtnExit")
         Me.BtnExit.Name = "BtnExit"
         Me.BtnExit.UseVisualStyleBackColor = True
+        '
+        'EmployeeCode
+        '
+        Me.EmployeeCode.DataPropertyName = "EmployeeCode"
+        resources.ApplyResources(Me.EmployeeCode, "EmployeeCode")
+        Me.EmployeeCode.Name = "EmployeeCode"
+        '
+        'EmployeeNameA
+        '
+        Me.EmployeeNameA.DataPropertyName = "EmployeeNameA"
+        resources.ApplyResources(Me.EmployeeNameA, "EmployeeNameA")
+        Me.EmployeeNameA.Name = "EmployeeNameA"
+        '
+        'DateInsert
+        '
+        Me.DateInsert.DataPropertyName = "DateInsert"
+        resources.ApplyResources(Me.DateInsert, "DateInsert")
+        Me.DateInsert.Name = "DateInsert"
+        '
+        'Status
+        '
+        Me.Status.DataPropertyName = "Status"
+        resources.ApplyResources(Me.Status, "Status")
+        Me.Status.Name = "Status"
+        '
+        'In1
+        '
+        Me.In1.DataPropertyName = "In1"
+        resources.ApplyResources(Me.In1, "In1")
+        Me.In1.Name = "In1"
+        '
+        'Ou1
+        '
+        Me.Ou1.DataPropertyName = "Ou1"
+        resources.ApplyResources(Me.Ou1, "Ou1")
+        Me.Ou1.Name = "Ou1"
+        '
+        'In2
+        '
+        Me.In2.DataPropertyName = "In2"
+        resources.ApplyResources(Me.In2, "In2")
+        Me.In2.Name = "In2"
+        '
+        'Ou2
+        '
+        Me.Ou2.DataPropertyName = "Ou2"
+        resources.ApplyResources(Me.Ou2, "Ou2")
+        Me.Ou2.Name = "Ou2"
+        '
+        'Late
+        '
+        Me.Late.DataPropertyName = "Late"
+        resources.ApplyResources(Me.Late, "Late")
+        Me.Late.Name = "Late"
+        '
+        'OverTime
+        '
+        Me.OverTime.DataPropertyName = "OverTime"
+        resources.ApplyResources(Me.OverTime, "OverTime")
+        Me.OverTime.Name = "OverTime"
         '
         'FrmAttendanceAutomated
         '
@@ -165,4 +238,14 @@ Partial Class FrmAttendanceAutomated
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents BtnSave As System.Windows.Forms.Button
     Friend WithEvents BtnExit As System.Windows.Forms.Button
+    Friend WithEvents EmployeeCode As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents EmployeeNameA As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DateInsert As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Status As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents In1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Ou1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents In2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Ou2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Late As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents OverTime As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class

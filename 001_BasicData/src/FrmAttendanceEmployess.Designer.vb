@@ -44,6 +44,15 @@ Partial Class FrmAttendanceEmployess
         Me.BtnDelete = New System.Windows.Forms.Button()
         Me.BtnUndo = New System.Windows.Forms.Button()
         Me.BtnExit = New System.Windows.Forms.Button()
+        Me.DateInsert = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.PeriodNo = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TypePeriod = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TimeInsert = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.FromTime = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ToTime = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Hourse = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.AveLeat = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TypeAtten = New System.Windows.Forms.DataGridViewTextBoxColumn()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
@@ -173,12 +182,15 @@ Partial Class FrmAttendanceEmployess
         '
         'DataGridView1
         '
+        Me.DataGridView1.AutoGenerateColumns = False
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DateInsert, Me.PeriodNo, Me.TypePeriod, Me.TimeInsert, Me.FromTime, Me.ToTime, Me.Hourse, Me.AveLeat, Me.TypeAtten})
         resources.ApplyResources(Me.DataGridView1, "DataGridView1")
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AllowUserToDeleteRows = False
         Me.DataGridView1.ReadOnly = True
         Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         '
         'BtnNew
         '
@@ -209,6 +221,60 @@ Partial Class FrmAttendanceEmployess
         resources.ApplyResources(Me.BtnExit, "BtnExit")
         Me.BtnExit.Name = "BtnExit"
         Me.BtnExit.UseVisualStyleBackColor = True
+        '
+        'DateInsert
+        '
+        Me.DateInsert.DataPropertyName = "DateInsert"
+        resources.ApplyResources(Me.DateInsert, "DateInsert")
+        Me.DateInsert.Name = "DateInsert"
+        '
+        'PeriodNo
+        '
+        Me.PeriodNo.DataPropertyName = "PeriodNo"
+        resources.ApplyResources(Me.PeriodNo, "PeriodNo")
+        Me.PeriodNo.Name = "PeriodNo"
+        '
+        'TypePeriod
+        '
+        Me.TypePeriod.DataPropertyName = "TypePeriod"
+        resources.ApplyResources(Me.TypePeriod, "TypePeriod")
+        Me.TypePeriod.Name = "TypePeriod"
+        '
+        'TimeInsert
+        '
+        Me.TimeInsert.DataPropertyName = "TimeInsert"
+        resources.ApplyResources(Me.TimeInsert, "TimeInsert")
+        Me.TimeInsert.Name = "TimeInsert"
+        '
+        'FromTime
+        '
+        Me.FromTime.DataPropertyName = "FromTime"
+        resources.ApplyResources(Me.FromTime, "FromTime")
+        Me.FromTime.Name = "FromTime"
+        '
+        'ToTime
+        '
+        Me.ToTime.DataPropertyName = "ToTime"
+        resources.ApplyResources(Me.ToTime, "ToTime")
+        Me.ToTime.Name = "ToTime"
+        '
+        'Hourse
+        '
+        Me.Hourse.DataPropertyName = "Hourse"
+        resources.ApplyResources(Me.Hourse, "Hourse")
+        Me.Hourse.Name = "Hourse"
+        '
+        'AveLeat
+        '
+        Me.AveLeat.DataPropertyName = "AveLeat"
+        resources.ApplyResources(Me.AveLeat, "AveLeat")
+        Me.AveLeat.Name = "AveLeat"
+        '
+        'TypeAtten
+        '
+        Me.TypeAtten.DataPropertyName = "TypeAtten"
+        resources.ApplyResources(Me.TypeAtten, "TypeAtten")
+        Me.TypeAtten.Name = "TypeAtten"
         '
         'FrmAttendanceEmployess
         '
@@ -263,4 +329,13 @@ Partial Class FrmAttendanceEmployess
     Friend WithEvents BtnDelete As System.Windows.Forms.Button
     Friend WithEvents BtnUndo As System.Windows.Forms.Button
     Friend WithEvents BtnExit As System.Windows.Forms.Button
+    Friend WithEvents DateInsert As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PeriodNo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TypePeriod As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TimeInsert As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FromTime As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ToTime As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Hourse As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AveLeat As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TypeAtten As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class

@@ -35,6 +35,16 @@ Partial Class FrmReportSumAttendanceOnly
         Me.BtnDetails = New System.Windows.Forms.Button()
         Me.BtnPrint = New System.Windows.Forms.Button()
         Me.BtnExit = New System.Windows.Forms.Button()
+        Me.EmployeeCode = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.EmployeeNameA = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DateInsert = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Status = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.In1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Ou1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.In2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Ou2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Late = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.OverTime = New System.Windows.Forms.DataGridViewTextBoxColumn()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -108,12 +118,15 @@ Partial Class FrmReportSumAttendanceOnly
         '
         'DataGridView2
         '
+        Me.DataGridView2.AutoGenerateColumns = False
+        Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.EmployeeCode, Me.EmployeeNameA, Me.DateInsert, Me.Status, Me.In1, Me.Ou1, Me.In2, Me.Ou2, Me.Late, Me.OverTime})
         resources.ApplyResources(Me.DataGridView2, "DataGridView2")
         Me.DataGridView2.Name = "DataGridView2"
         Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.AllowUserToDeleteRows = False
         Me.DataGridView2.ReadOnly = True
         Me.DataGridView2.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DataGridView2.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         '
         'BtnDetails
         '
@@ -132,6 +145,66 @@ Partial Class FrmReportSumAttendanceOnly
         resources.ApplyResources(Me.BtnExit, "BtnExit")
         Me.BtnExit.Name = "BtnExit"
         Me.BtnExit.UseVisualStyleBackColor = True
+        '
+        'EmployeeCode
+        '
+        Me.EmployeeCode.DataPropertyName = "EmployeeCode"
+        resources.ApplyResources(Me.EmployeeCode, "EmployeeCode")
+        Me.EmployeeCode.Name = "EmployeeCode"
+        '
+        'EmployeeNameA
+        '
+        Me.EmployeeNameA.DataPropertyName = "EmployeeNameA"
+        resources.ApplyResources(Me.EmployeeNameA, "EmployeeNameA")
+        Me.EmployeeNameA.Name = "EmployeeNameA"
+        '
+        'DateInsert
+        '
+        Me.DateInsert.DataPropertyName = "DateInsert"
+        resources.ApplyResources(Me.DateInsert, "DateInsert")
+        Me.DateInsert.Name = "DateInsert"
+        '
+        'Status
+        '
+        Me.Status.DataPropertyName = "Status"
+        resources.ApplyResources(Me.Status, "Status")
+        Me.Status.Name = "Status"
+        '
+        'In1
+        '
+        Me.In1.DataPropertyName = "In1"
+        resources.ApplyResources(Me.In1, "In1")
+        Me.In1.Name = "In1"
+        '
+        'Ou1
+        '
+        Me.Ou1.DataPropertyName = "Ou1"
+        resources.ApplyResources(Me.Ou1, "Ou1")
+        Me.Ou1.Name = "Ou1"
+        '
+        'In2
+        '
+        Me.In2.DataPropertyName = "In2"
+        resources.ApplyResources(Me.In2, "In2")
+        Me.In2.Name = "In2"
+        '
+        'Ou2
+        '
+        Me.Ou2.DataPropertyName = "Ou2"
+        resources.ApplyResources(Me.Ou2, "Ou2")
+        Me.Ou2.Name = "Ou2"
+        '
+        'Late
+        '
+        Me.Late.DataPropertyName = "Late"
+        resources.ApplyResources(Me.Late, "Late")
+        Me.Late.Name = "Late"
+        '
+        'OverTime
+        '
+        Me.OverTime.DataPropertyName = "OverTime"
+        resources.ApplyResources(Me.OverTime, "OverTime")
+        Me.OverTime.Name = "OverTime"
         '
         'FrmReportSumAttendanceOnly
         '
@@ -174,4 +247,14 @@ Partial Class FrmReportSumAttendanceOnly
     Friend WithEvents BtnDetails As System.Windows.Forms.Button
     Friend WithEvents BtnPrint As System.Windows.Forms.Button
     Friend WithEvents BtnExit As System.Windows.Forms.Button
+    Friend WithEvents EmployeeCode As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents EmployeeNameA As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DateInsert As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Status As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents In1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Ou1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents In2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Ou2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Late As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents OverTime As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class

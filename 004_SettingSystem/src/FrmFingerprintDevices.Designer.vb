@@ -27,6 +27,10 @@ Partial Class FrmFingerprintDevices
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.BtnSave = New System.Windows.Forms.Button()
         Me.BtnExit = New System.Windows.Forms.Button()
+        Me.EmployeeCode = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DateInsert = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TimeInsert = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Type = New System.Windows.Forms.DataGridViewTextBoxColumn()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -54,12 +58,15 @@ Partial Class FrmFingerprintDevices
         '
         'DataGridView1
         '
+        Me.DataGridView1.AutoGenerateColumns = False
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.EmployeeCode, Me.DateInsert, Me.TimeInsert, Me.Type})
         resources.ApplyResources(Me.DataGridView1, "DataGridView1")
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AllowUserToDeleteRows = False
         Me.DataGridView1.ReadOnly = True
         Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         '
         'OpenFileDialog1
         '
@@ -76,6 +83,30 @@ Partial Class FrmFingerprintDevices
         resources.ApplyResources(Me.BtnExit, "BtnExit")
         Me.BtnExit.Name = "BtnExit"
         Me.BtnExit.UseVisualStyleBackColor = True
+        '
+        'EmployeeCode
+        '
+        Me.EmployeeCode.DataPropertyName = "EmployeeCode"
+        resources.ApplyResources(Me.EmployeeCode, "EmployeeCode")
+        Me.EmployeeCode.Name = "EmployeeCode"
+        '
+        'DateInsert
+        '
+        Me.DateInsert.DataPropertyName = "DateInsert"
+        resources.ApplyResources(Me.DateInsert, "DateInsert")
+        Me.DateInsert.Name = "DateInsert"
+        '
+        'TimeInsert
+        '
+        Me.TimeInsert.DataPropertyName = "TimeInsert"
+        resources.ApplyResources(Me.TimeInsert, "TimeInsert")
+        Me.TimeInsert.Name = "TimeInsert"
+        '
+        'Type
+        '
+        Me.Type.DataPropertyName = "Type"
+        resources.ApplyResources(Me.Type, "Type")
+        Me.Type.Name = "Type"
         '
         'FrmFingerprintDevices
         '
@@ -101,4 +132,8 @@ Partial Class FrmFingerprintDevices
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents BtnSave As System.Windows.Forms.Button
     Friend WithEvents BtnExit As System.Windows.Forms.Button
+    Friend WithEvents EmployeeCode As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DateInsert As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TimeInsert As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Type As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class
