@@ -308,6 +308,8 @@ Public Class PayrollTests
     Public Sub OpenLeaveBalanceNeedsAnEmployee()
         Seed("2026/11")
         Dim Count = CInt(TestDb.Scalar("SELECT COUNT(*) FROM OpenBalanceLeave"))
+        ' The screen starts on the employee another screen left in EmployeeCodeR: here none.
+        GetType(ClsBasicData).Assembly.GetType("BasicData.ModBaiscData").GetField("EmployeeCodeR").SetValue(Nothing, "")
         Using d As New Dialogs(), f As New FrmReportLeaveOpen
             f.Show() : Dialogs.Pump()
             Click(f, "BtnNew")
