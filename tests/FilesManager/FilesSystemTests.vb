@@ -218,4 +218,25 @@ Public Class FilesSystemTests
         End Using
         Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM UsersData WHERE UserID=@p0", TestDb.UserID)))
     End Sub
+    <Fact>
+    Public Sub MaintenanceRunsTheUpdateScriptBesideTheProgramBatchByBatch()
+        TestDb.Use()
+        Dim Script = IO.Path.Combine(Application.StartupPath, "ScriptBraterixAccountingUpdate.sql")
+        IO.File.WriteAllText(Script, "CREATE TABLE dbo.I19Maintenance (ID int NOT NULL)" & vbLf & "GO" & vbLf & "INSERT INTO dbo.I19Maintenance VALUES (7)" & vbLf & "go" & vbLf)
+        Try
+            Using d As New Dialogs(), f As New FrmProgressBackup With {.TR = "M"}
+                f.Show() : Dialogs.Pump()
+                Assert.Equal(Cls.GetMsg("MaintenanceDone"), Ctl(Of Label)(f, "LblStatus").Text)
+                Assert.Equal(2, Ctl(Of ProgressBar)(f, "ProgressBar1").Value)
+            End Using
+            Assert.Equal(7, CInt(TestDb.Scalar("SELECT ID FROM I19Maintenance")))
+        Finally
+            IO.File.Delete(Script)
+            TestDb.Scalar("DROP TABLE I19Maintenance")
+        End Try
+        Using d As New Dialogs(), f As New FrmProgressBackup With {.TR = "M"}
+            f.Show() : Dialogs.Pump()
+            Assert.Equal(Cls.GetMsg("NoUpdateScript"), Ctl(Of Label)(f, "LblStatus").Text)
+        End Using
+    End Sub
 End Class
