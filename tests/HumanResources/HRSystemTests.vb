@@ -73,4 +73,50 @@ Public Class HRSystemTests
             TestDb.Scalar("UPDATE CompanyInformation SET CINameArb=@p0, CINameEng='Company Name', CIImage=NULL", Old)
         End Try
     End Sub
+    ''' <summary>The unread count the main window's TsMsg shows (MainMDI.SelectMsg).</summary>
+    Private Function Unread() As Integer
+        Return CInt(TestDb.Scalar("Select count(*) as C from TasksMessages where UserID = @p0 And ReadTask='False'", TestDb.UserID))
+    End Function
+
+    <Fact>
+    Public Sub ATaskSentToAUserIsListedAndMarkingItReadLowersTheUnreadCount()
+        UseHR()
+        Dim Before = Unread()
+        Dim Text = "Task " & Guid.NewGuid.ToString("N")
+        Using d As New Dialogs(DialogResult.Yes), f As New FrmTask
+            f.Show() : Dialogs.Pump()
+            Ctl(Of ComboBox)(f, "CmbUser").SelectedValue = CInt(TestDb.UserID)
+            Ctl(Of TextBox)(f, "TxtTaskText").Text = Text
+            Click(f, "BtnSave")
+            Assert.Equal(Before + 1, Unread())
+            Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM TasksMessages WHERE TaskText LIKE @p0 AND FromUserID=@p1 AND TaskDate=@p2", Text, TestDb.UserID, Now.ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture))))
+            Dim Grid = Ctl(Of DataGridView)(f, "DGVTasks")
+            Assert.Equal(Text, Grid.Rows(0).Cells("ColText").Value.ToString)
+            Assert.Equal("admin", Grid.Rows(0).Cells("ColFrom").Value.ToString)
+            Grid.CurrentCell = Grid.Rows(0).Cells(0)
+            Click(f, "BtnRead")
+            Assert.Equal(Before, Unread())
+            Assert.True(CBool(Grid.Rows(0).Cells("ColRead").Value))
+            Grid.CurrentCell = Grid.Rows(0).Cells(0)
+            Click(f, "BtnDelete")
+            Assert.Equal(0, CInt(TestDb.Scalar("SELECT count(*) FROM TasksMessages WHERE TaskText LIKE @p0", Text)))
+            Assert.Equal({Cls.GetMsg("DeleteN")}, d.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ATaskWithoutARecipientOrTextIsNotSent()
+        UseHR()
+        Dim Count = CInt(TestDb.Scalar("SELECT count(*) FROM TasksMessages"))
+        Using d As New Dialogs(), f As New FrmTask
+            f.Show() : Dialogs.Pump()
+            Ctl(Of TextBox)(f, "TxtTaskText").Text = "No one"
+            Click(f, "BtnSave")
+            Ctl(Of ComboBox)(f, "CmbUser").SelectedValue = CInt(TestDb.UserID)
+            Ctl(Of TextBox)(f, "TxtTaskText").Text = " "
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("SelectNameN"), Cls.GetMsg("TaskTextN")}, d.Messages)
+        End Using
+        Assert.Equal(Count, CInt(TestDb.Scalar("SELECT count(*) FROM TasksMessages")))
+    End Sub
 End Class
