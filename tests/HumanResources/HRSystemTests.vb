@@ -119,4 +119,12 @@ Public Class HRSystemTests
         End Using
         Assert.Equal(Count, CInt(TestDb.Scalar("SELECT count(*) FROM TasksMessages")))
     End Sub
+    <Fact>
+    Public Sub AboutShowsTheProgramsNameVersionAndCompany()
+        Using f As New FrmAboutBox
+            f.Show() : Dialogs.Pump()
+            Assert.Equal("About Human Resources", f.Text)
+            Assert.Equal({"Human Resources", "1.0.0.0", "Braterix"}, {Ctl(Of Label)(f, "LabelProductName").Text, Ctl(Of Label)(f, "LabelVersion").Text, Ctl(Of Label)(f, "LabelCompanyName").Text})
+        End Using
+    End Sub
 End Class
