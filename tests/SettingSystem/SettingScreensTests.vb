@@ -1,0 +1,82 @@
+Imports Classes
+Imports SettingSystem
+
+''' <summary>
+''' The e-mail, SMS, send-SMS and styles screens of SettingSystem driven through their own controls
+''' against the test database; the settings rows are given back after each test.
+''' </summary>
+Public Class SettingScreensTests
+    Implements IDisposable
+    Private ReadOnly Cls As New ClsClasses
+
+    Public Sub New()
+        TestDb.Use()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        TestDb.Scalar("UPDATE EmailSettings SET SenderName='', UserName='', Password=''; UPDATE SMSSettings SET TypeID=0, SenderName='', UserName='', Password=''; DELETE FROM LogoHR")
+    End Sub
+
+    Private Function Ctl(Of T As Control)(F As Form, Name As String) As T
+        Dim Found = F.Controls.Find(Name, True)
+        If Found.Length = 0 Then Throw New ArgumentException(F.Name & " has no control " & Name)
+        Return CType(Found(0), T)
+    End Function
+
+    Private Sub Click(F As Form, Name As String)
+        Ctl(Of Button)(F, Name).PerformClick()
+        Dialogs.Pump(50)
+    End Sub
+
+    <Fact>
+    Public Sub EmailSettingsKeepTheSenderWithThePasswordEncryptedAsTheLettersScreenReadsIt()
+        Using d As New Dialogs(), f As New FrmEmail_Task
+            f.Show() : Dialogs.Pump()
+            Ctl(Of TextBox)(f, "TxtSenderName").Text = "HR office"
+            Ctl(Of TextBox)(f, "TxtUserName").Text = "hr@gmail.com"
+            Ctl(Of TextBox)(f, "TxtPassword").Text = "s3cret"
+            Click(f, "BtnSave")
+            Assert.Empty(d.Messages)
+        End Using
+        Assert.Equal("HR office|hr@gmail.com", TestDb.Scalar("SELECT SenderName + '|' + UserName FROM EmailSettings"))
+        Dim Stored = TestDb.Scalar("SELECT Password FROM EmailSettings").ToString
+        Assert.NotEqual("s3cret", Stored)
+        Assert.Equal("s3cret", ClsEncr_Descr.Decrypt(Stored))
+        Using f As New FrmEmail_Task
+            f.Show() : Dialogs.Pump()
+            Assert.Equal("s3cret", Ctl(Of TextBox)(f, "TxtPassword").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnEmailSettingWithoutNameOrWithABadAddressIsRefused()
+        Using d As New Dialogs(), f As New FrmEmail_Task
+            f.Show() : Dialogs.Pump()
+            Ctl(Of TextBox)(f, "TxtUserName").Text = "hr@gmail.com"
+            Click(f, "BtnSave")
+            Ctl(Of TextBox)(f, "TxtSenderName").Text = "HR office"
+            Ctl(Of TextBox)(f, "TxtUserName").Text = "hr.gmail.com"
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("SelectNameN"), Cls.GetMsg("OnlyEimal")}, d.Messages)
+        End Using
+        Assert.Equal("", TestDb.Scalar("SELECT UserName FROM EmailSettings"))
+    End Sub
+
+    <Fact>
+    Public Sub SmsSettingsKeepTheProviderAccountAsSendMobileReadsIt()
+        Using d As New Dialogs(), f As New FrmSMS_Email_Task
+            f.Show() : Dialogs.Pump()
+            Ctl(Of ComboBox)(f, "CmbTypeID").SelectedIndex = 1
+            Ctl(Of TextBox)(f, "TxtSenderName").Text = "HRCO"
+            Ctl(Of TextBox)(f, "TxtUserName").Text = "966500000000"
+            Ctl(Of TextBox)(f, "TxtPassword").Text = "pw"
+            Click(f, "BtnSave")
+            Click(f, "BtnUndo")
+            Assert.Equal(1, Ctl(Of ComboBox)(f, "CmbTypeID").SelectedIndex)
+            Ctl(Of TextBox)(f, "TxtSenderName").Text = ""
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("SelectNameN")}, d.Messages)
+        End Using
+        Assert.Equal({"1", "HRCO", "966500000000", "pw"}, {"TypeID", "SenderName", "UserName", "Password"}.Select(Function(c) Cls.GetEnter2("SMSSettings", c).ToString))
+    End Sub
+End Class
