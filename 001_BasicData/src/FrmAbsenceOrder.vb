@@ -86,6 +86,7 @@ Public Class FrmAbsenceOrder
     Private Sub FrmAbsenceOrder_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Caption = Me.Text
         PermissionString = Clsmain.GetEnter6("UserDataPermissionHR", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
+        TxtDays.ReadOnly = True
         FillComboBoxes()
         CmbEmpNo.Text = EmployeeCodeR
         CmbEmpNo_SelectedIndexChanged(sender, e)
@@ -245,7 +246,6 @@ Public Class FrmAbsenceOrder
         DTEnd.Text = Format(Now, "yyyy/MM/dd")
         DTStart.Text = Format(Now, "yyyy/MM/dd")
         DTEnd.Text = Format(Now, "yyyy/MM/dd")
-        TxtDays.ReadOnly = True
         Me.Text = Caption
     End Sub
     Private Sub BtnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEdit.Click

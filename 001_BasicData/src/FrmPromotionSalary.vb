@@ -85,6 +85,7 @@ Public Class FrmPromotionSalary
     Private Sub FrmPromotionSalary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Caption = Me.Text
         PermissionString = Clsmain.GetEnter6("UserDataPermissionHR", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
+        TxtNet.ReadOnly = True
         FillComboBoxes()
         CmbEmpNo.Text = EmployeeCodeR
         CmbEmpNo_SelectedIndexChanged(sender, e)
@@ -220,7 +221,6 @@ Public Class FrmPromotionSalary
         BtnEnableFalse()
         TxtOrderNo.Text = Clsmain.MaxRecordC2("PromotionSalary", "OrderNo")
         DtOrder.Text = Format(Now, "yyyy/MM/dd")
-        TxtNet.ReadOnly = True
         Me.Text = Caption
     End Sub
     Private Sub BtnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEdit.Click

@@ -278,15 +278,17 @@ Public Class OrdersTests
     <Fact>
     Public Sub EndOfServiceTakesTheEmployeeOffTheWorkingLists()
         Emp("1610")
-        Using d As New Dialogs(DialogResult.Yes), f As New FrmExitData
+        Using d As New Dialogs(DialogResult.No, DialogResult.Yes), f As New FrmExitData
             f.Show() : Dialogs.Pump()
-            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedIndex = -1
+            Ctl(Of ComboBox)(f, "CmbEmpNo").Text = "1610"
+            ' No status chosen, then the question answered No: nothing changes.
+            Click(f, "BtnSave")
             Ctl(Of ComboBox)(f, "CmbStatus").SelectedValue = "3"
             Click(f, "BtnSave")
-            Assert.Equal({Cls.GetMsg("EmpNo")}, d.Messages)
-            Ctl(Of ComboBox)(f, "CmbEmpNo").Text = "1610"
+            Assert.Equal({Cls.GetMsg("ConN")}, d.Messages)
+            Assert.Equal(1, CInt(TestDb.Scalar("SELECT Status FROM EmployeesDetails WHERE EmployeeCode='1610'")))
             Click(f, "BtnSave")
-            Assert.Equal({Cls.GetMsg("EmpNo"), Cls.GetMsg("ConN")}, d.Messages)
+            Assert.Equal({Cls.GetMsg("ConN"), Cls.GetMsg("ConN")}, d.Messages)
             Assert.DoesNotContain("1610", Ctl(Of ComboBox)(f, "CmbEmpNo").Items.Cast(Of DataRowView).Select(Function(r) r("EmployeeCode").ToString))
         End Using
         Assert.Equal(3, CInt(TestDb.Scalar("SELECT Status FROM EmployeesDetails WHERE EmployeeCode='1610'")))
