@@ -244,8 +244,6 @@ Public Class FrmAbsenceOrder
         BtnEnableFalse()
         DTStart.Text = Format(Now, "yyyy/MM/dd")
         DTEnd.Text = Format(Now, "yyyy/MM/dd")
-        DTStart.Text = Format(Now, "yyyy/MM/dd")
-        DTEnd.Text = Format(Now, "yyyy/MM/dd")
         Me.Text = Caption
     End Sub
     Private Sub BtnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEdit.Click

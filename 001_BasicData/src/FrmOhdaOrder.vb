@@ -254,7 +254,6 @@ Public Class FrmOhdaOrder
         TxtOrderNo.Text = Clsmain.MaxRecordC2("OhdaOrder", "OhdaOrderNo")
         DtOrder.Text = Format(Now, "yyyy/MM/dd")
         DTReDate.Text = Format(Now, "yyyy/MM/dd")
-        DTReDate.Text = Format(Now, "yyyy/MM/dd")
         Me.Text = Caption
     End Sub
     Private Sub BtnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEdit.Click

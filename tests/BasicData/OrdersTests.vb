@@ -56,8 +56,11 @@ Public Class OrdersTests
             Ctl(Of ComboBox)(f, "CmTypeLeave").SelectedValue = "160"
             Ctl(Of TextBox)(f, "TxtAmount").Text = "500"
             Ctl(Of DateTimePicker)(f, "DTADDMonth").Text = "2025/03"
+            Ctl(Of DateTimePicker)(f, "DtOrder").Text = "2025/03/05"
             Click(f, "BtnSave")
             Assert.Empty(d.Messages)
+            ' The posting screen lists it as a bonus (106) not yet posted.
+            Assert.Equal(No, TestDb.Scalar("EXEC dbo.PostDocmentHR @p0, @p0, 1, 1, 106, 0", "2025/03/05"))
             Assert.Equal("2025/03/31", TestDb.Scalar("SELECT AddBounsDate FROM ViewBouns WHERE BonusOrderNo=@p0 AND EmployeeCode='1601' AND BonusAmount=500 AND BonusTypeID=160", No))
 
             Click(f, "BtnEdit")
