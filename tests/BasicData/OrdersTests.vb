@@ -56,8 +56,11 @@ Public Class OrdersTests
             Ctl(Of ComboBox)(f, "CmTypeLeave").SelectedValue = "160"
             Ctl(Of TextBox)(f, "TxtAmount").Text = "500"
             Ctl(Of DateTimePicker)(f, "DTADDMonth").Text = "2025/03"
+            Ctl(Of DateTimePicker)(f, "DtOrder").Text = "2025/03/05"
             Click(f, "BtnSave")
             Assert.Empty(d.Messages)
+            ' The posting screen lists it as a bonus (106) not yet posted.
+            Assert.Equal(No, TestDb.Scalar("EXEC dbo.PostDocmentHR @p0, @p0, 1, 1, 106, 0", "2025/03/05"))
             Assert.Equal("2025/03/31", TestDb.Scalar("SELECT AddBounsDate FROM ViewBouns WHERE BonusOrderNo=@p0 AND EmployeeCode='1601' AND BonusAmount=500 AND BonusTypeID=160", No))
 
             Click(f, "BtnEdit")
@@ -278,15 +281,17 @@ Public Class OrdersTests
     <Fact>
     Public Sub EndOfServiceTakesTheEmployeeOffTheWorkingLists()
         Emp("1610")
-        Using d As New Dialogs(DialogResult.Yes), f As New FrmExitData
+        Using d As New Dialogs(DialogResult.No, DialogResult.Yes), f As New FrmExitData
             f.Show() : Dialogs.Pump()
-            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedIndex = -1
+            Ctl(Of ComboBox)(f, "CmbEmpNo").Text = "1610"
+            ' No status chosen, then the question answered No: nothing changes.
+            Click(f, "BtnSave")
             Ctl(Of ComboBox)(f, "CmbStatus").SelectedValue = "3"
             Click(f, "BtnSave")
-            Assert.Equal({Cls.GetMsg("EmpNo")}, d.Messages)
-            Ctl(Of ComboBox)(f, "CmbEmpNo").Text = "1610"
+            Assert.Equal({Cls.GetMsg("ConN")}, d.Messages)
+            Assert.Equal(1, CInt(TestDb.Scalar("SELECT Status FROM EmployeesDetails WHERE EmployeeCode='1610'")))
             Click(f, "BtnSave")
-            Assert.Equal({Cls.GetMsg("EmpNo"), Cls.GetMsg("ConN")}, d.Messages)
+            Assert.Equal({Cls.GetMsg("ConN"), Cls.GetMsg("ConN")}, d.Messages)
             Assert.DoesNotContain("1610", Ctl(Of ComboBox)(f, "CmbEmpNo").Items.Cast(Of DataRowView).Select(Function(r) r("EmployeeCode").ToString))
         End Using
         Assert.Equal(3, CInt(TestDb.Scalar("SELECT Status FROM EmployeesDetails WHERE EmployeeCode='1610'")))
