@@ -79,4 +79,40 @@ Public Class SettingScreensTests
         End Using
         Assert.Equal({"1", "HRCO", "966500000000", "pw"}, {"TypeID", "SenderName", "UserName", "Password"}.Select(Function(c) Cls.GetEnter2("SMSSettings", c).ToString))
     End Sub
+    ''' <summary>A new active employee of branch 1 with this mobile; the send screen opened and searched for him.</summary>
+    Private Function SmsScreen(d As Dialogs, Mobile As String) As FrmSendSMS
+        Dim Code = (900000 + New Random().Next(99999)).ToString
+        TestDb.Scalar("INSERT INTO EmployeesDetails (EmployeeCode, EmployeeNameA, EmployeeNameE, BranchID, Mobile) VALUES (@p0, @p1, @p1, 1, @p2)", Code, "SMS " & Code, Mobile)
+        Dim f As New FrmSendSMS
+        f.Show() : Dialogs.Pump()
+        Ctl(Of TextBox)(f, "TxtSearch").Text = Code
+        Dim Grid = Ctl(Of DataGridView)(f, "DGVEmployees")
+        Assert.Equal({Mobile}, Grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Mobile").Value.ToString))
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub SendingToATickedEmployeeSaysThereIsNoInternetConnection()
+        TestDb.Scalar("UPDATE SMSSettings SET SenderName='HRCO', UserName='u', Password='p'")
+        Using d As New Dialogs(), f = SmsScreen(d, "0512345678")
+            Ctl(Of DataGridView)(f, "DGVEmployees").Rows(0).Cells("SelectA").Value = True
+            Ctl(Of TextBox)(f, "TxtMessage").Text = "Hello"
+            Click(f, "BtnSend")
+            Assert.Equal({Cls.GetMsg("InterntNotfoundN")}, d.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NoTextNoTickedMobileOrNoSmsSettingsSendsNothing()
+        Using d As New Dialogs(), f = SmsScreen(d, "123")
+            Click(f, "BtnSend")
+            Ctl(Of TextBox)(f, "TxtMessage").Text = "Hello"
+            Click(f, "BtnSend")
+            Ctl(Of DataGridView)(f, "DGVEmployees").Rows(0).Cells("SelectA").Value = True
+            Click(f, "BtnSend")
+            Ctl(Of DataGridView)(f, "DGVEmployees").Rows(0).Cells("Mobile").Value = "966512345678"
+            Click(f, "BtnSend")
+            Assert.Equal({Cls.GetMsg("MessageTextN"), Cls.GetMsg("EmpNa"), Cls.GetMsg("EmpNa"), Cls.GetMsg("SmsSettingsN")}, d.Messages)
+        End Using
+    End Sub
 End Class
