@@ -115,4 +115,24 @@ Public Class SettingScreensTests
             Assert.Equal({Cls.GetMsg("MessageTextN"), Cls.GetMsg("EmpNa"), Cls.GetMsg("EmpNa"), Cls.GetMsg("SmsSettingsN")}, d.Messages)
         End Using
     End Sub
+    <Fact>
+    Public Sub TheStylesScreenKeepsOneMainWindowBackgroundOrNone()
+        Dim Pic = IO.Path.Combine(IO.Path.GetTempPath(), "i19background.png")
+        Using B As New Drawing.Bitmap(6, 4) : B.Save(Pic, Drawing.Imaging.ImageFormat.Png) : End Using
+        Using d As New Dialogs(), f As New FrmStyleSystem
+            f.Show() : Dialogs.Pump()
+            Click(f, "BtnSave")
+            Assert.Equal({Cls.GetMsg("SelectImageN")}, d.Messages)
+            For i = 1 To 2
+                CType(f.GetType().GetProperty("OpenFileDialog1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), OpenFileDialog).FileName = Pic
+                Click(f, "BtnSave")
+            Next
+            Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM LogoHR")))
+            Assert.Equal(IO.File.ReadAllBytes(Pic), CType(TestDb.Scalar("SELECT ImageHo FROM LogoHR"), Byte()))
+            Assert.Equal(6, Ctl(Of PictureBox)(f, "PicBackground").Image.Width)
+            Click(f, "BtnDelete")
+            Assert.Equal(0, CInt(TestDb.Scalar("SELECT count(*) FROM LogoHR")))
+            Assert.Null(Ctl(Of PictureBox)(f, "PicBackground").Image)
+        End Using
+    End Sub
 End Class
