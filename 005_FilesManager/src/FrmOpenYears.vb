@@ -13,8 +13,13 @@ Public Class FrmOpenYears
     Private Sub FrmOpenYears_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         CmbSearch.SelectedIndex = 0
         FillCom()
-        LisBSearch_SelectedIndexChanged(sender, e)
         BTNENABLEDTRUE()
+    End Sub
+
+    ''' <summary>Shows the first entry of the list (Mono selects none when the list is bound).</summary>
+    Private Sub FrmOpenYears_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+        If LisBSearch.SelectedIndex < 0 AndAlso LisBSearch.Items.Count > 0 Then LisBSearch.SelectedIndex = 0
+        LisBSearch_SelectedIndexChanged(sender, e)
     End Sub
 
     Public Sub FillCom()

@@ -16,8 +16,13 @@ Public Class FrmPermissionsUsers
         Clsmain.FILLCOMBOBOX6("BranchsAndWarehouse", "BWBrWaName", "BWCode", "BWType", "0", CmbBranchName)
         CmbBranchName.SelectedValue = CInt(Val(BranchID))
         FillCom()
-        LisBSearch_SelectedIndexChanged(sender, e)
         BTNENABLEDTRUE()
+    End Sub
+
+    ''' <summary>Shows the first entry of the list (Mono selects none when the list is bound).</summary>
+    Private Sub FrmPermissionsUsers_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+        If LisBSearch.SelectedIndex < 0 AndAlso LisBSearch.Items.Count > 0 Then LisBSearch.SelectedIndex = 0
+        LisBSearch_SelectedIndexChanged(sender, e)
     End Sub
 
     Public Sub FillCom()
