@@ -4,6 +4,9 @@ Imports FilesManager
 Partial Public Class FrmEmployee
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>True while the employee on screen is a new one (FrmAddEmp's New) that Save inserts.</summary>
+    Friend NewEmp As Boolean
+
     Private Sub SetThisFormPermissions()
         Dim permissions As New ClsPermissions
         BtnEdit.Enabled = permissions.HasPermission(PermissionString, 329)
@@ -133,6 +136,11 @@ Partial Public Class FrmEmployee
         If TxtEmployeeCode.Text = "" Then
             TabControl1.SelectedIndex = 0
             MessageBox.Show(Clsmain.GetMsg("EmpNo"), Clsmain.GetMsg("HeaderRepN"))
+            TxtEmployeeCode.Focus()
+            Validations = False
+        ElseIf NewEmp AndAlso Clsmain.GetCount3("EmployeesDetails", "EmployeeCode", TxtEmployeeCode.Text) <> 0 Then
+            TabControl1.SelectedIndex = 0
+            MessageBox.Show(Clsmain.GetMsg("NoFoundN"), Clsmain.GetMsg("HeaderRepN"))
             TxtEmployeeCode.Focus()
             Validations = False
         ElseIf TxtEmployeeNameA.Text = "" Then
@@ -276,6 +284,11 @@ Partial Public Class FrmEmployee
                 COMSave.Parameters.Add("@EmpImage", SqlDbType.Image).Direction = ParameterDirection.Input
             End If
 
+            If NewEmp Then
+                Dim Cols = From p As SqlParameter In COMSave.Parameters Select p.ParameterName.Substring(1)
+                COMSave.CommandText = "INSERT INTO dbo.EmployeesDetails (" & String.Join(",", Cols) & ") VALUES (@" & String.Join(",@", Cols) & ")"
+            End If
+
             COMSave.Parameters(0).Value = TxtEmployeeCode.Text
             COMSave.Parameters(1).Value = TxtEmployeeNameA.Text
             COMSave.Parameters(2).Value = TxtEmployeeNameE.Text
@@ -344,7 +357,8 @@ Partial Public Class FrmEmployee
 
             i = COMSave.ExecuteNonQuery()
             If i > 0 Then
-                Clsmain.SaveAllTransfer("تعديل موظف", 7, 1, TxtEmployeeCode.Text, 0)
+                Clsmain.SaveAllTransfer(If(NewEmp, "إضافة موظف", "تعديل موظف"), 7, If(NewEmp, 0, 1), TxtEmployeeCode.Text, 0)
+                NewEmp = False
                 FileNameImage = ""
                 TxtEmployeeCode.ReadOnly = True
                 BTNENABLEDTRUE()

@@ -289,6 +289,7 @@ Partial Public Class FrmEmployee
         FillComboBoxes()
         fillCombox()
         FillCostCenter()
+        If NewEmp Then Exit Sub
         TxtEmployeeCode.Text = EmployeeCodeR
         ShowEmpData()
     End Sub

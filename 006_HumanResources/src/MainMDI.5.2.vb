@@ -88,14 +88,14 @@ Partial Public Class MainMDI
             ' this method the name means the new form, not the menu item. The handlers for
             ' contract types, contract status, leave types, alert screens, bonus types and
             ' discount types follow the same pattern.
-            Dim FrmAddEmp As New FrmEmployee
+            Dim FrmAddEmp As New FrmAddEmp
 
             If NOtOpen(FrmAddEmp.Name) = False Then
                 FrmAddEmp.MdiParent = Me
                 Me.WindowState = FormWindowState.Maximized
                 FrmAddEmp.Show()
             Else
-                Call ISMDIChiled("FrmEmployee")
+                Call ISMDIChiled("FrmAddEmp")
 
 
             End If
