@@ -38,6 +38,8 @@ Public Module TestDb
         Call New Accounting.ClsAccounting().Setvalues(ConnectionString, UserID, BranchID, FinancialID, "False", Language)
         Call New SettingSystem.ClsSetting().Setvalues(ConnectionString, UserID, BranchID, "False", Language, Name, "", "1", "sa", "sa")
         Call New BasicData.ClsBasicData().Setvalues(ConnectionString, UserID, BranchID, "False", Language, FinancialID)
+        ' No employee picked yet, as at a start: the screens open on EmployeeCodeR.
+        GetType(BasicData.ClsBasicData).Assembly.GetType("BasicData.ModBaiscData").GetField("EmployeeCodeR").SetValue(Nothing, "")
     End Sub
 
     ''' <summary>Runs SQL on the test database and returns the first value (Nothing for none).</summary>
