@@ -203,6 +203,7 @@ Public Class AttendanceTests
         End Using
         Using d As New Dialogs(DialogResult.Yes), f As New FrmAttendanceAutomated
             f.Show() : Dialogs.Pump()
+            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedIndex = 0
             Ctl(Of DateTimePicker)(f, "DTFrom").Value = New Date(2025, 3, 19)
             Ctl(Of DateTimePicker)(f, "DTTo").Value = New Date(2025, 3, 17)
             Click(f, "BtnSave")
