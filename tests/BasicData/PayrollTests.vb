@@ -252,24 +252,29 @@ Public Class PayrollTests
         TestDb.Scalar("INSERT INTO BankData (BankID, BankName, BankNameEng) VALUES (@p0, @p1, @p1)", Bank, "Bank " & Bank)
         TestDb.Scalar("UPDATE EmployeesDetails SET BankName=@p0 WHERE EmployeeCode=@p1", Bank, E1)
         Dim Fund = CInt(TestDb.Scalar("SELECT ISNULL(MAX(MDCode),0)+1 FROM MainData"))
+        ' The fund is taken out at the end: FrmBanksCash numbers a new fund's account after the last one.
         TestDb.Scalar("INSERT INTO MainData (MDCode, MDCodeID, MBranchID, MName, MNameEng, MFrmValue, MAccID) VALUES (@p0, @p0, 1, 'Payroll bank', 'Payroll bank', 0, '1101')", Fund)
+        Try
+            Assert.Equal({Cls.GetMsg("CashFundN")}, Prepare("2026/07", Dep, 1))
+            Assert.Equal(0, CInt(TestDb.Scalar("SELECT COUNT(*) FROM PayRoll WHERE EmployeeCode=@p0", E1)))
+            Assert.Empty(Prepare("2026/07", Dep, 1, Fund.ToString))
+            Assert.Equal(1101, CInt(TestDb.Scalar("SELECT BankID FROM ViewPayroll WHERE EmployeeCode=@p0", E1)))
 
-        Assert.Equal({Cls.GetMsg("CashFundN")}, Prepare("2026/07", Dep, 1))
-        Assert.Equal(0, CInt(TestDb.Scalar("SELECT COUNT(*) FROM PayRoll WHERE EmployeeCode=@p0", E1)))
-        Assert.Empty(Prepare("2026/07", Dep, 1, Fund.ToString))
-        Assert.Equal(1101, CInt(TestDb.Scalar("SELECT BankID FROM ViewPayroll WHERE EmployeeCode=@p0", E1)))
-
-        Using d As New Dialogs(), f As New FrmPayrollStatmentsBanks
-            f.Show() : Dialogs.Pump()
-            Ctl(Of DateTimePicker)(f, "DtOrder").Value = New Date(2026, 7, 1)
-            Ctl(Of ComboBox)(f, "CmbBank").SelectedValue = Bank.ToString
-            Click(f, "BtnFind")
-            Assert.Equal({E1 & " SA" & E1 & " 3700"}, Rows(f).Select(Function(r) r.Cells("EmployeeCode").Value.ToString & " " & r.Cells("BankAccountNo").Value.ToString & " " & Val(r.Cells("TotalPay").Value.ToString)))
-            Dim Rpt = Print(f)
-            Assert.Equal("RptReportPayrollStatmentBanks", Rpt.Name)
-            Assert.Equal("Bank " & Bank, Rpt.DataSource.Tables("ViewPayroll").Rows(0)("BankNameA"))
-        End Using
+            Using d As New Dialogs(), f As New FrmPayrollStatmentsBanks
+                f.Show() : Dialogs.Pump()
+                Ctl(Of DateTimePicker)(f, "DtOrder").Value = New Date(2026, 7, 1)
+                Ctl(Of ComboBox)(f, "CmbBank").SelectedValue = Bank.ToString
+                Click(f, "BtnFind")
+                Assert.Equal({E1 & " SA" & E1 & " 3700"}, Rows(f).Select(Function(r) r.Cells("EmployeeCode").Value.ToString & " " & r.Cells("BankAccountNo").Value.ToString & " " & Val(r.Cells("TotalPay").Value.ToString)))
+                Dim Rpt = Print(f)
+                Assert.Equal("RptReportPayrollStatmentBanks", Rpt.Name)
+                Assert.Equal("Bank " & Bank, Rpt.DataSource.Tables("ViewPayroll").Rows(0)("BankNameA"))
+            End Using
+        Finally
+            TestDb.Scalar("DELETE FROM MainData WHERE MDCode=@p0", Fund)
+        End Try
     End Sub
+
     Private Sub ClickRow(F As Form, Index As Integer)
         Dim Grid = Ctl(Of DataGridView)(F, "DataGridView1")
         Grid.CurrentCell = Grid.Rows(Index).Cells(0)
