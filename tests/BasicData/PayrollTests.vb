@@ -148,6 +148,13 @@ Public Class PayrollTests
         Assert.Equal(0, CInt(TestDb.Scalar("SELECT COUNT(*) FROM LeaveOrder WHERE EmployeeCode=@p0", E2)))
     End Sub
     <Fact>
+    Public Sub PreparingADepartmentWithoutEmployeesFindsNone()
+        Dim Dep = Seed("2026/12") + 1
+        TestDb.Scalar("INSERT INTO Departments (DepartmentID, DepartmentNameA, DepartmentNameE) VALUES (@p0, 'Empty', 'Empty')", Dep)
+        Assert.Equal({Cls.GetMsg("NoFoundN")}, Prepare("2026/12", Dep))
+    End Sub
+
+    <Fact>
     Public Sub PayrollSheetCorrectsARowAndPrintsTheMonth()
         Dim Dep = Seed("2026/04")
         Dim E1 = "P" & Dep & "1", E2 = "P" & Dep & "2"
