@@ -25,6 +25,10 @@ Public Class FrmAddEmp
         For Each Acc In {TxtAccountNoD, TxtAccountNoSD, TxtOh, TxtAccountNoLoans}
             Acc.Text = ""
         Next
+        ' Mono drops Load's SelectedValue = 0 on these text-valued lists; their first row is the 0 that Save writes.
+        For Each Cmb In {CmbProfessions, CmbSponsorName, CmbBank, CmbCostCenter}
+            Cmb.SelectedIndex = 0
+        Next
         OpenFileDialog1.FileName = ""
         PCBLog.Image = Nothing
         TxtEmployeeCode.ReadOnly = False

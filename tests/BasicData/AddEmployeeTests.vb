@@ -63,7 +63,7 @@ Public Class AddEmployeeTests
         Finally
             f.Close()
         End Try
-        Assert.Equal("Added one 92271 92272 92273 2026/02/01", TestDb.Scalar("SELECT EmployeeNameE + ' ' + AccIDDe + ' ' + AccIDE + ' ' + AccIDO + ' ' + HireDate FROM EmployeesDetails WHERE EmployeeCode='22701'"))
+        Assert.Equal("Added one 92271 92272 92273 2026/02/01 0 0 0", TestDb.Scalar("SELECT EmployeeNameE + ' ' + AccIDDe + ' ' + AccIDE + ' ' + AccIDO + ' ' + HireDate + ' ' + CAST(ProfessionsID AS nvarchar(9)) + ' ' + CAST(BankName AS nvarchar(9)) + ' ' + CAST(CostCenterID AS nvarchar(9)) FROM EmployeesDetails WHERE EmployeeCode='22701'"))
         Assert.Equal("Added two 92274 92275 92276 2026/02/01", TestDb.Scalar("SELECT EmployeeNameE + ' ' + AccIDDe + ' ' + AccIDE + ' ' + AccIDO + ' ' + HireDate FROM EmployeesDetails WHERE EmployeeCode='22702'"))
         Assert.Equal(2, CInt(TestDb.Scalar("SELECT COUNT(*) FROM AllTransUser WHERE TypeForm=7 AND NameButton=0 AND [No] IN ('22701','22702')")))
         For Each Code In {"22701", "22702"}
