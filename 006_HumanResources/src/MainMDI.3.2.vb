@@ -61,10 +61,12 @@ Partial Public Class MainMDI
     End Sub
 
     ''' <summary>
-    ''' Application.Exit raises FormClosing, so the confirmation and backup steps still run.
+    ''' Closing the main window raises FormClosing: the confirmation, log, backup and end of the process.
+    ''' (Under Mono, Application.Exit first closed the hidden login window, the application's main form,
+    ''' whose quit message ended the question's message loop before it showed.)
     ''' </summary>
     Private Sub خروجمنالبرنامجToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitSystem.Click
-        Application.Exit()
+        Me.Close()
     End Sub
 
     Private Sub ToolStripMenuItem24_Click(sender As Object, e As EventArgs) Handles FrmUserPermission.Click
@@ -106,9 +108,9 @@ Partial Public Class MainMDI
             End If
             If mesg = vbYes Then
 
-                Backup()
-
                 Clsmain.SaveAllTransfer("HR خروج المستخدم", -1, 2, UserLoginID, BranchID)
+
+                Backup()
             Else
                 ' Cancelling keeps the main window and its child windows open when the user
                 ' answers No.
