@@ -45,28 +45,30 @@ Public Class AddEmployeeTests
 
     <Fact>
     Public Sub TwoEmployeesAreAddedFoundBySearchAndOpenedInTheEmployeeFile()
-        Dim f = Open()
+        Dim f = Open(), Codes As String() = Nothing
         TestDb.Scalar("INSERT INTO TreeAccount (AccID, AccName, AccNameEng, MainAccountNo, MainOrSub, LevelAccount) VALUES (9227, 'Added staff', 'Added staff', 0, 0, 1), " &
                       "(92271, 'A1', 'A1', 9227, 1, 2), (92272, 'A2', 'A2', 9227, 1, 2), (92273, 'A3', 'A3', 9227, 1, 2), (92274, 'A4', 'A4', 9227, 1, 2), (92275, 'A5', 'A5', 9227, 1, 2), (92276, 'A6', 'A6', 9227, 1, 2)")
         Try
             Using d As New Dialogs()
-                ' The next code is offered.
-                Assert.Equal(CInt(TestDb.Scalar("SELECT ISNULL(MAX(CAST(EmployeeCode AS int)), 0) FROM EmployeesDetails")) + 1, CInt(C(Of TextBox)(f, "TxtEmployeeCode").Text))
-                Fill(f, d, "22701", "Added one", {"92271", "92272", "92273"})
+                ' The next code is offered; the first employee takes a higher one, the second the one offered after it.
+                Dim No = CInt(TestDb.Scalar("SELECT ISNULL(MAX(CAST(EmployeeCode AS int)), 0) FROM EmployeesDetails")) + 1
+                Assert.Equal(No, CInt(C(Of TextBox)(f, "TxtEmployeeCode").Text))
+                Codes = {(No + 100).ToString, (No + 101).ToString}
+                Fill(f, d, Codes(0), "Added one", {"92271", "92272", "92273"})
                 Press(f, "BtnSave")
                 Press(f, "BtnNew")
-                Assert.Equal("22702", C(Of TextBox)(f, "TxtEmployeeCode").Text)
-                Fill(f, d, "22702", "Added two", {"92274", "92275", "92276"})
+                Assert.Equal(Codes(1), C(Of TextBox)(f, "TxtEmployeeCode").Text)
+                Fill(f, d, Codes(1), "Added two", {"92274", "92275", "92276"})
                 Press(f, "BtnSave")
                 Assert.Empty(d.Messages)
             End Using
         Finally
             f.Close()
         End Try
-        Assert.Equal("Added one 92271 92272 92273 2026/02/01", TestDb.Scalar("SELECT EmployeeNameE + ' ' + AccIDDe + ' ' + AccIDE + ' ' + AccIDO + ' ' + HireDate FROM EmployeesDetails WHERE EmployeeCode='22701'"))
-        Assert.Equal("Added two 92274 92275 92276 2026/02/01", TestDb.Scalar("SELECT EmployeeNameE + ' ' + AccIDDe + ' ' + AccIDE + ' ' + AccIDO + ' ' + HireDate FROM EmployeesDetails WHERE EmployeeCode='22702'"))
-        Assert.Equal(2, CInt(TestDb.Scalar("SELECT COUNT(*) FROM AllTransUser WHERE TypeForm=7 AND NameButton=0 AND [No] IN ('22701','22702')")))
-        For Each Code In {"22701", "22702"}
+        Assert.Equal("Added one 92271 92272 92273 2026/02/01", TestDb.Scalar("SELECT EmployeeNameE + ' ' + AccIDDe + ' ' + AccIDE + ' ' + AccIDO + ' ' + HireDate FROM EmployeesDetails WHERE EmployeeCode=@p0", Codes(0)))
+        Assert.Equal("Added two 92274 92275 92276 2026/02/01", TestDb.Scalar("SELECT EmployeeNameE + ' ' + AccIDDe + ' ' + AccIDE + ' ' + AccIDO + ' ' + HireDate FROM EmployeesDetails WHERE EmployeeCode=@p0", Codes(1)))
+        Assert.Equal(2, CInt(TestDb.Scalar("SELECT COUNT(*) FROM AllTransUser WHERE TypeForm=7 AND NameButton=0 AND [No] IN (@p0,@p1)", Codes(0), Codes(1))))
+        For Each Code In Codes
             Using d As New Dialogs(), s As New FrmSearchEmployees
                 s.Show() : Dialogs.Pump()
                 C(Of TextBox)(s, "TxtSearch").Text = Code
@@ -76,7 +78,7 @@ Public Class AddEmployeeTests
             Dim e = Application.OpenForms.OfType(Of FrmEmployee).Single()
             Dim Shown = C(Of TextBox)(e, "TxtEmployeeCode").Text & " " & C(Of TextBox)(e, "TxtEmployeeNameE").Text
             e.Close()
-            Assert.Equal(Code & If(Code = "22701", " Added one", " Added two"), Shown)
+            Assert.Equal(Code & If(Code = Codes(0), " Added one", " Added two"), Shown)
         Next
     End Sub
 

@@ -23,7 +23,7 @@ Public Class PayrollTests
     ''' <summary>
     ''' A department of its own with two employees: E1 (3000 + 750 + 300 + 100, social insurance 350,
     ''' a loan instalment of 500 and a bonus of 400 in the month) and E2 (2000, a deduction of 200).
-    ''' Returns the department's number; the employees are "P" &amp; Dep &amp; "1" and "2".
+    ''' Returns the department's number; the employees are Dep &amp; "1" and "2".
     ''' </summary>
     Private Function Seed(Month As String) As Integer
         TestDb.Use()
@@ -33,13 +33,13 @@ Public Class PayrollTests
         TestDb.Scalar("INSERT INTO Departments (DepartmentID, DepartmentNameA, DepartmentNameE) VALUES (@p0, @p1, @p1)", Dep, "Payroll " & Dep)
         Dim Last = Month & "/" & Date.DaysInMonth(CInt(Month.Substring(0, 4)), CInt(Month.Substring(5, 2)))
         For Each E In {({"1", 3000, 750, 300, 100, 350}), ({"2", 2000, 0, 0, 0, 0})}
-            Dim Code = "P" & Dep & E(0)
+            Dim Code = Dep & E(0)
             TestDb.Scalar("INSERT INTO EmployeesDetails (EmployeeCode, EmployeeNameA, EmployeeNameE, BranchID, DepartmentID, HireDate, BankName, BankAccountNo, AccIDDe, AccIDL, CostCenterID) VALUES (@p0, @p1, @p1, 1, @p2, '2025/01/01', NULL, @p3, '2201', '121', 0)", Code, "Employee " & Code, Dep, "SA" & Code)
             TestDb.Scalar("INSERT INTO Contracts (ContractID, EmployeeCode, ContractStart, ContractEnd, BasicSalary, HousingAllow, TransAllow, HealthInsurance, OtherAllow, SocialnsuranceAmount) VALUES ((SELECT ISNULL(MAX(ContractID),0)+1 FROM Contracts), @p0, '2025/01/01', '2027/12/31', @p1, @p2, @p3, 0, @p4, @p5)", Code, E(1), E(2), E(3), E(4), E(5))
         Next
-        TestDb.Scalar("INSERT INTO LoansDetails (IDLoan, EmployeeCode, FromMonth, InstallmentAmount) VALUES (0, @p0, @p1, 500)", "P" & Dep & "1", Last)
-        TestDb.Scalar("INSERT INTO BonusOrder (BonusOrderNo, EmployeeCode, BonusOrderDate, AddBounsDate, BonusAmount) VALUES (0, @p0, @p1, @p1, 400)", "P" & Dep & "1", Month & "/10")
-        TestDb.Scalar("INSERT INTO DeductionOrder (DeductionOrderNo, EmployeeCode, DeductionOrderDate, DeductionForDate, DeductionAmount) VALUES (0, @p0, @p1, @p1, 200)", "P" & Dep & "2", Last)
+        TestDb.Scalar("INSERT INTO LoansDetails (IDLoan, EmployeeCode, FromMonth, InstallmentAmount) VALUES (0, @p0, @p1, 500)", Dep & "1", Last)
+        TestDb.Scalar("INSERT INTO BonusOrder (BonusOrderNo, EmployeeCode, BonusOrderDate, AddBounsDate, BonusAmount) VALUES (0, @p0, @p1, @p1, 400)", Dep & "1", Month & "/10")
+        TestDb.Scalar("INSERT INTO DeductionOrder (DeductionOrderNo, EmployeeCode, DeductionOrderDate, DeductionForDate, DeductionAmount) VALUES (0, @p0, @p1, @p1, 200)", Dep & "2", Last)
         Return Dep
     End Function
 
@@ -90,7 +90,7 @@ Public Class PayrollTests
     <Fact>
     Public Sub PreparedPayrollIsPostedBalancedAndAPostedRowIsNotPreparedAgain()
         Dim Dep = Seed("2026/03")
-        Dim E1 = "P" & Dep & "1", E2 = "P" & Dep & "2"
+        Dim E1 = Dep & "1", E2 = Dep & "2"
         Assert.Empty(Prepare("2026/03", Dep))
         Assert.Equal("2026/03/31", TestDb.Scalar("SELECT PayRollDate FROM PayRoll WHERE EmployeeCode=@p0", E1))
         Assert.Equal({3000.0, 750, 300, 100, 350, 400, 500, 31}, {"BasicSalary", "HousingAllow", "TransAllow", "OtherAllow", "Socialinsurance", "BonusAmount", "Loan", "Days"}.Select(Function(c) Pay(E1, c)))
@@ -150,7 +150,7 @@ Public Class PayrollTests
     <Fact>
     Public Sub PayrollSheetCorrectsARowAndPrintsTheMonth()
         Dim Dep = Seed("2026/04")
-        Dim E1 = "P" & Dep & "1", E2 = "P" & Dep & "2"
+        Dim E1 = Dep & "1", E2 = Dep & "2"
         Assert.Empty(Prepare("2026/04", Dep))
         Using d As New Dialogs(), f As New FrmPayrollEmp
             f.Show() : Dialogs.Pump()
@@ -179,7 +179,7 @@ Public Class PayrollTests
     <Fact>
     Public Sub PayrollSheetLocksAPostedRowAndAsksForARowToEdit()
         Dim Dep = Seed("2026/05")
-        Dim E1 = "P" & Dep & "1"
+        Dim E1 = Dep & "1"
         Assert.Empty(Prepare("2026/05", Dep))
         Dim ID1 = TestDb.Scalar("SELECT PayRollID FROM PayRoll WHERE EmployeeCode=@p0", E1).ToString
         Dim MoveID = CInt(TestDb.Scalar("SELECT ISNULL(MAX(MoveID),0)+1 FROM MoveGaid"))
@@ -194,14 +194,14 @@ Public Class PayrollTests
             SelectRow(f, E1)
             Assert.False(Ctl(Of Button)(f, "BtnEdit").Enabled)
             Assert.EndsWith(Cls.GetMsg("PostInvoice") & " " & MoveID, f.Text)
-            SelectRow(f, "P" & Dep & "2")
+            SelectRow(f, Dep & "2")
             Assert.True(Ctl(Of Button)(f, "BtnEdit").Enabled)
         End Using
     End Sub
     <Fact>
     Public Sub PayrollStatementListsTheMonthByEmployeeAndPrintsIt()
         Dim Dep = Seed("2026/06")
-        Dim E1 = "P" & Dep & "1"
+        Dim E1 = Dep & "1"
         Assert.Empty(Prepare("2026/06", Dep))
         Using d As New Dialogs(), f As New FrmPayrollStatments
             f.Show() : Dialogs.Pump()
@@ -247,7 +247,7 @@ Public Class PayrollTests
     <Fact>
     Public Sub BankPaymentNeedsAFundAndListsTheBankTransfers()
         Dim Dep = Seed("2026/07")
-        Dim E1 = "P" & Dep & "1"
+        Dim E1 = Dep & "1"
         Dim Bank = CInt(TestDb.Scalar("SELECT ISNULL(MAX(BankID),0)+1 FROM BankData"))
         TestDb.Scalar("INSERT INTO BankData (BankID, BankName, BankNameEng) VALUES (@p0, @p1, @p1)", Bank, "Bank " & Bank)
         TestDb.Scalar("UPDATE EmployeesDetails SET BankName=@p0 WHERE EmployeeCode=@p1", Bank, E1)
@@ -279,7 +279,7 @@ Public Class PayrollTests
     <Fact>
     Public Sub OpenLeaveBalanceIsAddedToTheLeaveBalanceEditedAndDeleted()
         Dim Dep = Seed("2026/10")
-        Dim E1 = "P" & Dep & "1"
+        Dim E1 = Dep & "1"
         Dim Before = Val(Cls.GetLeaveNo(E1, "2026/12/31", "2").ToString)
         Using d As New Dialogs(), f As New FrmReportLeaveOpen
             f.Show() : Dialogs.Pump()
