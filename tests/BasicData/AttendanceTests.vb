@@ -25,7 +25,7 @@ Public Class AttendanceTests
     End Sub
 
     Private Sub AddEmployee(Code As String)
-        If CInt(TestDb.Scalar("SELECT count(*) FROM Departments")) = 0 Then
+        If CInt(TestDb.Scalar("SELECT count(*) FROM Departments WHERE DepartmentID=1")) = 0 Then
             TestDb.Scalar("INSERT INTO Departments (DepartmentID,DepartmentNameA,DepartmentNameE) VALUES ('1',N'الإدارة','Administration')")
         End If
         If CInt(TestDb.Scalar("SELECT count(*) FROM EmployeesDetails WHERE EmployeeCode=@p0", Code)) > 0 Then Return

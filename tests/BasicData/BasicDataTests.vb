@@ -84,11 +84,9 @@ Public Class BasicDataTests
     End Sub
     ''' <summary>An employee with a contract (basic salary only) and a cash box for the settlement.</summary>
     Private Sub AddEmployee(Code As String, HireDate As String, Basic As Double, Optional ContractEnd As String = "2030/01/01")
-        If CInt(TestDb.Scalar("SELECT count(*) FROM Departments")) = 0 Then
-            TestDb.Scalar("INSERT INTO Departments (DepartmentID,DepartmentNameA,DepartmentNameE) VALUES ('1',N'الإدارة','Administration')")
-            TestDb.Scalar("INSERT INTO Job (JobID,JobNameA,JobNameE) VALUES ('1',N'محاسب','Accountant')")
-            TestDb.Scalar("INSERT INTO EmployeeCategory (CategoryID,CategoryNameA,CategoryNameE) VALUES (1,N'إداري','Staff')")
-        End If
+        If CInt(TestDb.Scalar("SELECT count(*) FROM Departments WHERE DepartmentID=1")) = 0 Then TestDb.Scalar("INSERT INTO Departments (DepartmentID,DepartmentNameA,DepartmentNameE) VALUES ('1',N'الإدارة','Administration')")
+        If CInt(TestDb.Scalar("SELECT count(*) FROM Job WHERE JobID='1'")) = 0 Then TestDb.Scalar("INSERT INTO Job (JobID,JobNameA,JobNameE) VALUES ('1',N'محاسب','Accountant')")
+        If CInt(TestDb.Scalar("SELECT count(*) FROM EmployeeCategory WHERE CategoryID=1")) = 0 Then TestDb.Scalar("INSERT INTO EmployeeCategory (CategoryID,CategoryNameA,CategoryNameE) VALUES (1,N'إداري','Staff')")
         TestDb.Scalar("INSERT INTO EmployeesDetails (EmployeeCode,EmployeeNameA,EmployeeNameE,BranchID,HireDate,GenderID,BloodType,MaritalStatus,Qualification,Nationality,ReligionID,ChType,AccIDDe,AccIDE,AccIDO," &
                       "DepartmentID,JobID,CategoryID,Status,Manager,ProfessionsID,SponsorName,BankName,CostCenterID) VALUES (@p0,@p1,@p2,1,@p3,1,1,1,1,1,1,1,'0','0','0','1','1',1,1,'0',0,'0',0,0)", Code, "موظف " & Code, "Employee " & Code, HireDate)
         TestDb.Scalar("INSERT INTO Contracts (ContractID,EmployeeCode,ContractStart,ContractEnd,BasicSalary,HousingAllow,TransAllow,HealthInsurance,OtherAllow,NoOfVacationDay,NoOfTicket,TicketAmount,SocialnsuranceAmount) " &
@@ -497,23 +495,27 @@ Public Class BasicDataTests
     <Fact>
     Public Sub CashBoxNeedsAnAccountPickedFromTheChartAndIsSaved()
         UseBasicData()
+        ' An account of its own (other tests' cash boxes use 1101).
+        TestDb.Scalar("INSERT INTO TreeAccount (AccID, AccName, AccNameEng, MainAccountNo, MainOrSub, LevelAccount) VALUES (9240, 'Cash test', 'Cash test', 0, 0, 1), (92401, 'Petty cash', 'Petty cash', 9240, 1, 2)")
         Using d As New Dialogs(), f As New FrmBanksCash
             f.Show() : Dialogs.Pump()
             Click(f, "BtnNew")
             Dim No = Ctl(Of TextBox)(f, "TxtCashNo").Text
+            ' New offers the account after the last cash box's, when there is one; the user clears it.
+            Ctl(Of TextBox)(f, "TxtAccountNo").Text = ""
             Ctl(Of TextBox)(f, "TxtCashEng").Text = "Petty cash"
             Click(f, "BtnSave")
             Assert.Equal({Cls.GetMsg("TxtAccountNameN")}, d.Messages)
             d.OnModal = Sub(m)
                             If TypeOf m Is Accounting.FrmTreeAccount Then
-                                AccountingTests.PickInTree(m, "1101")
+                                AccountingTests.PickInTree(m, "92401")
                             End If
                         End Sub
             Click(f, "BtnBrowse")
             Ctl(Of TextBox)(f, "TxtCashEng").Text = "Petty cash"
             Click(f, "BtnSave")
             Assert.Single(d.Messages)
-            Assert.Equal("1101", TestDb.Scalar("SELECT MAccID FROM MainData WHERE MFrmValue=0 AND MDCodeID=@p0", CInt(No)))
+            Assert.Equal("92401", TestDb.Scalar("SELECT MAccID FROM MainData WHERE MFrmValue=0 AND MDCodeID=@p0", CInt(No)))
         End Using
     End Sub
     <Fact>

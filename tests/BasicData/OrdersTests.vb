@@ -22,11 +22,9 @@ Public Class OrdersTests
 
     Private Sub Emp(Code As String)
         TestDb.Use()
-        If CInt(TestDb.Scalar("SELECT count(*) FROM Departments WHERE DepartmentID=1")) = 0 Then
-            TestDb.Scalar("INSERT INTO Departments (DepartmentID,DepartmentNameA,DepartmentNameE) VALUES ('1',N'الإدارة','Administration')")
-            TestDb.Scalar("INSERT INTO Job (JobID,JobNameA,JobNameE) VALUES ('1',N'محاسب','Accountant')")
-            TestDb.Scalar("INSERT INTO EmployeeCategory (CategoryID,CategoryNameA,CategoryNameE) VALUES (1,N'إداري','Staff')")
-        End If
+        If CInt(TestDb.Scalar("SELECT count(*) FROM Departments WHERE DepartmentID=1")) = 0 Then TestDb.Scalar("INSERT INTO Departments (DepartmentID,DepartmentNameA,DepartmentNameE) VALUES ('1',N'الإدارة','Administration')")
+        If CInt(TestDb.Scalar("SELECT count(*) FROM Job WHERE JobID='1'")) = 0 Then TestDb.Scalar("INSERT INTO Job (JobID,JobNameA,JobNameE) VALUES ('1',N'محاسب','Accountant')")
+        If CInt(TestDb.Scalar("SELECT count(*) FROM EmployeeCategory WHERE CategoryID=1")) = 0 Then TestDb.Scalar("INSERT INTO EmployeeCategory (CategoryID,CategoryNameA,CategoryNameE) VALUES (1,N'إداري','Staff')")
         TestDb.Scalar("INSERT INTO EmployeesDetails (EmployeeCode,EmployeeNameA,EmployeeNameE,BranchID,HireDate,DepartmentID,JobID,CategoryID,Status,AccIDDe) VALUES (@p0,@p1,@p2,1,'2022/01/01',1,'1',1,1,'2101')", Code, "موظف " & Code, "Employee " & Code)
         TestDb.Scalar("INSERT INTO Contracts (ContractID,EmployeeCode,ContractStart,ContractEnd,BasicSalary) VALUES (@p0,@p0,'2022/01/01','2030/01/01',3000)", CInt(Code))
     End Sub
