@@ -339,9 +339,12 @@ Public Class EmployeeFileTests
     Public Sub EmailSearchHandsBackTheAddressesOfTheTickedEmployeesFound()
         Employee("960")
         Employee("961")
+        ' Searched by a name no other test's employee has (other codes may hold "96").
+        TestDb.Scalar("UPDATE EmployeesDetails SET EmployeeNameE='Mailed ' + EmployeeCode WHERE EmployeeCode IN ('960','961')")
         Using d As New Dialogs(), f As New FrmSearchEmployeesEmail
             f.Show() : Dialogs.Pump()
-            C(Of TextBox)(f, "TxtSearch").Text = "96"
+            C(Of ComboBox)(f, "CmbSearch").SelectedIndex = 2
+            C(Of TextBox)(f, "TxtSearch").Text = "Mailed"
             Dim Grid = C(Of DataGridView)(f, "DataGridView1")
             Assert.Equal({"960", "961"}, Grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("EmployeeCode").Value.ToString))
             Grid.Rows(0).Cells("SelectA").Value = "False"
