@@ -101,6 +101,8 @@ Public Class AttendanceTests
             Ctl(Of DateTimePicker)(f, "TimFrom").Value = Today.AddHours(8)
             Ctl(Of DateTimePicker)(f, "TimTo").Value = Today.AddHours(8)
             Click(f, "BtnSave")
+            ' Under Mono a bound list set to -1 from a later item goes to the first; a second -1 clears it.
+            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedIndex = -1
             Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedIndex = -1
             Ctl(Of ComboBox)(f, "CmbEmpNo").Text = ""
             Ctl(Of DateTimePicker)(f, "TimTo").Value = Today.AddHours(16)
