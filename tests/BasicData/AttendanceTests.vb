@@ -25,7 +25,7 @@ Public Class AttendanceTests
     End Sub
 
     Private Sub AddEmployee(Code As String)
-        If CInt(TestDb.Scalar("SELECT count(*) FROM Departments")) = 0 Then
+        If CInt(TestDb.Scalar("SELECT count(*) FROM Departments WHERE DepartmentID=1")) = 0 Then
             TestDb.Scalar("INSERT INTO Departments (DepartmentID,DepartmentNameA,DepartmentNameE) VALUES ('1',N'الإدارة','Administration')")
         End If
         If CInt(TestDb.Scalar("SELECT count(*) FROM EmployeesDetails WHERE EmployeeCode=@p0", Code)) > 0 Then Return
@@ -101,6 +101,8 @@ Public Class AttendanceTests
             Ctl(Of DateTimePicker)(f, "TimFrom").Value = Today.AddHours(8)
             Ctl(Of DateTimePicker)(f, "TimTo").Value = Today.AddHours(8)
             Click(f, "BtnSave")
+            ' Under Mono a bound list set to -1 from a later item goes to the first; a second -1 clears it.
+            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedIndex = -1
             Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedIndex = -1
             Ctl(Of ComboBox)(f, "CmbEmpNo").Text = ""
             Ctl(Of DateTimePicker)(f, "TimTo").Value = Today.AddHours(16)
