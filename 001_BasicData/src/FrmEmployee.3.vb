@@ -192,7 +192,7 @@ Partial Public Class FrmEmployee
 
         ElseIf TxtAccountNoD.Text <> "0" Then
             If TxtAccountNoD.Text.ToString <> "" Then
-                If Clsmain.GetCountNot5("EmployeesDetails", "AccIDE", TxtAccountNoD.Text, "EmployeeCode", TxtEmployeeCode.Text) = "0" Then
+                If Clsmain.GetCountNot5("EmployeesDetails", "AccIDDe", TxtAccountNoD.Text, "EmployeeCode", TxtEmployeeCode.Text) = "0" Then
                     Clsmain.UpdateAcc(TxtAccountNoD.Text, "", TxtEmployeeNameA.Text, TxtEmployeeNameA.Text)
                 Else
                     MessageBox.Show(Clsmain.GetMsg("ReAccNoN"), Clsmain.GetMsg("HeaderRepN"))

@@ -35,6 +35,7 @@ Public Class FrmStatusLeaveMonths
             Else
                 DtOrder.CustomFormat = "MM/yyyy"
             End If
+            GetPeriodSetting()
             Dim SQL As String = ""
             Dim Ds As New DataSet
 

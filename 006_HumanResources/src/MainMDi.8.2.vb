@@ -38,7 +38,7 @@ Partial Public Class MainMDI
                 WindowState = FormWindowState.Maximized
                 Frn.Show()
             Else
-                ISMDIChiled("FrmReportLeave")
+                ISMDIChiled("FrmReportLeaveSum")
             End If
             Frn.BringToFront()
         Catch ex As Exception

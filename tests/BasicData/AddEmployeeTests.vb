@@ -83,17 +83,20 @@ Public Class AddEmployeeTests
     End Sub
 
     <Fact>
-    Public Sub ANamelessEmployeeAndATakenCodeAreRefused()
+    Public Sub ANamelessEmployeeATakenCodeAndATakenAccountAreRefused()
         Dim f = Open()
-        TestDb.Scalar("INSERT INTO EmployeesDetails (EmployeeCode,EmployeeNameA,EmployeeNameE,BranchID) VALUES ('22711',N'موظف 22711','Taken 22711',1)")
+        TestDb.Scalar("INSERT INTO EmployeesDetails (EmployeeCode,EmployeeNameA,EmployeeNameE,BranchID,AccIDDe) VALUES ('22711',N'موظف 22711','Taken 22711',1,'92711')")
+        TestDb.Scalar("INSERT INTO TreeAccount (AccID, AccName, AccNameEng, MainAccountNo, MainOrSub, LevelAccount) VALUES (9271, 'Taken staff', 'Taken staff', 0, 0, 1), (92711, 'T1', 'T1', 9271, 1, 2)")
         Try
             Using d As New Dialogs()
-                Fill(f, d, "22712", "", {"1101", "2201", "1101"})
+                Fill(f, d, "22712", "", {"92711", "2201", "1101"})
                 Press(f, "BtnSave")
                 C(Of TextBox)(f, "TxtEmployeeCode").Text = "22711"
                 C(Of TextBox)(f, "TxtEmployeeNameE").Text = "Another"
                 Press(f, "BtnSave")
-                Assert.Equal({Cls.GetMsg("EmpNa"), Cls.GetMsg("NoFoundN")}, d.Messages)
+                C(Of TextBox)(f, "TxtEmployeeCode").Text = "22712"
+                Press(f, "BtnSave")
+                Assert.Equal({Cls.GetMsg("EmpNa"), Cls.GetMsg("NoFoundN"), Cls.GetMsg("ReAccNoN")}, d.Messages)
             End Using
         Finally
             f.Close()

@@ -21,8 +21,6 @@ Public Class StatusLeaveMonthsPeriodTests
         Try
             Using d As New Dialogs(), f As New FrmStatusLeaveMonths
                 f.Show() : Dialogs.Pump()
-                ' The form's own reading of the tolerances (no caller in the program runs it yet).
-                f.GetPeriodSetting()
                 C(Of DateTimePicker)(f, "DtOrder").Text = "2025/03"
                 C(Of Button)(f, "BtnDetails").PerformClick() : Dialogs.Pump(50)
                 Dim Grid = C(Of DataGridView)(f, "DGData")
