@@ -306,14 +306,19 @@ Public Class FrmAbsenceOrder
             If PrintOpID = "" Then
                 Exit Sub
             ElseIf PrintOpID = "1" Then
-                RptSql &= "ID=" & Val(TxtOrderNo.Text)
+                RptSql &= "ID=@ID"
             ElseIf PrintOpID = "2" Then
                 RptSql &= "ID<>0"
             Else
-                RptSql &= "EmployeeCode='" & CmbEmpNo.Text.Replace("'", "''") & "'"
+                RptSql &= "EmployeeCode=@EmployeeCode"
             End If
+            Dim RptAd As New SqlDataAdapter(RptSql & SqlTypefrm, SqlConstring)
+            RptAd.SelectCommand.Parameters.AddWithValue("@ID", Val(TxtOrderNo.Text))
+            RptAd.SelectCommand.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+            Dim Ds As New Reports.DSReport
+            RptAd.Fill(Ds, "ViewAbsence")
             Dim Slc As New Reports.ClsReport
-            Slc.SetvaluesForReport(RptSql & SqlTypefrm, New Reports.DSReport, Application.StartupPath & "\RbtAbsenceOrder.rpt", "ViewAbsence")
+            Slc.SetvaluesForReport("", Ds, Application.StartupPath & "\RbtAbsenceOrder.rpt", "ViewAbsence")
             Dim FRpt As New Reports.FrmMainReport
             FRpt.Show()
         Catch ex As Exception

@@ -212,12 +212,17 @@ Public Class FrmAdministrativeDecisions
             If PrintOpID = "" Then
                 Exit Function
             ElseIf PrintOpID = "1" Then
-                ReportName = ReportName & " where EmployeeCode=N'" & CmbEmpNo.Text.Replace("'", "''") & "' and ID=" & Val(TxtID.Text)
+                ReportName = ReportName & " where EmployeeCode=@EmployeeCode and ID=@ID"
             ElseIf PrintOpID = "3" Then
-                ReportName = ReportName & " where EmployeeCode=N'" & CmbEmpNo.Text.Replace("'", "''") & "'"
+                ReportName = ReportName & " where EmployeeCode=@EmployeeCode"
             End If
+            Dim RptAd As New SqlDataAdapter(ReportName, SqlConstring)
+            RptAd.SelectCommand.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+            RptAd.SelectCommand.Parameters.AddWithValue("@ID", Val(TxtID.Text))
+            Dim Ds As New Reports.DSReport
+            RptAd.Fill(Ds, "ViewAdministDecisions")
             Dim ClsReports As New Reports.ClsReport
-            ClsReports.SetvaluesForReport(ReportName, New Reports.DSReport, Application.StartupPath & "\RbtAdministDecisions.rpt", "ViewAdministDecisions")
+            ClsReports.SetvaluesForReport("", Ds, Application.StartupPath & "\RbtAdministDecisions.rpt", "ViewAdministDecisions")
             Dim Frmreport As New Reports.FrmMainReport
             Frmreport.Show()
         Catch ex As Exception

@@ -302,14 +302,19 @@ Public Class FrmBounsOrder
             If PrintOpID = "" Then
                 Exit Sub
             ElseIf PrintOpID = "1" Then
-                RptSql &= "BonusOrderNo=" & Val(TxtOrderNo.Text)
+                RptSql &= "BonusOrderNo=@BonusOrderNo"
             ElseIf PrintOpID = "2" Then
                 RptSql &= "BonusOrderNo<>0"
             Else
-                RptSql &= "EmployeeCode='" & CmbEmpNo.Text.Replace("'", "''") & "'"
+                RptSql &= "EmployeeCode=@EmployeeCode"
             End If
+            Dim RptAd As New SqlDataAdapter(RptSql & SqlTypefrm, SqlConstring)
+            RptAd.SelectCommand.Parameters.AddWithValue("@BonusOrderNo", Val(TxtOrderNo.Text))
+            RptAd.SelectCommand.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+            Dim Ds As New Reports.DSReport
+            RptAd.Fill(Ds, "ViewBouns")
             Dim Slc As New Reports.ClsReport
-            Slc.SetvaluesForReport(RptSql & SqlTypefrm, New Reports.DSReport, Application.StartupPath & "\RbtBounsOrder.rpt", "ViewBouns")
+            Slc.SetvaluesForReport("", Ds, Application.StartupPath & "\RbtBounsOrder.rpt", "ViewBouns")
             Dim FRpt As New Reports.FrmMainReport
             FRpt.Show()
         Catch ex As Exception

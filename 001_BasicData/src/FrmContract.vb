@@ -271,20 +271,25 @@ Public Class FrmContract
             ' The typed table holds the A names only; the passport and company fields the reports
             ' carry are not view columns, so they go as empty texts as the table's own query had them.
             Dim Sql As String = "Select ContractTypeName" & Lang & " as ContractTypeNameA,ContractStatusName" & Lang & " as ContractStatusNameA,ContractID,ContractStart,ContractEnd,BasicSalary,Net,EmployeeCode,EmployeeNameA,ContractType,ContractStatusID,WorkingDays,WorkingHours,NoOfVacationDay,NoOfTicket,PayType,HousingAllow,TransAllow,HealthInsurance,OtherAllow,TicketAmount,EmployeeNameE,HireDate,CountryID,CConNameArb,CConNameEng,'' AS PassNo,'' AS PassDate,'' AS PassPlace,'' AS IDNo,'' AS IDDate,'' AS IDPlace,'' AS NameCom,'' AS MangerCom,'' AS IDCom,'' AS DateCom,SponsorAddress,SponsorPhone,SponsorName,Expr1,Passwords,GenderID,DOBHI,DOBGR,BloodType,Qualification,Major,Nationality,MaritalStatus,ReligionID,PassportNo,PassportExpires,BankAccountNo,SocialInsurance,BankName,Dependents,MedicalInsExpires,MedicalInsurance,DrivingLicExpires,DrivingLicNo,ResidenceExpires,ResidenceNo,NationalExpires,NationalNo,BWBrWaName,JobNameE,JobNameA,BloodTypeName,BloodTypeID,AddressE,AddressA,Phone,Mobile,Email,DepartmentNameE,DepartmentNameA,SocialnsuranceAmount from ViewContract where "
-            Dim Code As String = "EmployeeCode=N'" & CmbEmpNo.Text.Replace("'", "''") & "'"
+            Dim Code As String = "EmployeeCode=@EmployeeCode"
             Dim RptFile As String = Application.StartupPath & "\RptReportContracts.rpt"
             If PrintOpID = "" Then
                 Exit Function
             ElseIf PrintOpID = "1" Then
-                Sql = Sql & Code & " and ContractID=" & Val(TxtID.Text) & SqlTypefrm
+                Sql = Sql & Code & " and ContractID=@ContractID" & SqlTypefrm
                 RptFile = Application.StartupPath & "\RptPrintContracts.rpt"
             ElseIf PrintOpID = "2" Then
                 Sql = Sql & "ContractID<>0" & SqlTypefrm
             ElseIf PrintOpID = "3" Then
                 Sql = Sql & Code & SqlTypefrm
             End If
+            Dim RptAd As New SqlDataAdapter(Sql, SqlConstring)
+            RptAd.SelectCommand.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+            RptAd.SelectCommand.Parameters.AddWithValue("@ContractID", Val(TxtID.Text))
+            Dim Ds As New Reports.DSReport
+            RptAd.Fill(Ds, "ViewContract")
             Dim ClsReports As New Reports.ClsReport
-            ClsReports.SetvaluesForReport(Sql, New Reports.DSReport, RptFile, "ViewContract")
+            ClsReports.SetvaluesForReport("", Ds, RptFile, "ViewContract")
             Dim Frmreport As New Reports.FrmMainReport
             Frmreport.Show()
         Catch ex As Exception

@@ -312,14 +312,19 @@ Public Class FrmDiscounOrder
             If PrintOpID = "" Then
                 Exit Sub
             ElseIf PrintOpID = "1" Then
-                RptSql &= "DeductionOrderNo=" & Val(TxtOrderNo.Text)
+                RptSql &= "DeductionOrderNo=@DeductionOrderNo"
             ElseIf PrintOpID = "2" Then
                 RptSql &= "DeductionOrderNo<>0"
             Else
-                RptSql &= "EmployeeCode='" & CmbEmpNo.Text.Replace("'", "''") & "'"
+                RptSql &= "EmployeeCode=@EmployeeCode"
             End If
+            Dim RptAd As New SqlDataAdapter(RptSql & SqlTypefrm, SqlConstring)
+            RptAd.SelectCommand.Parameters.AddWithValue("@DeductionOrderNo", Val(TxtOrderNo.Text))
+            RptAd.SelectCommand.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+            Dim Ds As New Reports.DSReport
+            RptAd.Fill(Ds, "ViewDeducation")
             Dim Slc As New Reports.ClsReport
-            Slc.SetvaluesForReport(RptSql & SqlTypefrm, New Reports.DSReport, Application.StartupPath & "\RbtDiscountOrder.rpt", "ViewDeducation")
+            Slc.SetvaluesForReport("", Ds, Application.StartupPath & "\RbtDiscountOrder.rpt", "ViewDeducation")
             Dim FRpt As New Reports.FrmMainReport
             FRpt.Show()
         Catch ex As Exception

@@ -321,14 +321,19 @@ Public Class FrmOhdaOrder
             If PrintOpID = "" Then
                 Exit Sub
             ElseIf PrintOpID = "1" Then
-                RptSql &= "OhdaOrderNo=" & Val(TxtOrderNo.Text)
+                RptSql &= "OhdaOrderNo=@OhdaOrderNo"
             ElseIf PrintOpID = "2" Then
                 RptSql &= "OhdaOrderNo<>0"
             Else
-                RptSql &= "EmployeeCode='" & CmbEmpNo.Text.Replace("'", "''") & "'"
+                RptSql &= "EmployeeCode=@EmployeeCode"
             End If
+            Dim RptAd As New SqlDataAdapter(RptSql & SqlTypefrm, SqlConstring)
+            RptAd.SelectCommand.Parameters.AddWithValue("@OhdaOrderNo", Val(TxtOrderNo.Text))
+            RptAd.SelectCommand.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+            Dim Ds As New Reports.DSReport
+            RptAd.Fill(Ds, "ViewOhda")
             Dim Slc As New Reports.ClsReport
-            Slc.SetvaluesForReport(RptSql & SqlTypefrm, New Reports.DSReport, Application.StartupPath & "\RbtOhdaOrder.rpt", "ViewOhda")
+            Slc.SetvaluesForReport("", Ds, Application.StartupPath & "\RbtOhdaOrder.rpt", "ViewOhda")
             Dim FRpt As New Reports.FrmMainReport
             FRpt.Show()
         Catch ex As Exception

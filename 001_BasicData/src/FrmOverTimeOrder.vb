@@ -303,14 +303,19 @@ Public Class FrmOverTimeOrder
             If PrintOpID = "" Then
                 Exit Sub
             ElseIf PrintOpID = "1" Then
-                RptSql &= "OverTimeOrderNo=" & Val(TxtOrderNo.Text)
+                RptSql &= "OverTimeOrderNo=@OverTimeOrderNo"
             ElseIf PrintOpID = "2" Then
                 RptSql &= "OverTimeOrderNo<>0"
             Else
-                RptSql &= "EmployeeCode='" & CmbEmpNo.Text.Replace("'", "''") & "'"
+                RptSql &= "EmployeeCode=@EmployeeCode"
             End If
+            Dim RptAd As New SqlDataAdapter(RptSql & SqlTypefrm, SqlConstring)
+            RptAd.SelectCommand.Parameters.AddWithValue("@OverTimeOrderNo", Val(TxtOrderNo.Text))
+            RptAd.SelectCommand.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+            Dim Ds As New Reports.DSReport
+            RptAd.Fill(Ds, "ViewOverTime")
             Dim Slc As New Reports.ClsReport
-            Slc.SetvaluesForReport(RptSql & SqlTypefrm, New Reports.DSReport, Application.StartupPath & "\RbtOverTimeOrder.rpt", "ViewOverTime")
+            Slc.SetvaluesForReport("", Ds, Application.StartupPath & "\RbtOverTimeOrder.rpt", "ViewOverTime")
             Dim FRpt As New Reports.FrmMainReport
             FRpt.Show()
         Catch ex As Exception

@@ -297,14 +297,19 @@ Public Class FrmPromotionJob
             If PrintOpID = "" Then
                 Exit Sub
             ElseIf PrintOpID = "1" Then
-                RptSql &= "OrderNo=" & Val(TxtOrderNo.Text)
+                RptSql &= "OrderNo=@OrderNo"
             ElseIf PrintOpID = "2" Then
                 RptSql &= "OrderNo<>0"
             Else
-                RptSql &= "EmployeeCode='" & CmbEmpNo.Text.Replace("'", "''") & "'"
+                RptSql &= "EmployeeCode=@EmployeeCode"
             End If
+            Dim RptAd As New SqlDataAdapter(RptSql & SqlTypefrm, SqlConstring)
+            RptAd.SelectCommand.Parameters.AddWithValue("@OrderNo", Val(TxtOrderNo.Text))
+            RptAd.SelectCommand.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+            Dim Ds As New Reports.DSReport
+            RptAd.Fill(Ds, "ViewPromotion")
             Dim Slc As New Reports.ClsReport
-            Slc.SetvaluesForReport(RptSql & SqlTypefrm, New Reports.DSReport, Application.StartupPath & "\RbtPromoJobOrder.rpt", "ViewPromotion")
+            Slc.SetvaluesForReport("", Ds, Application.StartupPath & "\RbtPromoJobOrder.rpt", "ViewPromotion")
             Dim FRpt As New Reports.FrmMainReport
             FRpt.Show()
         Catch ex As Exception

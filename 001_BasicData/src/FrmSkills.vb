@@ -272,19 +272,23 @@ Public Class FrmSkills
             If PrintOpID = "" Then
                 Exit Function
             ElseIf PrintOpID = "1" Then
-                ReportName = "Select * from ViewSkills where EmployeeCode='" & CmbEmpNo.Text.Replace("'", "''") & "' and ID=" & Val(TxtID.Text)
+                ReportName = "Select * from ViewSkills where EmployeeCode=@EmployeeCode and ID=@ID"
             ElseIf PrintOpID = "2" Then
                 ReportName = "Select * from ViewSkills"
             ElseIf PrintOpID = "3" Then
-                ReportName = "Select * from ViewSkills where EmployeeCode='" & CmbEmpNo.Text.Replace("'", "''") & "'"
+                ReportName = "Select * from ViewSkills where EmployeeCode=@EmployeeCode"
             End If
             If currentLanguage = "ar-Sa" Then
                 RptFile = Application.StartupPath & "\RbtSkills.rpt"
             ElseIf currentLanguage = "en-Us" Then
                 RptFile = Application.StartupPath & "\RbtSkills.rpt"
             End If
+            Dim RptAd As New SqlDataAdapter(ReportName, SqlConstring)
+            RptAd.SelectCommand.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+            RptAd.SelectCommand.Parameters.AddWithValue("@ID", Val(TxtID.Text))
+            RptAd.Fill(ds, "ViewSkills")
             Dim ClsReports As New Reports.ClsReport
-            ClsReports.SetvaluesForReport(ReportName, ds, RptFile, "ViewSkills")
+            ClsReports.SetvaluesForReport("", ds, RptFile, "ViewSkills")
             Dim Frmreport As New Reports.FrmMainReport
             Frmreport.Show()
         Catch ex As Exception

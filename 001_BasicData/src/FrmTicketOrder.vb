@@ -288,14 +288,19 @@ Public Class FrmTicketOrder
             If PrintOpID = "" Then
                 Exit Sub
             ElseIf PrintOpID = "1" Then
-                RptSql &= "TicOrderNo=" & Val(TxtOrderNo.Text)
+                RptSql &= "TicOrderNo=@TicOrderNo"
             ElseIf PrintOpID = "2" Then
                 RptSql &= "TicOrderNo<>0"
             Else
-                RptSql &= "EmployeeCode='" & CmbEmpNo.Text.Replace("'", "''") & "'"
+                RptSql &= "EmployeeCode=@EmployeeCode"
             End If
+            Dim RptAd As New SqlDataAdapter(RptSql & SqlTypefrm, SqlConstring)
+            RptAd.SelectCommand.Parameters.AddWithValue("@TicOrderNo", Val(TxtOrderNo.Text))
+            RptAd.SelectCommand.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
+            Dim Ds As New Reports.DSReport
+            RptAd.Fill(Ds, "ViewTickets")
             Dim Slc As New Reports.ClsReport
-            Slc.SetvaluesForReport(RptSql & SqlTypefrm, New Reports.DSReport, Application.StartupPath & "\RbtTicketOrder.rpt", "ViewTickets")
+            Slc.SetvaluesForReport("", Ds, Application.StartupPath & "\RbtTicketOrder.rpt", "ViewTickets")
             Dim FRpt As New Reports.FrmMainReport
             FRpt.Show()
         Catch ex As Exception
