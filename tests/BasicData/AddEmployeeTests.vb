@@ -50,10 +50,11 @@ Public Class AddEmployeeTests
                       "(92271, 'A1', 'A1', 9227, 1, 2), (92272, 'A2', 'A2', 9227, 1, 2), (92273, 'A3', 'A3', 9227, 1, 2), (92274, 'A4', 'A4', 9227, 1, 2), (92275, 'A5', 'A5', 9227, 1, 2), (92276, 'A6', 'A6', 9227, 1, 2)")
         Try
             Using d As New Dialogs()
-                ' The next code is offered; the first employee takes a higher one, the second the one offered after it.
+                ' The next code is offered; the first employee takes a higher one (above the other tests' fixed
+                ' codes, all below 1000000), the second the one offered after it.
                 Dim No = CInt(TestDb.Scalar("SELECT ISNULL(MAX(CAST(EmployeeCode AS int)), 0) FROM EmployeesDetails")) + 1
                 Assert.Equal(No, CInt(C(Of TextBox)(f, "TxtEmployeeCode").Text))
-                Codes = {(No + 100).ToString, (No + 101).ToString}
+                Codes = {(No + 1000000).ToString, (No + 1000001).ToString}
                 Fill(f, d, Codes(0), "Added one", {"92271", "92272", "92273"})
                 Press(f, "BtnSave")
                 Press(f, "BtnNew")
