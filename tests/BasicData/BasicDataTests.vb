@@ -624,6 +624,8 @@ Public Class BasicDataTests
     Public Sub EmployeePhotoAndAccountsArePickedAndSaved()
         UseBasicData()
         AddEmployee("921", "2022/01/01", 3000)
+        ' An account of its own: the file refuses an account another employee has (payroll's employees have 2201).
+        TestDb.Scalar("INSERT INTO TreeAccount (AccID, AccName, AccNameEng, MainAccountNo, MainOrSub, LevelAccount) VALUES (9250, 'Photo test', 'Photo test', 0, 0, 1), (92501, 'Dues 921', 'Dues 921', 9250, 1, 2)")
         Dim Photo = IO.Path.Combine(IO.Path.GetTempPath(), "emp921.png")
         Using b As New Drawing.Bitmap(8, 8) : b.Save(Photo, Drawing.Imaging.ImageFormat.Png) : End Using
         Using d As New Dialogs(), s As New FrmSearchEmployees
@@ -642,7 +644,7 @@ Public Class BasicDataTests
                                     CType(m.GetType().GetField("_OpenFileDialog1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m), OpenFileDialog).FileName = Photo
                                     Click(m, "BtnSave")
                                 ElseIf TypeOf m Is Accounting.FrmTreeAccount Then
-                                    AccountingTests.PickInTree(m, "2201")
+                                    AccountingTests.PickInTree(m, "92501")
                                 End If
                             End Sub
                 Click(f, "BtnCamra")
@@ -658,7 +660,7 @@ Public Class BasicDataTests
         Finally
             f.Close()
         End Try
-        Assert.Equal("2201", TestDb.Scalar("SELECT AccIDO FROM EmployeesDetails WHERE EmployeeCode='921'"))
+        Assert.Equal("92501", TestDb.Scalar("SELECT AccIDO FROM EmployeesDetails WHERE EmployeeCode='921'"))
         Assert.True(CType(TestDb.Scalar("SELECT EmpImage FROM EmployeesDetails WHERE EmployeeCode='921'"), Byte()).Length > 0)
     End Sub
 End Class
