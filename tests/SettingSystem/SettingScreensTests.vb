@@ -80,8 +80,7 @@ Public Class SettingScreensTests
         Assert.Equal({"1", "HRCO", "966500000000", "pw"}, {"TypeID", "SenderName", "UserName", "Password"}.Select(Function(c) Cls.GetEnter2("SMSSettings", c).ToString))
     End Sub
     ''' <summary>A new active employee of branch 1 with this mobile; the send screen opened and searched for him.</summary>
-    Private Function SmsScreen(d As Dialogs, Mobile As String) As FrmSendSMS
-        Dim Code = (900000 + New Random().Next(99999)).ToString
+    Private Function SmsScreen(d As Dialogs, Code As String, Mobile As String) As FrmSendSMS
         TestDb.Scalar("INSERT INTO EmployeesDetails (EmployeeCode, EmployeeNameA, EmployeeNameE, BranchID, Mobile) VALUES (@p0, @p1, @p1, 1, @p2)", Code, "SMS " & Code, Mobile)
         Dim f As New FrmSendSMS
         f.Show() : Dialogs.Pump()
@@ -94,7 +93,7 @@ Public Class SettingScreensTests
     <Fact>
     Public Sub SendingToATickedEmployeeSaysThereIsNoInternetConnection()
         TestDb.Scalar("UPDATE SMSSettings SET SenderName='HRCO', UserName='u', Password='p'")
-        Using d As New Dialogs(), f = SmsScreen(d, "0512345678")
+        Using d As New Dialogs(), f = SmsScreen(d, "951201", "0512345678")
             Ctl(Of DataGridView)(f, "DGVEmployees").Rows(0).Cells("SelectA").Value = True
             Ctl(Of TextBox)(f, "TxtMessage").Text = "Hello"
             Click(f, "BtnSend")
@@ -104,7 +103,7 @@ Public Class SettingScreensTests
 
     <Fact>
     Public Sub NoTextNoTickedMobileOrNoSmsSettingsSendsNothing()
-        Using d As New Dialogs(), f = SmsScreen(d, "123")
+        Using d As New Dialogs(), f = SmsScreen(d, "951202", "123")
             Click(f, "BtnSend")
             Ctl(Of TextBox)(f, "TxtMessage").Text = "Hello"
             Click(f, "BtnSend")
