@@ -9546,7 +9546,7 @@ Partial Public Class DSReport
             MyBase.Columns.Add(Me.columnStatus)
             Me.columnAccID = New Global.System.Data.DataColumn("AccID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAccID)
-            Me.columnEmpImage = New Global.System.Data.DataColumn("EmpImage", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnEmpImage = New Global.System.Data.DataColumn("EmpImage", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEmpImage)
             Me.columnAccIDDe = New Global.System.Data.DataColumn("AccIDDe", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAccIDDe)
