@@ -132,7 +132,7 @@ Partial Public Class FrmFormsOthers
             cmddatabasa.Parameters(0).Value = CmbNameForm.Text
             ' The RTF markup is stored rather than the plain text, so fonts, styles and alignment
             ' survive a reload.
-            cmddatabasa.Parameters(1).Value = TxtNotes.Rtf.ToString
+            cmddatabasa.Parameters(1).Value = NotesRtf()
             ' The date is stored as the text the picker shows, so the stored format follows the
             ' control's display format.
             cmddatabasa.Parameters(2).Value = DtOrder.Text
@@ -154,6 +154,21 @@ Partial Public Class FrmFormsOthers
         cmddatabasa.Dispose()
         CON.Close()
     End Sub
+    ''' <summary>
+    ''' TxtNotes.Rtf as it is stored. Mono writes a character above U+00FF as \' with three or four hex
+    ''' digits (\'627), which no RTF reader reads back: each such escape is written as \uN? instead, the
+    ''' text's own characters telling where its digits end. Other escapes stay as they are.
+    ''' </summary>
+    Private Function NotesRtf() As String
+        Dim Chars = TxtNotes.Text.Where(Function(c) AscW(c) > 127).GetEnumerator()
+        Return System.Text.RegularExpressions.Regex.Replace(TxtNotes.Rtf, "\\'([0-9A-Fa-f]{2,4})",
+            Function(m)
+                If Not Chars.MoveNext() Then Return m.Value
+                Dim H = Hex(AscW(Chars.Current))
+                If H.Length < 3 OrElse Not m.Groups(1).Value.StartsWith(H) Then Return m.Value
+                Return "\u" & AscW(Chars.Current) & "?" & m.Groups(1).Value.Substring(H.Length)
+            End Function)
+    End Function
     Public Sub UPDATERECORD()
         Dim CON As New SqlClient.SqlConnection
         CON.ConnectionString = SqlConstring
@@ -173,7 +188,7 @@ Partial Public Class FrmFormsOthers
             cmddatabasa.Parameters.Add("@BranchID", SqlDbType.Int).Direction = ParameterDirection.Input
             cmddatabasa.Parameters.Add("@ID", SqlDbType.Int).Direction = ParameterDirection.Input
             cmddatabasa.Parameters(0).Value = CmbNameForm.Text
-            cmddatabasa.Parameters(1).Value = TxtNotes.Rtf.ToString
+            cmddatabasa.Parameters(1).Value = NotesRtf()
 
             cmddatabasa.Parameters(2).Value = DtOrder.Text
             cmddatabasa.Parameters(3).Value = UserLoginID
