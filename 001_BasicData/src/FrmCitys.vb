@@ -95,7 +95,7 @@ Public Class FrmCitys
             Return False
         End If
         If Val(CmbCountry.SelectedValue & "") = 0 Then
-            MessageBox.Show(Clsmain.GetMsg("SelectNameN"), Clsmain.GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("SelectCountryN"), Clsmain.GetMsg("HeaderRepN"))
             CmbCountry.Focus()
             Return False
         End If

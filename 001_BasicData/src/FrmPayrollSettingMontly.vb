@@ -59,7 +59,7 @@ Public Class FrmPayrollSettingMontly
         Ad.SelectCommand.Parameters.AddWithValue("@B", Val(CmbBranchName.SelectedValue))
         Ad.SelectCommand.Parameters.AddWithValue("@Dep", Val(CmbJobDepartment.SelectedValue))
         Ad.Fill(Emps)
-        If Emps.Rows.Count = 0 Then MessageBox.Show(Clsmain.GetMsg("NoFoundN"), Clsmain.GetMsg("HeaderRepN")) : Exit Sub
+        If Emps.Rows.Count = 0 Then MessageBox.Show(Clsmain.GetMsg("NoEmployeesN"), Clsmain.GetMsg("HeaderRepN")) : Exit Sub
         ProgressBar1.Maximum = Emps.Rows.Count
         ProgressBar1.Value = 0
         Using Cn As New SqlConnection(SqlConstring)

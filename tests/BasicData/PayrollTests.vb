@@ -151,7 +151,7 @@ Public Class PayrollTests
     Public Sub PreparingADepartmentWithoutEmployeesFindsNone()
         Dim Dep = Seed("2026/12") + 1
         TestDb.Scalar("INSERT INTO Departments (DepartmentID, DepartmentNameA, DepartmentNameE) VALUES (@p0, 'Empty', 'Empty')", Dep)
-        Assert.Equal({Cls.GetMsg("NoFoundN")}, Prepare("2026/12", Dep))
+        Assert.Equal({Cls.GetMsg("NoEmployeesN")}, Prepare("2026/12", Dep))
     End Sub
 
     <Fact>
