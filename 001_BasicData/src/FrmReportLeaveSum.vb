@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports Classes
 
 ''' <summary>
-''' Report of the leave totalled per employee: the approved days of a type taken in the period, and the balance up to the period's end as FrmLeaveNo works it out.
+''' Report of the leave totalled per employee: the approved days of a type taken in the period, and the balance up to the period's end as the leave order works it out.
 ''' </summary>
 Public Class FrmReportLeaveSum
     Dim Clsmain As New ClsClasses
@@ -34,7 +34,7 @@ Public Class FrmReportLeaveSum
     End Function
 
     ''' <summary>
-    ''' Adds the leave earned up to the end date (GetLeaveNo) and what remains after the days used.
+    ''' Adds the leave earned up to the end date (GetLeaveNo "1") and what remains, the balance the leave order and the employee file give (GetLeaveNo "2").
     ''' </summary>
     Sub GetData(T As DataTable)
         GetCommand().Fill(T)
@@ -42,7 +42,7 @@ Public Class FrmReportLeaveSum
         If Not T.Columns.Contains("LeaveRemain") Then T.Columns.Add("LeaveRemain", GetType(Double))
         For Each R As DataRow In T.Rows
             R("LeaveNo") = Val(Clsmain.GetLeaveNo(R("EmployeeCode").ToString, DtTo.Text, "1"))
-            R("LeaveRemain") = Math.Round(R("LeaveNo") - Val(R("LeaveUse").ToString), 2)
+            R("LeaveRemain") = Val(Clsmain.GetLeaveNo(R("EmployeeCode").ToString, DtTo.Text, "2"))
         Next
     End Sub
 

@@ -185,6 +185,35 @@ Public Class FormsReportsTests
             Assert.Equal(5.0, CDbl(Assert.Single(Print(f).DataSource.Tables("ViewLeave1").Rows.Cast(Of DataRow))("CountDayLeave")))
         End Using
     End Sub
+    <Fact>
+    Public Sub LeaveTotalsGiveTheBalanceTheLeaveOrderShowsForAnEmployeeWithASettlement()
+        Use()
+        Emp("1831", "2020/01/01")
+        TestDb.Scalar("INSERT INTO Contracts (ContractID,EmployeeCode,ContractStart,ContractEnd,BasicSalary,NoOfVacationDay) VALUES (1831,'1831','2020/01/01','2030/01/01',3000,30)")
+        TestDb.Scalar("INSERT INTO LeaveOrder (LeaveOrderNo,EmployeeCode,LeaveOrderDate,TypeLeaveID,LeaveStart,LeaveEnd,LeaveDone,CountDayLeave) VALUES (1831,'1831','2025/02/10',1,'2025/03/02','2025/03/06',1,5)")
+        TestDb.Scalar("INSERT INTO SettlementEmp (SettNo,EmployeeCode,SettDate,TypeSett,DaysLeave) VALUES (1831,'1831','2025/06/01',1,40)")
+        Dim Remain As Double
+        Using f As New FrmReportLeaveSum
+            f.Show() : Dialogs.Pump()
+            Find(f, "1831", "2025/01/01", "2025/12/31")
+            Remain = CDbl(Assert.Single(Grid(f)).Cells("LeaveRemain").Value)
+        End Using
+        ' The leave order screen shows the balance when more days are asked than it holds; No keeps the order unsaved.
+        Using d As New Dialogs(DialogResult.No), f As New FrmLeaveOrder
+            f.Show() : Dialogs.Pump()
+            Ctl(Of ComboBox)(f, "CmbEmpNo").Text = "1831"
+            Click(f, "BtnNew")
+            Ctl(Of ComboBox)(f, "CmTypeLeave").SelectedValue = "1"
+            Ctl(Of DateTimePicker)(f, "DTLeaveStart").Text = "2025/12/31"
+            Ctl(Of DateTimePicker)(f, "DTPLeaveEnd").Text = "2027/12/30"
+            Ctl(Of DateTimePicker)(f, "DtRetLeave").Text = "2028/01/02"
+            Ctl(Of CheckBox)(f, "ChkLeave").Checked = True
+            Click(f, "BtnSave")
+            Dim Msg = Assert.Single(d.Messages)
+            Assert.StartsWith(Cls.GetMsg("LeaveNo") & " = " & Remain & vbNewLine, Msg)
+        End Using
+        Assert.Equal(0, CInt(TestDb.Scalar("SELECT count(*) FROM LeaveOrder WHERE EmployeeCode='1831' AND LeaveOrderNo<>1831")))
+    End Sub
     ''' <summary>Clicks a grid's button column on the row, as Alerts' approve buttons are clicked.</summary>
     Private Sub CellClick(G As DataGridView, Row As DataGridViewRow, Column As String)
         G.CurrentCell = Row.Cells(Column)
