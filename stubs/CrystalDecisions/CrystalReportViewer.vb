@@ -72,11 +72,11 @@ Namespace Windows.Forms
             Return New Label With {.Text = text, .Dock = DockStyle.Top, .Height = CInt(size * 2.5), .Font = New Font(Font.FontFamily, size, FontStyle.Bold), .TextAlign = ContentAlignment.BottomLeft}
         End Function
 
-        ' A read-only grid as high as its rows, up to 400 pixels (it scrolls itself past that).
+        ' A read-only grid as high as its rows and a horizontal scroll bar below them, up to 400 pixels (it scrolls itself past that).
         Private Shared Function NewGrid(ByVal table As DataTable) As DataGridView
             Dim grid As New DataGridView With {.Dock = DockStyle.Top, .ReadOnly = True, .AllowUserToAddRows = False,
                 .AllowUserToDeleteRows = False, .DataSource = table}
-            grid.Height = Math.Min(400, grid.ColumnHeadersHeight + table.Rows.Count * grid.RowTemplate.Height + 4)
+            grid.Height = Math.Min(400, grid.ColumnHeadersHeight + table.Rows.Count * grid.RowTemplate.Height + SystemInformation.HorizontalScrollBarHeight + 4)
             AddHandler grid.DataBindingComplete, Sub(s As Object, e As DataGridViewBindingCompleteEventArgs) grid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
             ' A picture column whose bytes are no image shows empty instead of raising an error box.
             AddHandler grid.DataError, Sub(s As Object, e As DataGridViewDataErrorEventArgs) e.ThrowException = False
