@@ -135,11 +135,12 @@ Public Class FrmMainAccount
     End Sub
 
     Private Sub DataGridView1_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
-        ' Binding also raises this event, and xR stays 0 then. One pass re-syncs every row and
-        ' resets xR, so later edits are not synced until xR is set again.
+        ' Binding also raises this event, and xR stays 0 then. One pass re-syncs every row; xR is
+        ' reset first, so the values it sets don't sync again, nor later edits until xR is set again.
         If xR = 1 Then
 
             Try
+                xR = 0
                 For Each R As DataGridViewRow In DataGridView1.Rows
                     If R.IsNewRow = False Then
                         If e.ColumnIndex = (CType(Me.DataGridView1.Columns("AccountID").Index, Integer).ToString) Then
@@ -151,8 +152,6 @@ Public Class FrmMainAccount
                     End If
 
                 Next
-
-                xR = 0
 
             Catch ex As Exception
             End Try

@@ -28,10 +28,12 @@ Public Class AccountingTests
         TestDb.Scalar("DELETE FROM MoveGaid WHERE MoveID IN (SELECT MovementID FROM MoveGaidDetails WHERE AccID IN ('9101', '9102', '9103'))")
         TestDb.Scalar("DELETE FROM MoveGaidDetails WHERE AccID IN ('9101', '9102', '9103')")
         TestDb.Scalar("DELETE FROM LoansForms WHERE EmployeeCode='T1'")
+        TestDb.Scalar("DELETE FROM LoansDetails WHERE EmployeeCode='T1'")
+        TestDb.Scalar("DELETE FROM MainData WHERE MDCode=9102")
         TestDb.Scalar("DELETE FROM EmployeesDetails WHERE EmployeeCode='T1'")
         TestDb.Scalar("DELETE FROM TreeAccount WHERE AccID IN (9100, 9101)")
         TestDb.Scalar("DELETE FROM UserDataPermissionHR WHERE UserID=92")
-        TestDb.Scalar("UPDATE MainAccCompanyHR SET AccountID='0' WHERE AccountValue=20")
+        TestDb.Scalar("UPDATE MainAccCompanyHR SET AccountID='0' WHERE AccountValue IN (20, 25)")
     End Sub
 
     Private Sub ClickCell(Grid As DataGridView, Column As String, Row As DataGridViewRow)
@@ -69,6 +71,33 @@ Public Class AccountingTests
             Assert.False(Ctl(Of Button)(f, "BtnSave").Enabled)
         End Using
         Assert.Equal("9101", Cls.GetAccountPost(20).ToString)
+    End Sub
+
+    ''' <summary>Accounts picked on two rows of the screen opened as the menu opens it (an MDI child) are kept.</summary>
+    <Fact>
+    Public Sub MainAccountsPickedOnTwoRowsAreSavedAndShownAgain()
+        UseAccounting()
+        Using d As New Dialogs(), Main As New Form With {.IsMdiContainer = True}
+            Dim Pick = ""
+            d.OnModal = Sub(t)
+                            If TypeOf t Is FrmTreeAccount AndAlso Pick <> "" Then PickInTree(t, Pick) : Pick = ""
+                        End Sub
+            Main.Show()
+            Dim Row = Function(f As Form, Value As String) Ctl(Of DataGridView)(f, "DataGridView1").Rows.Cast(Of DataGridViewRow).First(Function(r) Not r.IsNewRow AndAlso r.Cells("AccountValue").Value.ToString = Value)
+            Using f As New FrmMainAccount With {.MdiParent = Main}
+                f.Show() : Dialogs.Pump()
+                Ctl(Of Button)(f, "BtnEdit").PerformClick()
+                Pick = "9101" : ClickCell(Ctl(Of DataGridView)(f, "DataGridView1"), "AddAcc", Row(f, "20"))
+                Pick = "5102" : ClickCell(Ctl(Of DataGridView)(f, "DataGridView1"), "AddAcc", Row(f, "25"))
+                Ctl(Of Button)(f, "BtnSave").PerformClick()
+                Assert.Empty(d.Messages)
+            End Using
+            Using f As New FrmMainAccount With {.MdiParent = Main}
+                f.Show() : Dialogs.Pump()
+                Assert.Equal({"9101", "9101", "5102", "5102"}, {Row(f, "20").Cells("AccountID").Value.ToString, Row(f, "20").Cells("CmbAccountName").Value.ToString, Row(f, "25").Cells("AccountID").Value.ToString, Row(f, "25").Cells("CmbAccountName").Value.ToString})
+            End Using
+        End Using
+        Assert.Equal({"9101", "5102"}, {Cls.GetAccountPost(20).ToString, Cls.GetAccountPost(25).ToString})
     End Sub
 
     <Fact>
