@@ -32,6 +32,8 @@ Partial Class FrmLoans
         Me.TxtInsNo = New System.Windows.Forms.TextBox()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.DTADDMonth = New System.Windows.Forms.DateTimePicker()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.CmbFund = New System.Windows.Forms.ComboBox()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.MonthDate = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.InstallAmount = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -111,6 +113,17 @@ Partial Class FrmLoans
         Me.DTADDMonth.TabIndex = 6
         Me.DTADDMonth.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DTADDMonth.CustomFormat = "yyyy/MM"
+        'Label7
+        Me.Label7.Location = New System.Drawing.Point(280, 96)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(110, 20)
+        Me.Label7.Text = "Cash fund"
+        'CmbFund
+        Me.CmbFund.Location = New System.Drawing.Point(140, 94)
+        Me.CmbFund.Name = "CmbFund"
+        Me.CmbFund.Size = New System.Drawing.Size(135, 21)
+        Me.CmbFund.TabIndex = 7
+        Me.CmbFund.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         'DataGridView1
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.MonthDate, Me.InstallAmount})
         Me.DataGridView1.Location = New System.Drawing.Point(10, 125)
@@ -161,6 +174,8 @@ Partial Class FrmLoans
         Me.Controls.Add(Me.BtnExit)
         Me.Controls.Add(Me.BtnSave)
         Me.Controls.Add(Me.DataGridView1)
+        Me.Controls.Add(Me.CmbFund)
+        Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.DTADDMonth)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.TxtInsNo)
@@ -193,6 +208,8 @@ Partial Class FrmLoans
     Friend WithEvents TxtInsNo As System.Windows.Forms.TextBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents DTADDMonth As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents CmbFund As System.Windows.Forms.ComboBox
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents MonthDate As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents InstallAmount As System.Windows.Forms.DataGridViewTextBoxColumn

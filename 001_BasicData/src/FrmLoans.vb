@@ -3,8 +3,9 @@ Imports Classes
 
 ''' <summary>
 ''' A loan: the amount spread over monthly instalments (LoansDetails) that the payroll and the
-''' settlement deduct. Opened from FrmAramForms with a loan request (LoFormID, EmployeeCodeR),
-''' saving approves the request (LoansForms.Done); opened alone it records a new loan.
+''' settlement deduct, paid from a cash fund whose ledger account (MainData MAccID) posting 101 credits.
+''' Opened from FrmAramForms with a loan request (LoFormID, EmployeeCodeR), saving approves the request
+''' (LoansForms.Done); opened alone it records a new loan.
 ''' </summary>
 Public Class FrmLoans
     Dim Clsmain As New ClsClasses
@@ -16,6 +17,11 @@ Public Class FrmLoans
             Clsmain.FILLCOMBOBOX6("ViewEmployessStatus", "EmployeeNameA", "EmployeeCode", "Active", 0, CmbEmpName)
         Else
             Clsmain.FILLCOMBOBOX6("ViewEmployessStatus", "EmployeeNameE", "EmployeeCode", "Active", 0, CmbEmpName)
+        End If
+        If currentLanguage = "ar-Sa" Then
+            Clsmain.filldataset(CmbFund, New DataSet, "SELECT MAccID,MName,MNameEng FROM MainData where MFrmValue=0", "2")
+        Else
+            Clsmain.filldataset(CmbFund, New DataSet, "SELECT MAccID,MNameEng,MName FROM MainData where MFrmValue=0", "2")
         End If
         TbL.Columns.Add("MonthDate")
         TbL.Columns.Add("InstallAmount", GetType(Double))
@@ -48,6 +54,7 @@ Public Class FrmLoans
                 DTADDMonth.Text = Microsoft.VisualBasic.Left(dr.Item("FromMonth").ToString, 7)
                 TxtInsNo.Text = dr.Item("InstallmentIn").ToString
                 TxtAmount.Text = Val(dr.Item("InstallmentAmount").ToString)
+                If dr.Item("AccFundID").ToString <> "" Then CmbFund.SelectedValue = dr.Item("AccFundID").ToString
             End If
             dr.Close()
             cn.Close()
@@ -106,6 +113,11 @@ Public Class FrmLoans
             MessageBox.Show(Clsmain.GetMsg("NoeEqelLoans"), Clsmain.GetMsg("HeaderRepN"))
             Return False
         End If
+        If Val(CmbFund.SelectedValue & "") = 0 Then
+            MessageBox.Show(Clsmain.GetMsg("CashFundN"), Clsmain.GetMsg("HeaderRepN"))
+            CmbFund.Focus()
+            Return False
+        End If
         Return True
     End Function
 
@@ -126,9 +138,10 @@ Public Class FrmLoans
             cm.Parameters.AddWithValue("@FromMonth", DTADDMonth.Text & "/01")
             cm.Parameters.AddWithValue("@InstallmentAmount", Val(TxtAmount.Text))
             cm.Parameters.AddWithValue("@InstallmentIn", Val(TxtInsNo.Text))
-            cm.CommandText = "Update LoansForms set EmployeeCode=@EmployeeCode,LoanOrderDate=@LoanOrderDate,FromMonth=@FromMonth,InstallmentAmount=@InstallmentAmount,InstallmentIn=@InstallmentIn,Done=1 where LoanOrderNo=@LoanOrderNo"
+            cm.Parameters.AddWithValue("@AccFundID", CmbFund.SelectedValue & "")
+            cm.CommandText = "Update LoansForms set EmployeeCode=@EmployeeCode,LoanOrderDate=@LoanOrderDate,FromMonth=@FromMonth,InstallmentAmount=@InstallmentAmount,InstallmentIn=@InstallmentIn,AccFundID=@AccFundID,Done=1 where LoanOrderNo=@LoanOrderNo"
             If cm.ExecuteNonQuery() = 0 Then
-                cm.CommandText = "Insert into LoansForms (LoanOrderNo,EmployeeCode,LoanOrderDate,FromMonth,InstallmentAmount,InstallmentIn,Done) Values (@LoanOrderNo,@EmployeeCode,@LoanOrderDate,@FromMonth,@InstallmentAmount,@InstallmentIn,1)"
+                cm.CommandText = "Insert into LoansForms (LoanOrderNo,EmployeeCode,LoanOrderDate,FromMonth,InstallmentAmount,InstallmentIn,AccFundID,Done) Values (@LoanOrderNo,@EmployeeCode,@LoanOrderDate,@FromMonth,@InstallmentAmount,@InstallmentIn,@AccFundID,1)"
                 cm.ExecuteNonQuery()
             End If
             cm.CommandText = "Delete from LoansDetails where IDLoan=@LoanOrderNo"

@@ -183,6 +183,30 @@ Public Class AccountingTests
         Assert.Equal(0, CInt(TestDb.Scalar("SELECT COUNT(*) FROM ViewMovementsEntry WHERE DocNo='9002' AND GaneralType=101")))
     End Sub
 
+    <Fact>
+    Public Sub ALoanSavedInTheLoansScreenIsPostedFromItsCashFund()
+        UseAccounting()
+        TestDb.Scalar("INSERT INTO EmployeesDetails (EmployeeCode, EmployeeNameA, EmployeeNameE, BranchID, AccIDL) VALUES ('T1', 'Test employee', 'Test employee', 1, '9101')")
+        TestDb.Scalar("INSERT INTO MainData (MDCode, MDCodeID, MBranchID, MName, MNameEng, MFrmValue, MAccID) VALUES (9102, 9102, 1, 'Test fund', 'Test fund', 0, '9102')")
+        Dim No As String
+        Using d As New Dialogs(), f As New BasicData.FrmLoans
+            f.Show() : Dialogs.Pump()
+            No = Ctl(Of TextBox)(f, "TxtOrderNo").Text
+            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedValue = "T1"
+            Ctl(Of TextBox)(f, "TxtAmount").Text = "1200"
+            Ctl(Of TextBox)(f, "TxtInsNo").Text = "3"
+            Ctl(Of Button)(f, "BtnSave").PerformClick()
+            Assert.Equal({Cls.GetMsg("CashFundN")}, d.Messages)
+            Ctl(Of ComboBox)(f, "CmbFund").SelectedValue = "9102"
+            Ctl(Of Button)(f, "BtnSave").PerformClick()
+            Assert.Single(d.Messages)
+        End Using
+        Assert.Equal("9102", TestDb.Scalar("SELECT AccFundID FROM LoansForms WHERE LoanOrderNo=@p0", No))
+        Assert.Empty(PostLoan(No))
+        Assert.Equal({1200.0, 1200}, {CDbl(TestDb.Scalar("SELECT SUM(DebitLocal) FROM ViewMovementsEntry WHERE DocNo=@p0 AND GaneralType=101 AND AccID='9101'", No)), CDbl(TestDb.Scalar("SELECT SUM(CreditLocal) FROM ViewMovementsEntry WHERE DocNo=@p0 AND GaneralType=101 AND AccID='9102'", No))})
+        Assert.Equal(0.0, CDbl(TestDb.Scalar("SELECT SUM(DebitLocal)-SUM(CreditLocal) FROM ViewMovementsEntry WHERE DocNo=@p0 AND GaneralType=101", No)))
+    End Sub
+
     Private Sub AddMovement(MoveID As Integer, DaysAgo As Integer, Debit As Double, Credit As Double)
         TestDb.Scalar("INSERT INTO MoveGaid (MoveID, MoveCode, BranchID, DateGr, FinancialID, DateHi) VALUES (@p0, @p0, 1, @p1, 1, @p1)", MoveID, Day(DaysAgo))
         TestDb.Scalar("INSERT INTO MoveGaidDetails (MovementID, AccID, DocNo, DateGr, Details, DebitLocal, CreditLocal, GaneralType, DateHi, CostCenterID) VALUES (@p0, '9103', @p0, @p1, 'Test', @p2, @p3, 106, @p1, 0)", MoveID, Day(DaysAgo), Debit, Credit)

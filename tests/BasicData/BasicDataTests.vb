@@ -204,6 +204,7 @@ Public Class BasicDataTests
         UseBasicData()
         AddEmployee("905", "2022/01/01", 3000)
         TestDb.Scalar("INSERT INTO LoansForms (LoanOrderNo,EmployeeCode,LoanOrderDate,InstallmentAmount,InstallmentIn,FromMonth,Done) VALUES (905,'905','2023/12/20',1000,3,'2024/01/01',0)")
+        TestDb.Scalar("INSERT INTO MainData (MDCode,MBranchID,MName,MNameEng,MFrmValue,MAccID) VALUES (9050,1,N'صندوق','Cash box 905',0,'9051')")
         TestDb.Scalar("INSERT INTO LeaveOrder (LeaveOrderNo,EmployeeCode,LeaveOrderDate,TypeLeaveID,LeaveStart,LeaveEnd,LeaveDone,CountDayLeave) VALUES (905,'905','2025/02/20',1,'2025/03/02','2025/03/03',0,2)")
         Using d As New Dialogs(), a As New FrmAramForms
             a.Show() : Dialogs.Pump()
@@ -221,6 +222,7 @@ Public Class BasicDataTests
             d.OnModal = Sub(m)
                             If TypeOf m Is FrmLoans Then
                                 Assert.Equal("1000", Ctl(Of TextBox)(m, "TxtAmount").Text)
+                                Ctl(Of ComboBox)(m, "CmbFund").SelectedValue = "9051"
                                 Click(m, "BtnSave")
                                 m.Close()
                             End If
@@ -233,6 +235,8 @@ Public Class BasicDataTests
         Assert.Equal(1000.0, CDbl(TestDb.Scalar("SELECT sum(InstallmentAmount) FROM LoansDetails WHERE EmployeeCode='905'")))
         Assert.Equal(333.34, CDbl(TestDb.Scalar("SELECT InstallmentAmount FROM LoansDetails WHERE EmployeeCode='905' AND FromMonth LIKE '2024/03%'")))
         Assert.True(CBool(TestDb.Scalar("SELECT Done FROM LoansForms WHERE LoanOrderNo=905")))
+        Assert.Equal("9051", TestDb.Scalar("SELECT AccFundID FROM LoansForms WHERE LoanOrderNo=905"))
+        TestDb.Scalar("DELETE FROM MainData WHERE MDCode=9050")
 
         ' One instalment paid through the payroll: the settlement deducts the other two.
         TestDb.Scalar("INSERT INTO PayRoll (PayRollID,EmployeeCode,PayRollDate,Loan) VALUES (905,'905','2024/01/31',333.33)")

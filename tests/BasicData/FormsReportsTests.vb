@@ -219,7 +219,8 @@ Public Class FormsReportsTests
             Click(f, "BtnSave")
         End Using
         Assert.Equal("1200|3|2025/04/01|False", TestDb.Scalar("SELECT CAST(CAST(InstallmentAmount AS int) AS nvarchar(20))+'|'+CAST(InstallmentIn AS nvarchar(20))+'|'+FromMonth+'|'+CASE WHEN Done=1 THEN 'True' ELSE 'False' END FROM LoansForms WHERE LoanOrderNo=@p0", No))
-        ' Both requests wait in Alerts; the first is approved there through the loan screen.
+        ' Both requests wait in Alerts; the first is approved there through the loan screen, paid from a cash fund.
+        TestDb.Scalar("INSERT INTO MainData (MDCode,MBranchID,MName,MNameEng,MFrmValue,MAccID) VALUES (18210,1,N'صندوق','Cash box 1821',0,'18211')")
         Using d As New Dialogs(), a As New FrmAramForms
             a.Show() : Dialogs.Pump()
             Ctl(Of TabControl)(a, "TabControl1").SelectedIndex = 1
@@ -229,6 +230,7 @@ Public Class FormsReportsTests
             Assert.Equal({No, No + 1}, Pending())
             d.OnModal = Sub(m)
                             If TypeOf m Is FrmLoans Then
+                                Ctl(Of ComboBox)(m, "CmbFund").SelectedValue = "18211"
                                 Click(m, "BtnSave")
                                 m.Close()
                             End If
@@ -237,6 +239,7 @@ Public Class FormsReportsTests
             Assert.Equal({No + 1}, Pending())
         End Using
         Assert.Equal(1200.0, CDbl(TestDb.Scalar("SELECT sum(InstallmentAmount) FROM LoansDetails WHERE IDLoan=@p0", No)))
+        TestDb.Scalar("DELETE FROM MainData WHERE MDCode=18210")
     End Sub
 
     <Fact>
