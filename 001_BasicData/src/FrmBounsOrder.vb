@@ -1,8 +1,9 @@
 Imports System.Data.SqlClient
 ''' <summary>
-''' Bonus and commission orders (BonusOrder): type, amount, the month whose pay it joins (AddBounsDate, a
+''' Bonus and commission orders (BonusOrder): type, amount, the pay month it counts in (AddBounsDate, a
 ''' month key like Deduction.FromMonth) and cost centre. FrmPostDocumnets posts them as document 106 by
-''' BonusOrderNo; an order already posted can be neither changed nor deleted.
+''' BonusOrderNo, to the employee's account (the payroll doesn't add them again); an order already
+''' posted can be neither changed nor deleted.
 ''' </summary>
 Public Class FrmBounsOrder
     ''' <summary>

@@ -4,9 +4,11 @@ Imports Classes
 ''' <summary>
 ''' Prepares a month's payroll: one PayRoll row per active employee of the branch (and department),
 ''' with PayRollDate = month/last day. The salary items come from PayrollDes (contract or salary
-''' promotion), the loan from the month's LoansDetails, and the bonuses, overtime, deductions,
-''' absences and leave allowance from the month's orders. An employee whose row of that month is
-''' posted (102/103) keeps it; the other rows of the month are prepared again.
+''' promotion), the loan from the month's LoansDetails, and the overtime, deductions, absences and
+''' leave allowance from the month's orders. Bonus orders are not added: each is posted by itself
+''' (106, to the employee's account), so BonusAmount starts at 0 for the payroll sheet's own bonus.
+''' An employee whose row of that month is posted (102/103) keeps it; the other rows of the month
+''' are prepared again.
 ''' </summary>
 Public Class FrmPayrollSettingMontly
     Dim Clsmain As New ClsClasses
@@ -94,7 +96,7 @@ Public Class FrmPayrollSettingMontly
         Dim V As New DataTable
         Ad = New SqlDataAdapter(Cmd)
         Cmd.CommandText = "SELECT dbo.PayrollDes(@E,@D,'',17) AS Days,dbo.PayrollDes(@E,@D,'',1) AS BasicSalary,dbo.PayrollDes(@E,@D,'',2) AS HousingAllow,dbo.PayrollDes(@E,@D,'',3) AS TransAllow,dbo.PayrollDes(@E,@D,'',4) AS HealthInsurance,dbo.PayrollDes(@E,@D,'',5) AS OtherAllow," &
-            "(SELECT ISNULL(SUM(BonusAmount),0) FROM BonusOrder WHERE EmployeeCode=@E AND AddBounsDate BETWEEN @F AND @D) AS BonusAmount," &
+            "0 AS BonusAmount," &
             "(SELECT ISNULL(SUM(OverTimeAmount),0) FROM OverTimeOrder WHERE EmployeeCode=@E AND AddOverDate BETWEEN @F AND @D) AS TotalOverTime," &
             "(SELECT ISNULL(SUM(Amount),0) FROM LeaveOrder WHERE EmployeeCode=@E AND ChPayment=1 AND DateAddPayment BETWEEN @F AND @D) AS AllowanceLeave," &
             "(SELECT ISNULL(SUM(dd.InstallmentAmount),0) FROM DeductionDetails dd INNER JOIN Deduction dn ON dn.DisOrderNo=dd.IDDis WHERE dd.EmployeeCode=@E AND dn.ChPaymentSalar=1 AND dd.FromMonth=@D)+(SELECT ISNULL(SUM(DeductionAmount),0) FROM DeductionOrder WHERE EmployeeCode=@E AND DeductionForDate BETWEEN @F AND @D) AS TotalDeduction," &

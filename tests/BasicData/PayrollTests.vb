@@ -22,7 +22,7 @@ Public Class PayrollTests
 
     ''' <summary>
     ''' A department of its own with two employees: E1 (3000 + 750 + 300 + 100, social insurance 350,
-    ''' a loan instalment of 500 and a bonus of 400 in the month) and E2 (2000, a deduction of 200).
+    ''' a loan instalment of 500 and overtime of 400 in the month) and E2 (2000, a deduction of 200).
     ''' Returns the department's number; the employees are Dep &amp; "1" and "2".
     ''' </summary>
     Private Function Seed(Month As String) As Integer
@@ -38,7 +38,7 @@ Public Class PayrollTests
             TestDb.Scalar("INSERT INTO Contracts (ContractID, EmployeeCode, ContractStart, ContractEnd, BasicSalary, HousingAllow, TransAllow, HealthInsurance, OtherAllow, SocialnsuranceAmount) VALUES ((SELECT ISNULL(MAX(ContractID),0)+1 FROM Contracts), @p0, '2025/01/01', '2027/12/31', @p1, @p2, @p3, 0, @p4, @p5)", Code, E(1), E(2), E(3), E(4), E(5))
         Next
         TestDb.Scalar("INSERT INTO LoansDetails (IDLoan, EmployeeCode, FromMonth, InstallmentAmount) VALUES (0, @p0, @p1, 500)", Dep & "1", Last)
-        TestDb.Scalar("INSERT INTO BonusOrder (BonusOrderNo, EmployeeCode, BonusOrderDate, AddBounsDate, BonusAmount) VALUES (0, @p0, @p1, @p1, 400)", Dep & "1", Month & "/10")
+        TestDb.Scalar("INSERT INTO OverTimeOrder (OverTimeOrderNo, EmployeeCode, OverTimeOrderDate, AddOverDate, OverTimeHours, OverTimeAmount) VALUES (0, @p0, @p1, @p1, 8, 400)", Dep & "1", Month & "/10")
         TestDb.Scalar("INSERT INTO DeductionOrder (DeductionOrderNo, EmployeeCode, DeductionOrderDate, DeductionForDate, DeductionAmount) VALUES (0, @p0, @p1, @p1, 200)", Dep & "2", Last)
         Return Dep
     End Function
@@ -93,7 +93,7 @@ Public Class PayrollTests
         Dim E1 = Dep & "1", E2 = Dep & "2"
         Assert.Empty(Prepare("2026/03", Dep))
         Assert.Equal("2026/03/31", TestDb.Scalar("SELECT PayRollDate FROM PayRoll WHERE EmployeeCode=@p0", E1))
-        Assert.Equal({3000.0, 750, 300, 100, 350, 400, 500, 31}, {"BasicSalary", "HousingAllow", "TransAllow", "OtherAllow", "Socialinsurance", "BonusAmount", "Loan", "Days"}.Select(Function(c) Pay(E1, c)))
+        Assert.Equal({3000.0, 750, 300, 100, 350, 400, 500, 31}, {"BasicSalary", "HousingAllow", "TransAllow", "OtherAllow", "Socialinsurance", "TotalOverTime", "Loan", "Days"}.Select(Function(c) Pay(E1, c)))
         Assert.Equal(3700.0, Pay(E1, "TotalPay"))
         Assert.Equal(200.0, Pay(E2, "TotalDeduction"))
         Assert.Equal(1800.0, Pay(E2, "TotalPay"))
@@ -121,8 +121,8 @@ Public Class PayrollTests
         Assert.Equal(4200.0, CDbl(TestDb.Scalar("SELECT SUM(CreditLocal) FROM ViewMovementsEntry WHERE DocNo=@p0 AND GaneralType=102", ID1)))
         Assert.Equal(3700.0, CDbl(TestDb.Scalar("SELECT CreditLocal FROM ViewMovementsEntry WHERE DocNo=@p0 AND GaneralType=102 AND AccID='2201'", ID1)))
 
-        ' Prepared again after a new bonus each: the posted row stays, the other is replaced.
-        TestDb.Scalar("INSERT INTO BonusOrder (BonusOrderNo, EmployeeCode, BonusOrderDate, AddBounsDate, BonusAmount) VALUES (0, @p0, '2026/03/20', '2026/03/20', 100), (0, @p1, '2026/03/20', '2026/03/20', 100)", E1, E2)
+        ' Prepared again after new overtime each: the posted row stays, the other is replaced.
+        TestDb.Scalar("INSERT INTO OverTimeOrder (OverTimeOrderNo, EmployeeCode, OverTimeOrderDate, AddOverDate, OverTimeHours, OverTimeAmount) VALUES (0, @p0, '2026/03/20', '2026/03/20', 2, 100), (0, @p1, '2026/03/20', '2026/03/20', 2, 100)", E1, E2)
         Assert.Empty(Prepare("2026/03", Dep))
         Assert.Equal(ID1, TestDb.Scalar("SELECT PayRollID FROM PayRoll WHERE EmployeeCode=@p0", E1).ToString)
         Assert.Equal(3700.0, Pay(E1, "TotalPay"))
@@ -147,6 +147,38 @@ Public Class PayrollTests
         End Using
         Assert.Equal(0, CInt(TestDb.Scalar("SELECT COUNT(*) FROM LeaveOrder WHERE EmployeeCode=@p0", E2)))
     End Sub
+    ''' <summary>
+    ''' A bonus order of 500 posted on its own (106) and the month's payroll posted after it: the
+    ''' bonus account and the employee's account take the bonus once, and both vouchers balance.
+    ''' </summary>
+    <Fact>
+    Public Sub ABonusPostedOnItsOwnIsNotPostedAgainWithThePayroll()
+        Dim Dep = Seed("2026/02")
+        Dim E2 = Dep & "2"
+        Dim No = TestDb.Scalar("SELECT ISNULL(MAX(BonusOrderNo),0)+1 FROM BonusOrder").ToString
+        TestDb.Scalar("INSERT INTO BonusOrder (BonusOrderNo, EmployeeCode, BonusOrderDate, AddBounsDate, BonusAmount, Note) VALUES (@p0, @p1, '2026/02/10', '2026/02/28', 500, 'Bonus')", No, E2)
+        Assert.Empty(Prepare("2026/02", Dep))
+        Dim ID2 = TestDb.Scalar("SELECT PayRollID FROM PayRoll WHERE EmployeeCode=@p0", E2).ToString
+        TestDb.Scalar("UPDATE MainAccCompanyHR SET AccountID=CASE AccountValue WHEN 20 THEN 5101 WHEN 22 THEN 4101 ELSE 5102 END WHERE AccountValue IN (20, 22, 25)")
+        Try
+            Using d As New Dialogs(), f As New Accounting.FrmPostDocumnets
+                f.Show() : Dialogs.Pump()
+                Ctl(Of DateTimePicker)(f, "DTFrom").Value = New Date(2026, 2, 1)
+                Ctl(Of DateTimePicker)(f, "DTTo").Value = New Date(2026, 2, 28)
+                Click(f, "BtnShow")
+                For Each r As DataGridViewRow In Ctl(Of DataGridView)(f, "DGVINVOICE").Rows
+                    r.Cells("TypePost").Value = (r.Cells("DocNo").Value.ToString & "/" & r.Cells("FrmValue").Value.ToString) = (No & "/106") OrElse (r.Cells("DocNo").Value.ToString & "/" & r.Cells("FrmValue").Value.ToString) = (ID2 & "/102")
+                Next
+                Click(f, "BtnPost")
+                Assert.Empty(d.Messages)
+            End Using
+        Finally
+            TestDb.Scalar("UPDATE MainAccCompanyHR SET AccountID=0 WHERE AccountValue IN (20, 22, 25)")
+        End Try
+        Dim Sum = Function(Column As String, Acc As String) CDbl(TestDb.Scalar("SELECT ISNULL(SUM(" & Column & "),0) FROM ViewMovementsEntry WHERE ((DocNo=@p0 AND GaneralType=106) OR (DocNo=@p1 AND GaneralType=102)) AND (@p2='' OR AccID=@p2)", No, ID2, Acc))
+        Assert.Equal({500.0, 2300, 2500, 2500}, {Sum("DebitLocal", "5102"), Sum("CreditLocal", "2201"), Sum("DebitLocal", ""), Sum("CreditLocal", "")})
+    End Sub
+
     <Fact>
     Public Sub PreparingADepartmentWithoutEmployeesFindsNone()
         Dim Dep = Seed("2026/12") + 1
@@ -222,7 +254,7 @@ Public Class PayrollTests
             Dim Rpt = Print(f)
             Assert.Equal("RptReportPayrollStatment", Rpt.Name)
             Dim Printed = Rpt.DataSource.Tables("ViewPayroll").Rows.Cast(Of DataRow).Single()
-            Assert.Equal({3000.0, 400, 500, 3700}, {"BasicSalary", "BonusAmount", "Loan", "TotalPay"}.Select(Function(c) Val(Printed(c).ToString)))
+            Assert.Equal({3000.0, 400, 500, 3700}, {"BasicSalary", "TotalOverTime", "Loan", "TotalPay"}.Select(Function(c) Val(Printed(c).ToString)))
         End Using
     End Sub
 
