@@ -28,10 +28,12 @@ Public Class AccountingTests
         TestDb.Scalar("DELETE FROM MoveGaid WHERE MoveID IN (SELECT MovementID FROM MoveGaidDetails WHERE AccID IN ('9101', '9102', '9103'))")
         TestDb.Scalar("DELETE FROM MoveGaidDetails WHERE AccID IN ('9101', '9102', '9103')")
         TestDb.Scalar("DELETE FROM LoansForms WHERE EmployeeCode='T1'")
+        TestDb.Scalar("DELETE FROM LoansDetails WHERE EmployeeCode='T1'")
+        TestDb.Scalar("DELETE FROM MainData WHERE MDCode=9102")
         TestDb.Scalar("DELETE FROM EmployeesDetails WHERE EmployeeCode='T1'")
         TestDb.Scalar("DELETE FROM TreeAccount WHERE AccID IN (9100, 9101)")
         TestDb.Scalar("DELETE FROM UserDataPermissionHR WHERE UserID=92")
-        TestDb.Scalar("UPDATE MainAccCompanyHR SET AccountID='0' WHERE AccountValue=20")
+        TestDb.Scalar("UPDATE MainAccCompanyHR SET AccountID='0' WHERE AccountValue IN (20, 25)")
     End Sub
 
     Private Sub ClickCell(Grid As DataGridView, Column As String, Row As DataGridViewRow)
@@ -69,6 +71,33 @@ Public Class AccountingTests
             Assert.False(Ctl(Of Button)(f, "BtnSave").Enabled)
         End Using
         Assert.Equal("9101", Cls.GetAccountPost(20).ToString)
+    End Sub
+
+    ''' <summary>Accounts picked on two rows of the screen opened as the menu opens it (an MDI child) are kept.</summary>
+    <Fact>
+    Public Sub MainAccountsPickedOnTwoRowsAreSavedAndShownAgain()
+        UseAccounting()
+        Using d As New Dialogs(), Main As New Form With {.IsMdiContainer = True}
+            Dim Pick = ""
+            d.OnModal = Sub(t)
+                            If TypeOf t Is FrmTreeAccount AndAlso Pick <> "" Then PickInTree(t, Pick) : Pick = ""
+                        End Sub
+            Main.Show()
+            Dim Row = Function(f As Form, Value As String) Ctl(Of DataGridView)(f, "DataGridView1").Rows.Cast(Of DataGridViewRow).First(Function(r) Not r.IsNewRow AndAlso r.Cells("AccountValue").Value.ToString = Value)
+            Using f As New FrmMainAccount With {.MdiParent = Main}
+                f.Show() : Dialogs.Pump()
+                Ctl(Of Button)(f, "BtnEdit").PerformClick()
+                Pick = "9101" : ClickCell(Ctl(Of DataGridView)(f, "DataGridView1"), "AddAcc", Row(f, "20"))
+                Pick = "5102" : ClickCell(Ctl(Of DataGridView)(f, "DataGridView1"), "AddAcc", Row(f, "25"))
+                Ctl(Of Button)(f, "BtnSave").PerformClick()
+                Assert.Empty(d.Messages)
+            End Using
+            Using f As New FrmMainAccount With {.MdiParent = Main}
+                f.Show() : Dialogs.Pump()
+                Assert.Equal({"9101", "9101", "5102", "5102"}, {Row(f, "20").Cells("AccountID").Value.ToString, Row(f, "20").Cells("CmbAccountName").Value.ToString, Row(f, "25").Cells("AccountID").Value.ToString, Row(f, "25").Cells("CmbAccountName").Value.ToString})
+            End Using
+        End Using
+        Assert.Equal({"9101", "5102"}, {Cls.GetAccountPost(20).ToString, Cls.GetAccountPost(25).ToString})
     End Sub
 
     <Fact>
@@ -152,6 +181,30 @@ Public Class AccountingTests
         AddLoan(9002, DBNull.Value)
         Assert.Equal({Cls.GetMsg("ExpeeFundEmpAcc")}, PostLoan("9002"))
         Assert.Equal(0, CInt(TestDb.Scalar("SELECT COUNT(*) FROM ViewMovementsEntry WHERE DocNo='9002' AND GaneralType=101")))
+    End Sub
+
+    <Fact>
+    Public Sub ALoanSavedInTheLoansScreenIsPostedFromItsCashFund()
+        UseAccounting()
+        TestDb.Scalar("INSERT INTO EmployeesDetails (EmployeeCode, EmployeeNameA, EmployeeNameE, BranchID, AccIDL) VALUES ('T1', 'Test employee', 'Test employee', 1, '9101')")
+        TestDb.Scalar("INSERT INTO MainData (MDCode, MDCodeID, MBranchID, MName, MNameEng, MFrmValue, MAccID) VALUES (9102, 9102, 1, 'Test fund', 'Test fund', 0, '9102')")
+        Dim No As String
+        Using d As New Dialogs(), f As New BasicData.FrmLoans
+            f.Show() : Dialogs.Pump()
+            No = Ctl(Of TextBox)(f, "TxtOrderNo").Text
+            Ctl(Of ComboBox)(f, "CmbEmpNo").SelectedValue = "T1"
+            Ctl(Of TextBox)(f, "TxtAmount").Text = "1200"
+            Ctl(Of TextBox)(f, "TxtInsNo").Text = "3"
+            Ctl(Of Button)(f, "BtnSave").PerformClick()
+            Assert.Equal({Cls.GetMsg("CashFundN")}, d.Messages)
+            Ctl(Of ComboBox)(f, "CmbFund").SelectedValue = "9102"
+            Ctl(Of Button)(f, "BtnSave").PerformClick()
+            Assert.Single(d.Messages)
+        End Using
+        Assert.Equal("9102", TestDb.Scalar("SELECT AccFundID FROM LoansForms WHERE LoanOrderNo=@p0", No))
+        Assert.Empty(PostLoan(No))
+        Assert.Equal({1200.0, 1200}, {CDbl(TestDb.Scalar("SELECT SUM(DebitLocal) FROM ViewMovementsEntry WHERE DocNo=@p0 AND GaneralType=101 AND AccID='9101'", No)), CDbl(TestDb.Scalar("SELECT SUM(CreditLocal) FROM ViewMovementsEntry WHERE DocNo=@p0 AND GaneralType=101 AND AccID='9102'", No))})
+        Assert.Equal(0.0, CDbl(TestDb.Scalar("SELECT SUM(DebitLocal)-SUM(CreditLocal) FROM ViewMovementsEntry WHERE DocNo=@p0 AND GaneralType=101", No)))
     End Sub
 
     Private Sub AddMovement(MoveID As Integer, DaysAgo As Integer, Debit As Double, Credit As Double)
