@@ -157,17 +157,20 @@ Partial Public Class FrmFormsOthers
     ''' <summary>
     ''' TxtNotes.Rtf as it is stored. Mono writes a character above U+00FF as \' with three or four hex
     ''' digits (\'627), which no RTF reader reads back: each such escape is written as \uN? instead, the
-    ''' text's own characters telling where its digits end. Other escapes stay as they are.
+    ''' text's own characters telling where its digits end. Other escapes stay as they are. Mono also
+    ''' ends the last line with \par and a bare line feed, which its reader takes for one more line: that
+    ''' last \par is left out. Windows breaks its lines with a carriage return, so its output keeps it.
     ''' </summary>
     Private Function NotesRtf() As String
         Dim Chars = TxtNotes.Text.Where(Function(c) AscW(c) > 127).GetEnumerator()
-        Return System.Text.RegularExpressions.Regex.Replace(TxtNotes.Rtf, "\\'([0-9A-Fa-f]{2,4})",
+        Dim Rtf = System.Text.RegularExpressions.Regex.Replace(TxtNotes.Rtf, "\\'([0-9A-Fa-f]{2,4})",
             Function(m)
                 If Not Chars.MoveNext() Then Return m.Value
                 Dim H = Hex(AscW(Chars.Current))
                 If H.Length < 3 OrElse Not m.Groups(1).Value.StartsWith(H) Then Return m.Value
                 Return "\u" & AscW(Chars.Current) & "?" & m.Groups(1).Value.Substring(H.Length)
             End Function)
+        Return System.Text.RegularExpressions.Regex.Replace(Rtf, "\\par\n\}\n?$", "}")
     End Function
     Public Sub UPDATERECORD()
         Dim CON As New SqlClient.SqlConnection

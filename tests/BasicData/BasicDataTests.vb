@@ -311,17 +311,16 @@ Public Class BasicDataTests
             ' Typing a new name leaves no list entry selected.
             Ctl(Of ComboBox)(f, "CmbNameForm").SelectedIndex = -1
             Ctl(Of ComboBox)(f, "CmbNameForm").Text = "Work certificate"
-            Dim Typed = "نشهد بأن <<اسم الموظف>> (<<رقم الموظف>>) يعمل لدينا منذ <<تاريخ التعيين>>."
+            Dim Typed = "نشهد بأن <<اسم الموظف>> (<<رقم الموظف>>)" & vbLf & "يعمل لدينا منذ <<تاريخ التعيين>>."
             Ctl(Of RichTextBox)(f, "TxtNotes").Text = Typed
             Click(f, "BtnSave")
             Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM OthersForms WHERE Address='Work certificate'")))
-            ' Picked again from the list, the letter reads back as it was typed (Mono's reader makes the
-            ' closing \par a line end).
+            ' Picked again from the list, the letter reads back as it was typed.
             Ctl(Of RichTextBox)(f, "TxtNotes").Clear()
             Dim Names = Ctl(Of ComboBox)(f, "CmbNameForm")
             Names.SelectedIndex = Names.FindStringExact("Work certificate")
             Names.GetType().GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Names, {EventArgs.Empty})
-            Assert.Equal(Typed & vbLf, Ctl(Of RichTextBox)(f, "TxtNotes").Text)
+            Assert.Equal(Typed, Ctl(Of RichTextBox)(f, "TxtNotes").Text)
 
             ' Print preview: the employee is picked in the search window, the preview shows the filled letter.
             d.OnModal = Sub(m)
@@ -335,7 +334,7 @@ Public Class BasicDataTests
                         End Sub
             Ctl(Of ToolStrip)(f, "ToolStrip1").Items("ToolStripButton8").PerformClick()
         End Using
-        Assert.Equal("نشهد بأن موظف 908 (908) يعمل لدينا منذ 2023/05/01." & vbLf, Shown)
+        Assert.Equal("نشهد بأن موظف 908 (908)" & vbLf & "يعمل لدينا منذ 2023/05/01.", Shown)
     End Sub
     <Fact>
     Public Sub LeaveOrderCountsItsDaysAndRefusesAnEndBeforeTheStart()
