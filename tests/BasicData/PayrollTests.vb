@@ -87,6 +87,30 @@ Public Class PayrollTests
         Dialogs.Pump(50)
     End Sub
 
+    ''' <summary>
+    ''' Posts the month's documents given as "number/type" through FrmPostDocumnets, with the posting
+    ''' accounts of salaries (20), absence and deductions (22) and bonuses and overtime (25) set meanwhile;
+    ''' no message may show.
+    ''' </summary>
+    Private Sub Post(Month As Date, ParamArray Docs() As String)
+        TestDb.Scalar("UPDATE MainAccCompanyHR SET AccountID=CASE AccountValue WHEN 20 THEN 5101 WHEN 22 THEN 4101 ELSE 5102 END WHERE AccountValue IN (20, 22, 25)")
+        Try
+            Using d As New Dialogs(), f As New Accounting.FrmPostDocumnets
+                f.Show() : Dialogs.Pump()
+                Ctl(Of DateTimePicker)(f, "DTFrom").Value = Month
+                Ctl(Of DateTimePicker)(f, "DTTo").Value = Month.AddMonths(1).AddDays(-1)
+                Click(f, "BtnShow")
+                For Each r As DataGridViewRow In Ctl(Of DataGridView)(f, "DGVINVOICE").Rows
+                    r.Cells("TypePost").Value = Docs.Contains(r.Cells("DocNo").Value.ToString & "/" & r.Cells("FrmValue").Value.ToString)
+                Next
+                Click(f, "BtnPost")
+                Assert.Empty(d.Messages)
+            End Using
+        Finally
+            TestDb.Scalar("UPDATE MainAccCompanyHR SET AccountID=0 WHERE AccountValue IN (20, 22, 25)")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub PreparedPayrollIsPostedBalancedAndAPostedRowIsNotPreparedAgain()
         Dim Dep = Seed("2026/03")
@@ -100,23 +124,7 @@ Public Class PayrollTests
 
         ' FrmPostDocumnets posts E1's payroll (102: credit the employee's account) and the voucher balances.
         Dim ID1 = TestDb.Scalar("SELECT PayRollID FROM PayRoll WHERE EmployeeCode=@p0", E1).ToString
-        TestDb.Scalar("UPDATE MainAccCompanyHR SET AccountID=CASE AccountValue WHEN 20 THEN 5101 WHEN 22 THEN 4101 ELSE 5102 END WHERE AccountValue IN (20, 22, 25)")
-        Try
-            Using d As New Dialogs(), f As New Accounting.FrmPostDocumnets
-                f.Show() : Dialogs.Pump()
-                Ctl(Of DateTimePicker)(f, "DTFrom").Value = New Date(2026, 3, 1)
-                Ctl(Of DateTimePicker)(f, "DTTo").Value = New Date(2026, 3, 31)
-                Ctl(Of ComboBox)(f, "CmbDocmnetType").SelectedValue = "102"
-                Click(f, "BtnShow")
-                For Each r As DataGridViewRow In Ctl(Of DataGridView)(f, "DGVINVOICE").Rows
-                    r.Cells("TypePost").Value = (r.Cells("DocNo").Value.ToString = ID1)
-                Next
-                Click(f, "BtnPost")
-                Assert.Empty(d.Messages)
-            End Using
-        Finally
-            TestDb.Scalar("UPDATE MainAccCompanyHR SET AccountID=0 WHERE AccountValue IN (20, 22, 25)")
-        End Try
+        Post(New Date(2026, 3, 1), ID1 & "/102")
         Assert.Equal(4200.0, CDbl(TestDb.Scalar("SELECT SUM(DebitLocal) FROM ViewMovementsEntry WHERE DocNo=@p0 AND GaneralType=102", ID1)))
         Assert.Equal(4200.0, CDbl(TestDb.Scalar("SELECT SUM(CreditLocal) FROM ViewMovementsEntry WHERE DocNo=@p0 AND GaneralType=102", ID1)))
         Assert.Equal(3700.0, CDbl(TestDb.Scalar("SELECT CreditLocal FROM ViewMovementsEntry WHERE DocNo=@p0 AND GaneralType=102 AND AccID='2201'", ID1)))
@@ -159,22 +167,7 @@ Public Class PayrollTests
         TestDb.Scalar("INSERT INTO BonusOrder (BonusOrderNo, EmployeeCode, BonusOrderDate, AddBounsDate, BonusAmount, Note) VALUES (@p0, @p1, '2026/02/10', '2026/02/28', 500, 'Bonus')", No, E2)
         Assert.Empty(Prepare("2026/02", Dep))
         Dim ID2 = TestDb.Scalar("SELECT PayRollID FROM PayRoll WHERE EmployeeCode=@p0", E2).ToString
-        TestDb.Scalar("UPDATE MainAccCompanyHR SET AccountID=CASE AccountValue WHEN 20 THEN 5101 WHEN 22 THEN 4101 ELSE 5102 END WHERE AccountValue IN (20, 22, 25)")
-        Try
-            Using d As New Dialogs(), f As New Accounting.FrmPostDocumnets
-                f.Show() : Dialogs.Pump()
-                Ctl(Of DateTimePicker)(f, "DTFrom").Value = New Date(2026, 2, 1)
-                Ctl(Of DateTimePicker)(f, "DTTo").Value = New Date(2026, 2, 28)
-                Click(f, "BtnShow")
-                For Each r As DataGridViewRow In Ctl(Of DataGridView)(f, "DGVINVOICE").Rows
-                    r.Cells("TypePost").Value = (r.Cells("DocNo").Value.ToString & "/" & r.Cells("FrmValue").Value.ToString) = (No & "/106") OrElse (r.Cells("DocNo").Value.ToString & "/" & r.Cells("FrmValue").Value.ToString) = (ID2 & "/102")
-                Next
-                Click(f, "BtnPost")
-                Assert.Empty(d.Messages)
-            End Using
-        Finally
-            TestDb.Scalar("UPDATE MainAccCompanyHR SET AccountID=0 WHERE AccountValue IN (20, 22, 25)")
-        End Try
+        Post(New Date(2026, 2, 1), No & "/106", ID2 & "/102")
         Dim Sum = Function(Column As String, Acc As String) CDbl(TestDb.Scalar("SELECT ISNULL(SUM(" & Column & "),0) FROM ViewMovementsEntry WHERE ((DocNo=@p0 AND GaneralType=106) OR (DocNo=@p1 AND GaneralType=102)) AND (@p2='' OR AccID=@p2)", No, ID2, Acc))
         Assert.Equal({500.0, 2300, 2500, 2500}, {Sum("DebitLocal", "5102"), Sum("CreditLocal", "2201"), Sum("DebitLocal", ""), Sum("CreditLocal", "")})
     End Sub
