@@ -338,11 +338,11 @@ Partial Public Class ClsClasses
             End If
 
             ' T "1" is the entitlement plus the opening balance. T "2" also subtracts the annual
-            ' leave taken. Any other T returns Nothing.
+            ' leave taken and the days paid in settlements. Any other T returns Nothing.
             If T = "1" Then
                 Return Math.Round(Val(LeaveSub3) + Val(OpenBalLeave), 2)
             ElseIf T = "2" Then
-                Return Math.Round(Val(LeaveSub3) + Val(OpenBalLeave) - Val(LeaveSub2), 2)
+                Return Math.Round(Val(LeaveSub3) + Val(OpenBalLeave) - Val(LeaveSub2) - Val(LeaveSett), 2)
             End If
         Catch ex As Exception
         End Try

@@ -196,7 +196,10 @@ Public Class FormsReportsTests
         Using f As New FrmReportLeaveSum
             f.Show() : Dialogs.Pump()
             Find(f, "1831", "2025/01/01", "2025/12/31")
-            Remain = CDbl(Assert.Single(Grid(f)).Cells("LeaveRemain").Value)
+            Dim Row = Assert.Single(Grid(f))
+            Remain = CDbl(Row.Cells("LeaveRemain").Value)
+            ' Earned less the annual leave and the settled days.
+            Assert.Equal(Math.Round(CDbl(Row.Cells("LeaveNo").Value) - 5 - 40, 2), Remain)
         End Using
         ' The leave order screen shows the balance when more days are asked than it holds; No keeps the order unsaved.
         Using d As New Dialogs(DialogResult.No), f As New FrmLeaveOrder
