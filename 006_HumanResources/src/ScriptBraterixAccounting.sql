@@ -348,7 +348,6 @@ AS
 BEGIN
 DECLARE @D nvarchar(50), @CS nvarchar(50), @PS nvarchar(50), @LP nvarchar(50), @R float
 SET @D = CASE WHEN ISNULL(@Date, N'') = N'' THEN N'9999/12/31' ELSE @Date END
-IF @Code = 13 RETURN 0
 IF @Code = 17
 BEGIN
 IF ISNULL(@Date, N'') = N'' RETURN 0
@@ -362,9 +361,9 @@ END
 SELECT @CS = MAX(ContractStart) FROM dbo.Contracts WHERE EmployeeCode = @EmployeeCode AND ContractStart <= @D
 SELECT @PS = MAX(OrderDate) FROM dbo.PromotionSalary WHERE EmployeeCode = @EmployeeCode AND OrderDate <= @D AND OrderDate >= ISNULL(@CS, N'')
 IF @PS IS NOT NULL
-SELECT @R = MAX(CASE @Code WHEN 1 THEN BasicSalary WHEN 2 THEN HousingAllow WHEN 3 THEN TransAllow WHEN 4 THEN HealthInsurance WHEN 5 THEN OtherAllow WHEN 15 THEN SocialnsuranceAmount END) FROM dbo.PromotionSalary WHERE EmployeeCode = @EmployeeCode AND OrderDate = @PS
+SELECT @R = MAX(CASE @Code WHEN 1 THEN BasicSalary WHEN 2 THEN HousingAllow WHEN 3 THEN TransAllow WHEN 4 THEN HealthInsurance WHEN 5 THEN OtherAllow WHEN 13 THEN Net WHEN 15 THEN SocialnsuranceAmount END) FROM dbo.PromotionSalary WHERE EmployeeCode = @EmployeeCode AND OrderDate = @PS
 ELSE
-SELECT @R = MAX(CASE @Code WHEN 1 THEN BasicSalary WHEN 2 THEN HousingAllow WHEN 3 THEN TransAllow WHEN 4 THEN HealthInsurance WHEN 5 THEN OtherAllow WHEN 15 THEN SocialnsuranceAmount END) FROM dbo.Contracts WHERE EmployeeCode = @EmployeeCode AND ContractStart = @CS
+SELECT @R = MAX(CASE @Code WHEN 1 THEN BasicSalary WHEN 2 THEN HousingAllow WHEN 3 THEN TransAllow WHEN 4 THEN HealthInsurance WHEN 5 THEN OtherAllow WHEN 13 THEN Net WHEN 15 THEN SocialnsuranceAmount END) FROM dbo.Contracts WHERE EmployeeCode = @EmployeeCode AND ContractStart = @CS
 RETURN ISNULL(@R, 0)
 END
 GO

@@ -301,6 +301,7 @@ Public Class BasicDataTests
     Public Sub LetterTemplateIsSavedAndFilledWithTheEmployeesDataForPrinting()
         UseBasicData()
         AddEmployee("908", "2023/05/01", 5000)
+        TestDb.Scalar("UPDATE Contracts SET HousingAllow=750,Net=5750 WHERE EmployeeCode='908'")
         Dim Shown As String = ""
         Using d As New Dialogs(), f As New FrmFormsOthers
             f.Show() : Dialogs.Pump()
@@ -311,7 +312,7 @@ Public Class BasicDataTests
             ' Typing a new name leaves no list entry selected.
             Ctl(Of ComboBox)(f, "CmbNameForm").SelectedIndex = -1
             Ctl(Of ComboBox)(f, "CmbNameForm").Text = "Work certificate"
-            Dim Typed = "نشهد بأن <<اسم الموظف>> (<<رقم الموظف>>)" & vbLf & "يعمل لدينا منذ <<تاريخ التعيين>>."
+            Dim Typed = "نشهد بأن <<اسم الموظف>> (<<رقم الموظف>>)" & vbLf & "يعمل لدينا منذ <<تاريخ التعيين>> براتب <<إجمالي الراتب>>."
             Ctl(Of RichTextBox)(f, "TxtNotes").Text = Typed
             Click(f, "BtnSave")
             Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM OthersForms WHERE Address='Work certificate'")))
@@ -334,7 +335,7 @@ Public Class BasicDataTests
                         End Sub
             Ctl(Of ToolStrip)(f, "ToolStrip1").Items("ToolStripButton8").PerformClick()
         End Using
-        Assert.Equal("نشهد بأن موظف 908 (908)" & vbLf & "يعمل لدينا منذ 2023/05/01.", Shown)
+        Assert.Equal("نشهد بأن موظف 908 (908)" & vbLf & "يعمل لدينا منذ 2023/05/01 براتب 5750.", Shown)
     End Sub
     <Fact>
     Public Sub LeaveOrderCountsItsDaysAndRefusesAnEndBeforeTheStart()
