@@ -102,7 +102,6 @@ Partial Public Class FrmSettlement
             End If
             DTPWork.Text = Clsmain.GetEnter4("EmployeesDetails", "HireDate", "EmployeeCode", CmbEmpNo.Text)
             If BtnSave.Enabled Then
-                TxtOpenBalance.Text = Math.Round(Val(PayDes(13)), 2)
                 TxtDayS.Text = Val(PayDes(17))
                 TxtDayS_TextChanged(sender, e)
                 All()

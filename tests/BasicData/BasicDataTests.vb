@@ -89,8 +89,8 @@ Public Class BasicDataTests
         If CInt(TestDb.Scalar("SELECT count(*) FROM EmployeeCategory WHERE CategoryID=1")) = 0 Then TestDb.Scalar("INSERT INTO EmployeeCategory (CategoryID,CategoryNameA,CategoryNameE) VALUES (1,N'إداري','Staff')")
         TestDb.Scalar("INSERT INTO EmployeesDetails (EmployeeCode,EmployeeNameA,EmployeeNameE,BranchID,HireDate,GenderID,BloodType,MaritalStatus,Qualification,Nationality,ReligionID,ChType,AccIDDe,AccIDE,AccIDO," &
                       "DepartmentID,JobID,CategoryID,Status,Manager,ProfessionsID,SponsorName,BankName,CostCenterID) VALUES (@p0,@p1,@p2,1,@p3,1,1,1,1,1,1,1,'0','0','0','1','1',1,1,'0',0,'0',0,0)", Code, "موظف " & Code, "Employee " & Code, HireDate)
-        TestDb.Scalar("INSERT INTO Contracts (ContractID,EmployeeCode,ContractStart,ContractEnd,BasicSalary,HousingAllow,TransAllow,HealthInsurance,OtherAllow,NoOfVacationDay,NoOfTicket,TicketAmount,SocialnsuranceAmount) " &
-                      "VALUES (@p0,@p1,@p2,@p3,@p4,0,0,0,0,21,0,0,0)", CInt(Code), Code, HireDate, ContractEnd, Basic)
+        TestDb.Scalar("INSERT INTO Contracts (ContractID,EmployeeCode,ContractStart,ContractEnd,BasicSalary,HousingAllow,TransAllow,HealthInsurance,OtherAllow,NoOfVacationDay,NoOfTicket,TicketAmount,SocialnsuranceAmount,Net) " &
+                      "VALUES (@p0,@p1,@p2,@p3,@p4,0,0,0,0,21,0,0,0,@p4)", CInt(Code), Code, HireDate, ContractEnd, Basic)
     End Sub
 
     <Fact>
@@ -149,6 +149,8 @@ Public Class BasicDataTests
         End Using
         Assert.Equal(7500.0, CDbl(TestDb.Scalar("SELECT SetAmount FROM SettlementEmp WHERE EmployeeCode='902'")))
         Assert.Equal("2025/01/01", TestDb.Scalar("SELECT SettDate FROM SettlementEmp WHERE EmployeeCode='902'"))
+        ' The monthly salary (PayrollDes code 13) is no open balance the settlement pays.
+        Assert.Equal(0.0, CDbl(TestDb.Scalar("SELECT OpenBalance FROM SettlementEmp WHERE EmployeeCode='902'")))
         Assert.Equal(CDbl(TestDb.Scalar("SELECT SetAmount+SetLeveAmount+TickAmount+AmountOther+OpenBalance+BonusAmount+TotalOverTime-Socialinsurance-TotalDeduction-AbesnAmount-Loan FROM SettlementEmp WHERE EmployeeCode='902'")),
                      CDbl(TestDb.Scalar("SELECT TotalPay FROM SettlementEmp WHERE EmployeeCode='902'")), 2)
 
