@@ -93,6 +93,7 @@ Public Class FrmAramForms
 
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         MyCommand.Dispose()
         MyConn.Close()
@@ -141,6 +142,7 @@ Public Class FrmAramForms
 
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         MyCommand.Dispose()
         MyConn.Close()
@@ -152,6 +154,7 @@ Public Class FrmAramForms
             ' Enter moves focus to the next control the way Tab does.
             SendKeys.Send("{TAB}")
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Sub BTNFINDRECORD()
         Dim Frm As New FrmSearchEmployees
@@ -190,6 +193,7 @@ Public Class FrmAramForms
             dataAdapter.Fill(dt)
             Me.DataGridView1.DataSource = dt
         Catch ex As Exception
+            MsgBox(ex.Message)
             Exit Sub
         End Try
 
@@ -261,7 +265,7 @@ Public Class FrmAramForms
             ' column index.
             If e.ColumnIndex = Me.DataGridView1.Columns("BtnSave").Index.ToString Then
                 SAVERECORD("L")
-            ElseIf e.ColumnIndex = Me.DataGridView1.Columns("BtnCancel").Index.ToString Then
+            ElseIf e.ColumnIndex = Me.DataGridView1.Columns("BtnCancel").Index.ToString AndAlso e.RowIndex >= 0 Then
                 DELETERECORD("L")
             End If
         Catch ex As Exception
@@ -320,7 +324,7 @@ Public Class FrmAramForms
             ' CellClick fires for a click anywhere in the cell, not only on the button face.
             If e.ColumnIndex = Me.DataGridView2.Columns("BtnSave1").Index.ToString Then
                 SAVERECORD("O")
-            ElseIf e.ColumnIndex = Me.DataGridView2.Columns("BtnCancel1").Index.ToString Then
+            ElseIf e.ColumnIndex = Me.DataGridView2.Columns("BtnCancel1").Index.ToString AndAlso e.RowIndex >= 0 Then
                 DELETERECORD("O")
             End If
         Catch ex As Exception
@@ -403,7 +407,7 @@ Public Class FrmAramForms
 
             If e.ColumnIndex = Me.DataGridView3.Columns("BtnSave2").Index.ToString Then
                 SAVERECORD("E")
-            ElseIf e.ColumnIndex = Me.DataGridView3.Columns("BtnCancel2").Index.ToString Then
+            ElseIf e.ColumnIndex = Me.DataGridView3.Columns("BtnCancel2").Index.ToString AndAlso e.RowIndex >= 0 Then
                 DELETERECORD("E")
             End If
         Catch ex As Exception
