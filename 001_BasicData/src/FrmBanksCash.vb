@@ -278,8 +278,8 @@ Public Class FrmBanksCash
 
             Dim num As Integer = cmd.ExecuteNonQuery
 
-            ' The form leaves add mode only when a row was affected. Any exception is caught
-            ' without a message, so the form stays in add mode with the entered data.
+            ' The form leaves add mode only when a row was affected. Any exception shows its
+            ' message, and the form stays in add mode with the entered data.
             If num > 0 Then
                 TxtCashNo.ReadOnly = True
                 BTNENABLEDTRUE()
@@ -287,6 +287,7 @@ Public Class FrmBanksCash
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         con.Close()
@@ -330,6 +331,7 @@ Public Class FrmBanksCash
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         con.Close()
@@ -491,8 +493,8 @@ Public Class FrmBanksCash
 
     End Sub
     Public Function ShowBranches(ByVal ValueID As String)
+        Dim con As New SqlConnection
         Try
-            Dim con As New SqlConnection
             Dim cmd As New SqlCommand
             con.ConnectionString = ModBaiscData.SqlConstring
             cmd.Connection = con
@@ -516,6 +518,8 @@ Public Class FrmBanksCash
             con.Close()
         Catch ex As Exception
 
+        Finally
+            con.Close()
         End Try
     End Function
 
@@ -593,7 +597,7 @@ Public Class FrmBanksCash
             RepObject.Show()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
     End Function
 
