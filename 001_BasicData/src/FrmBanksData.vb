@@ -204,7 +204,7 @@ Data:
 
             Dim RES As Integer = SQLCOMM1.ExecuteNonQuery()
 
-            ' On any failure the form stays in add mode with no message, because the reset only
+            ' On any failure the form stays in add mode, because the reset only
             ' runs when a row was written.
             If RES > 0 Then
                 TxtDepNo.ReadOnly = True
@@ -214,6 +214,7 @@ Data:
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         SQLCOMM1.Dispose()
         SQLCONN1.Close()
@@ -242,6 +243,7 @@ Data:
                 Call FillCom()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         SQLCOMM1.Dispose()
         SQLCONN1.Close()
@@ -257,8 +259,8 @@ Data:
 
         ' Makes the next save an update, not an insert.
         X = True
-        TxtNameArb.Focus()
         BtnEnableFalse()
+        TxtNameArb.Focus()
     End Sub
     Private Sub BtnUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUndo.Click
         BTNUNDORECORD()
@@ -370,15 +372,16 @@ Data:
     End Sub
 
     Function ShowBranches(ByVal ValueID As String)
+        Dim SqlConn1 As New SqlClient.SqlConnection
+        Dim RDR1 As SqlDataReader = Nothing
         Try
-            Dim SqlConn1 As New SqlClient.SqlConnection
             SqlConn1.ConnectionString = SqlConstring
             Dim SqlComm1 As New SqlClient.SqlCommand
             SqlComm1.Connection = SqlConn1
             SqlConn1.Open()
             SqlComm1.CommandText = "select * from BankData where BankID =@BankID"
             SqlComm1.Parameters.Add("@BankID", SqlDbType.Int).Value = ValueID
-            Dim RDR1 As SqlDataReader = SqlComm1.ExecuteReader
+            RDR1 = SqlComm1.ExecuteReader
             ' If no row matches, the fields keep their previous values.
             If RDR1.Read = True Then
                 Me.TxtDepNo.Text = RDR1("BankID").ToString
@@ -389,6 +392,9 @@ Data:
             SqlConn1.Close()
 
         Catch ex As Exception
+        Finally
+            If RDR1 IsNot Nothing Then RDR1.Close()
+            SqlConn1.Close()
         End Try
     End Function
     Private Sub TxtSearch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtSearch.TextChanged
