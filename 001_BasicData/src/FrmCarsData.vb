@@ -241,8 +241,8 @@ Public Class FrmCarsData
    End Sub
    ''' <summary>
    ''' Inserts the form as a new CarsData row. The connection opens outside the Try, so a failed
-   ''' Open reaches the caller. Any later error is swallowed, and the form stays in edit mode with
-   ''' no message, because the buttons are reset only when a row was written.
+   ''' Open reaches the caller. Any later error is shown to the user, and the form stays in edit
+   ''' mode, because the buttons are reset only when a row was written.
    ''' </summary>
    Sub SAVERECORD()
        Dim MySqlConnectionc As New SqlConnection
@@ -357,7 +357,7 @@ Public Class FrmCarsData
            End If
 
        Catch ex As Exception
-
+           MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
        End Try
        MySqlCommandc.Dispose()
        MySqlConnectionc.Close()
@@ -465,7 +465,7 @@ Public Class FrmCarsData
 
 
        Catch ex As Exception
-
+           MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
        End Try
        MySqlCommand.Dispose()
        MySqlConnection.Close()
@@ -636,8 +636,9 @@ Public Class FrmCarsData
 
            If MySqlDataReader.Read Then
                ' Only the typed dates are shown; the Gregorian columns are not read back, and the
-               ' employee combos are left as they are.
+               ' employee is selected by its code in CmbEmpNo, which fills in the name.
                TxtID.Text = MySqlDataReader("NoID").ToString
+               CmbEmpNo.Text = MySqlDataReader("EmployeeCode").ToString
                DtOrder.Text = MySqlDataReader("LicenseDate").ToString
                TxtModuleCar.Text = MySqlDataReader("ModelCar").ToString
                TxtPlantNo.Text = MySqlDataReader("PlantNo").ToString
@@ -749,13 +750,12 @@ Public Class FrmCarsData
 
    ''' <summary>
    ''' Both this handler and TxtBranchPhone_KeyPress run for TxtModuleCar, and neither sets Handled
-   ''' back to False, so the stricter rule wins. Only the digits 0 to 9 (codes 48 to 57) get
-   ''' through, and Backspace (8) is rejected as well. TxtAmount also takes digits only, so no
-   ''' decimal point can be typed into it. The Enter focus moves still work because they run in
-   ''' KeyUp, which is a separate event.
+   ''' back to False, so the stricter rule wins. Only the digits 0 to 9 (codes 48 to 57) and
+   ''' Backspace (8) get through, and TxtAmount also accepts a decimal point. The Enter focus
+   ''' moves still work because they run in KeyUp, which is a separate event.
    ''' </summary>
    Private Sub TxtContNo_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtAmount.KeyPress, TxtModuleCar.KeyPress
-       If (Asc(e.KeyChar) >= 48) And (Asc(e.KeyChar) <= 57) Then
+       If ((Asc(e.KeyChar) >= 48) And (Asc(e.KeyChar) <= 57)) Or (Asc(e.KeyChar) = 8) Or (e.KeyChar = "."c And sender Is TxtAmount) Then
        Else
            e.Handled = True
        End If
@@ -805,14 +805,14 @@ Public Class FrmCarsData
            Dim MySqlCommandc As New SqlCommand
            MySqlCommandc.Connection = MySqlConnection
            MySqlConnection.Open()
-           MySqlCommandc.CommandText = "Select * from CarsData where ModelCar =(select max(ModelCar)   from  CarsData where EmployeeCode=@EmployeeCode)"
+           MySqlCommandc.CommandText = "Select * from CarsData where EmployeeCode=@EmployeeCode and ModelCar =(select max(ModelCar)   from  CarsData where EmployeeCode=@EmployeeCode)"
            MySqlCommandc.Parameters.AddWithValue("@EmployeeCode", CmbEmpName.SelectedValue & "")
            Dim MySqlDataReader As SqlDataReader = MySqlCommandc.ExecuteReader
            If MySqlDataReader.Read Then
-               TxtModuleCar.Text = MySqlDataReader("NoID").ToString
-               TxtTypeCar.Text = MySqlDataReader("PlantNo").ToString
-               TxtStuNo.Text = Val(MySqlDataReader("StratFDateG").ToString)
-               TxtPlantNo.Text = Val(MySqlDataReader("EndFDateG").ToString)
+               TxtModuleCar.Text = MySqlDataReader("ModelCar").ToString
+               TxtTypeCar.Text = MySqlDataReader("TypeCar").ToString
+               TxtStuNo.Text = MySqlDataReader("SturchNo").ToString
+               TxtPlantNo.Text = MySqlDataReader("PlantNo").ToString
            Else
                CLEARDATA()
            End If
