@@ -67,7 +67,7 @@ Public Class FrmChangePasswordEmp
                 Me.Close()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
         command.Dispose()
         Connection.Close()
