@@ -182,7 +182,7 @@ Public Class FrmClassesEmp
             MessageBox.Show(Clsmain.GetMsg("SelectNoN"), Clsmain.GetMsg("HeaderRepN"))
             TxtDepNo.Focus()
             Validations = False
-        ElseIf TxtNameArb.Text = "" Then
+        ElseIf TxtNameArb.Text.Trim = "" Then
             MessageBox.Show(Clsmain.GetMsg("SelectNameN"), Clsmain.GetMsg("HeaderRepN"))
             TxtNameArb.Focus()
             Validations = False
@@ -232,6 +232,7 @@ Public Class FrmClassesEmp
                 Beep()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         sqlcomm.Dispose()
         sqlconnection1.Close()
@@ -267,6 +268,7 @@ Public Class FrmClassesEmp
                 FillCom()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         sqlcomm.Dispose()
         sqlconnection1.Close()
@@ -320,28 +322,35 @@ Public Class FrmClassesEmp
             Case Keys.F8
                 If BtnDelete.Enabled = True Then
                     DELETEDRECORD()
+                    Return True
                 End If
             Case Keys.F2
                 If BtnNew.Enabled = True Then
                     BTNADDRECORD()
+                    Return True
                 End If
             Case Keys.F6
                 If BtnUndo.Enabled = True Then
                     BTNUNDORECORD()
+                    Return True
                 End If
             Case Keys.F3
                 If BtnEdit.Enabled = True Then
                     BTNUPDATERECORD()
+                    Return True
                 End If
             Case Keys.F5
                 If BtnSave.Enabled = True Then
                     BTNSAVEANDUPDATERECORD()
+                    Return True
                 End If
             Case Keys.Escape
                 If BtnExit.Enabled = True Then
                     Close()
+                    Return True
                 End If
         End Select
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Public Sub DELETEDRECORD()
         If TxtDepNo.Text = "" Then
@@ -350,7 +359,7 @@ Public Class FrmClassesEmp
         End If
         Dim selection As String
         ' Nothing is deleted unless the user answers Yes.
-        selection = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        selection = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If selection = vbYes Then
             Dim sqlconnection1 As New SqlConnection
             sqlconnection1.ConnectionString = SqlConstring
@@ -385,15 +394,15 @@ Public Class FrmClassesEmp
     End Sub
 
     Function ShowBranches(ByVal ValueID As String)
+        Dim sqlconnection As New SqlConnection
+        Dim sqlcomm As New SqlCommand
+        Dim sqldr As SqlDataReader = Nothing
         Try
-            Dim sqlconnection As New SqlConnection
             sqlconnection.ConnectionString = SqlConstring
-            Dim sqlcomm As New SqlCommand
             sqlcomm.Connection = sqlconnection
             sqlconnection.Open()
             sqlcomm.CommandText = "select * from EmployeeCategory where CategoryID = @CategoryID"
             sqlcomm.Parameters.Add("@CategoryID", SqlDbType.NVarChar, 50).Value = ValueID
-            Dim sqldr As SqlDataReader
             sqldr = sqlcomm.ExecuteReader
             ' Fields are changed only when the ID matches a row; otherwise they keep their earlier
             ' values.
@@ -406,6 +415,10 @@ Public Class FrmClassesEmp
             sqldr.Close()
             sqlconnection.Close()
         Catch ex As Exception
+        Finally
+            If sqldr IsNot Nothing Then sqldr.Close()
+            sqlcomm.Dispose()
+            sqlconnection.Close()
 
         End Try
     End Function
