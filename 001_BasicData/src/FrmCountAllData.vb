@@ -49,9 +49,9 @@ Public Class FrmCountAllData
     Function GetCountSend(ByVal Value As String, ByVal NoB As Integer) As Integer
         ' Any failure returns 0, so a zero in the grid can mean either no entries or a failed
         ' query.
+        Dim cn As New SqlConnection
         Try
             GetCountSend = 0
-            Dim cn As New SqlConnection
             cn.ConnectionString = SqlConstring
             cn.Open()
             Dim SqlComm As New SqlCommand
@@ -141,6 +141,7 @@ Public Class FrmCountAllData
             cn.Close()
             GetCountSend = GetCountSend
         Catch ex As Exception
+            cn.Close()
             GetCountSend = 0
         End Try
     End Function
@@ -149,9 +150,9 @@ Public Class FrmCountAllData
     ''' totals are not limited to user actions.
     ''' </summary>
     Function GetCount(ByVal Value As String) As Integer
+        Dim cn As New SqlConnection
         Try
             GetCount = 0
-            Dim cn As New SqlConnection
             cn.ConnectionString = SqlConstring
             cn.Open()
             Dim SqlComm As New SqlCommand
@@ -239,6 +240,7 @@ Public Class FrmCountAllData
             cn.Close()
             GetCount = GetCount
         Catch ex As Exception
+            cn.Close()
             GetCount = 0
         End Try
     End Function
