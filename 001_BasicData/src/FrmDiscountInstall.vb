@@ -226,9 +226,9 @@ Public Class FrmDiscountInstall
             Registered = False
             Return Registered
         End If
-        ' The schedule total must equal the order amount exactly, so a rounding difference of one
+        ' The schedule total, rounded to cents, must equal the order amount, so a difference of one
         ' cent blocks the save.
-        If Val(SUMTotal()) <> Val(TxtAmount.Text) Then
+        If Math.Round(Val(SUMTotal()), 2) <> Math.Round(Val(TxtAmount.Text), 2) Then
             MessageBox.Show(Clsmain.GetMsg("NoeEqelLoans"), Clsmain.GetMsg("HeaderRepN"))
             Registered = False
             Return Registered
@@ -309,7 +309,7 @@ Public Class FrmDiscountInstall
     ''' <summary>
     ''' The Deduction row is inserted on its own connection, outside the transaction used in
     ''' SAVERECORDLoan. A rollback of the schedule therefore leaves this header row saved. Errors
-    ''' are swallowed, and the form then stays in edit mode because the reset below runs only after
+    ''' are shown in a message, and the form then stays in edit mode because the reset below runs only after
     ''' a successful insert.
     ''' </summary>
     Public Sub SAVERECORD()
@@ -360,6 +360,7 @@ Public Class FrmDiscountInstall
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         cnn.Close()
@@ -423,7 +424,9 @@ Public Class FrmDiscountInstall
             End If
         Catch ex As Exception
             tr.Rollback()
-
+            cmd.Dispose()
+            cnn.Close()
+            Throw
         End Try
         cmd.Dispose()
         cnn.Close()
@@ -479,7 +482,7 @@ Public Class FrmDiscountInstall
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         cnn.Close()
@@ -527,7 +530,11 @@ Public Class FrmDiscountInstall
     Sub BTNUNDORECORD()
         BTNENABLEDTRUE()
         TxtOrderNo.ReadOnly = True
-        ShowConData(DataGridView1.CurrentRow.Cells("DisOrderNo").Value)
+        If DataGridView1.CurrentRow IsNot Nothing Then
+            ShowConData(DataGridView1.CurrentRow.Cells("DisOrderNo").Value)
+        Else
+            CLEARDATA()
+        End If
         FillGridInsta(1)
         PostGaid()
 
@@ -653,18 +660,18 @@ Public Class FrmDiscountInstall
     ''' values.
     ''' </summary>
     Function ShowConData(ByVal ConNo As String)
+        Dim cnn As New SqlConnection
+        Dim Dr As SqlDataReader = Nothing
         Try
 
             BTNENABLEDTRUE()
 
-            Dim cnn As New SqlConnection
             cnn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = cnn
             cnn.Open()
             cmd.CommandText = "Select * from dbo.Deduction where DisOrderNo =@DisOrderNo"
             cmd.Parameters.AddWithValue("@DisOrderNo", If(ConNo, ""))
-            Dim Dr As SqlDataReader
             Dr = cmd.ExecuteReader
             If Dr.Read Then
                 TxtOrderNo.Text = Dr("DisOrderNo").ToString
@@ -686,9 +693,10 @@ Public Class FrmDiscountInstall
             SetThisFormPermissions()
             ArchiveFiles()
             PostGaid()
-            Dr.Close()
-            cnn.Close()
         Catch ex As Exception
+        Finally
+            If Dr IsNot Nothing Then Dr.Close()
+            cnn.Close()
         End Try
     End Function
     Private Sub BtnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrint.Click
@@ -949,7 +957,7 @@ Public Class FrmDiscountInstall
                 ' For example, 1000 over 3 gives 333.33 per month and 999.99 in all, which
                 ' Validations rejects until a row is adjusted.
                 InsAmount = Math.Round(Val(TxtAmount.Text) / Val(TxtInsNo.Text), 2)
-                MonthDate = DTADDMonth.Text & "/01"
+                MonthDate = Format(DTADDMonth.Value, "yyyy/MM") & "/01"
                 Do While Val(TxtInsNo.Text) >= Rec
 
                     RemainPaO = Val(InsAmount) - Val(PaymentAmount)
