@@ -8,7 +8,7 @@ Partial Public Class FrmEmployee
         If TxtEmployeeCode.Text = "" Then
             MessageBox.Show(Clsmain.GetMsg("SelectDeleteN"), Clsmain.GetMsg("HeaderRepN"))
         Else
-            Msgg = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, Windows.Forms.MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            Msgg = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, Windows.Forms.MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             If Msgg = vbYes Then
                 Dim SqlCon1 As New SqlClient.SqlConnection
                 SqlCon1.ConnectionString = SqlConstring
@@ -21,9 +21,9 @@ Partial Public Class FrmEmployee
                     sqlcomm.CommandText = "Delete from dbo.EmployeesDetails   where  EmployeeCode =@EmployeeCode"
                     sqlcomm.Parameters.AddWithValue("@EmployeeCode", TxtEmployeeCode.Text)
                     Dim z As Integer = sqlcomm.ExecuteNonQuery
-                    'AddMain Details
-                    Clsmain.SaveAllTransfer("حذف موظف", 7, 2, TxtEmployeeCode.Text, 0)
                     If z > 0 Then
+                        'AddMain Details
+                        Clsmain.SaveAllTransfer("حذف موظف", 7, 2, TxtEmployeeCode.Text, 0)
                         CLEARDATA()
                     Else
                     End If
@@ -38,8 +38,8 @@ Partial Public Class FrmEmployee
     End Sub
 
     Function ShowEmpData()
+        Dim sqlcon As New SqlClient.SqlConnection
         Try
-            Dim sqlcon As New SqlClient.SqlConnection
 
             sqlcon.ConnectionString = SqlConstring
             Dim sqlcomm As New SqlClient.SqlCommand
@@ -130,7 +130,9 @@ Partial Public Class FrmEmployee
             sqlcon.Close()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
+        Finally
+            sqlcon.Close()
         End Try
     End Function
 
@@ -208,10 +210,12 @@ Partial Public Class FrmEmployee
                     .Title = "Select Image"
                 End If
 
-                .ShowDialog()
+                If .ShowDialog() <> DialogResult.OK Then
+                    Exit Sub
+                End If
 
                 If Len(.FileName) > 0 Then
-                    PCBLog.Image = Image.FromFile(OpenFileDialog1.FileName)
+                    SetLogImage(OpenFileDialog1.FileName)
 
                     TxtImageLog.Text = OpenFileDialog1.FileName
                 End If
@@ -244,7 +248,7 @@ Partial Public Class FrmEmployee
 
                 strPath = "\Images\" & mystrSTrname
                 If System.IO.File.Exists(Application.StartupPath + "\Images\" & TxtImageLog.Text) Then
-                    PCBLog.Image = Image.FromFile(Pathimg & TxtImageLog.Text)
+                    SetLogImage(Pathimg & TxtImageLog.Text)
                 End If
 
                 mystrSTrname = Pathimg & mystrSTrname
@@ -252,7 +256,7 @@ Partial Public Class FrmEmployee
             End With
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
     End Sub
 
@@ -275,8 +279,18 @@ Partial Public Class FrmEmployee
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
+    End Sub
+
+    Private Sub SetLogImage(ByVal imagePath As String)
+        Dim oldImage As Image = PCBLog.Image
+        Using fs As New IO.FileStream(imagePath, IO.FileMode.Open, IO.FileAccess.Read)
+            Using img As Image = Image.FromStream(fs)
+                PCBLog.Image = New Bitmap(img)
+            End Using
+        End Using
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub FrmEmployee_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
