@@ -7,7 +7,7 @@ Partial Public Class FrmEmployee
 
     ''' <summary>
     ''' Builds and shows the job status report for the employee code typed in TxtEmployeeCode. Any
-    ''' failure is swallowed, so no report opens and no message appears.
+    ''' failure shows its message, and no report opens.
     ''' </summary>
     Public Function BTNPRINTEDForms()
         Try
@@ -64,17 +64,19 @@ Partial Public Class FrmEmployee
             Dim frm As New FrmMainReport
             frm.Show()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Function
     ''' <summary>
     ''' Returns a select-list fragment with the department, job and category of the latest promotion
     ''' (highest ID in ViewPromotion), or the contract's own values when there is no promotion. If
-    ''' anything throws it returns Nothing, which concatenates as an empty string, and the report
-    ''' query then has none of these columns.
+    ''' anything throws, the reader and connection are closed and the exception is passed on to
+    ''' the caller.
     ''' </summary>
     Function ShowOldJob() As String
+        Dim SqlCon As New SqlConnection
+        Dim SQLreader As SqlDataReader = Nothing
         Try
-            Dim SqlCon As New SqlConnection
             SqlCon.ConnectionString = SqlConstring
             Dim SQLCmD As New SqlCommand
             SQLCmD.Connection = SqlCon
@@ -82,7 +84,7 @@ Partial Public Class FrmEmployee
             ' The single @EmployeeCode parameter serves both the outer filter and the subquery.
             SQLCmD.CommandText = "Select * from ViewPromotion where EmployeeCode =@EmployeeCode and ID=(select Max(ID) from ViewPromotion where EmployeeCode =@EmployeeCode)"
             SQLCmD.Parameters.AddWithValue("@EmployeeCode", Me.TxtEmployeeCode.Text)
-            Dim SQLreader As SqlDataReader = SQLCmD.ExecuteReader()
+            SQLreader = SQLCmD.ExecuteReader()
             If SQLreader.Read Then
                 ' The promotion values are written into the query as N'...' literals with quotes
                 ' doubled, so Arabic text is kept and a name with an apostrophe doesn't end the
@@ -99,23 +101,28 @@ Partial Public Class FrmEmployee
             SQLreader.Close()
             SqlCon.Close()
         Catch ex As Exception
+            Throw
+        Finally
+            If SQLreader IsNot Nothing Then SQLreader.Close()
+            SqlCon.Close()
         End Try
     End Function
     ''' <summary>
     ''' Follows the same pattern as ShowOldJob for pay figures from ViewPromotionSalary, falling
-    ''' back to the contract's figures. On any exception it also returns Nothing, so the salary
-    ''' columns drop out of the report query.
+    ''' back to the contract's figures. On any exception it also closes the reader and connection
+    ''' and passes the exception on to the caller.
     ''' </summary>
     Function ShowOldSalary() As String
+        Dim SqlCon As New SqlConnection
+        Dim SQLreader As SqlDataReader = Nothing
         Try
-            Dim SqlCon As New SqlConnection
             SqlCon.ConnectionString = SqlConstring
             Dim SQLCmD As New SqlCommand
             SQLCmD.Connection = SqlCon
             SqlCon.Open()
             SQLCmD.CommandText = "Select * from ViewPromotionSalary where EmployeeCode =@EmployeeCode and ID=(select Max(ID) from ViewPromotionSalary where EmployeeCode =@EmployeeCode)"
             SQLCmD.Parameters.AddWithValue("@EmployeeCode", Me.TxtEmployeeCode.Text)
-            Dim SQLreader As SqlDataReader = SQLCmD.ExecuteReader()
+            SQLreader = SQLCmD.ExecuteReader()
             If SQLreader.Read Then
                 ' Val turns each field into a number that is embedded as a bare literal. A null
                 ' field (empty text) or non-numeric text gives 0, and leading digits are kept,
@@ -136,6 +143,10 @@ Partial Public Class FrmEmployee
             SQLreader.Close()
             SqlCon.Close()
         Catch ex As Exception
+            Throw
+        Finally
+            If SQLreader IsNot Nothing Then SQLreader.Close()
+            SqlCon.Close()
         End Try
     End Function
 
