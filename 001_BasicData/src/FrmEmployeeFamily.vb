@@ -324,7 +324,7 @@ Public Class FrmEmployeeFamily
             cmd.Parameters(24).Value = 0
 
             ' The refresh and the return to browse mode run only when a row was written. Errors
-            ' inside the Try are dropped without a message and leave the form in edit mode.
+            ' inside the Try show their message and leave the form in edit mode.
             Dim i As Integer = cmd.ExecuteNonQuery()
             If i > 0 Then
                 LoadLeave()
@@ -333,7 +333,7 @@ Public Class FrmEmployeeFamily
             End If
 
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
 
@@ -433,7 +433,7 @@ Public Class FrmEmployeeFamily
             End If
 
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
 
@@ -500,7 +500,9 @@ Public Class FrmEmployeeFamily
 
         If keyData = Keys.F10 Then
 
-            BTNBROWSEEMPLOYEE()
+            If BtnBrowse.Enabled = True Then
+                BTNBROWSEEMPLOYEE()
+            End If
 
         End If
 
@@ -679,7 +681,7 @@ Public Class FrmEmployeeFamily
             frm.Show()
 
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         Return Nothing
     End Function
