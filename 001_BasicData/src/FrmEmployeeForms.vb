@@ -199,7 +199,7 @@ Public Class FrmEmployeeForms
             ObjF.Show()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Function
 
