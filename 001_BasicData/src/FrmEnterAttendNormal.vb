@@ -53,31 +53,33 @@ Public Class FrmEnterAttendNormal
     ''' </summary>
     Function ShowConData(ByVal T As Integer)
         Try
-            Dim SqlCon As New SqlConnection
-            SqlCon.ConnectionString = SqlConstring
-            Dim SqlCom As New SqlCommand
-            SqlCom.Connection = SqlCon
-            SqlCon.Open()
-            ' PeriodNo selects the first or second period, and only the first matching row is
-            ' read. DayID is compared with datepart(dw), so it follows the server's
-            ' first-day-of-week setting.
-            SqlCom.CommandText = "Select * from EmployessPeriod where PeriodNo =" & T & " and EmployeeCode=@EmployeeCode and DayID=(Select datepart (dw, (@DayDate)))"
-            SqlCom.Parameters.AddWithValue("@EmployeeCode", EmployeeCodeR & "")
-            SqlCom.Parameters.AddWithValue("@DayDate", Clsmain.ConvertDateCalendar(DateAttTranc, "Gregorian", "ar-Sa") & "")
-            Dim reader = SqlCom.ExecuteReader
-            If reader.Read Then
-                If T = 1 Then
-                    TimLeaveStart1.Text = reader("FromTime").ToString
-                    TimLeaveEnd1.Text = reader("ToTime").ToString
-                ElseIf T = 2 Then
-                    TimLeaveStart2.Text = reader("FromTime").ToString
-                    TimLeaveEnd2.Text = reader("ToTime").ToString
+            Using SqlCon As New SqlConnection
+                SqlCon.ConnectionString = SqlConstring
+                Dim SqlCom As New SqlCommand
+                SqlCom.Connection = SqlCon
+                SqlCon.Open()
+                ' PeriodNo selects the first or second period, and only the first matching row is
+                ' read. DayID is compared with datepart(dw), so it follows the server's
+                ' first-day-of-week setting.
+                SqlCom.CommandText = "Select * from EmployessPeriod where PeriodNo =" & T & " and EmployeeCode=@EmployeeCode and DayID=(Select datepart (dw, (@DayDate)))"
+                SqlCom.Parameters.AddWithValue("@EmployeeCode", EmployeeCodeR & "")
+                SqlCom.Parameters.AddWithValue("@DayDate", Clsmain.ConvertDateCalendar(DateAttTranc, "Gregorian", "ar-Sa") & "")
+                Using reader = SqlCom.ExecuteReader
+                    If reader.Read Then
+                        If T = 1 Then
+                            TimLeaveStart1.Text = reader("FromTime").ToString
+                            TimLeaveEnd1.Text = reader("ToTime").ToString
+                        ElseIf T = 2 Then
+                            TimLeaveStart2.Text = reader("FromTime").ToString
+                            TimLeaveEnd2.Text = reader("ToTime").ToString
 
 
-                End If
-            End If
-            reader.Close()
-            SqlCon.Close()
+                        End If
+                    End If
+                    reader.Close()
+                End Using
+                SqlCon.Close()
+            End Using
         Catch ex As Exception
 
         End Try
