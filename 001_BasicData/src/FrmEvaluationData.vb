@@ -244,6 +244,7 @@ Public Class FrmEvaluationData
                 BtnNew.Focus()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         Com.Dispose()
         Con.Close()
@@ -356,6 +357,7 @@ Public Class FrmEvaluationData
                 BtnNew.Focus()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         Com.Dispose()
         Con.Close()
@@ -377,7 +379,7 @@ Public Class FrmEvaluationData
         Else
             Dim Response As String
             Response = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question,
-                                       MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+                                       MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             ' The row is deleted only after the user confirms with Yes.
             If Response = vbYes Then
                 Dim Con As New SqlConnection
