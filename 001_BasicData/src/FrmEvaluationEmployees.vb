@@ -201,6 +201,7 @@ Public Class FrmEvaluationEmployees
             End If
         Catch ex As Exception
             SqlTrans.Rollback()
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         cn.Close()
@@ -233,7 +234,7 @@ Public Class FrmEvaluationEmployees
     End Sub
     ''' <summary>
     ''' Each shortcut acts only when its button is enabled, so permissions and mode apply to keys as
-    ''' well. F10 browses without that check.
+    ''' well. F10 follows the browse button.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.F8 Then
@@ -267,7 +268,9 @@ Public Class FrmEvaluationEmployees
             End If
         End If
         If keyData = Keys.F10 Then
-            BTNBROWSEEMPLOYEE()
+            If BtnBrowse.Enabled = True Then
+                BTNBROWSEEMPLOYEE()
+            End If
         End If
         If keyData = Keys.F5 Then
             If BtnSave.Enabled = True Then
@@ -350,6 +353,7 @@ Public Class FrmEvaluationEmployees
             FM.GetValue3("3 ", AverAGE, GetAverAge(AverAGE))
             FM.Show()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
     End Function
     ''' <summary>
