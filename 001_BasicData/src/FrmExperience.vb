@@ -239,6 +239,7 @@ Public Class FrmExperience
                 Beep()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         CMD.Dispose()
         ConSQL.Close()
@@ -290,7 +291,7 @@ Public Class FrmExperience
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         CMD.Dispose()
         ConSQL.Close()
@@ -335,8 +336,8 @@ Public Class FrmExperience
 
     ''' <summary>
     ''' Enter is turned into Tab to move to the next field. Each shortcut runs only while its button
-    ''' is enabled, so permissions and the edit state apply to keys too; F10 browses without such a
-    ''' check. No value is assigned, so the result is False and the key also goes on to normal
+    ''' is enabled, so permissions and the edit state apply to keys too; F10 and F12 browse only while
+    ''' the employee box is enabled. No value is assigned, so the result is False and the key also goes on to normal
     ''' processing.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
@@ -369,7 +370,9 @@ Public Class FrmExperience
             End If
         End If
         If (keyData = Keys.F10) Then
-            BTNBROWSEEMPLOYEE()
+            If CmbEmpNo.Enabled Then
+                BTNBROWSEEMPLOYEE()
+            End If
 
         End If
         If keyData = (Keys.F6) Then
@@ -684,9 +687,9 @@ Public Class FrmExperience
     End Sub
 
     Private Sub TxtAmount_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtAmount.KeyPress
-        ' Only the digits 0 to 9, character codes 48 to 57, get through; every other key is
-        ' swallowed.
-        If Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57 Then
+        ' Only the digits 0 to 9, character codes 48 to 57, Backspace and one decimal point get
+        ' through; every other key is swallowed.
+        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57) Or e.KeyChar = ControlChars.Back Or (e.KeyChar = "."c And Not TxtAmount.Text.Contains(".")) Then
         Else
             e.Handled = True
         End If
