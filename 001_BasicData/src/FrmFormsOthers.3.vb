@@ -141,7 +141,7 @@ Partial Public Class FrmFormsOthers
             cmddatabasa.Parameters(5).Value = BranchID
             cmddatabasa.Parameters(6).Value = TxtID.Text
             ' The buttons are reset only when a row was written. On any exception the form stays
-            ' in edit mode and no message is shown.
+            ' in edit mode and the error message is shown.
             Dim rows As Integer = cmddatabasa.ExecuteNonQuery()
             If rows > 0 Then
                 ' The combo is reloaded so the new template name can be picked.
@@ -150,6 +150,7 @@ Partial Public Class FrmFormsOthers
                 Beep()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
         cmddatabasa.Dispose()
         CON.Close()
@@ -204,7 +205,7 @@ Partial Public Class FrmFormsOthers
                 Beep()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
         cmddatabasa.Dispose()
         CON.Close()
@@ -227,7 +228,7 @@ Partial Public Class FrmFormsOthers
         OpenFileDialog1.DefaultExt = "rtf"
         OpenFileDialog1.Filter = "Rich Text Files|*.rtf|Text Files|*.txt|HTML Files|*.htm|All Files|*.*"
         OpenFileDialog1.FilterIndex = 1
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         If OpenFileDialog1.FileName = "" Then Exit Sub
         Dim FileExtension As String
@@ -251,7 +252,7 @@ Partial Public Class FrmFormsOthers
         TxtNotes.Modified = False
     End Sub
     Private Sub tbrSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbrSave.Click
-        On Error Resume Next
+        On Error GoTo SaveError
         ' With no file path yet, saving goes through Save As to get one.
         If TxtPath.Text = "" Then
             SaveAsToolStripMenuItem_Click(Me, e)
@@ -274,6 +275,9 @@ Partial Public Class FrmFormsOthers
                 TxtNotes.Modified = False
             End If
         End If
+        Exit Sub
+SaveError:
+        MessageBox.Show(Err.Description)
     End Sub
     Private Sub tbrFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbrFont.Click
         On Error Resume Next
