@@ -18,12 +18,11 @@ Partial Public Class FrmFormsOthers
             Dim NewFontStyle As FontStyle
 
             If TxtNotes.SelectionFont.Underline Then
-                NewFontStyle = FontStyle.Regular
+                NewFontStyle = bFont.Style And Not FontStyle.Underline
             Else
-                NewFontStyle = FontStyle.Underline
+                NewFontStyle = bFont.Style Or FontStyle.Underline
             End If
-            ' The new style is Underline or Regular alone, so any bold or italic on the selection
-            ' is replaced, not combined.
+            ' Only the underline bit is toggled, so any bold or italic on the selection is kept.
             TxtNotes.SelectionFont = New Font(bFont.FontFamily, bFont.Size, NewFontStyle)
         End If
     End Sub
@@ -97,9 +96,9 @@ Partial Public Class FrmFormsOthers
         Dim intStart As Integer
         Dim lngMaxCount As Integer
 
-        ' The loop runs exactly twice and each pass searches again from the start, so one call
-        ' replaces at most two occurrences of F1.
-        For lngMaxCount = 0 To 1
+        ' The loop runs once for each occurrence of F1 in the text and each pass searches again
+        ' from the start, so one call replaces as many occurrences as the text held.
+        For lngMaxCount = 0 To UBound(Split(TxtNotes.Text, F1)) - 1
             Dim Comp As CompareMethod
             Comp = CompareMethod.Binary
             ' InStr is 1-based and returns 0 when F1 is absent. Select is 0-based, so a match
@@ -153,7 +152,7 @@ Partial Public Class FrmFormsOthers
         SaveFileDialog1.DefaultExt = "rtf"
         SaveFileDialog1.Filter = "Rich Text Files|*.rtf|Text Files|*.txt|HTML Files|*.htm|All Files|*.*"
         SaveFileDialog1.FilterIndex = 1
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         If SaveFileDialog1.FileName = "" Then Exit Sub
         Dim FileExt As String
         FileExt = System.IO.Path.GetExtension(SaveFileDialog1.FileName)
@@ -230,16 +229,16 @@ Partial Public Class FrmFormsOthers
         OpenFileDialog1.DefaultExt = "rtf"
         OpenFileDialog1.Filter = "Bitmap Files|*.bmp|JPEG Files|*.jpg|GIF Files|*.gif"
         OpenFileDialog1.FilterIndex = 1
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         If OpenFileDialog1.FileName = "" Then Exit Sub
 
         Try
             Dim ImageFile As String = OpenFileDialog1.FileName
-            Dim ImageIn As Image = Image.FromFile(ImageFile)
+            Using ImageIn As Image = Image.FromFile(ImageFile)
             ' The image travels through the clipboard, so whatever the user had copied is
             ' overwritten.
-            Clipboard.SetDataObject(ImageIn)
+            Clipboard.SetDataObject(ImageIn, True)
             Dim Format As DataFormats.Format = DataFormats.GetFormat(DataFormats.Bitmap)
 
             ' The image is pasted only if the editor accepts bitmap data. Load or paste errors are
@@ -247,6 +246,7 @@ Partial Public Class FrmFormsOthers
             If TxtNotes.CanPaste(Format) Then
                 TxtNotes.Paste(Format)
             End If
+            End Using
 
         Catch ex As Exception
 
@@ -514,12 +514,13 @@ Partial Public Class FrmFormsOthers
 
     ''' <summary>
     ''' Loads one stored letter by ID. If there is no row, the editor and path are cleared but TxtID
-    ''' and DtOrder keep their earlier values. Any error is swallowed and leaves the fields
-    ''' unchanged.
+    ''' and DtOrder keep their earlier values. Any error, as for a Nothing IDR when no template is
+    ''' chosen, is swallowed; the reader and connection are closed either way.
     ''' </summary>
     Function ShowConData(IDR As String)
+        Dim sqlcn As New SqlConnection, sqlsttr As String
+        Dim sqlDr As SqlDataReader = Nothing
         Try
-            Dim sqlcn As New SqlConnection, sqlsttr As String
             Dim sqlcm As New SqlCommand
             sqlcn.ConnectionString = SqlConstring
             sqlcm.Connection = sqlcn
@@ -527,7 +528,7 @@ Partial Public Class FrmFormsOthers
             sqlsttr = "Select * from dbo.OthersForms where ID = @ID"
             sqlcm.CommandText = sqlsttr
             sqlcm.Parameters.AddWithValue("@ID", IDR)
-            Dim sqlDr As SqlDataReader = sqlcm.ExecuteReader
+            sqlDr = sqlcm.ExecuteReader
             If sqlDr.Read() Then
                 TxtID.Text = IDR
                 ' The Notes column holds RTF, so it is loaded through Rtf rather than Text to keep
@@ -542,7 +543,9 @@ Partial Public Class FrmFormsOthers
             sqlDr.Close()
             sqlcn.Close()
         Catch ex As Exception
-
+        Finally
+            If sqlDr IsNot Nothing Then sqlDr.Close()
+            sqlcn.Close()
         End Try
     End Function
 
@@ -590,8 +593,8 @@ Partial Public Class FrmFormsOthers
 
     Public Function SelectDataSMS()
 
+        Dim sqlcn As New SqlConnection, sqlsttr As String
         Try
-            Dim sqlcn As New SqlConnection, sqlsttr As String
             Dim sqlcm As New SqlCommand
             sqlcn.ConnectionString = SqlConstring
             sqlcm.Connection = sqlcn
@@ -611,21 +614,24 @@ Partial Public Class FrmFormsOthers
             End If
             sqlDr.Close()
             sqlcn.Close()
+            SelectDataSMS = True
         Catch ex As Exception
 
+        Finally
+            sqlcn.Close()
         End Try
     End Function
 
     Public Sub SendEmails()
+        Dim mail As New System.Net.Mail.MailMessage()
         Try
-            ' SelectDataSMS swallows its own errors. If it fails, Obj keeps whatever values it
-            ' held before. If no settings row exists, all three entries are empty strings.
-            SelectDataSMS()
+            ' SelectDataSMS swallows its own errors and returns True only when the settings were
+            ' read, so a failed read stops the send. If no settings row exists, all three entries are empty strings.
+            If Not CBool(SelectDataSMS()) Then Throw New InvalidOperationException(Clsmain.GetMsg("SendEmailNotDone"))
             Dim Snam, mailN1, pass As String
             Snam = Obj(0)
             mailN1 = Obj(1)
             pass = Obj(2)
-            Dim mail As New System.Net.Mail.MailMessage()
             SmtpServer.Credentials = New System.Net.NetworkCredential(mailN1 & "", pass & "")
             ' Port 587 with EnableSsl means the connection is upgraded with STARTTLS rather than
             ' opened as implicit SSL.
@@ -661,8 +667,10 @@ Partial Public Class FrmFormsOthers
             SmtpServer.EnableSsl = True
             ' SendAsync returns at once. PictureBox1 is hidden and the result reported in
             ' SmtpServer_SendCompleted.
-            SmtpServer.SendAsync(mail, Nothing)
+            SmtpServer.SendAsync(mail, mail)
         Catch ex As Exception
+            mail.Dispose()
+            PictureBox1.Visible = False
             MessageBox.Show(ex.Message, Clsmain.GetMsg("SendEmailNotDone"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -674,6 +682,8 @@ Partial Public Class FrmFormsOthers
     Private Sub SmtpServer_SendCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles SmtpServer.SendCompleted
         Try
             PictureBox1.Visible = False
+            Dim sentMail As MailMessage = TryCast(e.UserState, MailMessage)
+            If sentMail IsNot Nothing Then sentMail.Dispose()
             If e.Error IsNot Nothing Then
                 MessageBox.Show(e.Error.Message, Clsmain.GetMsg("SendEmailNotDone"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Else
