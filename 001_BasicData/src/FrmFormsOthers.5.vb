@@ -66,7 +66,7 @@ Partial Public Class FrmFormsOthers
             Con.Open()
             ' The subquery picks the latest end date for this employee, and the outer query
             ' returns the row with that date.
-            cmd.CommandText = "Select * from PassportData where EndNewDate =(select max(EndNewDate)   from  PassportData where EmployeeCode=@EmpID and TypeID=1) and TypeID=1"
+            cmd.CommandText = "Select * from PassportData where EndNewDate =(select max(EndNewDate)   from  PassportData where EmployeeCode=@EmpID and TypeID=1) and TypeID=1 and EmployeeCode=@EmpID"
             cmd.Parameters.AddWithValue("@EmpID", If(EmpID, ""))
 
             dr = cmd.ExecuteReader()
@@ -100,7 +100,7 @@ Partial Public Class FrmFormsOthers
             Dim dr As SqlDataReader
             cmd.Connection = Con
             Con.Open()
-            cmd.CommandText = "Select * from PassportData where EndNewDate =(select max(EndNewDate)   from  PassportData where EmployeeCode=@EmpID and TypeID=2) and TypeID=2"
+            cmd.CommandText = "Select * from PassportData where EndNewDate =(select max(EndNewDate)   from  PassportData where EmployeeCode=@EmpID and TypeID=2) and TypeID=2 and EmployeeCode=@EmpID"
             cmd.Parameters.AddWithValue("@EmpID", If(EmpID, ""))
 
             dr = cmd.ExecuteReader()
