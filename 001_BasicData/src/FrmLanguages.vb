@@ -153,7 +153,7 @@ Public Class FrmLanguages
                 Beep()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         ComCommand.Dispose()
         ComConnection.Close()
@@ -188,6 +188,7 @@ Public Class FrmLanguages
                 Beep()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         ComCommand.Dispose()
         ComConnection.Close()
@@ -242,7 +243,7 @@ Public Class FrmLanguages
             If BtnPrint.Enabled = True Then BTNPRINTED() Else Exit Function
         End If
         If (keyData = Keys.F10) Then
-            BTNBROWSEEMPLOYEE()
+            If BtnBrowse.Enabled = True Then BTNBROWSEEMPLOYEE() Else Exit Function
         End If
         If (keyData = Keys.F6) Then
             If BtnUndo.Enabled = True Then BTNUNDORECORD() Else Exit Function
@@ -289,8 +290,8 @@ Public Class FrmLanguages
     End Sub
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''' SHOW CONTROL DATA''''''''''''''''''''''''''''''''''''''''''''''
     Function ShowConData(ByVal ConNo As String)
+        Dim comcon As New SqlConnection
         Try
-            Dim comcon As New SqlConnection
             comcon.ConnectionString = SqlConstring
             Dim comcom As New SqlCommand
             comcom.Connection = comcon
@@ -311,6 +312,7 @@ Public Class FrmLanguages
             dr.Close()
             comcon.Close()
         Catch ex As Exception
+            comcon.Close()
         End Try
     End Function
     Private Sub BtnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrint.Click
@@ -351,6 +353,7 @@ Public Class FrmLanguages
             Dim Frmreport As New Reports.FrmMainReport
             Frmreport.Show()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
     End Function
     ''' <summary>
