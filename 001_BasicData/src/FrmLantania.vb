@@ -13,16 +13,16 @@ Public Class FrmLantania
     Private Sub FrmLantania_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Valuedate As String = ""
         Dim DaysEndContract As String
-        DaysEndContract = Val(Clsmain.GetEnter4("SettingSystemHR", "AramPossPortDay", "AramPossPortCh", "True"))
+        DaysEndContract = Clsmain.GetEnter4("SettingSystemHR", "AramPossPortDay", "AramPossPortCh", "True")
 
         ' When TypeCalendarNo is not "0", the passport cutoff is converted to the ar-Sa calendar
         ' before the query; the contract, custody and leave cutoffs are always Gregorian.
         If Clsmain.GetEnter2("SettingSystemHR", "TypeCalendarNo") = "0" Then
             ' For example, a setting of 30 gives today plus 30 days as a yyyy/MM/dd string,
             ' compared against EndNewDateG in SQL.
-            Valuedate = Format(DateAdd("D", CInt(DaysEndContract), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd")
+            Valuedate = Format(DateAdd("D", CInt(Val(DaysEndContract)), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd")
         Else
-            Valuedate = Clsmain.ConvertDateCalendar(CDate(Format(DateAdd("D", CInt(DaysEndContract), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd")), "Gregorian", "ar-Sa")
+            Valuedate = Clsmain.ConvertDateCalendar(CDate(Format(DateAdd("D", CInt(Val(DaysEndContract)), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd")), "Gregorian", "ar-Sa")
         End If
 
         If DaysEndContract = "" Then
@@ -34,7 +34,7 @@ Public Class FrmLantania
         End If
         '....................................................
         Dim DaysEndContract6 As String
-        DaysEndContract6 = Val(Clsmain.GetEnter4("SettingSystemHR", "AramConDay", "AramConCh", "True"))
+        DaysEndContract6 = Clsmain.GetEnter4("SettingSystemHR", "AramConDay", "AramConCh", "True")
         If DaysEndContract6 = "" Then
             TxtCountConNo.Text = "---"
         Else
@@ -42,16 +42,16 @@ Public Class FrmLantania
             ' included.
             TxtCountConNo.Text = Clsmain.MaxAccount("SELECT count(*) as C" &
             " FROM dbo.ViewContract WHERE Active=0 and (ContractEnd IN" &
-                        " (SELECT  MAX(ContractEnd) AS DE FROM  dbo.ViewContract AS ViewContract_1 WHERE    (EmployeeCode = dbo.ViewContract.EmployeeCode))) and ContractEnd <='" & Format(DateAdd("D", CInt(DaysEndContract6), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd") & "'")
+                        " (SELECT  MAX(ContractEnd) AS DE FROM  dbo.ViewContract AS ViewContract_1 WHERE    (EmployeeCode = dbo.ViewContract.EmployeeCode))) and ContractEnd <='" & Format(DateAdd("D", CInt(Val(DaysEndContract6)), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd") & "'")
         End If
         '....................................................
         Dim DocumentDay As String
-        DocumentDay = Val(Clsmain.GetEnter4("SettingSystemHR", "AramDocumentDay", "AramDocumentCh", "True"))
+        DocumentDay = Clsmain.GetEnter4("SettingSystemHR", "AramDocumentDay", "AramDocumentCh", "True")
 
         If Clsmain.GetEnter2("SettingSystemHR", "TypeCalendarNo") = "0" Then
-            Valuedate = Format(DateAdd("D", CInt(DocumentDay), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd")
+            Valuedate = Format(DateAdd("D", CInt(Val(DocumentDay)), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd")
         Else
-            Valuedate = Clsmain.ConvertDateCalendar(CDate(Format(DateAdd("D", CInt(DocumentDay), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd")), "Gregorian", "ar-Sa")
+            Valuedate = Clsmain.ConvertDateCalendar(CDate(Format(DateAdd("D", CInt(Val(DocumentDay)), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd")), "Gregorian", "ar-Sa")
         End If
 
         If DocumentDay = "" Then
@@ -63,21 +63,21 @@ Public Class FrmLantania
         End If
 
         Dim DayOdaDay As String
-        DayOdaDay = Val(Clsmain.GetEnter4("SettingSystemHR", "AramDocumentOhda", "AramOhdCh", "True"))
+        DayOdaDay = Clsmain.GetEnter4("SettingSystemHR", "AramDocumentOhda", "AramOhdCh", "True")
         If DayOdaDay = "" Then
             TxtCountOdaNo.Text = "---"
         Else
             TxtCountOdaNo.Text = Clsmain.MaxAccount("SELECT count(*) as O " &
-            " FROM dbo.ViewOhda WHERE Active=0 and  ReDate <='" & Format(DateAdd("D", CInt(DayOdaDay), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd") & "' and RetOhdaDone='False'")
+            " FROM dbo.ViewOhda WHERE Active=0 and  ReDate <='" & Format(DateAdd("D", CInt(Val(DayOdaDay)), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd") & "' and RetOhdaDone='False'")
         End If
         '....................................................
         Dim DaysEndLeave10 As String
-        DaysEndLeave10 = Val(Clsmain.GetEnter4("SettingSystemHR", "AramLeaveDay", "AramLeaveCh", "True"))
+        DaysEndLeave10 = Clsmain.GetEnter4("SettingSystemHR", "AramLeaveDay", "AramLeaveCh", "True")
         If DaysEndLeave10 = "" Then
             TxtCountLeaveNo.Text = "---"
         Else
             ' This uses a strict "<", unlike the "<=" in the other counts.
-            TxtCountLeaveNo.Text = Clsmain.MaxAccount("Select count(*) as L from ViewLeave where Active=0 and RetLeaveDone='False' and LeaveEnd <'" & Format(DateAdd("D", CInt(DaysEndLeave10), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd") & "'")
+            TxtCountLeaveNo.Text = Clsmain.MaxAccount("Select count(*) as L from ViewLeave where Active=0 and RetLeaveDone='False' and LeaveEnd <'" & Format(DateAdd("D", CInt(Val(DaysEndLeave10)), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd") & "'")
         End If
     End Sub
     ''' <summary>
