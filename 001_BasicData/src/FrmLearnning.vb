@@ -198,6 +198,7 @@ Public Class FrmLearnning
                     Beep()
                 End If
             Catch ex As Exception
+                MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
             End Try
         End With
         cmd.Dispose()
@@ -245,6 +246,7 @@ Public Class FrmLearnning
                     Beep()
                 End If
             Catch ex As Exception
+                MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
             End Try
         End With
         cmd.Dispose()
@@ -284,7 +286,7 @@ Public Class FrmLearnning
 
     End Sub
     ''' <summary>
-    ''' Every shortcut except F10 checks the matching control's Enabled state, so keys follow the
+    ''' Every shortcut checks the matching control's Enabled state, so keys follow the
     ''' same permission and mode rules as the buttons. The function returns False, including through
     ''' Exit Function, so the base form still processes the key.
     ''' </summary>
@@ -308,7 +310,7 @@ Public Class FrmLearnning
             End If
         End If
         If (keyData = Keys.F10) Then
-            BTNBROWSEEMPLOYEE()
+            If BtnBrowse.Enabled = True Then BTNBROWSEEMPLOYEE()
         End If
         If (keyData = Keys.F4) Then
             If BtnPrint.Enabled = True Then
@@ -437,7 +439,9 @@ Public Class FrmLearnning
             Con.Open()
             command.CommandText = "Select * from dbo.Training where TrainID =@TrainID"
             command.Parameters.Add("@TrainID", SqlDbType.Int).Value = ConNo
-            Dim Dr As SqlDataReader = command.ExecuteReader()
+            Dim Dr As SqlDataReader = Nothing
+            Try
+            Dr = command.ExecuteReader()
             If Dr.Read() Then
                 TxtID.Text = ConNo
                 DtStartDate.Text = Dr("StartDate").ToString
@@ -454,11 +458,14 @@ Public Class FrmLearnning
                 TxtWorkComp.Text = Dr("WorkInCompany").ToString
             End If
 
-            Dr.Close()
-            Con.Close()
+            Finally
+                If Dr IsNot Nothing Then Dr.Close()
+                Con.Close()
+            End Try
 
         Catch ex As Exception
-
+            CLEARDATA()
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
 
         End Try
 
@@ -500,7 +507,7 @@ Public Class FrmLearnning
             Dim view As New Reports.FrmMainReport
             view.Show()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
     End Function
     
