@@ -46,7 +46,7 @@ Public Class FrmLeaveNo
     End Function
     Private Sub LoadLeave(ByVal EmpID As String)
         Try
-            Dim cnn As New SqlConnection
+            Using cnn As New SqlConnection
             Dim cmm As New SqlCommand
             Dim ad As SqlDataAdapter
             cnn.ConnectionString = SqlConstring
@@ -65,8 +65,9 @@ Public Class FrmLeaveNo
             ad.Fill(Tb)
             DataGridView2.DataSource = Tb
             cnn.Close()
+            End Using
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
 
