@@ -282,8 +282,8 @@ Public Class FrmLeaveOrder
 
             Dim r As Integer = cmd.ExecuteNonQuery
 
-            ' Only a positive row count returns the form to browse mode and reloads the grid. A
-            ' failed insert shows no message and leaves the form in editing state.
+            ' Only a positive row count returns the form to browse mode and reloads the grid. An
+            ' insert that affects no row shows no message and leaves the form in editing state.
             If r > 0 Then
                 Me.TxtOrderNo.ReadOnly = True
                 BTNENABLEDTRUE()
@@ -291,7 +291,7 @@ Public Class FrmLeaveOrder
                 Beep()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         conn.Close()
@@ -353,7 +353,7 @@ Public Class FrmLeaveOrder
                 Beep()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         conn.Close()
@@ -433,7 +433,11 @@ Public Class FrmLeaveOrder
             End If
         End If
         If keyData = Keys.F10 Then
-            BTNBROWSEEMPLOYEE()
+            If BtnBrowse.Enabled = True Then
+                BTNBROWSEEMPLOYEE()
+            Else
+                Exit Function
+            End If
         End If
         If keyData = Keys.F5 Then
             If BtnSave.Enabled = True Then
@@ -490,8 +494,9 @@ Public Class FrmLeaveOrder
         End If
     End Sub
     Function ShowConData(ByVal ConNo As String)
+        Dim conn As New SqlConnection
+        Dim dr As SqlClient.SqlDataReader = Nothing
         Try
-            Dim conn As New SqlConnection
             conn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = conn
@@ -500,7 +505,7 @@ Public Class FrmLeaveOrder
             ' caller must set it first.
             cmd.CommandText = "Select * from dbo.LeaveOrder where " & " LeaveOrderNo =@LeaveOrderNo"
             cmd.Parameters.AddWithValue("@LeaveOrderNo", ConNo)
-            Dim dr As SqlClient.SqlDataReader = cmd.ExecuteReader
+            dr = cmd.ExecuteReader
             If dr.Read Then
                 TxtOrderNo.Text = dr.Item("LeaveOrderNo").ToString
                 DtOrder.Text = dr.Item("LeaveOrderDate").ToString
@@ -530,6 +535,8 @@ Public Class FrmLeaveOrder
             dr.Close()
             conn.Close()
         Catch ex As Exception
+            If dr IsNot Nothing Then dr.Close()
+            conn.Close()
         End Try
     End Function
     Private Sub BtnPrint_Click(sender As Object, e As EventArgs) Handles BtnPrint.Click
