@@ -208,6 +208,7 @@ Public Class FrmNewPassportForms
 
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
 
     End Function
@@ -257,9 +258,9 @@ Public Class FrmNewPassportForms
     ''' </summary>
     Public Function ShowEmp()
 
+        Dim sqlCon As New System.Data.SqlClient.SqlConnection
         Try
 
-            Dim sqlCon As New System.Data.SqlClient.SqlConnection
 
             sqlCon.ConnectionString = SqlConstring
             Dim sqlComm As New System.Data.SqlClient.SqlCommand
@@ -303,6 +304,8 @@ Public Class FrmNewPassportForms
 
 
         Catch ex As Exception
+        Finally
+            sqlCon.Close()
         End Try
 
     End Function
