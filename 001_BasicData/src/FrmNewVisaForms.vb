@@ -190,7 +190,7 @@ Public Class FrmNewVisaForms
                 REPORT.Show()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
     End Function
 
@@ -239,8 +239,8 @@ Public Class FrmNewVisaForms
     End Sub
 
     Function ShowEmp() As Object
+        Dim cn As New SqlConnection
         Try
-            Dim cn As New SqlConnection
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = cn
@@ -279,7 +279,7 @@ Public Class FrmNewVisaForms
             Reader.Close()
             cn.Close()
         Catch ex As Exception
-
+            cn.Close()
         End Try
     End Function
     Function ShowEmpPassportData() As Object
