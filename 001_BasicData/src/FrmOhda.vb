@@ -179,7 +179,7 @@ Public Class FrmOhda
         End If
 
 
-        If TxtNameArb.Text = "" Then
+        If TxtNameArb.Text.Trim = "" Then
 
             MessageBox.Show(Clsmain.GetMsg("SelectNameN"), Clsmain.GetMsg("HeaderRepN")) : TxtNameArb.Focus() : Validations = False : Exit Function
         End If
@@ -254,6 +254,7 @@ Public Class FrmOhda
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
 
         command.Dispose()
@@ -293,6 +294,7 @@ Public Class FrmOhda
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
 
         command.Dispose()
@@ -357,7 +359,7 @@ Public Class FrmOhda
 
             Dim ITEM As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, _
                                           MessageBoxIcon.Question, _
-                                          MessageBoxDefaultButton.Button3, _
+                                          MessageBoxDefaultButton.Button2, _
                                           MessageBoxOptions.RightAlign)
 
             If ITEM = vbYes Then
@@ -404,8 +406,8 @@ Public Class FrmOhda
     ''' Nothing is returned; callers use it only for filling the fields.
     ''' </summary>
     Public Function ShowBranches(ByVal ValueID As String) As Object
+        Dim Sqlconnection As New SqlConnection
         Try
-            Dim Sqlconnection As New SqlConnection
             Sqlconnection.ConnectionString = SqlConstring
             Dim sqlcommand As New SqlCommand
             sqlcommand.Connection = Sqlconnection
@@ -426,6 +428,8 @@ Public Class FrmOhda
             sqlreader.Close()
             Sqlconnection.Close()
         Catch ex As Exception
+        Finally
+            Sqlconnection.Close()
         End Try
     End Function
     ''' <summary>
