@@ -81,6 +81,7 @@ Public Class FrmOptionsPrintSearch
         ' Clears any filter from an earlier use. Print only appends the date clause when no type
         ' is chosen, so a leftover value would carry into the new filter.
         ModBaiscData.SqlTypefrm = ""
+        ModBaiscData.PrintOpID = ""
     End Sub
     Private Sub BtnUndo_Click(sender As Object, e As EventArgs) Handles BtnUndo.Click
         ' Both values are left empty so the caller can tell the dialog was cancelled.
@@ -236,5 +237,6 @@ Public Class FrmOptionsPrintSearch
         If keyData = Keys.Enter Then
             SendKeys.Send("{TAB}")
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class
