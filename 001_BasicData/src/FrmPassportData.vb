@@ -261,8 +261,8 @@ Public Class FrmPassportData
                         DTS.Text = Format(DateAdd("M", 1, DTS.Text), "yyyy/MM/dd")
                         M = M + 1
                     End While
-                    SAVERECORDEMPCOST("6")
                 End If
+                SAVERECORDEMPCOST("6")
 
             End If
             ' Reset because the loop above advanced DTS and may have raised RN.
@@ -303,8 +303,8 @@ Public Class FrmPassportData
                         DTS.Text = Format(DateAdd("M", 1, DTS.Text), "yyyy/MM/dd")
                         M = M + 1
                     End While
-                    SAVERECORDEMPCOST("7")
                 End If
+                SAVERECORDEMPCOST("7")
             End If
             M = 0
             RN = 12
@@ -340,8 +340,8 @@ Public Class FrmPassportData
                         DTS.Text = Format(DateAdd("M", 1, DTS.Text), "yyyy/MM/dd")
                         M = M + 1
                     End While
-                    SAVERECORDEMPCOST("8")
                 End If
+                SAVERECORDEMPCOST("8")
             End If
 
         Catch ex As Exception
@@ -480,6 +480,7 @@ Public Class FrmPassportData
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         con.Close()
@@ -542,9 +543,21 @@ Public Class FrmPassportData
             cmd.Parameters(12).Value = Val(TxtAmountVist.Text)
             cmd.Parameters(13).Value = Val(TxtAmountRenwal.Text)
 
+            Dim OldCmd As New SqlCommand("Select TypeID from dbo.PassportData where ID=@ID", con)
+            OldCmd.Parameters.Add("@ID", SqlDbType.Int).Value = TxtID.Text
+            Dim OldType As String = Convert.ToString(OldCmd.ExecuteScalar())
             Dim iupd = cmd.ExecuteNonQuery()
             ' Same order as SAVERECORD: costs first, then LoadLeave, which clears the fields.
             If iupd > 0 Then
+                If OldType <> Convert.ToString(CmbTypeLeave.SelectedValue) Then
+                    If OldType = "1" Then
+                        cmd.CommandText = "Delete from EmployeeCosting where ContractID=" & 0 & " and EmployeeCode=@EmployeeCode and TypeDocument in (6,7) "
+                        cmd.ExecuteNonQuery()
+                    ElseIf OldType = "4" Then
+                        cmd.CommandText = "Delete from EmployeeCosting where ContractID=" & 0 & " and EmployeeCode=@EmployeeCode and TypeDocument in (8) "
+                        cmd.ExecuteNonQuery()
+                    End If
+                End If
                 GetAllEmployeeCost()
                 LoadLeave()
                 BTNENABLEDTRUE()
@@ -593,8 +606,8 @@ Public Class FrmPassportData
     End Sub
     ''' <summary>
     ''' Each shortcut runs only while its button is enabled, so keys follow the same permission and
-    ''' edit state. F10 opens the search without that check, and F12 only while the employee combo
-    ''' is enabled. No result is assigned, so it returns False and the key is still passed on.
+    ''' edit state. F10 and F12 open the search only while the employee combo is enabled. No result
+    ''' is assigned, so it returns False and the key is still passed on.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
         If keyData = Keys.F8 Then
@@ -630,7 +643,9 @@ Public Class FrmPassportData
             End If
         End If
         If keyData = Keys.F10 Then
-            BTNBROWSEEMPLOYEE()
+            If CmbEmpNo.Enabled = True Then
+                BTNBROWSEEMPLOYEE()
+            End If
         End If
 
         If keyData = Keys.F5 Then
@@ -935,7 +950,7 @@ Public Class FrmPassportData
             con.Open()
             Dim R As SqlDataReader
 
-            cmd.CommandText = "Select * from PassportData where EndNewDate =(select max(EndNewDate)   from  PassportData where EmployeeCode=@EmployeeCode)"
+            cmd.CommandText = "Select * from PassportData where EmployeeCode=@EmployeeCode and EndNewDate =(select max(EndNewDate)   from  PassportData where EmployeeCode=@EmployeeCode)"
             cmd.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
             R = cmd.ExecuteReader
             If R.Read = True Then
