@@ -73,21 +73,24 @@ Public Class FrmPaymentForms
 
         If keyData = Keys.F4 Then
             If BtnPrint.Enabled = True Then BTNPRINTED()
-
+            Return True
         End If
         If keyData = Keys.F10 Then
             BTNBROWSEEMPLOYEE()
+            Return True
         End If
 
         If keyData = Keys.Escape Then
             If BtnExit.Enabled = True Then Me.Close()
+            Return True
         End If
         If keyData = Keys.F12 Then
             If CmbEmpNo.Enabled = True Then
                 BTNBROWSEEMPLOYEE()
             End If
+            Return True
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Private Sub BtnPrint_Click(sender As Object, e As EventArgs) Handles BtnPrint.Click
         BTNPRINTED()
@@ -127,7 +130,7 @@ Public Class FrmPaymentForms
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
 
     End Function
@@ -259,14 +262,13 @@ Public Class FrmPaymentForms
         End If
     End Sub
     ''' <summary>
-    ''' Only digits 48 to 57, '.' (46) and Backspace (8) get through. More than one '.' can be
-    ''' typed, and Val then reads only up to the second one, so "12.5.3" prints as 12.5. Enter is
+    ''' Only digits 48 to 57, a single '.' (46) and Backspace (8) get through. Enter is
     ''' dropped here but still reaches KeyUp. Pasted text is not filtered.
     ''' </summary>
     Private Sub TxtAmount_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtAmount.KeyPress
         If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57) Then
 
-        ElseIf (Asc(e.KeyChar) = 46 Or Asc(e.KeyChar) = 8) Then
+        ElseIf ((Asc(e.KeyChar) = 46 And Not TxtAmount.Text.Remove(TxtAmount.SelectionStart, TxtAmount.SelectionLength).Contains(".")) Or Asc(e.KeyChar) = 8) Then
         Else
             e.Handled = True
         End If
@@ -290,6 +292,7 @@ Public Class FrmPaymentForms
         EmpS = "1"
         Dim Frm As New FrmSearchEmployees()
         Frm.ShowDialog()
+        Frm.Dispose()
         CmbEmpNo.Text = EmployeeCodeR
     End Sub
 
