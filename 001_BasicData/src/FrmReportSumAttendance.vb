@@ -74,7 +74,7 @@ Public Class FrmReportSumAttendance
         FRM.Show()
 
     Catch ex As Exception
-
+        MessageBox.Show(ex.Message)
     End Try
   End Function
 
@@ -113,7 +113,7 @@ Public Class FrmReportSumAttendance
 
             bgrLongProcess.WorkerReportsProgress = True
             bgrLongProcess.WorkerSupportsCancellation = True
-            bgrLongProcess.RunWorkerAsync()
+            If Not bgrLongProcess.IsBusy Then bgrLongProcess.RunWorkerAsync()
 
             ' The Details button stays disabled while loading, so F7 cannot start a second run.
             BtnDetails.Enabled = False
@@ -230,6 +230,8 @@ Public Class FrmReportSumAttendance
             BtnDetails.Enabled = True
             Exit Sub
         Catch ex As Exception
+            BtnDetails.Enabled = True
+            MessageBox.Show(ex.Message)
             Exit Sub
         End Try
   End Sub
@@ -239,13 +241,13 @@ Public Class FrmReportSumAttendance
   ''' ViewAttan. If it fails, the row keeps the zeros from the query, or is only partly filled.
   ''' </summary>
   Private Sub LoadLeave(ByVal EmpID As String, ByVal R As Integer)
+    Dim SqlConn As New SqlConnection
     Try
       Dim N As Integer
       Dim DayN As String = ""
 
             DayN = DateDiff("d", DTFrom.Text, DTTo.Text, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) + 1
 
-            Dim SqlConn As New SqlConnection
             Dim SqlComm As New SqlCommand
 
             SqlConn.ConnectionString = SqlConstring
@@ -337,6 +339,8 @@ Public Class FrmReportSumAttendance
             Exit Sub
         Catch ex As Exception
       Exit Sub
+    Finally
+      SqlConn.Close()
     End Try
   End Sub
 
