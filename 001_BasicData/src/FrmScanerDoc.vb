@@ -28,7 +28,7 @@ Public Class FrmScanerDoc
             OpenFileDialog1.AddExtension = True
             OpenFileDialog1.ValidateNames = True
             OpenFileDialog1.InitialDirectory = System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             If OpenFileDialog1.FileName <> "" Then
                 TxtDocumentPath.Text = OpenFileDialog1.FileName
             End If
@@ -47,7 +47,10 @@ Public Class FrmScanerDoc
             Next
             NewFileName = Clsmain.getRandomRename(NewFileName)
             With pictureBox1
-                .BackgroundImage = Bitmap.FromFile(TxtDocumentPath.Text)
+                Try
+                    SetBackgroundImage(TxtDocumentPath.Text)
+                Catch ex As ArgumentException
+                End Try
                 .Tag = ""
             End With
             Dim fs As Scripting.FileSystemObject
@@ -99,7 +102,8 @@ Public Class FrmScanerDoc
             Dim FileExt As String = "."
             Dim FileSize As Int32 = 1
 
-            img = cd.ShowAcquireImage(WiaDeviceType.ScannerDeviceType, WiaImageIntent.ColorIntent, WiaImageBias.MinimizeSize, "{00000000-0000-0000-0000-000000000000}", True, True, False)
+            img = cd.ShowAcquireImage(WiaDeviceType.ScannerDeviceType, WiaImageIntent.ColorIntent, WiaImageBias.MinimizeSize, WIA.FormatID.wiaFormatJPEG, True, True, False)
+            If img Is Nothing Then Exit Sub
             FileExt = img.FileExtension
             img.SaveFile(file)
             Application.DoEvents()
@@ -107,15 +111,25 @@ Public Class FrmScanerDoc
             img = Nothing
             TxtDocumentPath.Text = file
             With pictureBox1
-                .BackgroundImage = Bitmap.FromFile(file)
+                SetBackgroundImage(file)
                 ' Tag holds the scanned file's path; for picked files it is left empty.
                 .Tag = file
             End With
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
 
 
+    End Sub
+
+    Private Sub SetBackgroundImage(ByVal fileName As String)
+        Dim oldImage As Image = pictureBox1.BackgroundImage
+        Using stream As New FileStream(fileName, FileMode.Open, FileAccess.Read)
+            Using loaded As Image = Image.FromStream(stream)
+                pictureBox1.BackgroundImage = New Bitmap(loaded)
+            End Using
+        End Using
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub AddDoc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddDoc.Click

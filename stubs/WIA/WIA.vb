@@ -15,6 +15,11 @@ Public Enum WiaImageBias
     MinimizeSize = 65536
 End Enum
 
+' The image format identifiers that ShowAcquireImage takes.
+Public NotInheritable Class FormatID
+    Public Const wiaFormatJPEG As String = "{B96B3CAE-0728-11D3-9D7B-0000F81EF32E}"
+End Class
+
 Public Class CommonDialog
 
     ' Returns the picked image, or Nothing when the user cancels (an error instead when cancelError is True).
