@@ -23,8 +23,8 @@ Public Class FrmSearchEmployees
 
     '########################################################
     Sub ShowEmployees()
+        Dim Cnn As New SqlConnection
         Try
-            Dim Cnn As New SqlConnection
             Dim Cmd As New SqlCommand
             Dim Da As SqlDataAdapter
             Dim Ds As DataSet
@@ -67,6 +67,8 @@ Public Class FrmSearchEmployees
             Cnn.Close()
 
         Catch ex As Exception
+        Finally
+            Cnn.Close()
         End Try
     End Sub
     '#######################################################
