@@ -30,7 +30,7 @@ Public Class FrmSearchEmployeesEmail
     Sub ShowEmployees()
 
         Try
-            Dim Sqlcon As New SqlConnection
+            Using Sqlcon As New SqlConnection
             Sqlcon.ConnectionString = ModBaiscData.SqlConstring
             Sqlcon.Open()
 
@@ -79,8 +79,9 @@ Public Class FrmSearchEmployeesEmail
             SQLcmd.Dispose()
             da.Dispose()
             Sqlcon.Close()
+            End Using
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Sub flipflop()
