@@ -26,7 +26,7 @@ Partial Public Class FrmSettlement
         MyCommand.Connection = CONCLIENT
         Dim STranS As SqlClient.SqlTransaction
         ' Edit runs as a delete followed by an insert, and both share this transaction. If the
-        ' insert fails, the rollback keeps the old row. The Catch shows no message.
+        ' insert fails, the rollback keeps the old row. The Catch shows the error message.
         STranS = CONCLIENT.BeginTransaction
         MyCommand.Transaction = STranS
         MyCommand.CommandType = CommandType.Text
@@ -182,6 +182,7 @@ Partial Public Class FrmSettlement
             End If
         Catch ex As Exception
             STranS.Rollback()
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
 
         MyCommand.Dispose()
@@ -338,7 +339,7 @@ Partial Public Class FrmSettlement
             Exit Sub
         End If
         Dim Resultret As String
-        Resultret = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        Resultret = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If Resultret = vbYes Then
             Dim Consls As New SqlClient.SqlConnection
             Consls.ConnectionString = SqlConstring
@@ -369,8 +370,8 @@ Partial Public Class FrmSettlement
 
     End Sub
     Public Function ShowSavePay()
+        Dim constrallown As New SqlClient.SqlConnection
         Try
-            Dim constrallown As New SqlClient.SqlConnection
             constrallown.ConnectionString = ModBaiscData.SqlConstring
             Dim Mycmmndallown As New SqlClient.SqlCommand
             Mycmmndallown.Connection = constrallown
@@ -449,7 +450,7 @@ Partial Public Class FrmSettlement
 
 
             ' PostGaid runs last, so its disabling of Delete and Edit is the final state set here.
-            ' Any exception in this method is swallowed.
+            ' Any exception in this method is shown in a message.
             SetThisFormPermissions()
             ArchiveFiles()
             PostGaid()
@@ -457,7 +458,9 @@ Partial Public Class FrmSettlement
             constrallown.Close()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
+        Finally
+            constrallown.Close()
         End Try
 
     End Function
