@@ -158,6 +158,9 @@ Partial Public Class FrmSettlement
                 Me.TxtLeaveAmount.Text = 0
             End If
         Catch ex As Exception
+            Me.TxtNoDay.Text = 0
+            Me.TxtLeaveAmount.Text = 0
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
@@ -179,9 +182,8 @@ Partial Public Class FrmSettlement
     Sub GetTick()
         Try
             Dim MinusTic As String = Val(Clsmain.MaxAccount("Select isnull(Sum(TicNo),0) from Tickets where EmployeeCode='" & Me.CmbEmpNo.Text.Replace("'", "''") & "'"))
-            ' DateDiff with "yyyy" counts calendar-year boundaries crossed, not completed
-            ' years, so a December hire settled the next January gives 1.
-            Dim Y As String = DateDiff("yyyy", Me.DTPWork.Text, Me.DtSett.Text)
+            ' Completed years of service between the hire date and the settlement date.
+            Dim Y As String = Clsmain.GetAnyDataAll(Me.DTPWork.Text, Me.DtSett.Text, "Y")
             Dim TicMonth As String = Val(Clsmain.MaxAccount("Select isnull(Sum(NoOfTicket),0) from Contracts where EmployeeCode='" & Me.CmbEmpNo.Text.Replace("'", "''") & "' and ContractStart in (select max(ContractStart) from Contracts where  EmployeeCode='" & Me.CmbEmpNo.Text.Replace("'", "''") & "')"))
             Dim TicYear As String = Val(Clsmain.MaxAccount("Select isnull(Sum(TicketAmount),0) from Contracts where EmployeeCode='" & Me.CmbEmpNo.Text.Replace("'", "''") & "' and ContractStart in (select max(ContractStart) from Contracts where  EmployeeCode='" & Me.CmbEmpNo.Text.Replace("'", "''") & "')"))
             Dim MinusTicNo As String = Clsmain.MaxAccount("Select sum(DayNoRemain) from SettlementEmp where SettNo<" & Val(Me.TxtSetNo.Text) & " and EmployeeCode='" & Me.CmbEmpNo.Text.Replace("'", "''") & "'")
@@ -228,7 +230,7 @@ Partial Public Class FrmSettlement
             Dim Dset As New Reports.DSReport
             ' PeriodNote comes from the row with the latest SettDate among this employee's
             ' settlements dated before the current settlement date.
-            Dim NoteMinus As String = Clsmain.MaxAccount("Select PeriodNote from SettlementEmp where SettDate =(Select max(SettDate) from SettlementEmp where EmployeeCode='" & Me.CmbEmpNo.Text.Replace("'", "''") & "' and SettDate<'" & Me.DtSett.Text & "')")
+            Dim NoteMinus As String = Clsmain.MaxAccount("Select PeriodNote from SettlementEmp where EmployeeCode='" & Me.CmbEmpNo.Text.Replace("'", "''") & "' and SettDate =(Select max(SettDate) from SettlementEmp where EmployeeCode='" & Me.CmbEmpNo.Text.Replace("'", "''") & "' and SettDate<'" & Me.DtSett.Text & "')")
             ' A note of "0" prints as dashes.
             If NoteMinus.ToString = "0" Then
                 NoteMinus = "------"
@@ -248,6 +250,7 @@ Partial Public Class FrmSettlement
             Dim RptF As New Reports.FrmMainReport
             RptF.Show()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Function
 
