@@ -278,6 +278,7 @@ Public Class FrmSponsors
                 Beep()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmdOrders.Dispose()
         ConNorthwind.Close()
@@ -333,6 +334,7 @@ Public Class FrmSponsors
                 FillCom()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmdOrders.Dispose()
         ConNorthwind.Close()
@@ -531,6 +533,7 @@ Public Class FrmSponsors
             Dim FRP As New Reports.FrmMainReport
             FRP.Show()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
     End Function
     ''' <summary>
