@@ -266,7 +266,7 @@ Public Class FrmStatusContract
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         SQLcmd.Dispose()
         SQLCon.Close()
@@ -302,7 +302,7 @@ Public Class FrmStatusContract
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         SQLcmd.Dispose()
         SQLCon.Close()
@@ -400,7 +400,7 @@ Public Class FrmStatusContract
         End If
         Dim MsgB As String
         MsgB = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo,
-                                               MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+                                               MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
 
         If MsgB = vbYes Then
             Dim SQLCon As SqlConnection
@@ -446,8 +446,8 @@ Public Class FrmStatusContract
     ''' current values. All errors are ignored.
     ''' </summary>
     Function ShowBranches(ByVal ValueID As String)
+        Dim SQLCon As New SqlConnection
         Try
-            Dim SQLCon As New SqlConnection
             SQLCon.ConnectionString = SqlConstring
             Dim SQLCmd As New SqlCommand
             SQLCmd.Connection = SQLCon
@@ -465,7 +465,7 @@ Public Class FrmStatusContract
             dr.Close()
             SQLCon.Close()
         Catch ex As Exception
-
+            SQLCon.Close()
         End Try
     End Function
 
