@@ -171,11 +171,15 @@ Public Class FrmTransferNewEmp
 #Region "Initialize Insert function"
     Private Sub BTNSAVEANDUPDATERECORD()
         ' Documents are copied before the data groups. The finish message is shown once both calls
-        ' return.
+        ' return; a failing copy shows its error instead.
         If Validations() = True Then
-            SAVERECORDDoc(Chieck1())
-            SAVERECORDATA(Chieck())
-            MessageBox.Show(Clsmain.GetMsg("FinishData"), Clsmain.GetMsg("HeaderRepN"))
+            Try
+                SAVERECORDDoc(Chieck1())
+                SAVERECORDATA(Chieck())
+                MessageBox.Show(Clsmain.GetMsg("FinishData"), Clsmain.GetMsg("HeaderRepN"))
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
+            End Try
 
         End If
     End Sub
@@ -188,9 +192,8 @@ Public Class FrmTransferNewEmp
     Function Validations() As Boolean
         Validations = True
 
-        ' Compares the codes as text, so two empty selections also count as the same employee and
-        ' block the copy.
-        If CmbEmpNo.Text = CmbEmpNoTo.Text Then
+        ' An empty target, or a target that is the source itself, blocks the copy.
+        If CmbEmpNo.Text = CmbEmpNoTo.Text Or CmbEmpNoTo.Text = "" Then
             MessageBox.Show(Clsmain.GetMsg("EmpNoTrans"), Clsmain.GetMsg("HeaderRepN"))
             CmbEmpNoTo.Focus()
             Validations = False
@@ -414,7 +417,7 @@ Public Class FrmTransferNewEmp
                 cmd.Parameters(3).Value = readerA("HireDate").ToString
                 cmd.Parameters(4).Value = readerA("CategoryID").ToString
                 cmd.Parameters(5).Value = readerA("JobID").ToString
-                cmd.Parameters(6).Value = readerA("Status").ToString
+                cmd.Parameters(6).Value = readerA("Status")
 
 
                 ' The reader has to be closed before ExecuteNonQuery on the same connection, so
@@ -423,12 +426,10 @@ Public Class FrmTransferNewEmp
                 cmd.ExecuteNonQuery()
             End If
 
-        Catch ex As Exception
-
+        Finally
+            cmd.Dispose()
+            connection.Close()
         End Try
-
-        cmd.Dispose()
-        connection.Close()
 
     End Sub
     Public Sub SAVERECORDEmp()
@@ -483,15 +484,15 @@ Public Class FrmTransferNewEmp
                 ' Positions 0 to 24 follow the Add order above. Position 0 is the target code used
                 ' in the WHERE clause.
                 cmd.Parameters(0).Value = Me.CmbEmpNoTo.Text
-                cmd.Parameters(1).Value = readerA("GenderID").ToString
+                cmd.Parameters(1).Value = readerA("GenderID")
                 cmd.Parameters(2).Value = readerA("DOBHI").ToString
                 cmd.Parameters(3).Value = readerA("DOBGR").ToString
-                cmd.Parameters(4).Value = readerA("ReligionID").ToString
-                cmd.Parameters(5).Value = readerA("BloodType").ToString
-                cmd.Parameters(6).Value = readerA("Qualification").ToString
+                cmd.Parameters(4).Value = readerA("ReligionID")
+                cmd.Parameters(5).Value = readerA("BloodType")
+                cmd.Parameters(6).Value = readerA("Qualification")
                 cmd.Parameters(7).Value = readerA("Major").ToString
-                cmd.Parameters(8).Value = readerA("Nationality").ToString
-                cmd.Parameters(9).Value = readerA("MaritalStatus").ToString
+                cmd.Parameters(8).Value = readerA("Nationality")
+                cmd.Parameters(9).Value = readerA("MaritalStatus")
                 cmd.Parameters(10).Value = readerA("Dependents").ToString
                 cmd.Parameters(11).Value = readerA("AddressA").ToString
                 cmd.Parameters(12).Value = readerA("AddressE").ToString
@@ -503,11 +504,11 @@ Public Class FrmTransferNewEmp
                 ' source.
                 cmd.Parameters(17).Value = ""
                 cmd.Parameters(18).Value = ""
-                cmd.Parameters(19).Value = readerA("ProfessionsID").ToString
+                cmd.Parameters(19).Value = readerA("ProfessionsID")
                 cmd.Parameters(20).Value = readerA("BranchID").ToString
                 cmd.Parameters(21).Value = readerA("ResidenceNo").ToString
                 cmd.Parameters(22).Value = readerA("PassportNo").ToString
-                cmd.Parameters(23).Value = readerA("ChType").ToString
+                cmd.Parameters(23).Value = readerA("ChType")
                 ' The image is passed as the raw column value instead of text, so binary data and
                 ' DBNull pass through unchanged.
                 cmd.Parameters(24).Value = readerA("EmpImage")
@@ -538,6 +539,7 @@ Public Class FrmTransferNewEmp
         ' Each position maps to the ListData item order set in the designer: 0 personal, 1 job, 2
         ' family, 3 contracts, 4 skills and languages, 5 passport, 6 training, 7 experience.
         ' Reordering or inserting items there changes what gets copied.
+        Try
         For Each item In ListData.CheckedIndices
             If item = 0 Then
                 SAVERECORDEmp()
@@ -555,7 +557,7 @@ Public Class FrmTransferNewEmp
             If item = 3 Then
                 'Contract
                 cmd.CommandText = "Insert into Contracts (ContractID,EmployeeCode,ContractType,ContractStatusID,ContractStart,ContractEnd,WorkingDays,WorkingHours,NoOfVacationDay,NoOfTicket,PayType,BasicSalary,HousingAllow,TransAllow,HealthInsurance,OtherAllow,TicketAmount,Net,SocialnsuranceAmount)" & _
-                " select (select Max(ContractID)+1 from Contracts) as ContractID ,@EmpTo,ContractType,ContractStatusID,ContractStart,	ContractEnd,WorkingDays,WorkingHours,NoOfVacationDay,NoOfTicket,PayType,BasicSalary,	HousingAllow,TransAllow,HealthInsurance,OtherAllow,TicketAmount,Net,SocialnsuranceAmount from Contracts where EmployeeCode=@EmpFrom"
+                " select (select Max(ContractID) from Contracts) + ROW_NUMBER() OVER (ORDER BY ContractID) as ContractID ,@EmpTo,ContractType,ContractStatusID,ContractStart,	ContractEnd,WorkingDays,WorkingHours,NoOfVacationDay,NoOfTicket,PayType,BasicSalary,	HousingAllow,TransAllow,HealthInsurance,OtherAllow,TicketAmount,Net,SocialnsuranceAmount from Contracts where EmployeeCode=@EmpFrom"
                 cmd.ExecuteNonQuery()
             End If
             If item = 4 Then
@@ -590,8 +592,10 @@ Public Class FrmTransferNewEmp
             End If
 
         Next
-        cmd.Dispose()
-        connection.Close()
+        Finally
+            cmd.Dispose()
+            connection.Close()
+        End Try
 
     End Sub
 
