@@ -143,7 +143,7 @@ Public Class FrmTypeBouns
             TxtDepNo.Focus()
             Val = False
             Exit Function
-        ElseIf TxtNameArb.Text = "" Then
+        ElseIf TxtNameArb.Text.Trim = "" Then
             MessageBox.Show(Clsmain.GetMsg("SelectNameN"), Clsmain.GetMsg("HeaderRepN"))
             TxtNameArb.Focus()
             Val = False
@@ -203,6 +203,7 @@ Public Class FrmTypeBouns
                     Beep()
                 End If
             Catch ex As Exception
+                MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
             End Try
 
 
@@ -238,6 +239,7 @@ Public Class FrmTypeBouns
                     FillCom()
                 End If
             Catch ex As Exception
+                MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
             End Try
 
 
@@ -259,8 +261,8 @@ Public Class FrmTypeBouns
             Exit Sub
         End If
         X = True
-        TxtNameArb.Focus()
         BtnEnableFalse()
+        TxtNameArb.Focus()
     End Sub
     Private Sub BtnUndo_Click(sender As Object, e As EventArgs) Handles BtnUndo.Click
         BTNUNDORECORD()
@@ -375,8 +377,8 @@ Public Class FrmTypeBouns
     ''' When no row matches, the boxes keep whatever they held before.
     ''' </summary>
     Function ShowBranches(ByVal ValueID As String)
+        Dim Con As New SqlConnection()
         Try
-            Dim Con As New SqlConnection()
             Con.ConnectionString = SqlConstring
             Dim Cmd As New SqlCommand()
             Cmd.Connection = Con
@@ -394,6 +396,8 @@ Public Class FrmTypeBouns
             Con.Close()
 
         Catch ex As Exception
+        Finally
+            Con.Close()
         End Try
 
     End Function
