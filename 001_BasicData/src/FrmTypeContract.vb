@@ -253,6 +253,7 @@ Public Class FrmTypeContract
             End If
 
         Catch ex As System.Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         ocmd.Dispose()
         oradoconnect.Close()
@@ -298,6 +299,7 @@ Public Class FrmTypeContract
             End If
 
         Catch ex As System.Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         ocmd.Dispose()
         oradoconnect.Close()
@@ -397,7 +399,7 @@ Public Class FrmTypeContract
             Exit Sub
         End If
 
-        Dim Result As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        Dim Result As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If Result = DialogResult.Yes Then
             Dim myConnection As New SqlConnection
             Dim mycommand As New SqlCommand
@@ -442,8 +444,8 @@ Public Class FrmTypeContract
 
 
     Function ShowBranches(ByVal ValueID As String)
+        Dim cn As New SqlConnection
         Try
-            Dim cn As New SqlConnection
             cn.ConnectionString = SqlConstring
             Dim cmdd As New SqlCommand
             cmdd.Connection = cn
@@ -462,6 +464,7 @@ Public Class FrmTypeContract
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
         End Try
     End Function
     Private Sub TxtSearch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtSearch.TextChanged
