@@ -163,7 +163,7 @@ Public Class FrmTypeDiscount
         If TxtNameEng.Text.Trim = "" Then
             TxtNameEng.Text = TxtNameArb.Text
         End If
-        If TxtNameArb.Text = "" Then
+        If TxtNameArb.Text.Trim = "" Then
             MessageBox.Show(Clsmain.GetMsg("TypeDiscount"), Clsmain.GetMsg("HeaderRepN"))
             TxtNameArb.Focus()
             Return False
@@ -213,7 +213,7 @@ Public Class FrmTypeDiscount
                 Beep()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         Conn.Close()
@@ -247,7 +247,7 @@ Public Class FrmTypeDiscount
                 FillCom()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         Conn.Close()
@@ -377,10 +377,10 @@ Public Class FrmTypeDiscount
     End Sub
     Function ShowBranches(ByVal ValueID As String)
 
+        Dim CN As New SqlConnection
         Try
 
 
-            Dim CN As New SqlConnection
             CN.ConnectionString = SqlConstring
             Dim CMD As New SqlCommand
             CMD.Connection = CN
@@ -402,6 +402,8 @@ Public Class FrmTypeDiscount
             CN.Close()
         Catch ex As Exception
 
+        Finally
+            CN.Close()
         End Try
     End Function
 
