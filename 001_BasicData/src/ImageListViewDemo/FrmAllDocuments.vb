@@ -36,8 +36,9 @@ Partial Public Class FrmAllDocuments
         openFileDialog.FilterIndex = 1
         openFileDialog.Title = Clsmain.GetMsg("SelectImageN")
         openFileDialog.FileName = BackupPath
-        openFileDialog.ShowDialog()
-        imageListView1.Items.AddRange(openFileDialog.FileNames)
+        If openFileDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            imageListView1.Items.AddRange(openFileDialog.FileNames)
+        End If
     End Sub
 
 
@@ -57,9 +58,11 @@ Partial Public Class FrmAllDocuments
             ' file.
             item.BeginEdit()
 
-            Using image As System.Drawing.Image = System.Drawing.Image.FromFile(item.FileName)
+            Using ms As New MemoryStream(File.ReadAllBytes(item.FileName))
+            Using image As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
                 image.RotateFlip(System.Drawing.RotateFlipType.Rotate90FlipNone)
                 image.Save(item.FileName)
+            End Using
             End Using
 
             item.Update()
@@ -79,10 +82,12 @@ Partial Public Class FrmAllDocuments
         For Each item As Manina.Windows.Forms.ImageListViewItem In imageListView1.SelectedItems
             item.BeginEdit()
 
-            Using image As System.Drawing.Image = System.Drawing.Image.FromFile(item.FileName)
+            Using ms As New MemoryStream(File.ReadAllBytes(item.FileName))
+            Using image As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
                 ' A counter-clockwise quarter turn is done as a 270-degree clockwise turn.
                 image.RotateFlip(System.Drawing.RotateFlipType.Rotate270FlipNone)
                 image.Save(item.FileName)
+            End Using
             End Using
 
             item.Update()
@@ -99,9 +104,13 @@ Partial Public Class FrmAllDocuments
 
                 Dim ImagePath As String = item.FileName.ToString
 
-                ' Opens the file with its associated program. Any exception ends the loop, so
-                ' later selected items are not opened.
-                Diagnostics.Process.Start(ImagePath)
+                ' Opens the file with its associated program. An exception for one file is
+                ' reported and the loop goes on to the next selected item.
+                Try
+                    Diagnostics.Process.Start(ImagePath)
+                Catch ex As Exception
+                    System.Windows.Forms.MessageBox.Show(ex.Message)
+                End Try
             Next
         Catch ex As Exception
 
@@ -169,7 +178,7 @@ Partial Public Class FrmAllDocuments
                 End If
 
                 If bytImageData IsNot Nothing Then
-                    Using flImage As New FileStream(imagePath, FileMode.OpenOrCreate, FileAccess.Write)
+                    Using flImage As New FileStream(imagePath, FileMode.Create, FileAccess.Write)
                         flImage.Write(bytImageData, 0, bytImageData.Length)
                         flImage.Flush()
                         flImage.Close()
@@ -184,7 +193,7 @@ Partial Public Class FrmAllDocuments
             ' the next search or sort.
             imageListView1.ThumbnailSize = New Size(120, 120)
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub thumbnailsToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thumbnailsToolStripButton.Click
