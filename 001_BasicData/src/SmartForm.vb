@@ -63,6 +63,7 @@ Public Class SmartForm
                 ' The current values are the defaults, so on first use the form keeps its own size
                 ' and state.
                 varWinSt = GetSetting(mvarAppName, .Name, "WindowState", CStr(.WindowState))
+                .WindowState = FormWindowState.Normal
                 If .WindowState = FormWindowState.Normal Then
 
                     ' CInt throws if a stored value is not numeric.
