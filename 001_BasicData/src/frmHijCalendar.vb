@@ -19,6 +19,7 @@ Public Class frmHijCalendar
             If IsDate(txtGregDate.Text) = False Then
                 MessageBox.Show(Me, Clsmain.GetMsg("DateErr"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
                 txtGregDate.Clear()
+                Exit Sub
             End If
 
             Dim Greg As String = txtGregDate.Text
@@ -65,7 +66,9 @@ Public Class frmHijCalendar
                 Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("ar-SA")
             End If
         Catch ex As Exception
-
+            lblGregDate.Text = String.Empty
+            lblHijDate.Text = String.Empty
+            MessageBox.Show(Me, Clsmain.GetMsg("DateErr"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
         End Try
 
     End Sub
