@@ -108,9 +108,9 @@ Partial Public Class ClsClasses
     ''' so the reader throws and the result stays 0.
     ''' </summary>
     Public Function SumChartBranches(ByVal Month As String, ByVal DF As String, ByVal DT As String, ByVal T As String, ByVal BraID As String) As Double
+        Dim SqlCon As New SqlConnection
         Try
             SumChartBranches = 0
-            Dim SqlCon As New SqlConnection
             SqlCon.ConnectionString = SqlConstring
             Dim SqlCmd As New SqlCommand
             SqlCmd.Connection = SqlCon
@@ -170,6 +170,8 @@ Partial Public Class ClsClasses
             SqlRead.Close()
             SqlCon.Close()
         Catch ex As Exception
+        Finally
+            SqlCon.Close()
         End Try
     End Function
 
@@ -197,7 +199,6 @@ Partial Public Class ClsClasses
             Dim StrSql As String = "PerNo=" & CostID & ""
             Dim rows() As DataRow = _costCenterTable.Select(StrSql)
             If rows.Length > 0 Then
-                Childs = Childs & "," & rows(0)("MDCode").ToString.Trim
             Else
                 Exit Sub
             End If
@@ -278,8 +279,10 @@ Partial Public Class ClsClasses
     Sub SetCommCurrentUserVar(ByVal RegKey As String, ByVal VarName As String, ByVal datapath As String)
         Dim SubKey2 = DataBasePath + "\" + RegKey
         Dim BranchKey = My.Computer.Registry.CurrentUser.CreateSubKey(SubKey2)
+        BranchKey.Close()
         BranchKey = My.Computer.Registry.CurrentUser.OpenSubKey(SubKey2, True)
         BranchKey.SetValue(VarName, datapath)
+        BranchKey.Close()
     End Sub
     Function GetDatePost(ByVal GaidOnly As String)
         ' Only stores the value in PostGaidOnly. The function itself returns Nothing.
