@@ -221,11 +221,11 @@ Partial Public Class ClsClasses
     End Function
 
     Function GetLeaveWeek(ByVal DT As String)
+        Dim cn As New SqlConnection
         Try
             ' Set before any database work, so a failure anywhere below still returns "0", which
             ' means not a weekly holiday.
             GetLeaveWeek = "0"
-            Dim cn As New SqlConnection
             cn.ConnectionString = SqlConstring
             Dim cmdGet As New SqlCommand
             cmdGet.Connection = cn
@@ -254,15 +254,17 @@ Partial Public Class ClsClasses
             DR1.Close()
             cn.Close()
         Catch ex As Exception
+        Finally
+            cn.Close()
 
         End Try
     End Function
 
     Function GetLeaveYear(ByVal DT As String)
+        Dim cn As New SqlConnection
         Try
             ' Set first, so a failure still returns "0", which means not an annual holiday.
             GetLeaveYear = "0"
-            Dim cn As New SqlConnection
             cn.ConnectionString = SqlConstring
             Dim cmdGet As New SqlCommand
             cmdGet.Connection = cn
@@ -293,6 +295,8 @@ Partial Public Class ClsClasses
             DR1.Close()
             cn.Close()
         Catch ex As Exception
+        Finally
+            cn.Close()
 
         End Try
     End Function
