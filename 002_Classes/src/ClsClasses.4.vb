@@ -248,7 +248,7 @@ Partial Public Class ClsClasses
         dd = s.LastIndexOf(".")
         Dim f As Integer
         f = s.Length - dd
-        ext = s.Substring(dd, f)
+        If dd >= 0 Then ext = s.Substring(dd, f)
         Randomize()
         Dim rnd As New Random
         Dim aa As Double = rnd.Next(111111111, 999999999)
@@ -274,17 +274,21 @@ Partial Public Class ClsClasses
             cmd.Parameters.AddWithValue("@FinancialID", FinancialID)
         End If
 
-        Dim Readcol As SqlClient.SqlDataReader
-        Readcol = cmd.ExecuteReader()
-        While Readcol.Read()
-            If Readcol(Filed1 & "").ToString = IdNo.ToString Then
-                Exit While
-            Else
-                colcount = colcount + 1
-            End If
-        End While
-        cmd.Dispose()
-        Readcol.Close()
+        Dim Readcol As SqlClient.SqlDataReader = Nothing
+        Try
+            Readcol = cmd.ExecuteReader()
+            While Readcol.Read()
+                If Readcol(Filed1 & "").ToString = IdNo.ToString Then
+                    Exit While
+                Else
+                    colcount = colcount + 1
+                End If
+            End While
+        Finally
+            cmd.Dispose()
+            If Readcol IsNot Nothing Then Readcol.Close()
+            ColCon.Close()
+        End Try
         Return colcount
     End Function
     Public Function UpdateBalance(ByVal SDebit As String, ByVal SCredit As String, ByVal AccID As String, ByVal BranID As String)
@@ -333,6 +337,7 @@ Partial Public Class ClsClasses
                     No1 = 1
                 End If
             Catch ex As Exception
+                No1 = 1
             End Try
             cmd.Dispose()
             ColCon.Close()
