@@ -88,10 +88,9 @@ Partial Public Class ClsClasses
 
     Public Function GetCountGaid(ByVal FIELD1 As String, ByVal FIELD2 As String, ByVal FIELD3 As String, ByVal FIELD4 As String, ByVal FIELD5 As String)
         Try
-            ' Set first so the result is 0 when no row is read or when any step throws, as the
-            ' exception is swallowed.
+            ' Set first so the result is 0 when no row is read.
             GetCountGaid = 0
-            Dim mycon As New SqlConnection
+            Using mycon As New SqlConnection
             mycon.ConnectionString = SqlConstring
             Dim myCmd As New SqlCommand
             myCmd.Connection = mycon
@@ -116,7 +115,9 @@ Partial Public Class ClsClasses
             myCmd.Dispose()
             dr.Close()
             mycon.Close()
+            End Using
         Catch ex As Exception
+            Throw
         End Try
     End Function
 
