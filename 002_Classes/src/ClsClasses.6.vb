@@ -198,7 +198,7 @@ Partial Public Class ClsClasses
                 ' current culture, and text it cannot parse throws and rolls back the whole post.
                 CmdMain.Parameters(8).Value = Format(CDate(Tb.Rows(0).Item("LoanOrderDate").ToString), "yyyy/MM/dd")
                 If ChCostCenter = "True" Then
-                    CmdMain.Parameters(9).Value = Tb.Rows(0).Item("CostCenterID").ToString
+                    CmdMain.Parameters(9).Value = Val(Tb.Rows(0).Item("CostCenterID").ToString)
                 Else
                     CmdMain.Parameters(9).Value = 0
                 End If
@@ -211,7 +211,7 @@ Partial Public Class ClsClasses
                 CmdMain.Parameters(5).Value = 0
                 CmdMain.Parameters(6).Value = Val(Net)
                 If ChCostCenter = "True" Then
-                    CmdMain.Parameters(9).Value = Tb.Rows(0).Item("CostCenterID").ToString
+                    CmdMain.Parameters(9).Value = Val(Tb.Rows(0).Item("CostCenterID").ToString)
                 Else
                     CmdMain.Parameters(9).Value = 0
                 End If
@@ -228,7 +228,7 @@ Partial Public Class ClsClasses
                 CmdMain.Parameters(7).Value = Val(Frm)
                 CmdMain.Parameters(8).Value = Format(CDate(Tb.Rows(0).Item("OhdaOrderDate").ToString), "yyyy/MM/dd")
                 If ChCostCenter = "True" Then
-                    CmdMain.Parameters(9).Value = Tb.Rows(0).Item("CostCenterID").ToString
+                    CmdMain.Parameters(9).Value = Val(Tb.Rows(0).Item("CostCenterID").ToString)
                 Else
                     CmdMain.Parameters(9).Value = 0
                 End If
@@ -239,7 +239,7 @@ Partial Public Class ClsClasses
                 CmdMain.Parameters(5).Value = 0
                 CmdMain.Parameters(6).Value = Val(Net)
                 If ChCostCenter = "True" Then
-                    CmdMain.Parameters(9).Value = Tb.Rows(0).Item("CostCenterID").ToString
+                    CmdMain.Parameters(9).Value = Val(Tb.Rows(0).Item("CostCenterID").ToString)
                 Else
                     CmdMain.Parameters(9).Value = 0
                 End If
@@ -266,7 +266,7 @@ Partial Public Class ClsClasses
                 CmdMain.Parameters(6).Value = Val(Net)
 
                 If ChCostCenter = "True" Then
-                    CmdMain.Parameters(9).Value = Tb.Rows(0).Item("CostCenterID").ToString
+                    CmdMain.Parameters(9).Value = Val(Tb.Rows(0).Item("CostCenterID").ToString)
                 Else
                     CmdMain.Parameters(9).Value = 0
                 End If
@@ -291,7 +291,7 @@ Partial Public Class ClsClasses
                 CmdMain.Parameters(5).Value = 0
                 CmdMain.Parameters(6).Value = Val(Net)
                 If ChCostCenter = "True" Then
-                    CmdMain.Parameters(9).Value = Tb.Rows(0).Item("CostCenterID").ToString
+                    CmdMain.Parameters(9).Value = Val(Tb.Rows(0).Item("CostCenterID").ToString)
                 Else
                     CmdMain.Parameters(9).Value = 0
                 End If
@@ -342,7 +342,7 @@ Partial Public Class ClsClasses
                 CmdMain.Parameters(5).Value = 0
                 CmdMain.Parameters(6).Value = Val(Net)
                 If ChCostCenter = "True" Then
-                    CmdMain.Parameters(9).Value = Tb.Rows(0).Item("CostCenterID").ToString
+                    CmdMain.Parameters(9).Value = Val(Tb.Rows(0).Item("CostCenterID").ToString)
                 Else
                     CmdMain.Parameters(9).Value = 0
                 End If
@@ -368,7 +368,7 @@ Partial Public Class ClsClasses
                     CmdMain.Parameters(5).Value = 0
                     CmdMain.Parameters(6).Value = Val(Tb.Rows(0).Item("Loan"))
                     If ChCostCenter = "True" Then
-                        CmdMain.Parameters(9).Value = Tb.Rows(0).Item("CostCenterID").ToString
+                        CmdMain.Parameters(9).Value = Val(Tb.Rows(0).Item("CostCenterID").ToString)
                     Else
                         CmdMain.Parameters(9).Value = 0
                     End If
@@ -449,7 +449,7 @@ Partial Public Class ClsClasses
 
 
                 If ChCostCenter = "True" Then
-                    CmdMain.Parameters(9).Value = Tb.Rows(0).Item("CostCenterID").ToString
+                    CmdMain.Parameters(9).Value = Val(Tb.Rows(0).Item("CostCenterID").ToString)
                 Else
                     CmdMain.Parameters(9).Value = 0
                 End If
@@ -472,7 +472,7 @@ Partial Public Class ClsClasses
                     CmdMain.Parameters(5).Value = 0
                     CmdMain.Parameters(6).Value = Val(Tb.Rows(0).Item("Loan"))
                     If ChCostCenter = "True" Then
-                        CmdMain.Parameters(9).Value = Tb.Rows(0).Item("CostCenterID").ToString
+                        CmdMain.Parameters(9).Value = Val(Tb.Rows(0).Item("CostCenterID").ToString)
                     Else
                         CmdMain.Parameters(9).Value = 0
                     End If
@@ -491,12 +491,14 @@ Partial Public Class ClsClasses
             End If
         Catch exc As Exception
             ' Any failure before Commit undoes every delete and insert made in this call. Examples
-            ' are an empty Tb, a missing column, or date text CDate cannot parse. The exception is
-            ' swallowed here and does not reach the caller.
-            MainTr.Rollback()
+            ' are an empty Tb, a missing column, or date text CDate cannot parse. The error is
+            ' then shown to the user.
+            If MainTr.Connection IsNot Nothing Then MainTr.Rollback()
+            MessageBox.Show(exc.Message, GetMsg("HeaderRepN"))
+        Finally
+            CmdMain.Dispose()
+            ConMain.Close()
         End Try
-        CmdMain.Dispose()
-        ConMain.Close()
     End Sub
 
 End Class
