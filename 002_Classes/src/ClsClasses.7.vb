@@ -16,10 +16,11 @@ Partial Public Class ClsClasses
             CMD.Parameters.Add("@BrID", SqlDbType.NVarChar).Value = BrID & ""
             Dim i As Integer = CMD.ExecuteNonQuery()
         Catch ex As Exception
-
+            Throw
+        Finally
+            CMD.Dispose()
+            cn.Close()
         End Try
-        CMD.Dispose()
-        cn.Close()
     End Sub
     Public Function SaveAllTransfer(ByVal DisFormR As String, ByVal TypeFormR As Integer, ByVal NameButtonR As Integer, ByVal InvoiceNo As String, ByVal BrID As String)
         Try
@@ -107,9 +108,9 @@ Partial Public Class ClsClasses
     End Sub
 
     Public Function GetAccountPost(ByVal Filed1 As String)
+        Dim SCN As New SqlConnection
         Try
             GetAccountPost = 0
-            Dim SCN As New SqlConnection
             SCN.ConnectionString = SqlConstring
             Dim sCmd As New SqlCommand
             sCmd.Connection = SCN
@@ -122,12 +123,15 @@ Partial Public Class ClsClasses
             REDA.Close()
             SCN.Close()
         Catch ex As Exception
+            Throw
+        Finally
+            SCN.Close()
         End Try
     End Function
     Public Function ShowLevelAccount(ByVal AccountNo As String)
+        Dim SCN As New SqlConnection
         Try
             ShowLevelAccount = 1
-            Dim SCN As New SqlConnection
             SCN.ConnectionString = SqlConstring
             Dim sCmd As New SqlCommand
             sCmd.Connection = SCN
@@ -140,6 +144,8 @@ Partial Public Class ClsClasses
             REDA.Close()
             SCN.Close()
         Catch ex As Exception
+        Finally
+            SCN.Close()
         End Try
     End Function
     Public Function AllPermissionsList(ByVal where_clause As String) As DataSet
@@ -304,9 +310,9 @@ Partial Public Class ClsClasses
         End Try
     End Sub
     Public Function GetEnter6(ByVal [TABLE] As String, ByVal [FIELD] As String, ByVal [FIELD1] As String, ByVal [FIELD2] As String, ByVal [FIELD3] As String, ByVal [FIELD4] As String)
+        Dim SCN As New SqlConnection
         Try
             GetEnter6 = ""
-            Dim SCN As New SqlConnection
             SCN.ConnectionString = SqlConstring
             Dim sCmd As New SqlCommand
             sCmd.Connection = SCN
@@ -320,12 +326,14 @@ Partial Public Class ClsClasses
             REDA.Close()
             SCN.Close()
         Catch ex As Exception
+        Finally
+            SCN.Close()
         End Try
     End Function
     Public Function GetEnter8(ByVal [TABLE] As String, ByVal [FIELD] As String, ByVal [FIELD1] As String, ByVal [FIELD2] As String, ByVal [FIELD3] As String, ByVal [FIELD4] As String, ByVal [FIELD5] As String, ByVal [FIELD6] As String)
+        Dim SCN As New SqlConnection
         Try
             GetEnter8 = ""
-            Dim SCN As New SqlConnection
             SCN.ConnectionString = SqlConstring
             Dim sCmd As New SqlCommand
             sCmd.Connection = SCN
@@ -340,12 +348,14 @@ Partial Public Class ClsClasses
             REDA.Close()
             SCN.Close()
         Catch ex As Exception
+        Finally
+            SCN.Close()
         End Try
     End Function
     Public Function GetEnter10(ByVal [TABLE] As String, ByVal [FIELD] As String, ByVal [FIELD1] As String, ByVal [FIELD2] As String, ByVal [FIELD3] As String, ByVal [FIELD4] As String, ByVal [FIELD5] As String, ByVal [FIELD6] As String, ByVal [FIELD7] As String, ByVal [FIELD8] As String)
+        Dim SCN As New SqlConnection
         Try
             GetEnter10 = ""
-            Dim SCN As New SqlConnection
             SCN.ConnectionString = SqlConstring
             Dim sCmd As New SqlCommand
             sCmd.Connection = SCN
@@ -361,12 +371,14 @@ Partial Public Class ClsClasses
             REDA.Close()
             SCN.Close()
         Catch ex As Exception
+        Finally
+            SCN.Close()
         End Try
     End Function
     Public Function MaxRecord2(ByVal Tab As String, ByVal Filed1 As String)
+        Dim SCN As New SqlConnection
         Try
             MaxRecord2 = 1
-            Dim SCN As New SqlConnection
             SCN.ConnectionString = SqlConstring
             Dim sCmd As New SqlCommand
             sCmd.Connection = SCN
@@ -378,12 +390,14 @@ Partial Public Class ClsClasses
             REDA.Close()
             SCN.Close()
         Catch ex As Exception
+        Finally
+            SCN.Close()
         End Try
     End Function
     Public Function MaxRecordC2(ByVal Tab As String, ByVal Filed1 As String)
+        Dim SCN As New SqlConnection
         Try
             MaxRecordC2 = 1
-            Dim SCN As New SqlConnection
             SCN.ConnectionString = SqlConstring
             Dim sCmd As New SqlCommand
             sCmd.Connection = SCN
@@ -395,6 +409,8 @@ Partial Public Class ClsClasses
             REDA.Close()
             SCN.Close()
         Catch ex As Exception
+        Finally
+            SCN.Close()
         End Try
     End Function
 
