@@ -91,9 +91,9 @@ Partial Public Class ClsClasses
     ''' or on any error.
     ''' </summary>
     Function GetBalance(ByVal AccID As String, ByVal Filed1 As String, ByVal BraID As String)
+        Dim Conn As New SqlConnection
         Try
             GetBalance = 0
-            Dim Conn As New SqlConnection
             Conn.ConnectionString = SqlConstring
             Dim Command As SqlCommand = New SqlCommand
             Command.Connection = Conn
@@ -113,15 +113,16 @@ Partial Public Class ClsClasses
             dr.Close()
             Conn.Close()
         Catch ex As Exception
+            Conn.Close()
         End Try
     End Function
     ''' <summary>
     ''' Counts balance rows for the account, branch and year. It returns 0 on no match or on error.
     ''' </summary>
     Function GetCountNo(ByVal AccID As String, ByVal BrID As String, ByVal FinID As String)
+        Dim Conn As New SqlConnection
         Try
             GetCountNo = 0
-            Dim Conn As New SqlConnection
             Conn.ConnectionString = SqlConstring
             Dim Command As SqlCommand = New SqlCommand
             Command.Connection = Conn
@@ -138,6 +139,7 @@ Partial Public Class ClsClasses
             dr.Close()
             Conn.Close()
         Catch ex As Exception
+            Conn.Close()
         End Try
     End Function
     ''' <summary>
@@ -145,9 +147,9 @@ Partial Public Class ClsClasses
     ''' found or the query fails.
     ''' </summary>
     Function GetMainNo(ByVal AccID As String)
+        Dim Conn As New SqlConnection
         Try
             GetMainNo = 0
-            Dim Conn As New SqlConnection
             Conn.ConnectionString = SqlConstring
             Dim Command As SqlCommand = New SqlCommand
             Command.Connection = Conn
@@ -162,6 +164,7 @@ Partial Public Class ClsClasses
             dr.Close()
             Conn.Close()
         Catch ex As Exception
+            Conn.Close()
         End Try
     End Function
     ''' <summary>
@@ -169,9 +172,9 @@ Partial Public Class ClsClasses
     ''' no balance row exists.
     ''' </summary>
     Function GetMainNoBalance(ByVal AccID As String, ByVal BraID As String, ByVal FinID As String)
+        Dim Conn As New SqlConnection
         Try
             GetMainNoBalance = 0
-            Dim Conn As New SqlConnection
             Conn.ConnectionString = SqlConstring
             Dim Command As SqlCommand = New SqlCommand
             Command.Connection = Conn
@@ -188,6 +191,7 @@ Partial Public Class ClsClasses
             dr.Close()
             Conn.Close()
         Catch ex As Exception
+            Conn.Close()
         End Try
     End Function
     Function UpdateBalance(ByVal Debit As String, ByVal Credit As String, ByVal I As String, ByVal AccID As String, ByVal BraID As String, ByVal FiniID As String)
@@ -221,7 +225,7 @@ Partial Public Class ClsClasses
         Dim Conn As New SqlConnection
         Conn.ConnectionString = SqlConstring
         ' The connection opens outside the Try, so a failure to connect reaches the caller. Errors
-        ' from the insert are swallowed.
+        ' from the insert also reach the caller.
         If Conn.State = ConnectionState.Closed Then Conn.Open()
         Dim COmmand As SqlCommand
         COmmand = New SqlCommand
@@ -258,9 +262,11 @@ Partial Public Class ClsClasses
             If i > 0 Then
             End If
         Catch ex As Exception
+            Throw
+        Finally
+            COmmand.Dispose()
+            Conn.Close()
         End Try
-        COmmand.Dispose()
-        Conn.Close()
     End Sub
     Public Function SaveAcc(ByVal AccNo As String, ByVal AccName As String, ByVal MainAcc As String, ByVal BraIDR As String, ByVal DeOrCr As String, ByVal AccNameEng As String, ByVal TaxNo As String)
         Try
@@ -313,10 +319,10 @@ Partial Public Class ClsClasses
                     SAVERECORDBALANCE(AccNo, FinancialID, BraIDR, MainAcc)
 
                 End If
-            Catch ex As Exception
+            Finally
+                COmmand.Dispose()
+                Conn.Close()
             End Try
-            COmmand.Dispose()
-            Conn.Close()
 
         Catch ex As Exception
         End Try
@@ -327,10 +333,10 @@ Partial Public Class ClsClasses
     ''' when there are no rows or the value is NULL, because DBNull.ToString gives "".
     ''' </summary>
     Function MaxAccount1(ByVal Sql As String)
+        Dim Conn As New SqlConnection
         Try
             MaxAccount1 = 1
 
-            Dim Conn As New SqlConnection
             Conn.ConnectionString = SqlConstring
             Dim Command As SqlCommand = New SqlCommand
             Command.Connection = Conn
@@ -350,6 +356,7 @@ Partial Public Class ClsClasses
             dr.Close()
             Conn.Close()
         Catch ex As Exception
+            Conn.Close()
         End Try
 
     End Function
@@ -357,10 +364,10 @@ Partial Public Class ClsClasses
     ''' Same as MaxAccount1, but the default is 0 instead of 1.
     ''' </summary>
     Function MaxAccount(ByVal Sql As String)
+        Dim Conn As New SqlConnection
         Try
             MaxAccount = 0
 
-            Dim Conn As New SqlConnection
             Conn.ConnectionString = SqlConstring
             Dim Command As SqlCommand = New SqlCommand
             Command.Connection = Conn
@@ -380,6 +387,7 @@ Partial Public Class ClsClasses
             dr.Close()
             Conn.Close()
         Catch ex As Exception
+            Conn.Close()
         End Try
 
     End Function
@@ -414,9 +422,11 @@ Partial Public Class ClsClasses
             If i > 0 Then
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, GetMsg("HeaderRepN"))
+        Finally
+            COmmand.Dispose()
+            Conn.Close()
         End Try
-        COmmand.Dispose()
-        Conn.Close()
     End Function
 
     ''' <summary>
@@ -448,9 +458,9 @@ Partial Public Class ClsClasses
     ''' in Obj(1) to Obj(4).
     ''' </summary>
     Function GetAttandancePriod(ByVal EmpID As String, ByVal PeriodNo As String, ByVal DateDayIn As String)
+        Dim Conn As New SqlConnection
         Try
             GetAttandancePriod = ""
-            Dim Conn As New SqlConnection
             Conn.ConnectionString = SqlConstring
             Dim Command As SqlCommand = New SqlCommand
             Command.Connection = Conn
@@ -476,6 +486,7 @@ Partial Public Class ClsClasses
             dr.Close()
             Conn.Close()
         Catch ex As Exception
+            Conn.Close()
         End Try
     End Function
 
