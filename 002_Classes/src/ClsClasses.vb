@@ -299,6 +299,6 @@ Partial Public Class ClsClasses
 
         Dim unicodeEncoding As New UnicodeEncoding()
         Dim codePoint As Byte() = unicodeEncoding.GetBytes(Convert.ToString(ch))
-        Return fourDigits(codePoint(1) & codePoint(0).ToString("X"))
+        Return fourDigits(codePoint(1).ToString("X2") & codePoint(0).ToString("X2"))
     End Function
 End Class
