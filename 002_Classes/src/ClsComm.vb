@@ -18,7 +18,7 @@ Public Class ClsComm
             MyDataSet.Clear()
 
             Dim da As New SqlDataAdapter(sql, SqlConstring)
-            da.SelectCommand.ExecuteNonQuery()
+            ' Fill opens and closes the adapter's connection itself.
             da.Fill(MyDataSet)
             CobBox.DataSource = MyDataSet.Tables(0)
             CobBox.DisplayMember = MyDataSet.Tables(0).Columns(1).ColumnName
