@@ -20,7 +20,7 @@ Public Class ClsCommonFunctions
 
     Public Function ReadBitmap2ByteArray(ByVal fileName As String) As Byte()
         ' Create a new bitmap.
-        Dim bmp As New Bitmap(fileName)
+        Using bmp As New Bitmap(fileName)
 
         ' Create a stream.. and save the bitmap to it.
         Dim MS As New MemoryStream
@@ -28,6 +28,7 @@ Public Class ClsCommonFunctions
 
         ' Return the byte array from the memory stream.
         ReadBitmap2ByteArray = MS.ToArray
+        End Using
 
     End Function
 
