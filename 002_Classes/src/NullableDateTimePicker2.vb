@@ -168,6 +168,13 @@ Partial Public Class NullableDateTimePicker2
     Private Sub TxtMonth_TextChanged(sender As Object, e As EventArgs) Handles TxtMonth.TextChanged
 
     End Sub
+
+    Private Sub NullableDateTimePicker2_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If Cal IsNot Nothing Then
+            Cal.Dispose()
+            Cal = Nothing
+        End If
+    End Sub
     Protected Class Calendar
         Inherits Form
 
