@@ -13,6 +13,8 @@ Partial  Public Class ClsClasses
 
     Public Function SAVERECORDAFTERSAVE(ByVal SqlIn As String, ByVal FromDate As String, ByVal ToDate As String)
 
+        Dim mscon1 As New SqlConnection
+        Dim cmd1 As New SqlCommand
         Try
 
             GetPeriodSetting()
@@ -32,12 +34,10 @@ Partial  Public Class ClsClasses
 
             Dim DateLoop As String = FromDate
 
-            Dim mscon1 As New SqlConnection
             mscon1.ConnectionString = SqlConstring
             If mscon1.State = ConnectionState.Closed Then
                 mscon1.Open()
             End If
-            Dim cmd1 As New SqlCommand
             cmd1.Connection = mscon1
             cmd1.CommandType = CommandType.Text
 
@@ -211,6 +211,9 @@ Partial  Public Class ClsClasses
                                                 MC = 0
                                             End If
                                         Else
+                                            ' When both punches fall on the same side of the period, the check-in row already
+                                            ' holds its MC, so MC is taken off twice here: the two rows then add up to the time
+                                            ' between the punches (in 17:00, out 19:00 after a 16:00 end: 60 + 60 = 120).
                                             If DateAtten >= DateTo Then
                                                 hours = DateAtten - DateTo
                                                 If rr1 = 2 Then
@@ -269,6 +272,10 @@ Partial  Public Class ClsClasses
             cmd1.Dispose()
             mscon1.Close()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, GetMsg("HeaderRepN"))
+        Finally
+            cmd1.Dispose()
+            mscon1.Close()
         End Try
     End Function
 
