@@ -36,10 +36,10 @@ Public Class FrmMainAccount
     End Sub
 
     Private Sub LoadDisplayMainAccount()
+        Dim cnn1 As New SqlConnection()
         Try
 
             Dim dataSet1 As New DataSet()
-            Dim cnn1 As New SqlConnection()
             cnn1.ConnectionString = SqlConstring
             dataSet1.EnforceConstraints = False
             If cnn1.State = ConnectionState.Closed Then
@@ -61,6 +61,8 @@ Public Class FrmMainAccount
 
             BTNENABLEDTRUE()
         Catch ex As Exception
+            cnn1.Close()
+            MessageBox.Show(ex.Message)
             Exit Sub
         End Try
     End Sub
@@ -201,7 +203,7 @@ Public Class FrmMainAccount
                 xR = 0
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
         CMD.Dispose()
         CON.Close()
