@@ -68,6 +68,7 @@ Public Class FrmPostDocumnets
     ''' filter, branch and financial year, then sets which posting controls are usable.
     ''' </summary>
     Private Sub FillGridSearch()
+        Dim cn As New SqlConnection()
         Try
             Dim DateFrom As String
             Dim Dateto As String
@@ -87,7 +88,6 @@ Public Class FrmPostDocumnets
             End If
 
             Dim DA As SqlDataAdapter
-            Dim cn As New SqlConnection()
             Dim CMD As New SqlCommand()
 
             cn.ConnectionString = SqlConstring
@@ -152,6 +152,9 @@ Public Class FrmPostDocumnets
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
+        Finally
+            cn.Close()
         End Try
 
 
@@ -514,7 +517,7 @@ Public Class FrmPostDocumnets
             For Each r As DataGridViewRow In DGVINVOICE.Rows
                 If r.IsNewRow Then Continue For
 
-                If Not IsDBNull(r.Cells("TypePost").Value) And r.Cells("TypePost").Value = True Then
+                If Not IsDBNull(r.Cells("TypePost").Value) AndAlso r.Cells("TypePost").Value = True Then
 
                     ' InvoiceCode is passed as the document ID looked up in the view, and the
                     ' branch is always the current BranchID.
@@ -566,7 +569,7 @@ Public Class FrmPostDocumnets
         CHECKANYCOULMES = False
         For Each r As DataGridViewRow In DGVINVOICE.Rows
 
-            If r.Cells("TypePost").Value = True Then
+            If Not IsDBNull(r.Cells("TypePost").Value) AndAlso r.Cells("TypePost").Value = True Then
                 CHECKANYCOULMES = True
                 Exit For
             End If
