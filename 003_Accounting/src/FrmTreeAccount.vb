@@ -20,7 +20,7 @@ Public Class FrmTreeAccount
     Public Function GETMAXLEVEL()
         Try
             GETMAXLEVEL = 0
-            Dim Cnn As New SqlConnection
+            Using Cnn As New SqlConnection
             Dim CMS As New SqlCommand
             Dim DRS As SqlDataReader
             Cnn.ConnectionString = SqlConstring
@@ -34,6 +34,7 @@ Public Class FrmTreeAccount
             End If
             DRS.Close()
             Cnn.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Function
@@ -98,7 +99,7 @@ Public Class FrmTreeAccount
     Public Function SearchTabNo(ByVal Filed1 As String, ByVal FiledValueIn As String, ByVal ValueIn As String, ByVal COMBO As Object) As Object
         Try
             Dim Ds As New DataSet
-            Dim Cnn As New SqlConnection
+            Using Cnn As New SqlConnection
             Cnn.ConnectionString = SqlConstring
             Ds.EnforceConstraints = False
             Cnn.Open()
@@ -115,6 +116,7 @@ Public Class FrmTreeAccount
             Ds.EnforceConstraints = True
             Ad.Dispose()
             Cnn.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Function
