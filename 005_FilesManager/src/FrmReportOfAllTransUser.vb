@@ -77,13 +77,15 @@ Public Class FrmReportOfAllTransUser
             DGVINVOICE.DataSource = Tb.Tables("ViewAllTranUser")
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
 
     Private Sub DGVINVOICE_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DGVINVOICE.RowPostPaint
-        Label4.Text = (DGVINVOICE.CurrentRow.Cells("UserName").Value)
+        If DGVINVOICE.CurrentRow IsNot Nothing Then
+            Label4.Text = (DGVINVOICE.CurrentRow.Cells("UserName").Value)
+        End If
 
     End Sub
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
@@ -110,9 +112,9 @@ Public Class FrmReportOfAllTransUser
 
         If keyData = Keys.Escape Then
             Me.Close()
-
+            Return True
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     ''' <summary>
@@ -161,7 +163,7 @@ Public Class FrmReportOfAllTransUser
             FRM.Show()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Function
