@@ -22,7 +22,7 @@ Public Class FrmInformationSystem
     End Sub
     Function ShowYear()
         Try
-            Dim Connection As New SqlConnection
+            Using Connection As New SqlConnection
 
             Connection.ConnectionString = Sqlconstring()
             Dim command As New SqlCommand
@@ -39,8 +39,9 @@ Public Class FrmInformationSystem
             rom.Close()
             command.Dispose()
             Connection.Close()
+            End Using
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Function
     Function ShowFile()
