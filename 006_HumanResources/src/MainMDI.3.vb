@@ -31,11 +31,12 @@ Partial Public Class MainMDI
                 cmd.Parameters.AddWithValue("@PathDB", PathDB)
                 cmd.Parameters.AddWithValue("@BackupName", DBName & "-Full Database Backup")
                 ' The name and path are passed as parameters. NOINIT appends this backup set to an
-                ' existing file instead of overwriting it. Any failure is swallowed, and the
+                ' existing file instead of overwriting it. Any failure is shown to the user, and the
                 ' command and connection are still released.
                 cmd.CommandText = "BACKUP DATABASE @DBName TO  DISK = @PathDB WITH NOFORMAT, NOINIT,  NAME = @BackupName, SKIP, NOREWIND, NOUNLOAD,  STATS = 10"
                 count = cmd.ExecuteNonQuery()
             Catch ex As Exception
+                MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
             End Try
             cmd.Dispose()
             cn.Close()
@@ -66,10 +67,11 @@ Partial Public Class MainMDI
         If keyData = (Keys.Control Or Keys.M) Then
             ScriptUpdate()
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Sub ScriptUpdate()
         Dim Result As String
-        Result = MessageBox.Show("هل تريد بالتأكيد صيانة الملف الحالي", Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
+        Result = MessageBox.Show("هل تريد بالتأكيد صيانة الملف الحالي", Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         If Result = DialogResult.Yes Then
             ' If the script file is missing, the method returns silently without any message.
             If System.IO.File.Exists(Application.StartupPath & "\" & "ScriptBraterixAccountingUpdate.sql") Then
@@ -83,14 +85,15 @@ Partial Public Class MainMDI
     End Sub
 #End Region
     Private Sub SHOWPHOTO()
+        Dim cn As New SqlConnection
+        Dim cmd As SqlCommand = Nothing
         Try
-            Dim cn As New SqlConnection
             Dim sql As String = "SELECT ImageHo FROM LogoHR"
             cn.ConnectionString = Sqlconstring()
             Dim ImageData As Byte()
             If cn.State = ConnectionState.Open Then cn.Close()
             If cn.State = ConnectionState.Closed Then cn.Open()
-            Dim cmd As SqlCommand = New SqlCommand(sql, cn)
+            cmd = New SqlCommand(sql, cn)
             ' With no row or a NULL ImageHo, the Length check throws, and the catch leaves the
             ' background unchanged.
             ImageData = cmd.ExecuteScalar
@@ -104,6 +107,8 @@ Partial Public Class MainMDI
             cmd.Dispose()
             cn.Close()
         Catch ex As Exception
+            If cmd IsNot Nothing Then cmd.Dispose()
+            cn.Close()
         End Try
     End Sub
     Private Sub SHOWPHOTOLOGO()
@@ -162,7 +167,7 @@ Partial Public Class MainMDI
             ' Only the latest EndNewDateG for each EmployeeCode and TypeID is counted, so a
             ' passport that has already been renewed raises no alert. The cutoff is compared as a
             ' yyyy/MM/dd string.
-            Dim PO As String = Clsmain.MaxAccount("Select count(*) as P from ViewPassport where Active =0 and EndNewDateG <='" & Dnow & "' and EndNewDateG in (select DISTINCT max(EndNewDateG) from ViewPassport group by  EmployeeCode,TypeID)")
+            Dim PO As String = Clsmain.MaxAccount("Select count(*) as P from ViewPassport where Active =0 and EndNewDateG <='" & Dnow & "' and EndNewDateG in (select max(EndNewDateG) from ViewPassport AS ViewPassport_1 where ViewPassport_1.EmployeeCode = ViewPassport.EmployeeCode and ViewPassport_1.TypeID = ViewPassport.TypeID)")
             If PO <> 0 Then
                 Dim lantaniaForm As New BasicData.FrmLantania
                 lantaniaForm.MdiParent = Me
