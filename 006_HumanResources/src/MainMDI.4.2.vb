@@ -13,7 +13,7 @@ Partial Public Class MainMDI
 
     ''' <summary>
     ''' Runs a full BACKUP DATABASE of DBName to PathDB. Connection and backup errors are caught and
-    ''' the method returns with no message, so the caller cannot tell whether the backup succeeded.
+    ''' shown to the user in a message box.
     ''' </summary>
     Public Sub BtnCeateBackup(ByVal PathDB As String)
         Try
@@ -38,12 +38,14 @@ Partial Public Class MainMDI
 
                 Dim Numb As Integer = comm.ExecuteNonQuery()
             Catch ex As Exception
+                MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
-            ' The inner Try swallows backup errors, so this dispose and close still run when the
+            ' The inner Try catches backup errors, so this dispose and close still run when the
             ' backup fails.
             comm.Dispose()
             conn.Close()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -61,8 +63,8 @@ Partial Public Class MainMDI
     End Sub
 
     ''' <summary>
-    ''' Shift+Escape logs out and Ctrl+M offers maintenance. No Return is reached, so this always
-    ''' returns False, the Boolean default.
+    ''' Shift+Escape logs out and Ctrl+M offers maintenance. All keys are then passed on to the
+    ''' base processing.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         ' This is an exact match, so Shift+Escape with another modifier held does not log out.
@@ -72,6 +74,7 @@ Partial Public Class MainMDI
         If keyData = (Keys.M Or Keys.Control) Then
             ScriptUpdate()
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Public Sub ScriptUpdate()
@@ -92,13 +95,14 @@ Partial Public Class MainMDI
     ''' leaves the background unchanged.
     ''' </summary>
     Private Sub SHOWPHOTO()
+        Dim conn As New SqlClient.SqlConnection
+        Dim comm As SqlCommand = Nothing
         Try
-            Dim conn As New SqlClient.SqlConnection
             conn.ConnectionString = Sqlconstring()
             Dim sql As String = "SELECT ImageHo FROM LogoHR"
             If conn.State = ConnectionState.Open Then conn.Close()
             If conn.State = ConnectionState.Closed Then conn.Open()
-            Dim comm As SqlCommand = New SqlCommand(sql, conn)
+            comm = New SqlCommand(sql, conn)
             Dim photo_aray() As Byte
             ' ExecuteScalar returns the first column of the first row. A NULL image cannot convert
             ' to Byte(), and an empty table gives Nothing. Either case throws at this line or the
@@ -111,9 +115,10 @@ Partial Public Class MainMDI
                 ms.Close()
             Else
             End If
-            comm.Dispose()
-            conn.Close()
         Catch ex As Exception
+        Finally
+            If comm IsNot Nothing Then comm.Dispose()
+            conn.Close()
         End Try
     End Sub
     ''' <summary>
