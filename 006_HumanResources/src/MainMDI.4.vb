@@ -7,9 +7,8 @@ Partial Public Class MainMDI
     ''' They differ only in the form type and the literal name.
     ''' </summary>
     Private Sub حالاتالعقدToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FrmStatusContract.Click
-        ' The Catch below is empty, so every exception is discarded without a message. This
-        ' includes one thrown while constructing or loading the form, and the click then appears
-        ' to do nothing.
+        ' The Catch below shows the message of every exception. This
+        ' includes one thrown while constructing or loading the form.
         Try
             ' A fresh instance is built on every click, even when NOtOpen later sends control to
             ' the Else branch. There that instance is never shown.
@@ -33,6 +32,7 @@ Partial Public Class MainMDI
             ' never shown, not on a copy already open.
             FrmStatusContract.BringToFront()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -513,6 +513,7 @@ Partial Public Class MainMDI
             FrmReportEmp.MdiParent = Me
             FrmReportEmp.Show()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -528,6 +529,7 @@ Partial Public Class MainMDI
             FrmPostDocumnets.MdiParent = Me
             FrmPostDocumnets.Show()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
