@@ -161,6 +161,7 @@ Partial Public Class MainMDI
             Next
             Return FI
         Catch ex As Exception
+            Return New List(Of FileInfo)
         End Try
     End Function
     ''' <summary>
@@ -279,12 +280,14 @@ Partial Public Class MainMDI
     Public Function SelectMsg()
         ' The label is reset to 0 before the connection opens. If opening or querying throws, the
         ' label keeps showing 0 and the exception goes to the caller, because this method has no
-        ' Try.
+        ' Catch.
         TsMsg.Text = 0
         Dim con As New SqlConnection
         con.ConnectionString = Sqlconstring()
         Dim cmd As New SqlCommand
         cmd.Connection = con
+        Dim reader As SqlDataReader = Nothing
+        Try
         If con.State = ConnectionState.Closed Then
             con.Open()
         End If
@@ -296,7 +299,6 @@ Partial Public Class MainMDI
         ' AddWithValue infers nvarchar from the CStr result, and the server converts it to
         ' UserID's column type for the comparison.
         cmd.Parameters.AddWithValue("@UserID", CStr(UserLoginID))
-        Dim reader As SqlDataReader
         reader = cmd.ExecuteReader()
         If reader.Read Then
 
@@ -304,9 +306,11 @@ Partial Public Class MainMDI
 
         End If
 
+        Finally
         cmd.Dispose()
-        reader.Close()
+        If reader IsNot Nothing Then reader.Close()
         con.Close()
+        End Try
     End Function
     ''' <summary>
     ''' Adds up the pending leave, loan and exit-permission requests into one figure. For example, 3
