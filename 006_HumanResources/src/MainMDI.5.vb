@@ -35,6 +35,7 @@ Partial Public Class MainMDI
             End If
             frm.BringToFront()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
