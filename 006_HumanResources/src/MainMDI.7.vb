@@ -35,7 +35,7 @@ Partial Public Class MainMDI
             ' never shown.
             Frm.BringToFront()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
