@@ -67,7 +67,11 @@ Module ModInventory_Account
                 ' key doesn't exist
                 regKey = ParentKey.CreateSubKey(SubKeyName)
             End If
-            regKey.SetValue(ValueName, Value)
+            Try
+                regKey.SetValue(ValueName, Value)
+            Finally
+                regKey.Close()
+            End Try
             Return True
         Catch ex As Exception
             Return False
