@@ -58,6 +58,8 @@ Module ModInventory_Account
             Result = True
         Catch ex As Exception
             Result = False
+        Finally
+            If SubKey IsNot Nothing Then SubKey.Close()
         End Try
 
         Return Result
@@ -100,12 +102,14 @@ Module ModInventory_Account
       "CREATE DATABASE " + QuotedName + ""
 
         Try
-            Dim connection As New SqlConnection("Server=" + DbPath.Trim() + ";DataBase=;Integrated Security=SSPI")
-            Dim cmd As New SqlCommand(sqlText, connection)
+            Using connection As New SqlConnection("Server=" + DbPath.Trim() + ";DataBase=;Integrated Security=SSPI")
+            Using cmd As New SqlCommand(sqlText, connection)
             cmd.Parameters.AddWithValue("@Name", If(DBName, ""))
             connection.Open()
             cmd.ExecuteNonQuery()
             connection.Close()
+            End Using
+            End Using
         Catch ex As SqlException
             MsgBox(ex.Message, , "SQL Exception Error")
         Catch ex As Exception
@@ -123,14 +127,15 @@ Module ModInventory_Account
                 CreateDatabase()
                 SqlFile = Application.StartupPath + "\ScriptBraterixAccounting.sql"
                 ExecuteSqlScriptsWithOsql(DbPath, True, "", "", SqlFile)
-                ' Deleting the script makes this run once. Script errors are swallowed inside
-                ' ExecuteSqlScriptsWithOsql, so the file is deleted even when the script fails.
+                ' Deleting the script makes this run once. Script errors propagate from
+                ' ExecuteSqlScriptsWithOsql and skip the delete, so a failed script is kept.
                 Kill(Application.StartupPath + "\ScriptBraterixAccounting.sql")
             Else
                 Exit Sub
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -147,6 +152,7 @@ Module ModInventory_Account
             sr.Close()
         Catch ex As Exception
             If sr IsNot Nothing Then sr.Close()
+            Throw
         Finally
 
         End Try
