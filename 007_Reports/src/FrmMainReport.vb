@@ -91,11 +91,11 @@ Public Class FrmMainReport
 
     End Sub
     Public Function SHOWCOMAPNY()
+        Dim sqlConn As New SqlConnection
         Try
             ' This is set before any database work. A missing settings row, or an exception,
             ' therefore still yields "1".
             SHOWCOMAPNY = "1"
-            Dim sqlConn As New SqlConnection
             sqlConn.ConnectionString = SqlConstring
             Dim sql As New SqlCommand
             sql.Connection = sqlConn
@@ -122,6 +122,8 @@ Public Class FrmMainReport
             sqlConn.Close()
         Catch ex As Exception
 
+        Finally
+            sqlConn.Close()
         End Try
 
 
@@ -403,6 +405,9 @@ Public Class FrmMainReport
             End If
 
 
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        Finally
             ' The shared state is cleared so the next report does not reuse these values. XValue
             ' becomes 0, not Nothing. A later load without a GetValue call therefore takes the
             ' branch query in CompantName.
@@ -413,9 +418,7 @@ Public Class FrmMainReport
             NameR2 = ""
             ' Fill appends rows, so the header table is emptied here. Otherwise the next
             ' CompantName would add a second copy of the company row.
-            DSB.Tables("ViewCompanyData").Clear()
-        Catch ex As Exception
-
+            If DSB.Tables.Contains("ViewCompanyData") Then DSB.Tables("ViewCompanyData").Clear()
         End Try
     End Function
     ''' <summary>
