@@ -80,7 +80,7 @@ Partial Public Class MainMDI
     Public Sub ScriptUpdate()
 
         ' 6 is the value of DialogResult.Yes, so only Yes opens the maintenance progress form.
-        Dim Mess As String = MessageBox.Show(Clsmain.GetMsg("MantanDataBase"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
+        Dim Mess As String = MessageBox.Show(Clsmain.GetMsg("MantanDataBase"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         If Mess = 6 Then
             Dim frm As New FilesManager.FrmProgressBackup
             frm.TR = "M"
@@ -188,10 +188,9 @@ Partial Public Class MainMDI
                 DD = Clsmain.ConvertDateCalendar(CDate(Format(DateAdd("D", CInt(PP), Format(Now, "yyyy/MM/dd")), "yyyy/MM/dd")), "Gregorian", "ar-Sa")
             End If
 
-            ' The IN list holds the latest end date of every employee and type pair. A row
-            ' therefore counts when its date equals any such maximum, so earlier renewals are
-            ' usually excluded.
-            Dim CountN As String = Clsmain.MaxAccount("Select count(*) as P from ViewPassport where Active =0 and EndNewDateG <='" & DD & "' and EndNewDateG in (select DISTINCT max(EndNewDateG) from ViewPassport group by  EmployeeCode,TypeID)")
+            ' Only the latest end date of the row's own employee and type counts, as FrmLantania
+            ' counts it, so a passport already renewed raises no alert.
+            Dim CountN As String = Clsmain.MaxAccount("Select count(*) as P from ViewPassport where Active =0 and EndNewDateG <='" & DD & "' and EndNewDateG in (select DISTINCT max(EndNewDateG) from PassportData WHERE PassportData.EmployeeCode=ViewPassport.EmployeeCode AND PassportData.TypeID=ViewPassport.TypeID)")
             ' CountN is text compared with a number. A non-numeric result throws and is caught.
             If CountN <> 0 Then
                 Dim frm As New FrmLantania
