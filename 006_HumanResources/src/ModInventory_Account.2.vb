@@ -120,12 +120,14 @@ Module ModInventory_Account
 
         Try
             ' As Sqlconstring: Windows login only when AppTyp is 0, else the SQL login from the registry.
-            Dim connection As New SqlConnection("Server=" + DbPath.Trim() + ";DataBase=;" + If(AppTyp = 0, "Integrated Security=SSPI", "User ID=" + UserIdRemote + ";Password=" + UserPasswordRemote))
-            Dim cmd As New SqlCommand(sqlText, connection)
+            Using connection As New SqlConnection("Server=" + DbPath.Trim() + ";DataBase=;" + If(AppTyp = 0, "Integrated Security=SSPI", "User ID=" + UserIdRemote + ";Password=" + UserPasswordRemote))
+            Using cmd As New SqlCommand(sqlText, connection)
             cmd.Parameters.AddWithValue("@Name", If(DBName, ""))
             connection.Open()
             cmd.ExecuteNonQuery()
             connection.Close()
+            End Using
+            End Using
         Catch ex As SqlException
             MsgBox(ex.Message, , "SQL Exception Error")
         Catch ex As Exception
@@ -143,14 +145,15 @@ Module ModInventory_Account
                 CreateDatabase()
                 SqlFile = Application.StartupPath + "\ScriptBraterixAccounting.sql"
                 ExecuteSqlScriptsWithOsql(DbPath, True, "", "", SqlFile)
-                ' Deleting the script makes this run once. Script errors are swallowed inside
-                ' ExecuteSqlScriptsWithOsql, so the file is deleted even when the script fails.
+                ' Deleting the script makes this run once. Script errors propagate from
+                ' ExecuteSqlScriptsWithOsql and skip the delete, so a failed script is kept.
                 Kill(Application.StartupPath + "\ScriptBraterixAccounting.sql")
             Else
                 Exit Sub
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -167,6 +170,7 @@ Module ModInventory_Account
             sr.Close()
         Catch ex As Exception
             If sr IsNot Nothing Then sr.Close()
+            Throw
         Finally
 
         End Try
