@@ -344,6 +344,7 @@ Partial Public Class MainMDI
             FrmTask.BringToFront()
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub إعداداتالطابعهToolStripMenuItem_Click(sender As Object, e As EventArgs)
@@ -480,7 +481,7 @@ Partial Public Class MainMDI
             End If
             FrmStatusContract.BringToFront()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
