@@ -294,7 +294,7 @@ Partial Public Class MainMDI
             ASmdiChild.Show()
 #Enable Warning BC42016 ' Conversion from 'UI' to 'Form' implicit.
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -394,6 +394,7 @@ Partial Public Class MainMDI
             End If
             ASmdiChild.BringToFront()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub ConfigurationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ConfigurationToolStripMenuItem.Click
