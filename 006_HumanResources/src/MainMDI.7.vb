@@ -572,6 +572,7 @@ Partial Public Class MainMDI
             frm.MdiParent = Me
             frm.Show()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 #Region "بيانات السيارات"
