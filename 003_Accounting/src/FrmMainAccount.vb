@@ -101,8 +101,8 @@ Public Class FrmMainAccount
 
         Try
             ' BtnSave is enabled only between Edit and Save/Undo, so clicks outside edit mode do
-            ' nothing.
-            If BtnSave.Enabled Then
+            ' nothing; nor does a click on the column header.
+            If BtnSave.Enabled AndAlso e.RowIndex >= 0 Then
                 xR = 1
 
                 If e.ColumnIndex = ((Me.DataGridView1.Columns("AddAcc").Index).ToString) Then
