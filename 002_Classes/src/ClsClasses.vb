@@ -157,7 +157,7 @@ Partial Public Class ClsClasses
         objWriter.Close()
     End Function
     Public Function SendMessageResalty(ByVal username As String, ByVal password As String, ByVal msg As String, ByVal sender As String, ByVal numbers As String) As String
-        Dim str As String = ("http://www.resalty.net/api/sendSMS.php?userid=" & username & "&password=" & password & "&router=2&to=" & numbers & "&msg=" & msg & "&sender=" & sender & "&encoding=utf-8")
+        Dim str As String = ("http://www.resalty.net/api/sendSMS.php?userid=" & username & "&password=" & password & "&router=2&to=" & numbers & "&msg=" & Uri.EscapeDataString(msg & "") & "&sender=" & sender & "&encoding=utf-8")
         Process.Start(str)
 
     End Function
