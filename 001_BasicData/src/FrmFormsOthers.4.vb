@@ -480,7 +480,7 @@ Partial Public Class FrmFormsOthers
         End If
 
         Dim R As String
-        R = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        R = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         ' Only a Yes answer deletes. Any other answer leaves the record untouched.
         If R = vbYes Then
             Dim Cn2 As New SqlConnection, Cm2 As New SqlCommand, sqlsttr2 As String
