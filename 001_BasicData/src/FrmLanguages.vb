@@ -264,7 +264,7 @@ Public Class FrmLanguages
     Sub DELETEDRECORD()
         ' ''''''''''''''''''''''''''''''DELETE RECORD'''''''''''''''''''''''''''''''''''''''
         If TxtID.Text = "" Then MessageBox.Show(Clsmain.GetMsg("SelectDeleteN"), Clsmain.GetMsg("HeaderRepN")) : Exit Sub
-        Dim MSGS As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        Dim MSGS As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If MSGS = vbYes Then
             Dim ComConnection As New SqlConnection
             ComConnection.ConnectionString = SqlConstring
