@@ -361,7 +361,7 @@ Public Class FrmLearnning
         Else
             ' The comparison below depends on DialogResult.Yes and MsgBoxResult.Yes having the
             ' same numeric value.
-            Dim SS As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            Dim SS As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             If SS = MsgBoxResult.Yes Then
 
                 Dim Con As New SqlConnection
