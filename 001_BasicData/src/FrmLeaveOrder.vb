@@ -468,7 +468,7 @@ Public Class FrmLeaveOrder
             Exit Sub
         End If
         Dim h As String
-        h = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        h = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If h = vbYes Then
             Dim conn As New SqlConnection
             conn.ConnectionString = SqlConstring
