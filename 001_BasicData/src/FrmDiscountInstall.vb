@@ -586,7 +586,9 @@ Public Class FrmDiscountInstall
             End If
         End If
         If (keyData = Keys.F10) Then
-            BTNBROWSEEMPLOYEE()
+            If BtnBrowse.Enabled = True Then
+                BTNBROWSEEMPLOYEE()
+            End If
         End If
         If (keyData = Keys.F5) Then
             If BtnSave.Enabled = True Then
@@ -620,7 +622,7 @@ Public Class FrmDiscountInstall
             Exit Sub
         End If
 
-        Dim Response As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        Dim Response As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If Response = vbYes Then
             Dim cnn As New SqlConnection
             cnn.ConnectionString = SqlConstring
