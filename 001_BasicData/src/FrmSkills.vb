@@ -191,7 +191,7 @@ Public Class FrmSkills
             If BtnPrint.Enabled = True Then BTNPRINTED() Else Exit Function
         End If
         If (keyData = Keys.F10) Then
-            BTNBROWSEEMPLOYEE()
+            If BtnBrowse.Enabled = True Then BTNBROWSEEMPLOYEE() Else Exit Function
         End If
         If (keyData = Keys.F6) Then
             If BtnUndo.Enabled = True Then BTNUNDORECORD() Else Exit Function
@@ -211,7 +211,7 @@ Public Class FrmSkills
     End Function
     Sub DELETEDRECORD()
         If TxtID.Text = "" Then MessageBox.Show(Clsmain.GetMsg("SelectDeleteN"), Clsmain.GetMsg("HeaderRepN")) : Exit Sub
-        Dim MSGS As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        Dim MSGS As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If MSGS = vbYes Then
             Dim ComConnection As New SqlConnection
             ComConnection.ConnectionString = SqlConstring
