@@ -176,7 +176,7 @@ Public Class FrmDocuments
             If BtnNew.Enabled = True Then BTNADDRECORD() Else Exit Function
         End If
         If (keyData = Keys.F10) Then
-            BTNBROWSEEMPLOYEE()
+            If BtnBrowse.Enabled = True Then BTNBROWSEEMPLOYEE() Else Exit Function
         End If
         If (keyData = Keys.F6) Then
             If BtnUndo.Enabled = True Then BTNENABLEDTRUE() Else Exit Function
@@ -196,7 +196,7 @@ Public Class FrmDocuments
     End Function
     Sub DELETEDRECORD()
         If TxtID.Text = "" Then MessageBox.Show(Clsmain.GetMsg("SelectDeleteN"), Clsmain.GetMsg("HeaderRepN")) : Exit Sub
-        Dim MSGS As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        Dim MSGS As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If MSGS <> vbYes Then Exit Sub
         Dim ComConnection As New SqlConnection
         ComConnection.ConnectionString = SqlConstring
