@@ -189,7 +189,7 @@ Public Class FrmContract
             If BtnPrint.Enabled = True Then BTNPRINTED() Else Exit Function
         End If
         If (keyData = Keys.F10) Then
-            BTNBROWSEEMPLOYEE()
+            If BtnBrowse.Enabled = True Then BTNBROWSEEMPLOYEE() Else Exit Function
         End If
         If (keyData = Keys.F6) Then
             If BtnUndo.Enabled = True Then BTNENABLEDTRUE() Else Exit Function
@@ -209,7 +209,7 @@ Public Class FrmContract
     End Function
     Sub DELETEDRECORD()
         If TxtID.Text = "" Then MessageBox.Show(Clsmain.GetMsg("SelectDeleteN"), Clsmain.GetMsg("HeaderRepN")) : Exit Sub
-        Dim MSGS As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        Dim MSGS As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If MSGS <> vbYes Then Exit Sub
         Dim ComConnection As New SqlConnection
         ComConnection.ConnectionString = SqlConstring
