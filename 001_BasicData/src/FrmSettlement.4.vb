@@ -288,11 +288,11 @@ Partial Public Class FrmSettlement
             End If
 
         End If
-        ' F10 opens the employee browse with no button check at all.
+        ' F10 opens the employee browse only while the browse button is enabled.
         If keyData = Keys.F10 Then
 
 
-            BTNBROWSEEMPLOYEE()
+            If BtnBrowse.Enabled = True Then BTNBROWSEEMPLOYEE()
 
         End If
         If keyData = Keys.Escape Then
