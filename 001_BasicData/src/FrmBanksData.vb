@@ -147,7 +147,7 @@ Public Class FrmBanksData
             Result = False
             Exit Function
         End If
-        If TxtNameArb.Text = "" Then
+        If TxtNameArb.Text.Trim = "" Then
             MessageBox.Show(Clsmain.GetMsg("SelectNameN"), Clsmain.GetMsg("HeaderRepN"))
             TxtNameArb.Focus()
             Result = False
@@ -336,7 +336,7 @@ Data:
         End If
         Dim STR As String
         STR = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, _
-     MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+     MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If STR = vbYes Then
             Dim SQLCONN1 As New SqlConnection
             SQLCONN1.ConnectionString = SqlConstring
