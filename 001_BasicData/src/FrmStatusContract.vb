@@ -197,7 +197,7 @@ Public Class FrmStatusContract
             Validations = False
             Exit Function
         End If
-        If TxtNameArb.Text = "" Then
+        If TxtNameArb.Text.Trim = "" Then
             MessageBox.Show(Clsmain.GetMsg("SelectNameN"), Clsmain.GetMsg("HeaderRepN"))
             TxtNameArb.Focus()
             Validations = False
