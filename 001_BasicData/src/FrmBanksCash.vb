@@ -451,7 +451,7 @@ Public Class FrmBanksCash
             Exit Sub
         End If
         Dim msgdelete As String
-        msgdelete = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        msgdelete = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If msgdelete = DialogResult.Yes Then
             Dim con As New SqlConnection
             con.ConnectionString = ModBaiscData.SqlConstring
