@@ -593,7 +593,7 @@ Public Class FrmCarsData
            Exit Sub
        End If
        ' Only Yes deletes. Afterwards the fields still show the deleted row.
-       result = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+       result = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
        If result = vbYes Then
            Dim MySqlConnection As New SqlConnection
            MySqlConnection.ConnectionString = SqlConstring
