@@ -399,7 +399,7 @@ Public Class FrmCompanyDoucment
         Dim ynsave As String
         ynsave = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, _
                                   MessageBoxIcon.Question, _
-                                  MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+                                  MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If ynsave = vbYes Then
             Dim SconGAllary As New SqlConnection
             SconGAllary.ConnectionString = SqlConstring
