@@ -568,7 +568,7 @@ Public Class FrmEmployeeFamily
 
         ' The DialogResult is stored as text and compared with vbYes. This works because
         ' DialogResult.Yes and MsgBoxResult.Yes both have the value 6.
-        Dim result As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        Dim result As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
 
         If result = vbYes Then
             Dim cn As SqlConnection = New SqlConnection
