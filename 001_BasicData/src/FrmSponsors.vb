@@ -408,7 +408,7 @@ Public Class FrmSponsors
             Exit Sub
         Else
             Dim MSGG As String
-            MSGG = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            MSGG = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             If MSGG = vbYes Then
                 Dim ConNorthwind As New SqlConnection
                 ConNorthwind.ConnectionString = SqlConstring
