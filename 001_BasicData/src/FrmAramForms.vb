@@ -263,7 +263,7 @@ Public Class FrmAramForms
 
             ' Index.ToString is turned back into a number for the comparison, so this matches by
             ' column index.
-            If e.ColumnIndex = Me.DataGridView1.Columns("BtnSave").Index.ToString Then
+            If e.ColumnIndex = Me.DataGridView1.Columns("BtnSave").Index.ToString AndAlso e.RowIndex >= 0 Then
                 SAVERECORD("L")
             ElseIf e.ColumnIndex = Me.DataGridView1.Columns("BtnCancel").Index.ToString AndAlso e.RowIndex >= 0 Then
                 DELETERECORD("L")
@@ -322,7 +322,7 @@ Public Class FrmAramForms
 
 
             ' CellClick fires for a click anywhere in the cell, not only on the button face.
-            If e.ColumnIndex = Me.DataGridView2.Columns("BtnSave1").Index.ToString Then
+            If e.ColumnIndex = Me.DataGridView2.Columns("BtnSave1").Index.ToString AndAlso e.RowIndex >= 0 Then
                 SAVERECORD("O")
             ElseIf e.ColumnIndex = Me.DataGridView2.Columns("BtnCancel1").Index.ToString AndAlso e.RowIndex >= 0 Then
                 DELETERECORD("O")
@@ -405,7 +405,7 @@ Public Class FrmAramForms
         Try
 
 
-            If e.ColumnIndex = Me.DataGridView3.Columns("BtnSave2").Index.ToString Then
+            If e.ColumnIndex = Me.DataGridView3.Columns("BtnSave2").Index.ToString AndAlso e.RowIndex >= 0 Then
                 SAVERECORD("E")
             ElseIf e.ColumnIndex = Me.DataGridView3.Columns("BtnCancel2").Index.ToString AndAlso e.RowIndex >= 0 Then
                 DELETERECORD("E")
