@@ -482,7 +482,7 @@ Partial Public Class FrmEmployee
 
         If Not FileNameImage = "" Then
             OpenFileDialog1.FileName = FileNameImage
-            PCBLog.Image = Image.FromFile(OpenFileDialog1.FileName)
+            SetLogImage(OpenFileDialog1.FileName)
 
             TxtImageLog.Text = OpenFileDialog1.FileName
 
@@ -513,7 +513,7 @@ Partial Public Class FrmEmployee
 
             strPath = "\Images\" & mystrSTrname
             If System.IO.File.Exists(Application.StartupPath + "\Images\" & TxtImageLog.Text) Then
-                PCBLog.Image = Image.FromFile(Pathimg & TxtImageLog.Text)
+                SetLogImage(Pathimg & TxtImageLog.Text)
             End If
 
 
