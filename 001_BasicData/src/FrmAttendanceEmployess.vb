@@ -234,6 +234,7 @@ Public Class FrmAttendanceEmployess
         If keyData = Keys.F5 AndAlso BtnSave.Enabled Then BtnSave.PerformClick()
         If keyData = Keys.F6 AndAlso BtnUndo.Enabled Then BtnUndo.PerformClick()
         If keyData = Keys.F8 AndAlso BtnDelete.Enabled Then BtnDelete.PerformClick()
-        If keyData = Keys.Escape AndAlso BtnExit.Enabled Then Me.Close()
+        If keyData = Keys.Escape AndAlso BtnExit.Enabled Then Me.Close() : Return True
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class

@@ -366,8 +366,8 @@ Public Class FrmBanksCash
         DELETEDRECORD()
     End Sub
     ''' <summary>
-    ''' Never returns True and does not call the base method, so every key still reaches the focused
-    ''' control after the shortcut has run. A shortcut whose button is disabled does nothing.
+    ''' Escape closes the form and stops here; every other key goes on to the base after the
+    ''' shortcut has run. A shortcut whose button is disabled does nothing and stops here.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
 
@@ -437,12 +437,13 @@ Public Class FrmBanksCash
         If (keyData = Keys.Escape) Then
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
             Else
                 Exit Function
             End If
         End If
 
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Public Sub DELETEDRECORD()
 

@@ -278,8 +278,7 @@ Data:
         DELETEDRECORD()
     End Sub
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal KeyData As System.Windows.Forms.Keys) As Boolean
-        ' The function never sets a return value, so it returns False and every key still goes on
-        ' to normal handling.
+        ' Escape closes the form and stops here; every other key then goes on to the base.
         If KeyData = Keys.Enter Then
             SendKeys.Send("{TAB}")
         ElseIf KeyData = Keys.F8 Then
@@ -323,10 +322,12 @@ Data:
             If BtnExit.Enabled = True Then
 
                 Me.Close()
+                Return True
             Else
 
             End If
         End If
+        Return MyBase.ProcessCmdKey(msg, KeyData)
     End Function
 
     Sub DELETEDRECORD()

@@ -507,8 +507,8 @@ Public Class FrmCarsData
 
    ''' <summary>
    ''' Each shortcut acts only when its button is enabled, so the keys follow the same permissions,
-   ''' mode and archive lock as the buttons. No return value is ever set, so the function returns
-   ''' False and the key still goes on to normal processing.
+   ''' mode and archive lock as the buttons. Escape, and a shortcut whose button is disabled, stop
+   ''' here; every other key then goes on to the base.
    ''' </summary>
    Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
 
@@ -569,6 +569,7 @@ Public Class FrmCarsData
        If keyData = Keys.Escape Then
            If BtnExit.Enabled = True Then
                Me.Close()
+               Return True
            Else
                Exit Function
            End If
@@ -584,6 +585,7 @@ Public Class FrmCarsData
            End If
 
        End If
+       Return MyBase.ProcessCmdKey(msg, keyData)
    End Function
 
    Sub DELETEDRECORD()

@@ -25,9 +25,11 @@ Public Class FrmChangePasswordEmp
         If keyData = Keys.Escape Then
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
             Else
             End If
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Private Sub BTNSAVEANDUPDATERECORD()
         If Validations() Then

@@ -333,8 +333,8 @@ Public Class FrmCompanyDoucment
 
     ''' <summary>
     ''' Shortcuts: F2 New, F3 Edit, F4 Print, F5 Save, F6 Undo, F8 Delete, Esc Exit. Each one fires
-    ''' only while its button is enabled, so mode and permissions apply to keys too. No return value
-    ''' is ever set, so the function returns False and the key is not marked handled.
+    ''' only while its button is enabled, so mode and permissions apply to keys too. Esc, and a
+    ''' shortcut whose button is disabled, stop here; every other key then goes on to the base.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
 
@@ -386,6 +386,7 @@ Public Class FrmCompanyDoucment
                 Exit Function
             End If
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     ''' <summary>
     ''' The guard checks the record number, but the delete uses TxtID. After a successful delete the

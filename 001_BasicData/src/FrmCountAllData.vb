@@ -524,8 +524,8 @@ Public Class FrmCountAllData
     End Sub
     ''' <summary>
     ''' F7 refreshes only while BtnDetails is enabled, and F4 prints only while BtnPrint is enabled,
-    ''' so the keys follow the buttons' enabled state. The function never sets a return value, so it
-    ''' returns False and each key also goes through normal processing.
+    ''' so the keys follow the buttons' enabled state. Escape, and a shortcut whose button is
+    ''' disabled, stop here; every other key then goes on to the base.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If keyData = Keys.F7 Then
@@ -545,7 +545,9 @@ Public Class FrmCountAllData
         ' Escape closes the form whatever control has focus.
         If keyData = Keys.Escape Then
             Me.Close()
+            Return True
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     ''' <summary>
     ''' Sends the whole Tb DataSet to RptCountsData.rpt, which is expected in the application's

@@ -48,7 +48,8 @@ Public Class FrmCurrentUsers
             Else
             End If
         End If
-        If (keyData = Keys.Escape) Then Close()
+        If (keyData = Keys.Escape) Then Close() : Return True
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Private Sub BtnDetails_Click(sender As Object, e As EventArgs) _

@@ -71,6 +71,7 @@ Public Class FrmDataYear
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If keyData = Keys.F5 Then UPDATERECORD()
         If keyData = Keys.F6 Then LoadDays()
-        If keyData = Keys.Escape Then Me.Close()
+        If keyData = Keys.Escape Then Me.Close() : Return True
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class

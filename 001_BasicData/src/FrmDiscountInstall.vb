@@ -548,7 +548,7 @@ Public Class FrmDiscountInstall
 
     End Sub
     ''' <summary>
-    ''' Returns False in every case, so each key still reaches the focused control after its
+    ''' Escape closes the form and stops here; every other key goes on to the base after its
     ''' shortcut has run.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
@@ -598,6 +598,7 @@ Public Class FrmDiscountInstall
         If (keyData = Keys.Escape) Then
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
             End If
 
 
@@ -608,7 +609,7 @@ Public Class FrmDiscountInstall
                 BTNBROWSEEMPLOYEE()
             End If
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     ''' <summary>
     ''' Removes the header and then the schedule with two commands on one connection, with no

@@ -513,10 +513,11 @@ Partial Public Class FrmEmployee
         If keyData = Keys.Escape Then
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
             End If
 
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Public Sub BTNFINDRECORD()

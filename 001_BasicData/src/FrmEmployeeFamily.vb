@@ -479,8 +479,8 @@ Public Class FrmEmployeeFamily
     ''' <summary>
     ''' Each shortcut first checks the Enabled state of its button, so keys follow the same mode and
     ''' permission rules as the buttons. F12 opens the search only while CmbEmpNo is enabled, which
-    ''' is browse mode. The function never sets a return value, so it returns False and the key goes
-    ''' on to normal processing. The base class handler is not called.
+    ''' is browse mode. Escape, and a shortcut whose button is disabled, stop here; every other key
+    ''' then goes on to the base.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.F8 Then
@@ -535,6 +535,7 @@ Public Class FrmEmployeeFamily
             If BtnExit.Enabled = True Then
 
                 Me.Close()
+                Return True
             Else
                 Exit Function
             End If
@@ -548,7 +549,7 @@ Public Class FrmEmployeeFamily
                 BTNBROWSEEMPLOYEE()
             End If
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Public Sub BTNFINDRECORD()
         Dim Find As New FrmSearchEmployees

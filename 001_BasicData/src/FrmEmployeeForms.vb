@@ -124,11 +124,13 @@ Public Class FrmEmployeeForms
         If keyData = Keys.Escape Then
             If BtnExit.Enabled = True Then
                 Close()
+                Return True
             Else
 
                 Exit Function
             End If
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Private Sub BtnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrint.Click

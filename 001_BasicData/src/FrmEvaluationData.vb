@@ -123,11 +123,12 @@ Public Class FrmEvaluationData
         If keyData = Keys.Escape Then
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
             Else
             End If
         End If
 
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     ''' <summary>
     ''' Walks child controls before their parent, so text boxes nested in panels are reached as

@@ -280,15 +280,16 @@ Public Class FrmEvaluationEmployees
         If keyData = Keys.Escape Then
             If BtnExit.Enabled = True Then
                 Close()
+                Return True
             End If
         End If
-        ' The function never sets a return value, so it returns False and every key still goes on
-        ' to normal processing.
+        ' Escape closes the form and stops here; every other key then goes on to the base.
         If keyData = Keys.F12 Then
             If CmbEmpNo.Enabled = True Then
                 BTNBROWSEEMPLOYEE()
             End If
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Sub DELETEDRECORD()
         Dim resp As String

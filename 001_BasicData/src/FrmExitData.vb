@@ -69,6 +69,7 @@ Public Class FrmExitData
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.F5 AndAlso BtnSave.Enabled Then BtnSave.PerformClick()
         If keyData = Keys.F12 AndAlso CmbEmpNo.Enabled Then BtnBrowse.PerformClick()
-        If keyData = Keys.Escape Then Me.Close()
+        If keyData = Keys.Escape Then Me.Close() : Return True
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class

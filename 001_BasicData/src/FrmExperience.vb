@@ -337,8 +337,8 @@ Public Class FrmExperience
     ''' <summary>
     ''' Enter is turned into Tab to move to the next field. Each shortcut runs only while its button
     ''' is enabled, so permissions and the edit state apply to keys too; F10 and F12 browse only while
-    ''' the employee box is enabled. No value is assigned, so the result is False and the key also goes on to normal
-    ''' processing.
+    ''' the employee box is enabled. Escape closes the form and stops here; every other key then goes on to the
+    ''' base.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.Enter Then
@@ -402,6 +402,7 @@ Public Class FrmExperience
         If keyData = (Keys.Escape) Then
             If (BtnExit.Enabled = True) Then
                 Me.Close()
+                Return True
             Else 'the button is disabled and its function should not execute
 
             End If
@@ -413,7 +414,7 @@ Public Class FrmExperience
             End If
 
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Public Sub DELETEDRECORD()

@@ -390,8 +390,8 @@ Partial Public Class FrmFormsOthers
     End Sub
 
     ''' <summary>
-    ''' Every path returns False and the base method is never called, so a handled key is still
-    ''' passed on to the focused control.
+    ''' Escape, and a shortcut whose button is disabled, stop here; every other key then goes on
+    ''' to the base.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
         ' Each shortcut (F8 delete, F2 new, F6 undo, F3 edit, F5 save, Esc close) acts only while
@@ -441,12 +441,13 @@ Partial Public Class FrmFormsOthers
         If keyData = Keys.Escape Then
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
             Else
                 Exit Function
             End If
 
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Private Sub BtnNew_Click(sender As System.Object, e As System.EventArgs) Handles BtnNew.Click

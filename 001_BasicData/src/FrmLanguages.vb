@@ -219,8 +219,8 @@ Public Class FrmLanguages
         DELETEDRECORD()
     End Sub
     ''' <summary>
-    ''' The result is never set, so it returns False and every key still goes on to normal handling
-    ''' after the shortcut runs.
+    ''' Escape, and a shortcut whose button is disabled, stop here; every other key goes on to the
+    ''' base after the shortcut runs.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If (keyData = Keys.Enter) Then
@@ -255,11 +255,12 @@ Public Class FrmLanguages
             If BtnSave.Enabled = True Then BTNSAVEANDUPDATERECORD() Else Exit Function
         End If
         If (keyData = Keys.Escape) Then
-            If BtnExit.Enabled = True Then Close() Else Exit Function
+            If BtnExit.Enabled = True Then Close() : Return True Else Exit Function
         End If
         If (keyData = Keys.F12) Then
             If CmbEmpNo.Enabled = True Then BTNBROWSEEMPLOYEE()
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Sub DELETEDRECORD()
         ' ''''''''''''''''''''''''''''''DELETE RECORD'''''''''''''''''''''''''''''''''''''''

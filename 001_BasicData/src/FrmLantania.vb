@@ -81,8 +81,8 @@ Public Class FrmLantania
         End If
     End Sub
     ''' <summary>
-    ''' Enter moves focus like Tab, and Escape closes the form. The function returns False, so the
-    ''' key is still processed as usual.
+    ''' Enter moves focus like Tab, and Escape closes the form and stops here. Every other key
+    ''' then goes on to the base.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If keyData = Keys.Enter Then
@@ -90,8 +90,9 @@ Public Class FrmLantania
         End If
         If keyData = Keys.Escape Then
             Me.Close()
+            Return True
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     ''' <summary>
     ''' Each count label opens its detail list under the same MDI parent as this form.

@@ -287,8 +287,8 @@ Public Class FrmLearnning
     End Sub
     ''' <summary>
     ''' Every shortcut checks the matching control's Enabled state, so keys follow the
-    ''' same permission and mode rules as the buttons. The function returns False, including through
-    ''' Exit Function, so the base form still processes the key.
+    ''' same permission and mode rules as the buttons. Escape, and a shortcut whose button is
+    ''' disabled (Exit Function), stop here; every other key then goes on to the base.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, _
         ByVal keyData As System.Windows.Forms.Keys) As Boolean
@@ -343,6 +343,7 @@ Public Class FrmLearnning
         If (keyData = Keys.Escape) Then
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
             Else
                 Exit Function
             End If
@@ -354,6 +355,7 @@ Public Class FrmLearnning
                 Exit Function
             End If
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Public Sub DELETEDRECORD()
         If TxtID.Text = "" Then

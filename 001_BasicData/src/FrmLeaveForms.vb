@@ -145,6 +145,7 @@ Public Class FrmLeaveForms
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If keyData = Keys.F4 AndAlso BtnPrint.Enabled Then BTNPRINTED()
         If keyData = Keys.F10 OrElse keyData = Keys.F12 Then BTNBROWSEEMPLOYEE()
-        If keyData = Keys.Escape Then Me.Close()
+        If keyData = Keys.Escape Then Me.Close() : Return True
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class

@@ -386,8 +386,8 @@ Public Class FrmLeaveOrder
     End Sub
     ''' <summary>
     ''' Each shortcut acts only when its matching control is enabled, so the keys follow the same
-    ''' mode and permission state as the buttons. The function returns False, so every key still
-    ''' goes on to normal processing.
+    ''' mode and permission state as the buttons. Escape, and a shortcut whose control is disabled,
+    ''' stop here; every other key then goes on to the base.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As Keys) As Boolean
         If keyData = Keys.F8 Then
@@ -449,6 +449,7 @@ Public Class FrmLeaveOrder
         If keyData = Keys.Escape Then
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
             Else
                 Exit Function
             End If
@@ -460,7 +461,7 @@ Public Class FrmLeaveOrder
                 Exit Function
             End If
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Sub DELETEDRECORD()
         If TxtOrderNo.Text = "" Then

@@ -180,6 +180,7 @@ Public Class FrmLoansForms
         If keyData = Keys.F4 AndAlso BtnPrint.Enabled Then BTNPRINTED()
         If keyData = Keys.F5 AndAlso BtnSave.Enabled Then BtnSave.PerformClick()
         If keyData = Keys.F10 OrElse keyData = Keys.F12 Then BTNBROWSEEMPLOYEE()
-        If keyData = Keys.Escape Then Me.Close()
+        If keyData = Keys.Escape Then Me.Close() : Return True
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class

@@ -64,8 +64,8 @@ Public Class FrmNewPassportForms
     ''' <summary>
     ''' F4 prints only while BtnPrint is enabled, so archived years cannot print from the keyboard
     ''' either. F10 always opens the employee search, while F12 does so only when CmbEmpNo is
-    ''' enabled. Reaching the end of the function returns False, so handled keys still go on to
-    ''' normal processing.
+    ''' enabled. Escape, and a shortcut whose control is disabled, stop here; every other key then
+    ''' goes on to the base.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.F4 Then
@@ -81,6 +81,7 @@ Public Class FrmNewPassportForms
         If keyData = Keys.Escape Then
             If BtnExit.Enabled Then
                 Me.Close()
+                Return True
             Else
                 Return False
             End If
@@ -92,6 +93,7 @@ Public Class FrmNewPassportForms
                 Return False
             End If
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Private Sub BtnPrint_Click(sender As Object, e As EventArgs) Handles BtnPrint.Click

@@ -65,9 +65,9 @@ Public Class FrmNewVisaForms
     End Sub
 
     ''' <summary>
-    ''' Always returns False, so the key still reaches the focused control after any shortcut has
-    ''' run. F4 respects BtnPrint.Enabled, which ArchiveFiles may turn off. F10 and F12 both open
-    ''' the employee search, but F12 only while CmbEmpNo is enabled.
+    ''' Escape closes the form and stops here; every other key goes on to the base after any
+    ''' shortcut has run. F4 respects BtnPrint.Enabled, which ArchiveFiles may turn off. F10 and
+    ''' F12 both open the employee search, but F12 only while CmbEmpNo is enabled.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
         If keyData = Keys.F4 Then
@@ -82,6 +82,7 @@ Public Class FrmNewVisaForms
         If keyData = Keys.Escape Then
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
             Else
             End If
         End If
@@ -90,7 +91,7 @@ Public Class FrmNewVisaForms
                 BTNBROWSEEMPLOYEE()
             End If
         End If
-        Return False
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Private Sub BtnPrint_Click(sender As Object, e As EventArgs) Handles BtnPrint.Click

@@ -338,8 +338,8 @@ Public Class FrmOhda
     End Sub
     ''' <summary>
     ''' Each shortcut acts only when its button is enabled, so keys follow the same mode and
-    ''' permission rules as the buttons. The function always returns False, so the key is still
-    ''' passed on for normal handling.
+    ''' permission rules as the buttons. Escape, and a shortcut whose button is disabled, stop
+    ''' here; every other key then goes on to the base.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
 
@@ -350,7 +350,8 @@ Public Class FrmOhda
         If keyData = Keys.F6 Then If BtnUndo.Enabled = True Then BTNUNDORECORD() Else Exit Function
         If keyData = Keys.F3 Then If BtnEdit.Enabled = True Then BTNUPDATERECORD() Else Exit Function
         If keyData = Keys.F5 Then If BtnSave.Enabled = True Then BTNSAVEANDUPDATERECORD() Else Exit Function
-        If keyData = Keys.Escape Then If BtnExit.Enabled = True Then Me.Close() Else Exit Function
+        If keyData = Keys.Escape Then If BtnExit.Enabled = True Then Me.Close() : Return True Else Exit Function
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Sub DELETEDRECORD()
         If TxtDepNo.Text = "" Then

@@ -355,8 +355,8 @@ Public Class FrmOhdaOrder
         If Asc(e.KeyChar) <> 8 AndAlso Asc(e.KeyChar) <> 46 AndAlso Not IsNumeric(e.KeyChar) Then e.Handled = True
     End Sub
     ''' <summary>
-    ''' The sibling screens' keys; each acts only when its button is enabled. Returns False, so the
-    ''' key still reaches the focused control.
+    ''' The sibling screens' keys; each acts only when its button is enabled. Escape closes the
+    ''' form and stops here; every other key then goes on to the base.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.Return Then SendKeys.Send("{TAB}")
@@ -367,6 +367,7 @@ Public Class FrmOhdaOrder
         If keyData = Keys.F6 AndAlso BtnUndo.Enabled Then BTNUNDORECORD()
         If keyData = Keys.F8 AndAlso BtnDelete.Enabled Then DELETEDRECORD()
         If keyData = Keys.F12 AndAlso CmbEmpNo.Enabled Then BTNBROWSEEMPLOYEE()
-        If keyData = Keys.Escape AndAlso BtnExit.Enabled Then Me.Close()
+        If keyData = Keys.Escape AndAlso BtnExit.Enabled Then Me.Close() : Return True
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class

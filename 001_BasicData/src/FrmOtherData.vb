@@ -110,11 +110,12 @@ Public Class FrmOtherData
             If BtnUndo.Enabled = True Then BTNUNDORECORD() Else Exit Function
         End If
         If (keyData = Keys.Escape) Then
-            If BtnExit.Enabled = True Then Close() Else Exit Function
+            If BtnExit.Enabled = True Then Close() : Return True Else Exit Function
         End If
         If (keyData = Keys.F10 Or keyData = Keys.F12) Then
             If CmbEmpNo.Enabled = True Then BTNBROWSEEMPLOYEE()
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Private Sub FrmOtherData_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Clsmain.FILLCOMBOBOX6("ViewEmployessStatus", "EmployeeCode", "EmployeeCode", "Active", 0, CmbEmpNo)

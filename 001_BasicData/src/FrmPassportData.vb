@@ -606,8 +606,8 @@ Public Class FrmPassportData
     End Sub
     ''' <summary>
     ''' Each shortcut runs only while its button is enabled, so keys follow the same permission and
-    ''' edit state. F10 and F12 open the search only while the employee combo is enabled. No result
-    ''' is assigned, so it returns False and the key is still passed on.
+    ''' edit state. F10 and F12 open the search only while the employee combo is enabled. Escape
+    ''' closes the form and stops here; every other key then goes on to the base.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
         If keyData = Keys.F8 Then
@@ -658,6 +658,7 @@ Public Class FrmPassportData
         If keyData = Keys.Escape Then
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
             Else
             End If
         End If
@@ -667,6 +668,7 @@ Public Class FrmPassportData
             End If
 
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 #Region "Delete"
     Public Sub DELETEDRECORD()

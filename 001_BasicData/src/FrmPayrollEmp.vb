@@ -164,6 +164,7 @@ Public Class FrmPayrollEmp
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If keyData = Keys.F7 And BtnFind.Enabled Then LoadData()
         If keyData = Keys.F4 And BtnPrint.Enabled Then BtnPrint.PerformClick()
-        If keyData = Keys.Escape And BtnExit.Enabled Then Me.Close()
+        If keyData = Keys.Escape And BtnExit.Enabled Then Me.Close() : Return True
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class

@@ -66,6 +66,7 @@ Public Class FrmPayrollStatmentsBanks
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If keyData = Keys.F7 Then LoadData()
         If keyData = Keys.F4 And BtnPrint.Enabled Then BtnPrint.PerformClick()
-        If keyData = Keys.Escape Then Me.Close()
+        If keyData = Keys.Escape Then Me.Close() : Return True
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class

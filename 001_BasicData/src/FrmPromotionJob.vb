@@ -348,8 +348,8 @@ Public Class FrmPromotionJob
         End Using
     End Function
     ''' <summary>
-    ''' The sibling screens' keys; each acts only when its button is enabled. Returns False, so the
-    ''' key still reaches the focused control.
+    ''' The sibling screens' keys; each acts only when its button is enabled. Escape closes the
+    ''' form and stops here; every other key then goes on to the base.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.Return Then SendKeys.Send("{TAB}")
@@ -360,6 +360,7 @@ Public Class FrmPromotionJob
         If keyData = Keys.F6 AndAlso BtnUndo.Enabled Then BTNUNDORECORD()
         If keyData = Keys.F8 AndAlso BtnDelete.Enabled Then DELETEDRECORD()
         If keyData = Keys.F12 AndAlso CmbEmpNo.Enabled Then BTNBROWSEEMPLOYEE()
-        If keyData = Keys.Escape AndAlso BtnExit.Enabled Then Me.Close()
+        If keyData = Keys.Escape AndAlso BtnExit.Enabled Then Me.Close() : Return True
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class

@@ -323,8 +323,8 @@ Public Class FrmPromotionSalary
         TxtNet.Text = Math.Round(Val(TxtBasic.Text) + Val(TxtHousing.Text) + Val(TxtTrans.Text) + Val(TxtHealth.Text) + Val(TxtOther.Text), 2)
     End Sub
     ''' <summary>
-    ''' The sibling screens' keys; each acts only when its button is enabled. Returns False, so the
-    ''' key still reaches the focused control.
+    ''' The sibling screens' keys; each acts only when its button is enabled. Escape closes the
+    ''' form and stops here; every other key then goes on to the base.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.Return Then SendKeys.Send("{TAB}")
@@ -335,6 +335,7 @@ Public Class FrmPromotionSalary
         If keyData = Keys.F6 AndAlso BtnUndo.Enabled Then BTNUNDORECORD()
         If keyData = Keys.F8 AndAlso BtnDelete.Enabled Then DELETEDRECORD()
         If keyData = Keys.F12 AndAlso CmbEmpNo.Enabled Then BTNBROWSEEMPLOYEE()
-        If keyData = Keys.Escape AndAlso BtnExit.Enabled Then Me.Close()
+        If keyData = Keys.Escape AndAlso BtnExit.Enabled Then Me.Close() : Return True
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class

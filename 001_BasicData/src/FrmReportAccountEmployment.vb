@@ -261,7 +261,9 @@ Public Class FrmReportAccountEmployment
         'ESC
         If (keyData = Keys.Escape) Then
             Close()
+            Return True
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
  
 

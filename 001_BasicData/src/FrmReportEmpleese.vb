@@ -51,10 +51,11 @@ Public Class FrmReportEmpleese
 		If keyData = Keys.Escape Then
 			If BtnExit.Enabled Then
 				Me.Close()
+				Return True
 			Else
 			End If
 		End If
-
+		Return MyBase.ProcessCmdKey(msg, keyData)
 	End Function
 	Dim Clsmain As New ClsClasses
 	Dim PermData As New ClsPermissions

@@ -174,6 +174,7 @@ Public Class FrmReportLeaveOpen
         If keyData = Keys.F6 And BtnUndo.Enabled Then BtnUndo.PerformClick()
         If keyData = Keys.F8 And BtnDelete.Enabled Then BtnDelete.PerformClick()
         If (keyData = Keys.F10 Or keyData = Keys.F12) And BtnBrowse.Enabled Then BtnBrowse.PerformClick()
-        If keyData = Keys.Escape And BtnExit.Enabled Then Me.Close()
+        If keyData = Keys.Escape And BtnExit.Enabled Then Me.Close() : Return True
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class

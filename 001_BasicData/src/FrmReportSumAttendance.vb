@@ -16,8 +16,8 @@ Public Class FrmReportSumAttendance
   End Sub
 
   Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
-    ' Enter moves focus to the next control. The function returns False, so every key is still
-    ' handled normally.
+    ' Enter moves focus to the next control. Escape closes the form and stops here; every other
+    ' key then goes on to the base.
     If keyData = Keys.Enter Then SendKeys.Send("{TAB}")
     If keyData = Keys.F4 Then
       ' The shortcuts check the matching button's Enabled state, so a locked button also blocks
@@ -28,8 +28,9 @@ Public Class FrmReportSumAttendance
       If BtnDetails.Enabled Then LoadLeave()
     End If
     If keyData = Keys.Escape Then
-      If BtnExit.Enabled Then Me.Close()
+      If BtnExit.Enabled Then Me.Close() : Return True
     End If
+    Return MyBase.ProcessCmdKey(msg, keyData)
   End Function
 
   ''' <summary>

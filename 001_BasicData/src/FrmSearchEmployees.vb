@@ -13,12 +13,13 @@ Public Class FrmSearchEmployees
     End Sub
     '#####################################################
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
-        ' No value is returned, so this gives False and the key still reaches the focused control.
+        ' Escape closes the form and stops here; every other key then goes on to the base.
         If keyData = Keys.Enter Then ShowEmpNo()
         If keyData = Keys.Escape Then
             Me.Close()
+            Return True
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     '########################################################

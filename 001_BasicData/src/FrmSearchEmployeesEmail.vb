@@ -23,9 +23,10 @@ Public Class FrmSearchEmployeesEmail
         End If
         If keyData = Keys.Escape Then
             Me.Close()
+            Return True
 
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Sub ShowEmployees()
 

@@ -217,8 +217,8 @@ Partial Public Class FrmSettlement
         DELETEDRECORD()
     End Sub
     ''' <summary>
-    ''' The function never assigns a return value, so it always returns False. Keys handled here
-    ''' still continue to the focused control.
+    ''' Escape, and a shortcut whose button is disabled, stop here; every other key then goes on
+    ''' to the base.
     ''' </summary>
     Protected Overloads Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.Enter Then
@@ -299,6 +299,7 @@ Partial Public Class FrmSettlement
             If BtnExit.Enabled = True Then
 
                 Close()
+                Return True
             Else
                 Exit Function
             End If
@@ -322,7 +323,7 @@ Partial Public Class FrmSettlement
                 Exit Function
             End If
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Public Sub BTNFINDRECORD()
         ' The report form takes this form's MDI parent, and this form closes before that one is

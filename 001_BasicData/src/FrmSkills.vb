@@ -203,11 +203,12 @@ Public Class FrmSkills
             If BtnSave.Enabled = True Then BTNSAVEANDUPDATERECORD() Else Exit Function
         End If
         If (keyData = Keys.Escape) Then
-            If BtnExit.Enabled = True Then Close() Else Exit Function
+            If BtnExit.Enabled = True Then Close() : Return True Else Exit Function
         End If
         If (keyData = Keys.F12) Then
             If CmbEmpNo.Enabled = True Then BTNBROWSEEMPLOYEE()
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Sub DELETEDRECORD()
         If TxtID.Text = "" Then MessageBox.Show(Clsmain.GetMsg("SelectDeleteN"), Clsmain.GetMsg("HeaderRepN")) : Exit Sub

@@ -396,8 +396,9 @@ Public Class FrmSponsors
             If BtnSave.Enabled = True Then BTNSAVEANDUPDATERECORD() Else Exit Function
         End If
         If keyData = Keys.Escape Then
-            If BtnExit.Enabled = True Then Me.Close() Else Exit Function
+            If BtnExit.Enabled = True Then Me.Close() : Return True Else Exit Function
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     ''' <summary>
     ''' Deletes by SNo, not SID. SNo uniqueness is enforced only by Validations on insert.

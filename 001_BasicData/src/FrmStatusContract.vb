@@ -343,8 +343,8 @@ Public Class FrmStatusContract
     'ADD for "Enter=tab in form"
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         ' Enter moves focus like Tab. Each shortcut acts only when its button is enabled, so mode
-        ' and user rights apply to keys as well. The function never sets its result, so it returns
-        ' False.
+        ' and user rights apply to keys as well. Escape, and a shortcut whose button is disabled,
+        ' stop here; every other key then goes on to the base.
         If keyData = Keys.Enter Then
             SendKeys.Send("{TAB}")
         End If
@@ -386,10 +386,12 @@ Public Class FrmStatusContract
         If keyData = Keys.Escape Then
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
             Else
                 Exit Function
             End If
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Sub DELETEDRECORD()

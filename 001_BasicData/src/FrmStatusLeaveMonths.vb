@@ -57,8 +57,8 @@ Public Class FrmStatusLeaveMonths
     End Sub
     ''' <summary>
     ''' Enter moves focus the way Tab does. F4, F7 and Escape run print, refresh and close only
-    ''' while the matching button is enabled. The function returns False, so the key still goes
-    ''' through normal processing.
+    ''' while the matching button is enabled. Escape closes the form and stops here; every other
+    ''' key then goes on to the base.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
 
@@ -80,10 +80,11 @@ Public Class FrmStatusLeaveMonths
         If keyData = Keys.Escape Then
             If BtnExit.Enabled Then
                 Me.Close()
+                Return True
             Else
             End If
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Private Sub FillGrid()
         Try

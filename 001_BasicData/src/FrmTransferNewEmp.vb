@@ -240,8 +240,9 @@ Public Class FrmTransferNewEmp
         End If
         If keyData = (Keys.Escape) Then
             Me.Close()
+            Return True
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Public Sub BTNBROWSEEMPLOYEE()

@@ -322,10 +322,11 @@ Public Class FrmTypeBouns
         If keyData = Keys.Escape Then
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
             Else
             End If
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Public Sub DELETEDRECORD()
 

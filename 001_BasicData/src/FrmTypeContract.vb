@@ -345,8 +345,8 @@ Public Class FrmTypeContract
     End Sub
     ''' <summary>
     ''' Shortcuts act only when the matching button is enabled, so keys obey the same mode and
-    ''' permission rules as the buttons. No value is returned, so the result is False and every key
-    ''' still goes on to normal processing.
+    ''' permission rules as the buttons. Escape closes the form and stops here; every other key
+    ''' then goes on to the base.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If keyData = Keys.Enter Then
@@ -389,9 +389,11 @@ Public Class FrmTypeContract
         If keyData = Keys.Escape Then
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
             Else
             End If
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Sub DELETEDRECORD()
         If TxtTypeNo.Text = "" Then

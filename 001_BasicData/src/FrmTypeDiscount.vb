@@ -286,8 +286,8 @@ Public Class FrmTypeDiscount
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, _
                                                ByVal keyData As Keys) _
                                                As Boolean
-        ' Enter moves to the next field. The function returns False, so every key still goes on to
-        ' normal processing.
+        ' Enter moves to the next field. Escape closes the form and stops here; every other key
+        ' then goes on to the base.
         If keyData = Keys.Enter Then
             SendKeys.Send("{TAB}")
         End If
@@ -322,8 +322,10 @@ Public Class FrmTypeDiscount
         If keyData = Keys.Escape Then
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
             End If
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Sub DELETEDRECORD()
