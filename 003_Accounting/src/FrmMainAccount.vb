@@ -250,7 +250,7 @@ Public Class FrmMainAccount
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
 
 
-        ' The function never returns True, so every key also goes on to normal processing.
+        ' Escape closes the form and stops here; every other key then goes on to the base.
         If (keyData = Keys.Enter) Then
 
             SendKeys.Send("{TAB}")
@@ -274,12 +274,13 @@ Public Class FrmMainAccount
             If BtnExit.Enabled Then
 
                 Me.Close()
+                Return True
             Else
 
             End If
 
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Private Sub BtnUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUndo.Click

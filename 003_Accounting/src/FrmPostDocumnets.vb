@@ -444,8 +444,8 @@ Public Class FrmPostDocumnets
         Me.Close()
     End Sub
     ''' <summary>
-    ''' No return value is set, so the function returns False and each key still gets its normal
-    ''' handling after these actions.
+    ''' Escape closes the form and stops here; every other key goes on to the base after these
+    ''' actions.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
 
@@ -463,8 +463,9 @@ Public Class FrmPostDocumnets
         End If
         If keyData = Keys.Escape Then
             Me.Close()
+            Return True
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Private Sub DGVINVOICE_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles DGVINVOICE.DataError

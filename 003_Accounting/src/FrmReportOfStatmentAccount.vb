@@ -300,8 +300,8 @@ Public Class FrmReportOfStatmentAccount
 
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal KeyData As System.Windows.Forms.Keys) As Boolean
         ' Enter moves focus to the next control like Tab. F7 shows and F4 prints, but only while
-        ' the matching button is enabled. The function returns False, so the key is still
-        ' processed normally.
+        ' the matching button is enabled. Escape, and a shortcut whose button is disabled, stop
+        ' here; every other key then goes on to the base.
         If KeyData = Keys.Enter Then
             SendKeys.Send("{TAB}")
         End If
@@ -321,7 +321,9 @@ Public Class FrmReportOfStatmentAccount
         End If
         If KeyData = Keys.Escape Then
             Me.Close()
+            Return True
         End If
+        Return MyBase.ProcessCmdKey(msg, KeyData)
     End Function
     Private Sub DGVINVOICE_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DGVINVOICE.DataError
         Try

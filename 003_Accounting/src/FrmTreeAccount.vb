@@ -227,7 +227,7 @@ Public Class FrmTreeAccount
     End Function
 
     ''' <summary>
-    ''' No value is returned, so this gives False and the key still goes on to normal processing.
+    ''' Escape closes the form and stops here; every other key then goes on to the base.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If keyData = Keys.Enter Then
@@ -241,7 +241,9 @@ Public Class FrmTreeAccount
         End If
         If keyData = Keys.Escape Then
             Me.Close()
+            Return True
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExit.Click
