@@ -71,6 +71,8 @@ Public Class FrmEmail_Task
             LoadSetting()
         ElseIf keyData = Keys.Escape Then
             Me.Close()
+            Return True
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class

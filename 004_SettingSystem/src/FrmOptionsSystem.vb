@@ -161,6 +161,8 @@ Public Class FrmOptionsSystem
             LoadSetting()
         ElseIf keyData = Keys.Escape Then
             Me.Close()
+            Return True
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class

@@ -68,6 +68,8 @@ Public Class FrmSMS_Email_Task
             LoadSetting()
         ElseIf keyData = Keys.Escape Then
             Me.Close()
+            Return True
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class
