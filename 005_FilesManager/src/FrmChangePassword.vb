@@ -54,6 +54,7 @@ Public Class FrmChangePassword
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.Enter Then SendKeys.Send("{TAB}")
         If keyData = Keys.F5 Then BTNSAVEANDUPDATERECORD()
-        If keyData = Keys.Escape Then Me.Close()
+        If keyData = Keys.Escape Then Me.Close() : Return True
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class

@@ -243,6 +243,7 @@ Public Class FrmPermissionsUsers
         If keyData = Keys.F5 AndAlso BtnSave.Enabled Then BTNSAVEANDUPDATERECORD()
         If keyData = Keys.F6 AndAlso BtnUndo.Enabled Then BTNUNDORECORD()
         If keyData = Keys.F8 AndAlso BtnDelete.Enabled Then DELETEDRECORD()
-        If keyData = Keys.Escape AndAlso BtnExit.Enabled Then Me.Close()
+        If keyData = Keys.Escape AndAlso BtnExit.Enabled Then Me.Close() : Return True
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class

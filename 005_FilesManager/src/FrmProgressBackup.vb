@@ -48,6 +48,7 @@ Public Class FrmProgressBackup
     End Sub
 
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
-        If keyData = Keys.Escape AndAlso BtnExit.Enabled Then Me.Close()
+        If keyData = Keys.Escape AndAlso BtnExit.Enabled Then Me.Close() : Return True
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class
