@@ -112,6 +112,8 @@ Public Class FrmSettingSetup
             LoadSetting()
         ElseIf keyData = Keys.Escape Then
             Me.Close()
+            Return True
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class
