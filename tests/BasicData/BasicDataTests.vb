@@ -214,6 +214,12 @@ Public Class BasicDataTests
             Dim Leaves = Ctl(Of DataGridView)(a, "DataGridView1")
             Dim Leave = Leaves.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("LeaveOrderNo").Value.ToString = "905")
             Leaves.CurrentCell = Leave.Cells("BtnSave")
+            ' A click on the header of the approve or cancel column (row -1, which .NET hands the
+            ' handler; Mono's grid doesn't) leaves the current request as it is.
+            For Each Col In {"BtnSave", "BtnCancel"}
+                a.GetType().GetMethod("DataGridView1_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(a, {Leaves, New DataGridViewCellEventArgs(Leaves.Columns(Col).Index, -1)})
+            Next
+            Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM LeaveOrder WHERE LeaveOrderNo=905 AND LeaveDone=0")))
             Leaves.GetType().GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Leaves, {New DataGridViewCellEventArgs(Leaves.Columns("BtnSave").Index, Leave.Index)})
             Assert.True(CBool(TestDb.Scalar("SELECT LeaveDone FROM LeaveOrder WHERE LeaveOrderNo=905")))
             Ctl(Of TabControl)(a, "TabControl1").SelectedIndex = 1
