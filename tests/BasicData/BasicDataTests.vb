@@ -310,6 +310,8 @@ Public Class BasicDataTests
         UseBasicData()
         AddEmployee("908", "2023/05/01", 5000)
         TestDb.Scalar("UPDATE Contracts SET HousingAllow=750,Net=5750 WHERE EmployeeCode='908'")
+        ' Another employee's identity card ends on the same day as his: the letter takes his own.
+        TestDb.Scalar("INSERT INTO PassportData (PassportNo,EmployeeCode,TypeID,EndNewDate) VALUES ('ID-OTHER','9081',1,'2027/06/30'),('ID-908','908',1,'2027/06/30')")
         Dim Shown As String = ""
         Using d As New Dialogs(), f As New FrmFormsOthers
             f.Show() : Dialogs.Pump()
@@ -320,7 +322,7 @@ Public Class BasicDataTests
             ' Typing a new name leaves no list entry selected.
             Ctl(Of ComboBox)(f, "CmbNameForm").SelectedIndex = -1
             Ctl(Of ComboBox)(f, "CmbNameForm").Text = "Work certificate"
-            Dim Typed = "نشهد بأن <<اسم الموظف>> (<<رقم الموظف>>)" & vbLf & "يعمل لدينا منذ <<تاريخ التعيين>> براتب <<إجمالي الراتب>>."
+            Dim Typed = "نشهد بأن <<اسم الموظف>> (<<رقم الموظف>>)" & vbLf & "يعمل لدينا منذ <<تاريخ التعيين>> براتب <<إجمالي الراتب>> <<رقم الهوية>>."
             Ctl(Of RichTextBox)(f, "TxtNotes").Text = Typed
             Click(f, "BtnSave")
             Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM OthersForms WHERE Address='Work certificate'")))
@@ -343,7 +345,7 @@ Public Class BasicDataTests
                         End Sub
             Ctl(Of ToolStrip)(f, "ToolStrip1").Items("ToolStripButton8").PerformClick()
         End Using
-        Assert.Equal("نشهد بأن موظف 908 (908)" & vbLf & "يعمل لدينا منذ 2023/05/01 براتب 5750.", Shown)
+        Assert.Equal("نشهد بأن موظف 908 (908)" & vbLf & "يعمل لدينا منذ 2023/05/01 براتب 5750 ID-908.", Shown)
     End Sub
     <Fact>
     Public Sub LeaveOrderCountsItsDaysAndRefusesAnEndBeforeTheStart()
@@ -404,7 +406,8 @@ Public Class BasicDataTests
             ' 333.33 three times falls a cent short of 1000.
             Click(f, "BtnSave")
             Assert.Equal({Cls.GetMsg("NoeEqelLoans")}, d.Messages)
-            Ctl(Of TextBox)(f, "TxtAmount").Text = "900"
+            ' 100.10 three times is 300.30, though not in binary floating point.
+            Ctl(Of TextBox)(f, "TxtAmount").Text = "300.3"
             Ctl(Of TextBox)(f, "TxtInsNo").Text = "4"
             Ctl(Of TextBox)(f, "TxtInsNo").Text = "3"
             Click(f, "BtnSave")
@@ -426,8 +429,8 @@ Public Class BasicDataTests
             Report.Close()
             Assert.Equal(3, Rows)
         End Using
-        Assert.Equal(900.0, CDbl(TestDb.Scalar("SELECT InstallmentAmount FROM Deduction WHERE EmployeeCode='910'")))
-        Assert.Equal(3, CInt(TestDb.Scalar("SELECT count(*) FROM DeductionDetails WHERE EmployeeCode='910' AND InstallmentAmount=300")))
+        Assert.Equal(300.3, CDbl(TestDb.Scalar("SELECT InstallmentAmount FROM Deduction WHERE EmployeeCode='910'")))
+        Assert.Equal(3, CInt(TestDb.Scalar("SELECT count(*) FROM DeductionDetails WHERE EmployeeCode='910' AND InstallmentAmount=100.1")))
         Assert.Equal("2025/04/30", TestDb.Scalar("SELECT max(FromMonth) FROM DeductionDetails WHERE EmployeeCode='910'"))
     End Sub
     <Fact>
@@ -461,8 +464,11 @@ Public Class BasicDataTests
             Dialogs.Pump()
             Dim f = Application.OpenForms.OfType(Of FrmCarsData).Single()
             Dim Plate = Ctl(Of TextBox)(f, "TxtPlantNo").Text
+            ' The car comes with its employee, whom an edit saves again.
+            Dim Employee = Ctl(Of ComboBox)(f, "CmbEmpNo").Text
             f.Close()
             Assert.Equal("ABC 911", Plate)
+            Assert.Equal("911", Employee)
         End Using
     End Sub
     <Fact>

@@ -275,6 +275,14 @@ Public Class EmployeeFileTests
             Dim Grid = C(Of DataGridView)(f, "DataGridView1")
             Assert.Equal("80", Grid.Rows(0).Cells("EmpDegree").Value.ToString)
             Press(f, "BtnEdit")
+            ' While it is edited, F10 opens no employee search, as its browse button is off.
+            Dim Searched = False
+            d.OnModal = Sub(m)
+                            Searched = True
+                            m.Close()
+                        End Sub
+            GetType(Form).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New Message(), Keys.F10})
+            Assert.False(Searched)
             Grid.Rows(1).Cells("EmpDegree").Value = 90
             Press(f, "BtnSave")
             Assert.Equal(170, CInt(TestDb.Scalar("SELECT sum(DegreeNo) FROM View_EvaluationPer WHERE PerID=@p0", No)))
