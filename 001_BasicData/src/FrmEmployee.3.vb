@@ -143,7 +143,7 @@ Partial Public Class FrmEmployee
             MessageBox.Show(Clsmain.GetMsg("NoFoundN"), Clsmain.GetMsg("HeaderRepN"))
             TxtEmployeeCode.Focus()
             Validations = False
-        ElseIf TxtEmployeeNameA.Text = "" Then
+        ElseIf TxtEmployeeNameA.Text.Trim = "" Then
             TabControl1.SelectedIndex = 0
             MessageBox.Show(Clsmain.GetMsg("EmpNa"), Clsmain.GetMsg("HeaderRepN"))
             TxtEmployeeNameA.Focus()
