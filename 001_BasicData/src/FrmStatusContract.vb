@@ -318,8 +318,8 @@ Public Class FrmStatusContract
             Exit Sub
         End If
         X = True
-        TxtNameArb.Focus()
         BtnEnableFalse()
+        TxtNameArb.Focus()
     End Sub
 
     Private Sub BtnUndo_Click(sender As Object, e As EventArgs) Handles BtnUndo.Click
