@@ -179,7 +179,7 @@ Public Class FrmTypeContract
             Validations = False
             Exit Function
         End If
-        If TxtNameArb.Text = "" Then
+        If TxtNameArb.Text.Trim = "" Then
             MessageBox.Show(Clsmain.GetMsg("SelectNameN"), Clsmain.GetMsg("HeaderRepN"))
             TxtNameArb.Focus()
             Validations = False
@@ -318,8 +318,8 @@ Public Class FrmTypeContract
         ' Set before the fields unlock so that Save runs the update, not the insert.
         X = True
 
-        TxtNameArb.Focus()
         BtnEnableFalse()
+        TxtNameArb.Focus()
     End Sub
 
     Private Sub BtnUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUndo.Click
