@@ -263,8 +263,8 @@ Public Class FrmTypeDiscount
         End If
         ' Set before switching modes so Save takes the update path.
         X = True
-        TxtNameArb.Focus()
         BtnEnableFalse()
+        TxtNameArb.Focus()
     End Sub
 
     Private Sub BtnUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUndo.Click
