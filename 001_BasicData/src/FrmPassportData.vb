@@ -564,6 +564,7 @@ Public Class FrmPassportData
                 Beep()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         con.Close()
