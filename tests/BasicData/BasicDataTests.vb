@@ -179,6 +179,7 @@ Public Class BasicDataTests
         UseBasicData()
         AddEmployee("903", "2019/01/01", 3000)
         AddEmployee("904", "2024/06/01", 3000)
+        TestDb.Scalar("UPDATE Contracts SET NoOfTicket=1,TicketAmount=2000 WHERE EmployeeCode='904'")
         Using d As New Dialogs(), f As New FrmSettlement
             f.Show() : Dialogs.Pump()
             For Each Emp In {"903", "904"}
@@ -193,8 +194,9 @@ Public Class BasicDataTests
                     ' 6 years: 5 x 15 + 1 x 30 = 105 days x 100 = 10500, two thirds = 7000.
                     Assert.Equal("7000", Ctl(Of TextBox)(f, "TxtSettAmount").Text)
                 Else
-                    ' Under BounsYears (2) of service: nothing.
+                    ' Under BounsYears (2) of service: nothing; and no whole year for a ticket.
                     Assert.Equal("0", Ctl(Of TextBox)(f, "TxtSettAmount").Text)
+                    Assert.Equal("0", Ctl(Of TextBox)(f, "TxtTicNo").Text)
                 End If
                 Click(f, "BtnUndo")
             Next

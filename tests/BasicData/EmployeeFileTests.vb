@@ -298,7 +298,7 @@ Public Class EmployeeFileTests
         TestDb.Scalar("UPDATE EmployeesDetails SET Mobile='0551112222', DepartmentID=1, HireDate='2020/02/02' WHERE EmployeeCode='957'")
         TestDb.Scalar("INSERT INTO EmployeesDetailsFamily (EmployeeCode,EmployeeNameA,FamilyEmp) VALUES ('957',N'زوجة','Wife')")
         TestDb.Scalar("INSERT INTO EmpLang (EmployeeCode,LanguageID,LangSkillLevelID,LangYearsOfExperience) VALUES ('957',1,4,10)")
-        TestDb.Scalar("INSERT INTO Contracts (ContractID,EmployeeCode,ContractStart,ContractEnd,BasicSalary) VALUES (957,'957','2024/01/01','2026/01/01',4000)")
+        TestDb.Scalar("INSERT INTO Contracts (ContractID,EmployeeCode,ContractStart,ContractEnd,BasicSalary) VALUES (957,'957','2024/01/01','2026/01/01',4000),(95701,'957','2026/01/02','2027/01/01',4500)")
         TestDb.Scalar("INSERT INTO Documents (EmployeeCode,DocumentName,DocumentPath) VALUES ('957','Degree','957\degree.jpg'),('957','Licence','957\licence.jpg')")
         Using d As New Dialogs(), f As New FrmTransferNewEmp
             f.Show() : Dialogs.Pump()
@@ -319,7 +319,9 @@ Public Class EmployeeFileTests
         Assert.Equal("2020/02/02", TestDb.Scalar("SELECT HireDate FROM EmployeesDetails WHERE EmployeeCode='956'"))
         Assert.Equal("Wife", TestDb.Scalar("SELECT FamilyEmp FROM EmployeesDetailsFamily WHERE EmployeeCode='956'"))
         Assert.Equal(10.0, CDbl(TestDb.Scalar("SELECT LangYearsOfExperience FROM EmpLang WHERE EmployeeCode='956'")))
-        Assert.Equal(4000.0, CDbl(TestDb.Scalar("SELECT BasicSalary FROM Contracts WHERE EmployeeCode='956' AND ContractID>957")))
+        ' Both contracts are copied, each under a number of its own.
+        Assert.Equal(2, CInt(TestDb.Scalar("SELECT count(DISTINCT ContractID) FROM Contracts WHERE EmployeeCode='956'")))
+        Assert.Equal(4000.0, CDbl(TestDb.Scalar("SELECT BasicSalary FROM Contracts WHERE EmployeeCode='956' AND ContractStart='2024/01/01'")))
         Assert.Equal("Licence", TestDb.Scalar("SELECT DocumentName FROM Documents WHERE EmployeeCode='956'"))
         Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM Documents WHERE EmployeeCode='956'")))
         Assert.Equal("موظف 956", TestDb.Scalar("SELECT EmployeeNameA FROM EmployeesDetails WHERE EmployeeCode='956'"))
