@@ -1,4 +1,0 @@
-Partial Class MainMDI
-    Inherits System.Windows.Forms.Form
-
-End Class
