@@ -600,12 +600,12 @@ INSERT INTO dbo.AccountBalance (AccID, FinancialID, BranchID, StartDebit, StartC
 INSERT INTO dbo.AccountBalance (AccID, FinancialID, BranchID, StartDebit, StartCredit, BalanceDebit, BalanceCredit, MainAccountNo, VirualBalance) VALUES (N'5104', 1, 1, 0, 0, 0, 0, N'51', 0)
 INSERT INTO dbo.AccountBalance (AccID, FinancialID, BranchID, StartDebit, StartCredit, BalanceDebit, BalanceCredit, MainAccountNo, VirualBalance) VALUES (N'5105', 1, 1, 0, 0, 0, 0, N'51', 0)
 GO
--- Issue 17: payroll totals per month, branch and department (DSReport ViewPayrollTotal, FrmPayrollStatmentsTotal)
+-- Payroll totals per month, branch and department (DSReport ViewPayrollTotal, FrmPayrollStatmentsTotal)
 CREATE VIEW dbo.ViewPayrollTotal AS
 SELECT PayRollDate, BranchID, BWBrWaName, DepartmentID, DepartmentNameA, DepartmentNameE, COUNT(*) AS EmpCount, SUM(BasicSalary) AS BasicSalary, SUM(HousingAllow) AS HousingAllow, SUM(TransAllow) AS TransAllow, SUM(HealthInsurance) AS HealthInsurance, SUM(OtherAllow) AS OtherAllow, SUM(BonusAmount) AS BonusAmount, SUM(TotalOverTime) AS TotalOverTime, SUM(AllowanceLeave) AS AllowanceLeave, SUM(TotalDeduction) AS TotalDeduction, SUM(AbesnAmount) AS AbesnAmount, SUM(Loan) AS Loan, SUM(Socialinsurance) AS Socialinsurance, SUM(OpenBalance) AS OpenBalance, SUM(TotalPay) AS TotalPay
 FROM dbo.ViewPayroll GROUP BY PayRollDate, BranchID, BWBrWaName, DepartmentID, DepartmentNameA, DepartmentNameE
 GO
--- Issue 18: views of the loans, social insurance and pay movements reports
+-- Views of the loans, social insurance and pay movements reports
 CREATE VIEW dbo.ViewLoansInstallment AS
 SELECT ld.ID, ld.IDLoan, lf.LoanOrderNo, lf.LoanOrderDate, lf.InstallmentAmount AS LoanAmount, lf.InstallmentIn, ld.EmployeeCode, v.EmployeeNameA, v.EmployeeNameE, v.BranchID, ld.FromMonth, ld.InstallmentAmount, (SELECT ISNULL(SUM(pr.Loan), 0) FROM dbo.PayRoll pr WHERE pr.EmployeeCode = ld.EmployeeCode AND pr.PayRollDate = ld.FromMonth) AS PaymentAm, ld.InstallmentAmount - (SELECT ISNULL(SUM(pr.Loan), 0) FROM dbo.PayRoll pr WHERE pr.EmployeeCode = ld.EmployeeCode AND pr.PayRollDate = ld.FromMonth) AS RemainAm
 FROM dbo.LoansDetails ld INNER JOIN dbo.LoansForms lf ON lf.LoanOrderNo = ld.IDLoan INNER JOIN dbo.ViewEmployees v ON v.EmployeeCode = ld.EmployeeCode

@@ -4,7 +4,7 @@ Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared
 
 ''' <summary>
-''' The request forms (transfer, leave, loan, exit) and the report screens of issue 18, driven
+''' The request forms (transfer, leave, loan, exit) and the report screens, driven
 ''' through their own controls: the rows they write, list and print.
 ''' </summary>
 Public Class FormsReportsTests

@@ -2,7 +2,7 @@ Imports Classes
 Imports BasicData
 
 ''' <summary>
-''' The basic-data lookup screens (issue 13) driven through their own controls against the test
+''' The basic-data lookup screens driven through their own controls against the test
 ''' database: the rows they write where the employee file, leave orders and reports read them.
 ''' </summary>
 Public Class LookupScreensTests
