@@ -100,8 +100,6 @@ Partial Public Class FrmEmployee
             End If
             SQLreader.Close()
             SqlCon.Close()
-        Catch ex As Exception
-            Throw
         Finally
             If SQLreader IsNot Nothing Then SQLreader.Close()
             SqlCon.Close()
@@ -142,8 +140,6 @@ Partial Public Class FrmEmployee
             End If
             SQLreader.Close()
             SqlCon.Close()
-        Catch ex As Exception
-            Throw
         Finally
             If SQLreader IsNot Nothing Then SQLreader.Close()
             SqlCon.Close()

@@ -261,8 +261,6 @@ Partial Public Class ClsClasses
             Dim i As Integer = COmmand.ExecuteNonQuery
             If i > 0 Then
             End If
-        Catch ex As Exception
-            Throw
         Finally
             COmmand.Dispose()
             Conn.Close()

@@ -15,8 +15,6 @@ Partial Public Class ClsClasses
             CMD.Parameters.Add("@GID", SqlDbType.NVarChar).Value = GID & ""
             CMD.Parameters.Add("@BrID", SqlDbType.NVarChar).Value = BrID & ""
             Dim i As Integer = CMD.ExecuteNonQuery()
-        Catch ex As Exception
-            Throw
         Finally
             CMD.Dispose()
             cn.Close()
@@ -122,8 +120,6 @@ Partial Public Class ClsClasses
             sCmd.Dispose()
             REDA.Close()
             SCN.Close()
-        Catch ex As Exception
-            Throw
         Finally
             SCN.Close()
         End Try
