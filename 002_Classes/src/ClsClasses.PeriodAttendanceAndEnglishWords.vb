@@ -137,7 +137,7 @@ Partial  Public Class ClsClasses
                                                 & Format(DateAdd(DateInterval.Hour, CInt(CloseOffset), CDate(Format(DateAdd("D", CInt(pc11), CDate(DateLoop)), "yyyy/MM/dd") + " " + Obj(1))), "yyyy/MM/dd HH:mm:ss") _
                                                 & "'  and EmployeeCode='" & AttendanceTable.Rows(x).Item("EmployeeCode").ToString() & "'")
                                         If bb.ToString = aa.ToString Then
-                                            If DialogResult = 6 Then
+                                            If DialogResult = vbYes Then
                                                 If aa.ToString() <> "0" Then
                                                     aa = Format(DateAdd(DateInterval.Hour, 0, CDate(Format(DateAdd("D", CInt(pc11), CDate(DateLoop)), "yyyy/MM/dd") + " " + Obj(1))), "yyyy/MM/dd HH:mm:ss")
                                                 End If

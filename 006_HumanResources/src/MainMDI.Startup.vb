@@ -79,9 +79,9 @@ Partial Public Class MainMDI
 
     Public Sub ScriptUpdate()
 
-        ' 6 is the value of DialogResult.Yes, so only Yes opens the maintenance progress form.
+        ' Only Yes opens the maintenance progress form.
         Dim Mess As String = MessageBox.Show(Clsmain.GetMsg("MantanDataBase"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-        If Mess = 6 Then
+        If Mess = vbYes Then
             Dim frm As New FilesManager.FrmProgressBackup
             frm.TR = "M"
             frm.ShowDialog()
