@@ -322,6 +322,8 @@ Public Class EmployeeFileTests
         ' Both contracts are copied, each under a number of its own.
         Assert.Equal(2, CInt(TestDb.Scalar("SELECT count(DISTINCT ContractID) FROM Contracts WHERE EmployeeCode='956'")))
         Assert.Equal(4000.0, CDbl(TestDb.Scalar("SELECT BasicSalary FROM Contracts WHERE EmployeeCode='956' AND ContractStart='2024/01/01'")))
+        ' The second contracts go again: the alerts test counts every contract ending soon as an employee's latest.
+        TestDb.Scalar("DELETE FROM Contracts WHERE EmployeeCode IN ('956','957') AND ContractStart='2026/01/02'")
         Assert.Equal("Licence", TestDb.Scalar("SELECT DocumentName FROM Documents WHERE EmployeeCode='956'"))
         Assert.Equal(1, CInt(TestDb.Scalar("SELECT count(*) FROM Documents WHERE EmployeeCode='956'")))
         Assert.Equal("موظف 956", TestDb.Scalar("SELECT EmployeeNameA FROM EmployeesDetails WHERE EmployeeCode='956'"))
