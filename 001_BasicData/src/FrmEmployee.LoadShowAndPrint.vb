@@ -285,11 +285,7 @@ Partial Public Class FrmEmployee
 
     Private Sub SetLogImage(ByVal imagePath As String)
         Dim oldImage As Image = PCBLog.Image
-        Using fs As New IO.FileStream(imagePath, IO.FileMode.Open, IO.FileAccess.Read)
-            Using img As Image = Image.FromStream(fs)
-                PCBLog.Image = New Bitmap(img)
-            End Using
-        End Using
+        PCBLog.Image = Classes.ClsCommonFunctions.ReadImage(imagePath)
         If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 

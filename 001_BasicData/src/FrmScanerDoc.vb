@@ -124,11 +124,7 @@ Public Class FrmScanerDoc
 
     Private Sub SetBackgroundImage(ByVal fileName As String)
         Dim oldImage As Image = pictureBox1.BackgroundImage
-        Using stream As New FileStream(fileName, FileMode.Open, FileAccess.Read)
-            Using loaded As Image = Image.FromStream(stream)
-                pictureBox1.BackgroundImage = New Bitmap(loaded)
-            End Using
-        End Using
+        pictureBox1.BackgroundImage = Classes.ClsCommonFunctions.ReadImage(fileName)
         If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 

@@ -32,6 +32,15 @@ Public Class ClsCommonFunctions
 
     End Function
 
+    ' A copy of the image in the file, which is closed again, so the file can be copied over or deleted.
+    Public Shared Function ReadImage(ByVal fileName As String) As Image
+        Using stream As New FileStream(fileName, FileMode.Open, FileAccess.Read)
+            Using loaded As Image = Image.FromStream(stream)
+                Return New Bitmap(loaded)
+            End Using
+        End Using
+    End Function
+
 #End Region
 
 End Class
