@@ -98,8 +98,9 @@ Public Class NullableDateTimePicker
     ''' </summary>
     Public Function GetDateN(DataN As Date, TypeD As String)
         Dim DateN = DataN
-        ' Gregorian is used only when Val of the setting is 0; any other number selects Hijri.
-        If Val(CalendarHelper.GetEnter2("SettingSystemHR", "TypeCalendarNo")) = 0 Then
+        ' Gregorian is used when Val of the setting is 0; any other number selects Hijri, unless the
+        ' date's year is below 1700: it holds a Hijri date already and is shown as it is.
+        If Val(CalendarHelper.GetEnter2("SettingSystemHR", "TypeCalendarNo")) = 0 OrElse DateN.Year < 1700 Then
             Dim gd As System.Globalization.CultureInfo = New System.Globalization.CultureInfo("en-US")
             If TypeD = "Y" Then
                 GetDateN = DateN.ToString("yyyy", gd)
@@ -200,7 +201,7 @@ Public Class NullableDateTimePicker
                     If Val(TxtYear.Text) > 1700 Then
 
                     Else
-                        Dim Da As Date
+                        Dim Da As String
                         Try
                             Dim DateN As String = TxtYear.Text & "/" & TxtMonth.Text & "/" & TxtDay.Text
                             Da = CalendarHelper.GetDate(System.DateTime.ParseExact(DateN, "yyyy/MM/dd", System.Globalization.DateTimeFormatInfo.InvariantInfo))

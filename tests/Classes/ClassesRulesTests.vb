@@ -31,6 +31,26 @@ Public Class ClassesRulesTests
     End Sub
 
     <Fact>
+    Public Sub DatePickerTakesAHijriDateInEitherCalendarSetting()
+        TestDb.Use()
+        Using f As New Form, p As New NullableDateTimePicker
+            f.Controls.Add(p) : f.Show() : Dialogs.Pump()
+            Dim Box = Function(n As String) p.Controls.Find(n, True)(0)
+            ' Gregorian setting: a Hijri year typed in the boxes turns into its Gregorian date.
+            Box("TxtDay").Text = "15" : Box("TxtMonth").Text = "06" : Box("TxtYear").Text = "1445"
+            Assert.Equal(New Date(1445, 6, 15, New Globalization.UmAlQuraCalendar).ToString("yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture), p.Text)
+            ' Hijri setting: a Hijri date stays as it is, and the boxes show it.
+            TestDb.Scalar("UPDATE SettingSystemHR SET TypeCalendarNo=1")
+            Try
+                p.Text = "1445/06/15"
+                Assert.Equal({"1445/06/15", "1445", "06", "15"}, {p.Text, Box("TxtYear").Text, Box("TxtMonth").Text, Box("TxtDay").Text})
+            Finally
+                TestDb.Scalar("UPDATE SettingSystemHR SET TypeCalendarNo=0")
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EncryptionRoundTrip()
         Dim Stored As String = ClsEncr_Descr.Encrypt("sa-Pässword")
         Assert.NotEqual("sa-Pässword", Stored)
