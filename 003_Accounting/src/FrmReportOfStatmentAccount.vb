@@ -61,7 +61,7 @@ Public Class FrmReportOfStatmentAccount
             cmd.Parameters.AddWithValue("@AccID", TxtMainAccountNo.Text)
             cmd.Parameters.AddWithValue("@FromDate", DTFrom.Text)
             cmd.Parameters.AddWithValue("@ToDate", DTTo.Text)
-            cmd.Parameters.AddWithValue("@BranchID", BranchID)
+            cmd.Parameters.AddWithValue("@BranchID", CmbBranchName.SelectedValue)
             cmd.Parameters.AddWithValue("@FinancialID", FinancialID)
             ' F selects the query. An unknown key leaves CommandText empty, so ExecuteReader fails
             ' and the caught error returns "0".

@@ -33,6 +33,7 @@ Public Class AccountingTests
         TestDb.Scalar("DELETE FROM EmployeesDetails WHERE EmployeeCode='T1'")
         TestDb.Scalar("DELETE FROM TreeAccount WHERE AccID IN (9100, 9101)")
         TestDb.Scalar("DELETE FROM UserDataPermissionHR WHERE UserID=92")
+        TestDb.Scalar("DELETE FROM BranchsAndWarehouse WHERE BWCode=92")
         TestDb.Scalar("UPDATE MainAccCompanyHR SET AccountID='0' WHERE AccountValue IN (20, 25)")
     End Sub
 
@@ -207,8 +208,8 @@ Public Class AccountingTests
         Assert.Equal(0.0, CDbl(TestDb.Scalar("SELECT SUM(DebitLocal)-SUM(CreditLocal) FROM ViewMovementsEntry WHERE DocNo=@p0 AND GaneralType=101", No)))
     End Sub
 
-    Private Sub AddMovement(MoveID As Integer, DaysAgo As Integer, Debit As Double, Credit As Double)
-        TestDb.Scalar("INSERT INTO MoveGaid (MoveID, MoveCode, BranchID, DateGr, FinancialID, DateHi) VALUES (@p0, @p0, 1, @p1, 1, @p1)", MoveID, Day(DaysAgo))
+    Private Sub AddMovement(MoveID As Integer, DaysAgo As Integer, Debit As Double, Credit As Double, Optional Branch As Integer = 1)
+        TestDb.Scalar("INSERT INTO MoveGaid (MoveID, MoveCode, BranchID, DateGr, FinancialID, DateHi) VALUES (@p0, @p0, @p2, @p1, 1, @p1)", MoveID, Day(DaysAgo), Branch)
         TestDb.Scalar("INSERT INTO MoveGaidDetails (MovementID, AccID, DocNo, DateGr, Details, DebitLocal, CreditLocal, GaneralType, DateHi, CostCenterID) VALUES (@p0, '9103', @p0, @p1, 'Test', @p2, @p3, 106, @p1, 0)", MoveID, Day(DaysAgo), Debit, Credit)
     End Sub
 
@@ -222,6 +223,8 @@ Public Class AccountingTests
         AddMovement(9900, 20, 100, 0)
         AddMovement(9901, 5, 500, 0)
         AddMovement(9902, 2, 0, 200)
+        TestDb.Scalar("INSERT INTO BranchsAndWarehouse (BWCode, BWBrWaName, BWBrWaNameEng, BWType) VALUES (92, 'Test branch', 'Test branch', 0)")
+        AddMovement(9903, 3, 70, 0, 92)
         Using d As New Dialogs(), f As New FrmReportOfStatmentAccount
             f.Show() : Dialogs.Pump()
             Ctl(Of DateTimePicker)(f, "DTFrom").Value = Today.AddDays(-10)
@@ -250,6 +253,13 @@ Public Class AccountingTests
                 Assert.Equal({500.0, 0.0}, {CDbl(Printed(0)("DebitLocal")), CDbl(Printed(1)("DebitLocal"))})
                 Assert.Equal(6, Printed.Count)
             End Using
+
+            ' Another branch's statement: its lines and its totals are that branch's.
+            Ctl(Of ComboBox)(f, "CmbBranchName").SelectedValue = "92"
+            Ctl(Of Button)(f, "BtnShow").PerformClick()
+            Rows = Ctl(Of DataGridView)(f, "DGVINVOICE").Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToList()
+            Assert.Equal({70.0, 0, 70}, Cells(Rows(0), "DebitLocal", "CreditLocal", "BalN"))
+            Assert.Equal({70.0, 0, 70}, Cells(Rows(2), "DebitLocal", "CreditLocal", "Bal"))
         End Using
     End Sub
 End Class
