@@ -149,7 +149,7 @@ Public Class FrmCompanyDoucment
             TxtOrderNo.Focus()
             Validations = False
             Exit Function
-        ElseIf Not (CmbTypeLeave.SelectedValue Is Nothing Or CmbTypeLeave.Text.Trim <> "") Then
+        ElseIf Not (CmbTypeLeave.SelectedValue IsNot Nothing Or CmbTypeLeave.Text.Trim <> "") Then
             CmbTypeLeave.Focus()
             Validations = False
             Exit Function

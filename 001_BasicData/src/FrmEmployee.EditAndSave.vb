@@ -366,6 +366,7 @@ Partial Public Class FrmEmployee
                 Beep()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         COMSave.Dispose()
         ConSave.Close()

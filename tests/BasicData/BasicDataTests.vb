@@ -502,9 +502,14 @@ Public Class BasicDataTests
         Using d As New Dialogs(), f As New FrmCompanyDoucment
             f.Show() : Dialogs.Pump()
             Click(f, "BtnNew")
-            Ctl(Of ComboBox)(f, "CmbTypeLeave").Text = "Commercial register"
             Ctl(Of TextBox)(f, "TxtOrderNo").Text = "4030"
             Ctl(Of TextBox)(f, "TxtAddress").Text = "Riyadh"
+            ' Without a type nothing is saved (the type box takes the focus, no message).
+            Ctl(Of Classes.NullableDateTimePicker)(f, "DTLeaveStart").Text = "2024/01/01"
+            Ctl(Of Classes.NullableDateTimePicker)(f, "DTPLeaveEnd").Text = Ends
+            Click(f, "BtnSave")
+            Assert.Equal(0, CInt(TestDb.Scalar("SELECT count(*) FROM RecordsCompany WHERE RecordNo='4030'")))
+            Ctl(Of ComboBox)(f, "CmbTypeLeave").Text = "Commercial register"
             Ctl(Of Classes.NullableDateTimePicker)(f, "DTLeaveStart").Text = Ends
             Ctl(Of Classes.NullableDateTimePicker)(f, "DTPLeaveEnd").Text = "2024/01/01"
             Click(f, "BtnSave")
@@ -683,8 +688,14 @@ Public Class BasicDataTests
                 Click(f, "BtnBrowse4")
                 Click(f, "BtnSave")
                 Assert.Empty(d.Messages)
+                Assert.NotNull(Ctl(Of PictureBox)(f, "PCBLog").Image)
+                ' A photo file gone before the save: the user is told that the record wasn't saved.
+                Click(f, "BtnEdit")
+                Click(f, "BtnCamra")
+                IO.File.Delete(Photo)
+                Click(f, "BtnSave")
+                Assert.Single(d.Messages)
             End Using
-            Assert.NotNull(Ctl(Of PictureBox)(f, "PCBLog").Image)
         Finally
             f.Close()
         End Try
