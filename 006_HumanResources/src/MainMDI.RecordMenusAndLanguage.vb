@@ -503,9 +503,8 @@ Partial Public Class MainMDI
         Clsmain.Setvalues(Sqlconstring, UserLoginID, BranchID, FinicailID, FYear, currentLanguage)
         FileManager.Setvalues(Sqlconstring, UserLoginID, BranchID, FinicailID, FYear, currentLanguage, DBName, DbPath, AppTyp, UserIdRemote, UserPasswordRemote)
         BasicData.Setvalues(Sqlconstring, UserLoginID, BranchID, FYear, currentLanguage, FinicailID)
-        ' Report is passed the text of the TsBranchName label, not BranchID, so it depends on what
-        ' that label shows when this runs.
-        Report.Setvalues(Sqlconstring, UserLoginID, BranchID, FinicailID, FYear, TsBranchName.Text)
+        ' Report is passed the branch's name (the one TsBranchNameR shows), printed in the reports' header.
+        Report.Setvalues(Sqlconstring, UserLoginID, BranchID, FinicailID, FYear, Clsmain.GetEnter6("BranchsAndWarehouse", "BWBrWaName", "BWCode", BranchID, "BWType", 0))
         Setting.Setvalues(Sqlconstring, UserLoginID, BranchID, FYear, currentLanguage, DBName, DbPath, AppTyp, UserIdRemote, UserPasswordRemote)
         Account.Setvalues(Sqlconstring, UserLoginID, BranchID, FinicailID, FYear, currentLanguage)
     End Sub
@@ -538,7 +537,6 @@ Partial Public Class MainMDI
         ' since the rebuilt menu items carry only their designer state.
         PermissionString = Clsmain.GetEnter6("UserDataPermissionHR", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
         SetThisFormPermissions()
-        ' Runs after the labels are refilled because Report.Setvalues reads TsBranchName.Text.
         SetModuleValues()
         AppStatus()
         ' One timestamp feeds both labels, so the Gregorian and Hijri dates always describe the

@@ -89,6 +89,8 @@ Public Class HumanResourcesTests
                     If Part <> "Human_Resources.ModInventory_Account" Then Assert.Contains("Initial Catalog=" & TestDb.Name, Session(Asm, Part, "SqlConstring").ToString)
                 Next
                 Assert.Equal("en-Us", Session(GetType(ClsClasses).Assembly, "Classes.ModClasses", "currentLanguage"))
+                ' The reports' header names the branch logged in to.
+                Assert.Equal(TestDb.Scalar("SELECT BWBrWaName FROM BranchsAndWarehouse WHERE BWCode=@p0", TestDb.BranchID), Session(GetType(Reports.ClsReport).Assembly, "Reports.ModReports", "NamBranch"))
                 ' The login is logged and the user is marked as logged in; the status bar names the user; demo title.
                 Assert.Equal(1, CInt(TestDb.Scalar("SELECT StatsUser FROM UsersLogin WHERE UserID=@p0", TestDb.UserID)))
                 Dim Status = Ctl(Of StatusStrip)(Main, "StatusStrip")
@@ -220,6 +222,7 @@ Public Class HumanResourcesTests
                 Dim HR = GetType(MainMDI).Assembly.GetType("Human_Resources.ModInventory_Account")
                 Assert.Equal("ar-Sa", HR.GetField("currentLanguage").GetValue(Nothing))
                 Assert.Equal("ar-Sa", Session(GetType(ClsClasses).Assembly, "Classes.ModClasses", "currentLanguage"))
+                Assert.Equal(TestDb.Scalar("SELECT BWBrWaName FROM BranchsAndWarehouse WHERE BWCode=@p0", TestDb.BranchID), Session(GetType(Reports.ClsReport).Assembly, "Reports.ModReports", "NamBranch"))
                 Dim NewMenu = Ctl(Of MenuStrip)(Main, "MenuStrip1")
                 Assert.NotSame(OldMenu, NewMenu)
                 Assert.Empty(Main.MdiChildren)
