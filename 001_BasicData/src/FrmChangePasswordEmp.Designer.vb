@@ -48,6 +48,7 @@ Partial Class FrmChangePasswordEmp
         Me.TxtConfirmPassword.BackColor = System.Drawing.Color.LightYellow
         Me.TxtConfirmPassword.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TxtConfirmPassword.ForeColor = System.Drawing.Color.Navy
+        Me.TxtConfirmPassword.MaxLength = 20
         Me.TxtConfirmPassword.Name = "TxtConfirmPassword"
         '
         'Label2
@@ -64,6 +65,7 @@ Partial Class FrmChangePasswordEmp
         Me.TxtPassword.BackColor = System.Drawing.Color.LightYellow
         Me.TxtPassword.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TxtPassword.ForeColor = System.Drawing.Color.Navy
+        Me.TxtPassword.MaxLength = 20
         Me.TxtPassword.Name = "TxtPassword"
         '
         'TxtUserArb

@@ -429,6 +429,7 @@ Partial Class FrmEmployee
         Me.Label25.Text = "Password"
         'TxtPassword
         Me.TxtPassword.Location = New System.Drawing.Point(183, 315)
+        Me.TxtPassword.MaxLength = 20
         Me.TxtPassword.Name = "TxtPassword"
         Me.TxtPassword.Size = New System.Drawing.Size(180, 20)
         Me.TxtPassword.TabIndex = 23
