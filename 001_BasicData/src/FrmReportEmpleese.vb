@@ -176,6 +176,7 @@ Public Class FrmReportEmpleese
 				rprt.Load(OrderReportPath)
 				rprt.SetDataSource(Ds)
 				rprt.PrintToPrinter(1, True, 0, 0)
+				rprt.Dispose()
 				Conn.Close()
 			Next
         Catch ex As Exception

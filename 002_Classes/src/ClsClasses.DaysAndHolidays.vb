@@ -168,8 +168,7 @@ Partial Public Class ClsClasses
 
     End Function
     Function SAVERECORD(ByVal EmpID As String, ByVal DataIN As String, ByVal TimeIn As String, ByVal TypeAtt As Integer)
-        ' As with the action log, errors are swallowed, so a missing attendance row gives no
-        ' signal.
+        ' An attendance row that can't be written is reported with the error's message.
         Try
             Dim cn As New SqlConnection
             cn.ConnectionString = SqlConstring
@@ -209,14 +208,14 @@ Partial Public Class ClsClasses
                 End If
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, GetMsg("HeaderRepN"))
             End Try
 
-            ' Runs even when the insert fails, because the inner Try swallows the error.
+            ' Runs even when the insert fails, because the inner Try catches the error.
             cmdInsert.Dispose()
             cn.Close()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, GetMsg("HeaderRepN"))
         End Try
     End Function
 

@@ -447,9 +447,9 @@ Partial Public Class ClsClasses
     Public Function ConvertDateCalendarG(ByVal dt As Date) As String
         Try
             Dim miDate As Date = dt
-            ' Setting 1 formats with the en-US Gregorian calendar. Otherwise the date is formatted
-            ' with the ar-SA culture's default calendar.
-            If Val(GetEnter2("SettingSystemHR", "TypeCalendarNo")) = 1 Then
+            ' Setting 0 (Gregorian, as GetDate reads it) formats with the en-US Gregorian calendar.
+            ' Otherwise the date is formatted with the ar-SA culture's default calendar.
+            If Val(GetEnter2("SettingSystemHR", "TypeCalendarNo")) = 0 Then
                 Dim myCIintl As New CultureInfo("en-US")
                 ConvertDateCalendarG = (dt.ToString("yyyy/MM/dd", myCIintl))
             Else
